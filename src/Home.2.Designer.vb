@@ -1,0 +1,61 @@
+Partial Class Home
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents reception As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents MasterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExistToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReceptionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PatientEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LabTechnicianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DropDownListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AreaLocalityToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents optometrist As System.Windows.Forms.ToolStripButton
+    Friend WithEvents doctor As System.Windows.Forms.ToolStripButton
+    Friend WithEvents otcounselling As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ot As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PlanOfSurgeryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SystemInformationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PDFMargeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PDFJoinerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalculatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripProgressBar1 As System.Windows.Forms.ToolStripProgressBar
+
+    Friend WithEvents dashboard As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents optical As System.Windows.Forms.ToolStripButton
+    Friend WithEvents billing As System.Windows.Forms.ToolStripButton
+    Friend WithEvents InventoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddEmailListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents submitdailyreport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents showreport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PharmacyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DrugsListToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpticalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MiscellaneousToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddMiscellaneousItemsListToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseMiscellaneousItemsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DrugsManufacturerCompanyListToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EmployeeAttendanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ServiceListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PatientTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DrugsStockBalanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DrugsPriceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DrugsUseWithPackagesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseDrugsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetTableIDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LensToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddLensToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddLensDiopterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LensStockEntryToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LensPriceListToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+End Class

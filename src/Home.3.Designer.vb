@@ -1,0 +1,55 @@
+Partial Class Home
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PurchaseLensToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddFrameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OTStatusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdministrationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UserManagmentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RoleManagmentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WebsiteContentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BlogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContentCategoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BlogCategoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BlogToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrameFilterOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrameStockEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FramePriceListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseFrameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PatientFollowupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToDoListAssignATaskToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DailyTimesheetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MeetingDetailsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HindiTypingTutorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BengaliTypingTutorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MiscellaneousItemPriceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpSupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SuggestionFeedbackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents accounts As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccountHeadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CodeGroupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExpensesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DailyExpensesRecordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DailyExpensesListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExpensesToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsuranceTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsuranceCompanyListsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PatientInsuranceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsurancePolicyTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaleProductsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SeeReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SyncDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Release10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DashboardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PaymentModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReceiveDueAmountToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SurgicalProcedureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InventoryToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PharmacyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,885 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmBalanceSheet
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmBalanceSheet))
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.Panel4 = New System.Windows.Forms.Panel
+        Me.lv_t_balance = New System.Windows.Forms.ListView
+        Me.Panel3 = New System.Windows.Forms.Panel
+        Me.Label12 = New System.Windows.Forms.Label
+        Me.Label19 = New System.Windows.Forms.Label
+        Me.btn_Link = New System.Windows.Forms.GroupBox
+        Me.Label14 = New System.Windows.Forms.Label
+        Me.cmbMode = New System.Windows.Forms.ComboBox
+        Me.cmbPaymentMode = New System.Windows.Forms.ComboBox
+        Me.dtpPaymentDate = New System.Windows.Forms.DateTimePicker
+        Me.txtRemarks = New System.Windows.Forms.TextBox
+        Me.txtNarration = New System.Windows.Forms.TextBox
+        Me.txtBalance = New System.Windows.Forms.TextBox
+        Me.txtCreditAmount = New System.Windows.Forms.TextBox
+        Me.txtDue = New System.Windows.Forms.TextBox
+        Me.txtAdvance = New System.Windows.Forms.TextBox
+        Me.txtPatientName = New System.Windows.Forms.TextBox
+        Me.txtInvoiceNo = New System.Windows.Forms.TextBox
+        Me.Label23 = New System.Windows.Forms.Label
+        Me.txtMrdNo = New System.Windows.Forms.TextBox
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.txtBillAmount = New System.Windows.Forms.TextBox
+        Me.txtRecordID = New System.Windows.Forms.TextBox
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.Label15 = New System.Windows.Forms.Label
+        Me.Label16 = New System.Windows.Forms.Label
+        Me.Label25 = New System.Windows.Forms.Label
+        Me.Label8 = New System.Windows.Forms.Label
+        Me.Label17 = New System.Windows.Forms.Label
+        Me.Label13 = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label24 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.label11 = New System.Windows.Forms.Label
+        Me.toolStrip1 = New System.Windows.Forms.ToolStrip
+        Me.btn_Add = New System.Windows.Forms.ToolStripButton
+        Me.side1 = New System.Windows.Forms.ToolStripSeparator
+        Me.btn_Edit = New System.Windows.Forms.ToolStripButton
+        Me.side2 = New System.Windows.Forms.ToolStripSeparator
+        Me.btn_Delete = New System.Windows.Forms.ToolStripButton
+        Me.side3 = New System.Windows.Forms.ToolStripSeparator
+        Me.btn_Refresh = New System.Windows.Forms.ToolStripButton
+        Me.side4 = New System.Windows.Forms.ToolStripSeparator
+        Me.btn_Cancel = New System.Windows.Forms.ToolStripButton
+        Me.toolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator
+        Me.btn_close = New System.Windows.Forms.ToolStripButton
+        Me.panel2 = New System.Windows.Forms.Panel
+        Me.label9 = New System.Windows.Forms.Label
+        Me.lbl_Mode = New System.Windows.Forms.Label
+        Me.label7 = New System.Windows.Forms.Label
+        Me.label6 = New System.Windows.Forms.Label
+        Me.label3 = New System.Windows.Forms.Label
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Panel5 = New System.Windows.Forms.Panel
+        Me.lv_t_billing_items = New System.Windows.Forms.ListView
+        Me.Panel9 = New System.Windows.Forms.Panel
+        Me.Label18 = New System.Windows.Forms.Label
+        Me.Label22 = New System.Windows.Forms.Label
+        Me.Panel8 = New System.Windows.Forms.Panel
+        Me.txtRecordNo = New System.Windows.Forms.TextBox
+        Me.lv_DueLists = New System.Windows.Forms.ListView
+        Me.Panel6 = New System.Windows.Forms.Panel
+        Me.Label20 = New System.Windows.Forms.Label
+        Me.Label21 = New System.Windows.Forms.Label
+        Me.err1 = New System.Windows.Forms.ErrorProvider(Me.components)
+        Me.Panel1.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.btn_Link.SuspendLayout()
+        Me.toolStrip1.SuspendLayout()
+        Me.panel2.SuspendLayout()
+        Me.Panel5.SuspendLayout()
+        Me.Panel9.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        CType(Me.err1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.AliceBlue
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.Panel4)
+        Me.Panel1.Controls.Add(Me.Panel3)
+        Me.Panel1.Controls.Add(Me.btn_Link)
+        Me.Panel1.Controls.Add(Me.toolStrip1)
+        Me.Panel1.Controls.Add(Me.panel2)
+        Me.Panel1.Location = New System.Drawing.Point(12, 12)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(758, 533)
+        Me.Panel1.TabIndex = 31
+        '
+        'Panel4
+        '
+        Me.Panel4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Panel4.Controls.Add(Me.lv_t_balance)
+        Me.Panel4.Location = New System.Drawing.Point(3, 308)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(750, 220)
+        Me.Panel4.TabIndex = 35
+        '
+        'lv_t_balance
+        '
+        Me.lv_t_balance.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lv_t_balance.FullRowSelect = True
+        Me.lv_t_balance.GridLines = True
+        Me.lv_t_balance.Location = New System.Drawing.Point(9, 8)
+        Me.lv_t_balance.Name = "lv_t_balance"
+        Me.lv_t_balance.Size = New System.Drawing.Size(732, 209)
+        Me.lv_t_balance.TabIndex = 1
+        Me.lv_t_balance.UseCompatibleStateImageBehavior = False
+        Me.lv_t_balance.View = System.Windows.Forms.View.Details
+        '
+        'Panel3
+        '
+        Me.Panel3.BackgroundImage = My.Resources.Resources.title_form
+        Me.Panel3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Panel3.Controls.Add(Me.Label12)
+        Me.Panel3.Controls.Add(Me.Label19)
+        Me.Panel3.Location = New System.Drawing.Point(3, 258)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(750, 44)
+        Me.Panel3.TabIndex = 34
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.Label12.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label12.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label12.Location = New System.Drawing.Point(8, 6)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(51, 18)
+        Me.Label12.TabIndex = 4
+        Me.Label12.Text = "View"
+        '
+        'Label19
+        '
+        Me.Label19.AutoSize = True
+        Me.Label19.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.Label19.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label19.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label19.Location = New System.Drawing.Point(9, 26)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(264, 13)
+        Me.Label19.TabIndex = 3
+        Me.Label19.Text = "View Records With Selected Invoice No."
+        '
+        'btn_Link
+        '
+        Me.btn_Link.BackColor = System.Drawing.Color.Transparent
+        Me.btn_Link.Controls.Add(Me.Label14)
+        Me.btn_Link.Controls.Add(Me.cmbMode)
+        Me.btn_Link.Controls.Add(Me.cmbPaymentMode)
+        Me.btn_Link.Controls.Add(Me.dtpPaymentDate)
+        Me.btn_Link.Controls.Add(Me.txtRemarks)
+        Me.btn_Link.Controls.Add(Me.txtNarration)
+        Me.btn_Link.Controls.Add(Me.txtBalance)
+        Me.btn_Link.Controls.Add(Me.txtCreditAmount)
+        Me.btn_Link.Controls.Add(Me.txtDue)
+        Me.btn_Link.Controls.Add(Me.txtAdvance)
+        Me.btn_Link.Controls.Add(Me.txtPatientName)
+        Me.btn_Link.Controls.Add(Me.txtInvoiceNo)
+        Me.btn_Link.Controls.Add(Me.Label23)
+        Me.btn_Link.Controls.Add(Me.txtMrdNo)
+        Me.btn_Link.Controls.Add(Me.Label10)
+        Me.btn_Link.Controls.Add(Me.txtBillAmount)
+        Me.btn_Link.Controls.Add(Me.txtRecordID)
+        Me.btn_Link.Controls.Add(Me.Label5)
+        Me.btn_Link.Controls.Add(Me.Label15)
+        Me.btn_Link.Controls.Add(Me.Label16)
+        Me.btn_Link.Controls.Add(Me.Label25)
+        Me.btn_Link.Controls.Add(Me.Label8)
+        Me.btn_Link.Controls.Add(Me.Label17)
+        Me.btn_Link.Controls.Add(Me.Label13)
+        Me.btn_Link.Controls.Add(Me.Label2)
+        Me.btn_Link.Controls.Add(Me.Label24)
+        Me.btn_Link.Controls.Add(Me.Label1)
+        Me.btn_Link.Controls.Add(Me.label11)
+        Me.btn_Link.Location = New System.Drawing.Point(3, 84)
+        Me.btn_Link.Name = "btn_Link"
+        Me.btn_Link.Size = New System.Drawing.Size(750, 168)
+        Me.btn_Link.TabIndex = 33
+        Me.btn_Link.TabStop = False
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label14.Location = New System.Drawing.Point(97, 15)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(34, 13)
+        Me.Label14.TabIndex = 16
+        Me.Label14.Text = "Date"
+        '
+        'cmbMode
+        '
+        Me.cmbMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbMode.Enabled = False
+        Me.cmbMode.FormattingEnabled = True
+        Me.cmbMode.Items.AddRange(New Object() {"", "Receive", "Return"})
+        Me.cmbMode.Location = New System.Drawing.Point(203, 76)
+        Me.cmbMode.Name = "cmbMode"
+        Me.cmbMode.Size = New System.Drawing.Size(80, 21)
+        Me.cmbMode.TabIndex = 36
+        '
+        'cmbPaymentMode
+        '
+        Me.cmbPaymentMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbPaymentMode.FormattingEnabled = True
+        Me.cmbPaymentMode.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.cmbPaymentMode.Location = New System.Drawing.Point(443, 78)
+        Me.cmbPaymentMode.Name = "cmbPaymentMode"
+        Me.cmbPaymentMode.Size = New System.Drawing.Size(138, 21)
+        Me.cmbPaymentMode.TabIndex = 36
+        '
+        'dtpPaymentDate
+        '
+        Me.dtpPaymentDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpPaymentDate.Location = New System.Drawing.Point(82, 30)
+        Me.dtpPaymentDate.Name = "dtpPaymentDate"
+        Me.dtpPaymentDate.Size = New System.Drawing.Size(115, 20)
+        Me.dtpPaymentDate.TabIndex = 15
+        Me.dtpPaymentDate.TabStop = False
+        '
+        'txtRemarks
+        '
+        Me.txtRemarks.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtRemarks.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtRemarks.Location = New System.Drawing.Point(11, 127)
+        Me.txtRemarks.Name = "txtRemarks"
+        Me.txtRemarks.Size = New System.Drawing.Size(733, 22)
+        Me.txtRemarks.TabIndex = 7
+        '
+        'txtNarration
+        '
+        Me.txtNarration.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtNarration.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtNarration.Location = New System.Drawing.Point(587, 76)
+        Me.txtNarration.Name = "txtNarration"
+        Me.txtNarration.Size = New System.Drawing.Size(157, 22)
+        Me.txtNarration.TabIndex = 0
+        '
+        'txtBalance
+        '
+        Me.txtBalance.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtBalance.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtBalance.Location = New System.Drawing.Point(365, 76)
+        Me.txtBalance.Name = "txtBalance"
+        Me.txtBalance.ReadOnly = True
+        Me.txtBalance.Size = New System.Drawing.Size(73, 22)
+        Me.txtBalance.TabIndex = 0
+        '
+        'txtCreditAmount
+        '
+        Me.txtCreditAmount.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtCreditAmount.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCreditAmount.Location = New System.Drawing.Point(289, 76)
+        Me.txtCreditAmount.Name = "txtCreditAmount"
+        Me.txtCreditAmount.Size = New System.Drawing.Size(70, 22)
+        Me.txtCreditAmount.TabIndex = 0
+        '
+        'txtDue
+        '
+        Me.txtDue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtDue.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDue.Location = New System.Drawing.Point(82, 77)
+        Me.txtDue.Name = "txtDue"
+        Me.txtDue.ReadOnly = True
+        Me.txtDue.Size = New System.Drawing.Size(115, 22)
+        Me.txtDue.TabIndex = 0
+        '
+        'txtAdvance
+        '
+        Me.txtAdvance.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtAdvance.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtAdvance.Location = New System.Drawing.Point(11, 77)
+        Me.txtAdvance.Name = "txtAdvance"
+        Me.txtAdvance.ReadOnly = True
+        Me.txtAdvance.Size = New System.Drawing.Size(65, 22)
+        Me.txtAdvance.TabIndex = 0
+        '
+        'txtPatientName
+        '
+        Me.txtPatientName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtPatientName.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtPatientName.Location = New System.Drawing.Point(443, 28)
+        Me.txtPatientName.Name = "txtPatientName"
+        Me.txtPatientName.ReadOnly = True
+        Me.txtPatientName.Size = New System.Drawing.Size(204, 22)
+        Me.txtPatientName.TabIndex = 14
+        '
+        'txtInvoiceNo
+        '
+        Me.txtInvoiceNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtInvoiceNo.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtInvoiceNo.Location = New System.Drawing.Point(323, 28)
+        Me.txtInvoiceNo.Name = "txtInvoiceNo"
+        Me.txtInvoiceNo.Size = New System.Drawing.Size(114, 22)
+        Me.txtInvoiceNo.TabIndex = 14
+        '
+        'Label23
+        '
+        Me.Label23.AutoSize = True
+        Me.Label23.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label23.Location = New System.Drawing.Point(204, 60)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(37, 13)
+        Me.Label23.TabIndex = 7
+        Me.Label23.Text = "Mode"
+        '
+        'txtMrdNo
+        '
+        Me.txtMrdNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtMrdNo.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtMrdNo.Location = New System.Drawing.Point(203, 28)
+        Me.txtMrdNo.Name = "txtMrdNo"
+        Me.txtMrdNo.ReadOnly = True
+        Me.txtMrdNo.Size = New System.Drawing.Size(114, 22)
+        Me.txtMrdNo.TabIndex = 14
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label10.Location = New System.Drawing.Point(444, 62)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(91, 13)
+        Me.Label10.TabIndex = 7
+        Me.Label10.Text = "Payment Mode"
+        '
+        'txtBillAmount
+        '
+        Me.txtBillAmount.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtBillAmount.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtBillAmount.Location = New System.Drawing.Point(653, 28)
+        Me.txtBillAmount.Name = "txtBillAmount"
+        Me.txtBillAmount.ReadOnly = True
+        Me.txtBillAmount.Size = New System.Drawing.Size(91, 22)
+        Me.txtBillAmount.TabIndex = 14
+        '
+        'txtRecordID
+        '
+        Me.txtRecordID.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtRecordID.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtRecordID.Location = New System.Drawing.Point(11, 30)
+        Me.txtRecordID.Name = "txtRecordID"
+        Me.txtRecordID.ReadOnly = True
+        Me.txtRecordID.Size = New System.Drawing.Size(65, 22)
+        Me.txtRecordID.TabIndex = 14
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.Location = New System.Drawing.Point(12, 111)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(58, 13)
+        Me.Label5.TabIndex = 7
+        Me.Label5.Text = "Remarks"
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label15.Location = New System.Drawing.Point(443, 12)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(83, 13)
+        Me.Label15.TabIndex = 7
+        Me.Label15.Text = "Patient Name"
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label16.Location = New System.Drawing.Point(323, 12)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(68, 13)
+        Me.Label16.TabIndex = 7
+        Me.Label16.Text = "Invoice No"
+        '
+        'Label25
+        '
+        Me.Label25.AutoSize = True
+        Me.Label25.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label25.Location = New System.Drawing.Point(588, 60)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(60, 13)
+        Me.Label25.TabIndex = 7
+        Me.Label25.Text = "Narration"
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label8.Location = New System.Drawing.Point(11, 61)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(56, 13)
+        Me.Label8.TabIndex = 7
+        Me.Label8.Text = "Advance"
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label17.Location = New System.Drawing.Point(365, 60)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(52, 13)
+        Me.Label17.TabIndex = 7
+        Me.Label17.Text = "Balance"
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label13.Location = New System.Drawing.Point(203, 12)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(52, 13)
+        Me.Label13.TabIndex = 7
+        Me.Label13.Text = "MRD No"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(290, 60)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(51, 13)
+        Me.Label2.TabIndex = 7
+        Me.Label2.Text = "Amount"
+        '
+        'Label24
+        '
+        Me.Label24.AutoSize = True
+        Me.Label24.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label24.Location = New System.Drawing.Point(653, 12)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(72, 13)
+        Me.Label24.TabIndex = 7
+        Me.Label24.Text = "Bill Amount"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(83, 61)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(30, 13)
+        Me.Label1.TabIndex = 7
+        Me.Label1.Text = "Due"
+        '
+        'label11
+        '
+        Me.label11.AutoSize = True
+        Me.label11.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label11.Location = New System.Drawing.Point(11, 14)
+        Me.label11.Name = "label11"
+        Me.label11.Size = New System.Drawing.Size(65, 13)
+        Me.label11.TabIndex = 7
+        Me.label11.Text = "Record ID"
+        '
+        'toolStrip1
+        '
+        Me.toolStrip1.ImageScalingSize = New System.Drawing.Size(24, 24)
+        Me.toolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btn_Add, Me.side1, Me.btn_Edit, Me.side2, Me.btn_Delete, Me.side3, Me.btn_Refresh, Me.side4, Me.btn_Cancel, Me.toolStripSeparator7, Me.btn_close})
+        Me.toolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.toolStrip1.Name = "toolStrip1"
+        Me.toolStrip1.Size = New System.Drawing.Size(756, 31)
+        Me.toolStrip1.TabIndex = 0
+        Me.toolStrip1.Text = "toolStrip1"
+        '
+        'btn_Add
+        '
+        Me.btn_Add.Image = CType(resources.GetObject("btn_Add.Image"), System.Drawing.Image)
+        Me.btn_Add.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btn_Add.Name = "btn_Add"
+        Me.btn_Add.Size = New System.Drawing.Size(60, 28)
+        Me.btn_Add.Text = "&Add "
+        '
+        'side1
+        '
+        Me.side1.Name = "side1"
+        Me.side1.Size = New System.Drawing.Size(6, 31)
+        '
+        'btn_Edit
+        '
+        Me.btn_Edit.Image = CType(resources.GetObject("btn_Edit.Image"), System.Drawing.Image)
+        Me.btn_Edit.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btn_Edit.Name = "btn_Edit"
+        Me.btn_Edit.Size = New System.Drawing.Size(55, 28)
+        Me.btn_Edit.Text = "&Edit"
+        '
+        'side2
+        '
+        Me.side2.Name = "side2"
+        Me.side2.Size = New System.Drawing.Size(6, 31)
+        '
+        'btn_Delete
+        '
+        Me.btn_Delete.Image = CType(resources.GetObject("btn_Delete.Image"), System.Drawing.Image)
+        Me.btn_Delete.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btn_Delete.Name = "btn_Delete"
+        Me.btn_Delete.Size = New System.Drawing.Size(68, 28)
+        Me.btn_Delete.Text = "&Delete"
+        Me.btn_Delete.ToolTipText = "Delete"
+        '
+        'side3
+        '
+        Me.side3.Name = "side3"
+        Me.side3.Size = New System.Drawing.Size(6, 31)
+        '
+        'btn_Refresh
+        '
+        Me.btn_Refresh.Image = CType(resources.GetObject("btn_Refresh.Image"), System.Drawing.Image)
+        Me.btn_Refresh.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btn_Refresh.Name = "btn_Refresh"
+        Me.btn_Refresh.Size = New System.Drawing.Size(74, 28)
+        Me.btn_Refresh.Text = "&Refresh"
+        '
+        'side4
+        '
+        Me.side4.Name = "side4"
+        Me.side4.Size = New System.Drawing.Size(6, 31)
+        '
+        'btn_Cancel
+        '
+        Me.btn_Cancel.Image = CType(resources.GetObject("btn_Cancel.Image"), System.Drawing.Image)
+        Me.btn_Cancel.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btn_Cancel.Name = "btn_Cancel"
+        Me.btn_Cancel.Size = New System.Drawing.Size(71, 28)
+        Me.btn_Cancel.Text = "&Cancel"
+        '
+        'toolStripSeparator7
+        '
+        Me.toolStripSeparator7.Name = "toolStripSeparator7"
+        Me.toolStripSeparator7.Size = New System.Drawing.Size(6, 31)
+        '
+        'btn_close
+        '
+        Me.btn_close.Image = CType(resources.GetObject("btn_close.Image"), System.Drawing.Image)
+        Me.btn_close.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btn_close.Name = "btn_close"
+        Me.btn_close.Size = New System.Drawing.Size(64, 28)
+        Me.btn_close.Text = "&Close"
+        '
+        'panel2
+        '
+        Me.panel2.BackgroundImage = My.Resources.Resources.title_form
+        Me.panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.panel2.Controls.Add(Me.label9)
+        Me.panel2.Controls.Add(Me.lbl_Mode)
+        Me.panel2.Controls.Add(Me.label7)
+        Me.panel2.Controls.Add(Me.label6)
+        Me.panel2.Controls.Add(Me.label3)
+        Me.panel2.Controls.Add(Me.Label4)
+        Me.panel2.Location = New System.Drawing.Point(3, 34)
+        Me.panel2.Name = "panel2"
+        Me.panel2.Size = New System.Drawing.Size(750, 44)
+        Me.panel2.TabIndex = 31
+        '
+        'label9
+        '
+        Me.label9.AutoSize = True
+        Me.label9.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.label9.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label9.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.label9.Location = New System.Drawing.Point(8, 23)
+        Me.label9.Name = "label9"
+        Me.label9.Size = New System.Drawing.Size(69, 18)
+        Me.label9.TabIndex = 8
+        Me.label9.Text = "Report"
+        '
+        'lbl_Mode
+        '
+        Me.lbl_Mode.AutoSize = True
+        Me.lbl_Mode.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.lbl_Mode.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_Mode.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.lbl_Mode.Location = New System.Drawing.Point(436, 27)
+        Me.lbl_Mode.Name = "lbl_Mode"
+        Me.lbl_Mode.Size = New System.Drawing.Size(32, 13)
+        Me.lbl_Mode.TabIndex = 7
+        Me.lbl_Mode.Text = "Add"
+        '
+        'label7
+        '
+        Me.label7.AutoSize = True
+        Me.label7.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.label7.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label7.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.label7.Location = New System.Drawing.Point(381, 27)
+        Me.label7.Name = "label7"
+        Me.label7.Size = New System.Drawing.Size(49, 13)
+        Me.label7.TabIndex = 6
+        Me.label7.Text = "Mode :"
+        '
+        'label6
+        '
+        Me.label6.AutoSize = True
+        Me.label6.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.label6.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label6.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.label6.Location = New System.Drawing.Point(362, 25)
+        Me.label6.Name = "label6"
+        Me.label6.Size = New System.Drawing.Size(16, 16)
+        Me.label6.TabIndex = 5
+        Me.label6.Text = "|"
+        '
+        'label3
+        '
+        Me.label3.AutoSize = True
+        Me.label3.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.label3.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label3.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.label3.Location = New System.Drawing.Point(6, 5)
+        Me.label3.Name = "label3"
+        Me.label3.Size = New System.Drawing.Size(132, 18)
+        Me.label3.TabIndex = 4
+        Me.label3.Text = "Due Collection"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.Label4.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label4.Location = New System.Drawing.Point(162, 27)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(181, 13)
+        Me.Label4.TabIndex = 3
+        Me.Label4.Text = "Enter Due Payment Details"
+        '
+        'Panel5
+        '
+        Me.Panel5.BackColor = System.Drawing.Color.AliceBlue
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Controls.Add(Me.lv_t_billing_items)
+        Me.Panel5.Controls.Add(Me.Panel9)
+        Me.Panel5.Controls.Add(Me.Panel8)
+        Me.Panel5.Controls.Add(Me.Panel6)
+        Me.Panel5.Location = New System.Drawing.Point(776, 13)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(450, 532)
+        Me.Panel5.TabIndex = 32
+        '
+        'lv_t_billing_items
+        '
+        Me.lv_t_billing_items.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lv_t_billing_items.Location = New System.Drawing.Point(3, 53)
+        Me.lv_t_billing_items.Name = "lv_t_billing_items"
+        Me.lv_t_billing_items.Size = New System.Drawing.Size(442, 198)
+        Me.lv_t_billing_items.TabIndex = 41
+        Me.lv_t_billing_items.UseCompatibleStateImageBehavior = False
+        '
+        'Panel9
+        '
+        Me.Panel9.BackgroundImage = My.Resources.Resources.title_form
+        Me.Panel9.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Panel9.Controls.Add(Me.Label18)
+        Me.Panel9.Controls.Add(Me.Label22)
+        Me.Panel9.Location = New System.Drawing.Point(3, 257)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(442, 44)
+        Me.Panel9.TabIndex = 40
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.Label18.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label18.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label18.Location = New System.Drawing.Point(60, 26)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(247, 13)
+        Me.Label18.TabIndex = 5
+        Me.Label18.Text = "View Total Transactions With MRD No"
+        '
+        'Label22
+        '
+        Me.Label22.AutoSize = True
+        Me.Label22.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.Label22.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label22.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label22.Location = New System.Drawing.Point(8, 6)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(169, 18)
+        Me.Label22.TabIndex = 4
+        Me.Label22.Text = "View Transactions"
+        '
+        'Panel8
+        '
+        Me.Panel8.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Panel8.Controls.Add(Me.txtRecordNo)
+        Me.Panel8.Controls.Add(Me.lv_DueLists)
+        Me.Panel8.Location = New System.Drawing.Point(3, 307)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(442, 220)
+        Me.Panel8.TabIndex = 39
+        '
+        'txtRecordNo
+        '
+        Me.txtRecordNo.Location = New System.Drawing.Point(484, 186)
+        Me.txtRecordNo.Name = "txtRecordNo"
+        Me.txtRecordNo.Size = New System.Drawing.Size(100, 20)
+        Me.txtRecordNo.TabIndex = 2
+        Me.txtRecordNo.Visible = False
+        '
+        'lv_DueLists
+        '
+        Me.lv_DueLists.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lv_DueLists.FullRowSelect = True
+        Me.lv_DueLists.GridLines = True
+        Me.lv_DueLists.Location = New System.Drawing.Point(9, 8)
+        Me.lv_DueLists.Name = "lv_DueLists"
+        Me.lv_DueLists.Size = New System.Drawing.Size(425, 209)
+        Me.lv_DueLists.TabIndex = 1
+        Me.lv_DueLists.UseCompatibleStateImageBehavior = False
+        Me.lv_DueLists.View = System.Windows.Forms.View.Details
+        '
+        'Panel6
+        '
+        Me.Panel6.BackgroundImage = My.Resources.Resources.title_form
+        Me.Panel6.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Panel6.Controls.Add(Me.Label20)
+        Me.Panel6.Controls.Add(Me.Label21)
+        Me.Panel6.Location = New System.Drawing.Point(3, 3)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(442, 44)
+        Me.Panel6.TabIndex = 35
+        '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.Label20.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label20.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label20.Location = New System.Drawing.Point(8, 6)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(72, 18)
+        Me.Label20.TabIndex = 4
+        Me.Label20.Text = "Invoice"
+        '
+        'Label21
+        '
+        Me.Label21.AutoSize = True
+        Me.Label21.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.Label21.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label21.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label21.Location = New System.Drawing.Point(60, 26)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(52, 13)
+        Me.Label21.TabIndex = 3
+        Me.Label21.Text = "Details"
+        '
+        'err1
+        '
+        Me.err1.ContainerControl = Me
+        '
+        'frmBalanceSheet
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1234, 557)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Panel5)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "frmBalanceSheet"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Due Collection"
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        Me.btn_Link.ResumeLayout(False)
+        Me.btn_Link.PerformLayout()
+        Me.toolStrip1.ResumeLayout(False)
+        Me.toolStrip1.PerformLayout()
+        Me.panel2.ResumeLayout(False)
+        Me.panel2.PerformLayout()
+        Me.Panel5.ResumeLayout(False)
+        Me.Panel9.ResumeLayout(False)
+        Me.Panel9.PerformLayout()
+        Me.Panel8.ResumeLayout(False)
+        Me.Panel8.PerformLayout()
+        Me.Panel6.ResumeLayout(False)
+        Me.Panel6.PerformLayout()
+        CType(Me.err1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Private WithEvents toolStrip1 As System.Windows.Forms.ToolStrip
+    Private WithEvents btn_Add As System.Windows.Forms.ToolStripButton
+    Private WithEvents side1 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents btn_Edit As System.Windows.Forms.ToolStripButton
+    Private WithEvents side2 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents btn_Delete As System.Windows.Forms.ToolStripButton
+    Private WithEvents side3 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents btn_Refresh As System.Windows.Forms.ToolStripButton
+    Private WithEvents side4 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents btn_Cancel As System.Windows.Forms.ToolStripButton
+    Private WithEvents toolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents btn_close As System.Windows.Forms.ToolStripButton
+    Private WithEvents panel2 As System.Windows.Forms.Panel
+    Private WithEvents label9 As System.Windows.Forms.Label
+    Private WithEvents lbl_Mode As System.Windows.Forms.Label
+    Private WithEvents label7 As System.Windows.Forms.Label
+    Private WithEvents label6 As System.Windows.Forms.Label
+    Private WithEvents label3 As System.Windows.Forms.Label
+    Private WithEvents Label4 As System.Windows.Forms.Label
+    Private WithEvents btn_Link As System.Windows.Forms.GroupBox
+    Private WithEvents label11 As System.Windows.Forms.Label
+    Friend WithEvents txtDue As System.Windows.Forms.TextBox
+    Friend WithEvents txtRecordID As System.Windows.Forms.TextBox
+    Private WithEvents Label1 As System.Windows.Forms.Label
+    Private WithEvents Panel3 As System.Windows.Forms.Panel
+    Private WithEvents Label12 As System.Windows.Forms.Label
+    Private WithEvents Label19 As System.Windows.Forms.Label
+    Private WithEvents Panel4 As System.Windows.Forms.Panel
+    Private WithEvents lv_t_balance As System.Windows.Forms.ListView
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Private WithEvents Panel6 As System.Windows.Forms.Panel
+    Private WithEvents Label20 As System.Windows.Forms.Label
+    Private WithEvents Label21 As System.Windows.Forms.Label
+    Private WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents txtRecordNo As System.Windows.Forms.TextBox
+    Private WithEvents lv_DueLists As System.Windows.Forms.ListView
+    Friend WithEvents txtRemarks As System.Windows.Forms.TextBox
+    Private WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtAdvance As System.Windows.Forms.TextBox
+    Private WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents err1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents txtMrdNo As System.Windows.Forms.TextBox
+    Private WithEvents Label13 As System.Windows.Forms.Label
+    Private WithEvents Label14 As System.Windows.Forms.Label
+    Private WithEvents dtpPaymentDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtPatientName As System.Windows.Forms.TextBox
+    Private WithEvents Label15 As System.Windows.Forms.Label
+    Private WithEvents Panel9 As System.Windows.Forms.Panel
+    Private WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents lv_t_billing_items As System.Windows.Forms.ListView
+    Friend WithEvents cmbPaymentMode As System.Windows.Forms.ComboBox
+    Private WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txtInvoiceNo As System.Windows.Forms.TextBox
+    Private WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txtNarration As System.Windows.Forms.TextBox
+    Friend WithEvents txtBalance As System.Windows.Forms.TextBox
+    Friend WithEvents txtCreditAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtBillAmount As System.Windows.Forms.TextBox
+    Private WithEvents Label25 As System.Windows.Forms.Label
+    Private WithEvents Label17 As System.Windows.Forms.Label
+    Private WithEvents Label2 As System.Windows.Forms.Label
+    Private WithEvents Label24 As System.Windows.Forms.Label
+    Private WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents cmbMode As System.Windows.Forms.ComboBox
+    Private WithEvents Label23 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,1235 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmDrugPurchase
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDrugPurchase))
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.lvPurchasedItems = New System.Windows.Forms.ListView()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.btnSave = New System.Windows.Forms.Button()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.LK_Grand_Total = New System.Windows.Forms.LinkLabel()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.txtDue = New System.Windows.Forms.TextBox()
+        Me.txtDiscount = New System.Windows.Forms.TextBox()
+        Me.txtAmountPaid = New System.Windows.Forms.TextBox()
+        Me.btn_Link = New System.Windows.Forms.GroupBox()
+        Me.btnAdd = New System.Windows.Forms.Button()
+        Me.dtp_Indent_Date = New System.Windows.Forms.DateTimePicker()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.txtUOM_Details = New System.Windows.Forms.TextBox()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.txt_Drug_Name = New System.Windows.Forms.TextBox()
+        Me.txt_Drug_Code = New System.Windows.Forms.TextBox()
+        Me.txtAmount = New System.Windows.Forms.TextBox()
+        Me.txtUnitPurchased = New System.Windows.Forms.TextBox()
+        Me.txtMRPPerUnit = New System.Windows.Forms.TextBox()
+        Me.txtMRPPerPcs = New System.Windows.Forms.TextBox()
+        Me.txtRatePerPcs = New System.Windows.Forms.TextBox()
+        Me.txtRatePerUnit = New System.Windows.Forms.TextBox()
+        Me.txtIndent_No = New System.Windows.Forms.TextBox()
+        Me.txtRecordID = New System.Windows.Forms.TextBox()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.cmbUOM = New System.Windows.Forms.ComboBox()
+        Me.cmbBatch_No = New System.Windows.Forms.ComboBox()
+        Me.cmbSupplier = New System.Windows.Forms.ComboBox()
+        Me.cmbPriceCat = New System.Windows.Forms.ComboBox()
+        Me.cmbManufacturer = New System.Windows.Forms.ComboBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.label11 = New System.Windows.Forms.Label()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.LK_New_Unit_Stock = New System.Windows.Forms.LinkLabel()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.LK_New_Retail_Stock = New System.Windows.Forms.LinkLabel()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.LK_A_Retail_Stock = New System.Windows.Forms.LinkLabel()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.LK_A_Unit_Stock = New System.Windows.Forms.LinkLabel()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.txtDefRetailQtyPerUnit = New System.Windows.Forms.TextBox()
+        Me.label9 = New System.Windows.Forms.Label()
+        Me.lbl_Mode = New System.Windows.Forms.Label()
+        Me.label7 = New System.Windows.Forms.Label()
+        Me.label6 = New System.Windows.Forms.Label()
+        Me.label3 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.toolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.btn_Add = New System.Windows.Forms.ToolStripButton()
+        Me.side1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btn_Edit = New System.Windows.Forms.ToolStripButton()
+        Me.side2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btn_Delete = New System.Windows.Forms.ToolStripButton()
+        Me.side3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btn_Refresh = New System.Windows.Forms.ToolStripButton()
+        Me.side4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btn_Cancel = New System.Windows.Forms.ToolStripButton()
+        Me.toolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btn_close = New System.Windows.Forms.ToolStripButton()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.txtRecordNo = New System.Windows.Forms.TextBox()
+        Me.lvSearchDrugsList = New System.Windows.Forms.ListView()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.txtSearchDrugName = New System.Windows.Forms.TextBox()
+        Me.cmbPackages = New System.Windows.Forms.ComboBox()
+        Me.cmbAlphabet = New System.Windows.Forms.ComboBox()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.txtSearchDrugCode = New System.Windows.Forms.TextBox()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.lvPurchaseRegister = New System.Windows.Forms.ListView()
+        Me.err1 = New System.Windows.Forms.ErrorProvider(Me.components)
+        Me.Panel1.SuspendLayout()
+        Me.Panel5.SuspendLayout()
+        Me.btn_Link.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.toolStrip1.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        Me.Panel7.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        CType(Me.err1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Panel1
+        '
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.lvPurchasedItems)
+        Me.Panel1.Controls.Add(Me.Panel5)
+        Me.Panel1.Controls.Add(Me.btn_Link)
+        Me.Panel1.Controls.Add(Me.Panel4)
+        Me.Panel1.Controls.Add(Me.Panel3)
+        Me.Panel1.Controls.Add(Me.toolStrip1)
+        Me.Panel1.Location = New System.Drawing.Point(6, 7)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(672, 496)
+        Me.Panel1.TabIndex = 0
+        '
+        'lvPurchasedItems
+        '
+        Me.lvPurchasedItems.Location = New System.Drawing.Point(6, 352)
+        Me.lvPurchasedItems.Name = "lvPurchasedItems"
+        Me.lvPurchasedItems.Size = New System.Drawing.Size(657, 135)
+        Me.lvPurchasedItems.TabIndex = 126
+        Me.lvPurchasedItems.UseCompatibleStateImageBehavior = False
+        '
+        'Panel5
+        '
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Controls.Add(Me.btnSave)
+        Me.Panel5.Controls.Add(Me.Label26)
+        Me.Panel5.Controls.Add(Me.Label25)
+        Me.Panel5.Controls.Add(Me.Label28)
+        Me.Panel5.Controls.Add(Me.LK_Grand_Total)
+        Me.Panel5.Controls.Add(Me.Label29)
+        Me.Panel5.Controls.Add(Me.txtDue)
+        Me.Panel5.Controls.Add(Me.txtDiscount)
+        Me.Panel5.Controls.Add(Me.txtAmountPaid)
+        Me.Panel5.Location = New System.Drawing.Point(6, 305)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(659, 45)
+        Me.Panel5.TabIndex = 39
+        '
+        'btnSave
+        '
+        Me.btnSave.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSave.Location = New System.Drawing.Point(524, 2)
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(124, 38)
+        Me.btnSave.TabIndex = 37
+        Me.btnSave.Text = "Save"
+        Me.btnSave.UseVisualStyleBackColor = True
+        '
+        'Label26
+        '
+        Me.Label26.AutoSize = True
+        Me.Label26.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label26.Location = New System.Drawing.Point(408, 16)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(30, 13)
+        Me.Label26.TabIndex = 7
+        Me.Label26.Text = "Due"
+        '
+        'Label25
+        '
+        Me.Label25.AutoSize = True
+        Me.Label25.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label25.Location = New System.Drawing.Point(272, 16)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(56, 13)
+        Me.Label25.TabIndex = 7
+        Me.Label25.Text = "Discount"
+        '
+        'Label28
+        '
+        Me.Label28.AutoSize = True
+        Me.Label28.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label28.Location = New System.Drawing.Point(113, 16)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(79, 13)
+        Me.Label28.TabIndex = 7
+        Me.Label28.Text = "Amount Paid"
+        '
+        'LK_Grand_Total
+        '
+        Me.LK_Grand_Total.AutoSize = True
+        Me.LK_Grand_Total.Enabled = False
+        Me.LK_Grand_Total.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LK_Grand_Total.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
+        Me.LK_Grand_Total.Location = New System.Drawing.Point(16, 25)
+        Me.LK_Grand_Total.Name = "LK_Grand_Total"
+        Me.LK_Grand_Total.Size = New System.Drawing.Size(0, 13)
+        Me.LK_Grand_Total.TabIndex = 8
+        '
+        'Label29
+        '
+        Me.Label29.AutoSize = True
+        Me.Label29.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label29.Location = New System.Drawing.Point(12, 7)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(74, 13)
+        Me.Label29.TabIndex = 7
+        Me.Label29.Text = "Grand Total"
+        '
+        'txtDue
+        '
+        Me.txtDue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtDue.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDue.Location = New System.Drawing.Point(440, 13)
+        Me.txtDue.Name = "txtDue"
+        Me.txtDue.Size = New System.Drawing.Size(68, 22)
+        Me.txtDue.TabIndex = 7
+        '
+        'txtDiscount
+        '
+        Me.txtDiscount.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtDiscount.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDiscount.Location = New System.Drawing.Point(331, 13)
+        Me.txtDiscount.Name = "txtDiscount"
+        Me.txtDiscount.Size = New System.Drawing.Size(68, 22)
+        Me.txtDiscount.TabIndex = 7
+        '
+        'txtAmountPaid
+        '
+        Me.txtAmountPaid.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtAmountPaid.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtAmountPaid.Location = New System.Drawing.Point(198, 13)
+        Me.txtAmountPaid.Name = "txtAmountPaid"
+        Me.txtAmountPaid.Size = New System.Drawing.Size(68, 22)
+        Me.txtAmountPaid.TabIndex = 7
+        '
+        'btn_Link
+        '
+        Me.btn_Link.BackColor = System.Drawing.Color.Transparent
+        Me.btn_Link.Controls.Add(Me.btnAdd)
+        Me.btn_Link.Controls.Add(Me.dtp_Indent_Date)
+        Me.btn_Link.Controls.Add(Me.Label10)
+        Me.btn_Link.Controls.Add(Me.txtUOM_Details)
+        Me.btn_Link.Controls.Add(Me.Label31)
+        Me.btn_Link.Controls.Add(Me.Label30)
+        Me.btn_Link.Controls.Add(Me.Label24)
+        Me.btn_Link.Controls.Add(Me.Label18)
+        Me.btn_Link.Controls.Add(Me.Label17)
+        Me.btn_Link.Controls.Add(Me.Label23)
+        Me.btn_Link.Controls.Add(Me.txt_Drug_Name)
+        Me.btn_Link.Controls.Add(Me.txt_Drug_Code)
+        Me.btn_Link.Controls.Add(Me.txtAmount)
+        Me.btn_Link.Controls.Add(Me.txtUnitPurchased)
+        Me.btn_Link.Controls.Add(Me.txtMRPPerUnit)
+        Me.btn_Link.Controls.Add(Me.txtMRPPerPcs)
+        Me.btn_Link.Controls.Add(Me.txtRatePerPcs)
+        Me.btn_Link.Controls.Add(Me.txtRatePerUnit)
+        Me.btn_Link.Controls.Add(Me.txtIndent_No)
+        Me.btn_Link.Controls.Add(Me.txtRecordID)
+        Me.btn_Link.Controls.Add(Me.Label21)
+        Me.btn_Link.Controls.Add(Me.Label20)
+        Me.btn_Link.Controls.Add(Me.Label19)
+        Me.btn_Link.Controls.Add(Me.Label22)
+        Me.btn_Link.Controls.Add(Me.Label15)
+        Me.btn_Link.Controls.Add(Me.cmbUOM)
+        Me.btn_Link.Controls.Add(Me.cmbBatch_No)
+        Me.btn_Link.Controls.Add(Me.cmbSupplier)
+        Me.btn_Link.Controls.Add(Me.cmbPriceCat)
+        Me.btn_Link.Controls.Add(Me.cmbManufacturer)
+        Me.btn_Link.Controls.Add(Me.Label2)
+        Me.btn_Link.Controls.Add(Me.Label12)
+        Me.btn_Link.Controls.Add(Me.Label5)
+        Me.btn_Link.Controls.Add(Me.Label1)
+        Me.btn_Link.Controls.Add(Me.label11)
+        Me.btn_Link.Location = New System.Drawing.Point(5, 135)
+        Me.btn_Link.Name = "btn_Link"
+        Me.btn_Link.Size = New System.Drawing.Size(658, 163)
+        Me.btn_Link.TabIndex = 35
+        Me.btn_Link.TabStop = False
+        '
+        'btnAdd
+        '
+        Me.btnAdd.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAdd.Location = New System.Drawing.Point(608, 116)
+        Me.btnAdd.Name = "btnAdd"
+        Me.btnAdd.Size = New System.Drawing.Size(42, 38)
+        Me.btnAdd.TabIndex = 37
+        Me.btnAdd.Text = "+"
+        Me.btnAdd.UseVisualStyleBackColor = True
+        '
+        'dtp_Indent_Date
+        '
+        Me.dtp_Indent_Date.CustomFormat = ""
+        Me.dtp_Indent_Date.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dtp_Indent_Date.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtp_Indent_Date.Location = New System.Drawing.Point(154, 30)
+        Me.dtp_Indent_Date.Name = "dtp_Indent_Date"
+        Me.dtp_Indent_Date.Size = New System.Drawing.Size(91, 21)
+        Me.dtp_Indent_Date.TabIndex = 36
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label10.Location = New System.Drawing.Point(467, 62)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(125, 13)
+        Me.Label10.TabIndex = 7
+        Me.Label10.Text = "Details of UOM Code"
+        '
+        'txtUOM_Details
+        '
+        Me.txtUOM_Details.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtUOM_Details.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtUOM_Details.Location = New System.Drawing.Point(469, 78)
+        Me.txtUOM_Details.Name = "txtUOM_Details"
+        Me.txtUOM_Details.ReadOnly = True
+        Me.txtUOM_Details.Size = New System.Drawing.Size(181, 22)
+        Me.txtUOM_Details.TabIndex = 4
+        '
+        'Label31
+        '
+        Me.Label31.AutoSize = True
+        Me.Label31.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label31.Location = New System.Drawing.Point(516, 110)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(51, 13)
+        Me.Label31.TabIndex = 7
+        Me.Label31.Text = "Amount"
+        '
+        'Label30
+        '
+        Me.Label30.AutoSize = True
+        Me.Label30.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label30.Location = New System.Drawing.Point(411, 110)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(92, 13)
+        Me.Label30.TabIndex = 7
+        Me.Label30.Text = "Unit Purchased"
+        '
+        'Label24
+        '
+        Me.Label24.AutoSize = True
+        Me.Label24.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label24.Location = New System.Drawing.Point(184, 110)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(66, 13)
+        Me.Label24.TabIndex = 7
+        Me.Label24.Text = "MRP / Unit"
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label18.Location = New System.Drawing.Point(332, 110)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(63, 13)
+        Me.Label18.TabIndex = 7
+        Me.Label18.Text = "MRP / Pcs"
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label17.Location = New System.Drawing.Point(258, 110)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(65, 13)
+        Me.Label17.TabIndex = 7
+        Me.Label17.Text = "Rate / Pcs"
+        '
+        'Label23
+        '
+        Me.Label23.AutoSize = True
+        Me.Label23.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label23.Location = New System.Drawing.Point(108, 110)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(68, 13)
+        Me.Label23.TabIndex = 7
+        Me.Label23.Text = "Rate / Unit"
+        '
+        'txt_Drug_Name
+        '
+        Me.txt_Drug_Name.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txt_Drug_Name.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_Drug_Name.Location = New System.Drawing.Point(407, 29)
+        Me.txt_Drug_Name.Name = "txt_Drug_Name"
+        Me.txt_Drug_Name.ReadOnly = True
+        Me.txt_Drug_Name.Size = New System.Drawing.Size(243, 22)
+        Me.txt_Drug_Name.TabIndex = 1
+        '
+        'txt_Drug_Code
+        '
+        Me.txt_Drug_Code.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txt_Drug_Code.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_Drug_Code.Location = New System.Drawing.Point(251, 29)
+        Me.txt_Drug_Code.Name = "txt_Drug_Code"
+        Me.txt_Drug_Code.ReadOnly = True
+        Me.txt_Drug_Code.Size = New System.Drawing.Size(150, 22)
+        Me.txt_Drug_Code.TabIndex = 1
+        '
+        'txtAmount
+        '
+        Me.txtAmount.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtAmount.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtAmount.Location = New System.Drawing.Point(517, 126)
+        Me.txtAmount.Name = "txtAmount"
+        Me.txtAmount.ReadOnly = True
+        Me.txtAmount.Size = New System.Drawing.Size(86, 22)
+        Me.txtAmount.TabIndex = 7
+        '
+        'txtUnitPurchased
+        '
+        Me.txtUnitPurchased.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtUnitPurchased.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtUnitPurchased.Location = New System.Drawing.Point(409, 126)
+        Me.txtUnitPurchased.Name = "txtUnitPurchased"
+        Me.txtUnitPurchased.Size = New System.Drawing.Size(102, 22)
+        Me.txtUnitPurchased.TabIndex = 7
+        '
+        'txtMRPPerUnit
+        '
+        Me.txtMRPPerUnit.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtMRPPerUnit.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtMRPPerUnit.Location = New System.Drawing.Point(185, 126)
+        Me.txtMRPPerUnit.Name = "txtMRPPerUnit"
+        Me.txtMRPPerUnit.Size = New System.Drawing.Size(68, 22)
+        Me.txtMRPPerUnit.TabIndex = 7
+        '
+        'txtMRPPerPcs
+        '
+        Me.txtMRPPerPcs.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtMRPPerPcs.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtMRPPerPcs.Location = New System.Drawing.Point(333, 126)
+        Me.txtMRPPerPcs.Name = "txtMRPPerPcs"
+        Me.txtMRPPerPcs.Size = New System.Drawing.Size(68, 22)
+        Me.txtMRPPerPcs.TabIndex = 7
+        '
+        'txtRatePerPcs
+        '
+        Me.txtRatePerPcs.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtRatePerPcs.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtRatePerPcs.Location = New System.Drawing.Point(259, 126)
+        Me.txtRatePerPcs.Name = "txtRatePerPcs"
+        Me.txtRatePerPcs.Size = New System.Drawing.Size(68, 22)
+        Me.txtRatePerPcs.TabIndex = 7
+        '
+        'txtRatePerUnit
+        '
+        Me.txtRatePerUnit.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtRatePerUnit.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtRatePerUnit.Location = New System.Drawing.Point(109, 126)
+        Me.txtRatePerUnit.Name = "txtRatePerUnit"
+        Me.txtRatePerUnit.Size = New System.Drawing.Size(68, 22)
+        Me.txtRatePerUnit.TabIndex = 7
+        '
+        'txtIndent_No
+        '
+        Me.txtIndent_No.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtIndent_No.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtIndent_No.Location = New System.Drawing.Point(82, 30)
+        Me.txtIndent_No.Name = "txtIndent_No"
+        Me.txtIndent_No.Size = New System.Drawing.Size(66, 22)
+        Me.txtIndent_No.TabIndex = 14
+        Me.txtIndent_No.TabStop = False
+        '
+        'txtRecordID
+        '
+        Me.txtRecordID.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtRecordID.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtRecordID.Location = New System.Drawing.Point(11, 30)
+        Me.txtRecordID.Name = "txtRecordID"
+        Me.txtRecordID.ReadOnly = True
+        Me.txtRecordID.Size = New System.Drawing.Size(65, 22)
+        Me.txtRecordID.TabIndex = 14
+        '
+        'Label21
+        '
+        Me.Label21.AutoSize = True
+        Me.Label21.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label21.Location = New System.Drawing.Point(392, 63)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(33, 13)
+        Me.Label21.TabIndex = 16
+        Me.Label21.Text = "UOM"
+        '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label20.Location = New System.Drawing.Point(282, 63)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(58, 13)
+        Me.Label20.TabIndex = 16
+        Me.Label20.Text = "Batch No"
+        '
+        'Label19
+        '
+        Me.Label19.AutoSize = True
+        Me.Label19.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label19.Location = New System.Drawing.Point(154, 63)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(54, 13)
+        Me.Label19.TabIndex = 16
+        Me.Label19.Text = "Supplier"
+        '
+        'Label22
+        '
+        Me.Label22.AutoSize = True
+        Me.Label22.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label22.Location = New System.Drawing.Point(11, 110)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(92, 13)
+        Me.Label22.TabIndex = 16
+        Me.Label22.Text = "Price Category"
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label15.Location = New System.Drawing.Point(11, 63)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(82, 13)
+        Me.Label15.TabIndex = 16
+        Me.Label15.Text = "Manufacturer"
+        '
+        'cmbUOM
+        '
+        Me.cmbUOM.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbUOM.FormattingEnabled = True
+        Me.cmbUOM.Location = New System.Drawing.Point(392, 79)
+        Me.cmbUOM.Name = "cmbUOM"
+        Me.cmbUOM.Size = New System.Drawing.Size(71, 21)
+        Me.cmbUOM.TabIndex = 2
+        '
+        'cmbBatch_No
+        '
+        Me.cmbBatch_No.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbBatch_No.FormattingEnabled = True
+        Me.cmbBatch_No.Location = New System.Drawing.Point(282, 79)
+        Me.cmbBatch_No.Name = "cmbBatch_No"
+        Me.cmbBatch_No.Size = New System.Drawing.Size(104, 21)
+        Me.cmbBatch_No.TabIndex = 2
+        '
+        'cmbSupplier
+        '
+        Me.cmbSupplier.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbSupplier.FormattingEnabled = True
+        Me.cmbSupplier.Location = New System.Drawing.Point(154, 79)
+        Me.cmbSupplier.Name = "cmbSupplier"
+        Me.cmbSupplier.Size = New System.Drawing.Size(122, 21)
+        Me.cmbSupplier.TabIndex = 2
+        '
+        'cmbPriceCat
+        '
+        Me.cmbPriceCat.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbPriceCat.FormattingEnabled = True
+        Me.cmbPriceCat.Location = New System.Drawing.Point(11, 126)
+        Me.cmbPriceCat.Name = "cmbPriceCat"
+        Me.cmbPriceCat.Size = New System.Drawing.Size(92, 21)
+        Me.cmbPriceCat.TabIndex = 2
+        '
+        'cmbManufacturer
+        '
+        Me.cmbManufacturer.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbManufacturer.FormattingEnabled = True
+        Me.cmbManufacturer.Location = New System.Drawing.Point(11, 79)
+        Me.cmbManufacturer.Name = "cmbManufacturer"
+        Me.cmbManufacturer.Size = New System.Drawing.Size(137, 21)
+        Me.cmbManufacturer.TabIndex = 2
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(158, 14)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(75, 13)
+        Me.Label2.TabIndex = 7
+        Me.Label2.Text = "Indent Date"
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label12.Location = New System.Drawing.Point(406, 13)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(72, 13)
+        Me.Label12.TabIndex = 7
+        Me.Label12.Text = "Drug Name"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.Location = New System.Drawing.Point(250, 13)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(69, 13)
+        Me.Label5.TabIndex = 7
+        Me.Label5.Text = "Drug Code"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(82, 14)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(63, 13)
+        Me.Label1.TabIndex = 7
+        Me.Label1.Text = "Indent No"
+        '
+        'label11
+        '
+        Me.label11.AutoSize = True
+        Me.label11.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label11.Location = New System.Drawing.Point(11, 14)
+        Me.label11.Name = "label11"
+        Me.label11.Size = New System.Drawing.Size(65, 13)
+        Me.label11.TabIndex = 7
+        Me.label11.Text = "Record ID"
+        '
+        'Panel4
+        '
+        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel4.Controls.Add(Me.LK_New_Unit_Stock)
+        Me.Panel4.Controls.Add(Me.Label8)
+        Me.Panel4.Controls.Add(Me.LK_New_Retail_Stock)
+        Me.Panel4.Controls.Add(Me.Label14)
+        Me.Panel4.Controls.Add(Me.LK_A_Retail_Stock)
+        Me.Panel4.Controls.Add(Me.Label13)
+        Me.Panel4.Controls.Add(Me.LK_A_Unit_Stock)
+        Me.Panel4.Controls.Add(Me.Label32)
+        Me.Panel4.Location = New System.Drawing.Point(5, 88)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(659, 45)
+        Me.Panel4.TabIndex = 38
+        '
+        'LK_New_Unit_Stock
+        '
+        Me.LK_New_Unit_Stock.AutoSize = True
+        Me.LK_New_Unit_Stock.Enabled = False
+        Me.LK_New_Unit_Stock.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
+        Me.LK_New_Unit_Stock.Location = New System.Drawing.Point(244, 25)
+        Me.LK_New_Unit_Stock.Name = "LK_New_Unit_Stock"
+        Me.LK_New_Unit_Stock.Size = New System.Drawing.Size(0, 13)
+        Me.LK_New_Unit_Stock.TabIndex = 8
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label8.Location = New System.Drawing.Point(222, 7)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(93, 13)
+        Me.Label8.TabIndex = 7
+        Me.Label8.Text = "New Unit Stock"
+        '
+        'LK_New_Retail_Stock
+        '
+        Me.LK_New_Retail_Stock.AutoSize = True
+        Me.LK_New_Retail_Stock.Enabled = False
+        Me.LK_New_Retail_Stock.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
+        Me.LK_New_Retail_Stock.Location = New System.Drawing.Point(544, 25)
+        Me.LK_New_Retail_Stock.Name = "LK_New_Retail_Stock"
+        Me.LK_New_Retail_Stock.Size = New System.Drawing.Size(0, 13)
+        Me.LK_New_Retail_Stock.TabIndex = 8
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label14.Location = New System.Drawing.Point(522, 7)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(103, 13)
+        Me.Label14.TabIndex = 7
+        Me.Label14.Text = "New Retail Stock"
+        '
+        'LK_A_Retail_Stock
+        '
+        Me.LK_A_Retail_Stock.AutoSize = True
+        Me.LK_A_Retail_Stock.Enabled = False
+        Me.LK_A_Retail_Stock.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
+        Me.LK_A_Retail_Stock.Location = New System.Drawing.Point(376, 25)
+        Me.LK_A_Retail_Stock.Name = "LK_A_Retail_Stock"
+        Me.LK_A_Retail_Stock.Size = New System.Drawing.Size(0, 13)
+        Me.LK_A_Retail_Stock.TabIndex = 8
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label13.Location = New System.Drawing.Point(354, 7)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(131, 13)
+        Me.Label13.TabIndex = 7
+        Me.Label13.Text = "Available Retail Stock"
+        '
+        'LK_A_Unit_Stock
+        '
+        Me.LK_A_Unit_Stock.AutoSize = True
+        Me.LK_A_Unit_Stock.Enabled = False
+        Me.LK_A_Unit_Stock.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
+        Me.LK_A_Unit_Stock.Location = New System.Drawing.Point(34, 25)
+        Me.LK_A_Unit_Stock.Name = "LK_A_Unit_Stock"
+        Me.LK_A_Unit_Stock.Size = New System.Drawing.Size(0, 13)
+        Me.LK_A_Unit_Stock.TabIndex = 8
+        '
+        'Label32
+        '
+        Me.Label32.AutoSize = True
+        Me.Label32.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label32.Location = New System.Drawing.Point(12, 7)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Size = New System.Drawing.Size(121, 13)
+        Me.Label32.TabIndex = 7
+        Me.Label32.Text = "Available Unit Stock"
+        '
+        'Panel3
+        '
+        Me.Panel3.BackgroundImage = Global.Eye_Hospital.My.Resources.Resources.title_form
+        Me.Panel3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Panel3.Controls.Add(Me.txtDefRetailQtyPerUnit)
+        Me.Panel3.Controls.Add(Me.label9)
+        Me.Panel3.Controls.Add(Me.lbl_Mode)
+        Me.Panel3.Controls.Add(Me.label7)
+        Me.Panel3.Controls.Add(Me.label6)
+        Me.Panel3.Controls.Add(Me.label3)
+        Me.Panel3.Controls.Add(Me.Label4)
+        Me.Panel3.Location = New System.Drawing.Point(6, 38)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(657, 44)
+        Me.Panel3.TabIndex = 34
+        '
+        'txtDefRetailQtyPerUnit
+        '
+        Me.txtDefRetailQtyPerUnit.Location = New System.Drawing.Point(518, 23)
+        Me.txtDefRetailQtyPerUnit.Name = "txtDefRetailQtyPerUnit"
+        Me.txtDefRetailQtyPerUnit.Size = New System.Drawing.Size(100, 20)
+        Me.txtDefRetailQtyPerUnit.TabIndex = 127
+        Me.txtDefRetailQtyPerUnit.Visible = False
+        '
+        'label9
+        '
+        Me.label9.AutoSize = True
+        Me.label9.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.label9.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label9.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.label9.Location = New System.Drawing.Point(8, 23)
+        Me.label9.Name = "label9"
+        Me.label9.Size = New System.Drawing.Size(47, 18)
+        Me.label9.TabIndex = 8
+        Me.label9.Text = "Lists"
+        '
+        'lbl_Mode
+        '
+        Me.lbl_Mode.AutoSize = True
+        Me.lbl_Mode.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.lbl_Mode.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_Mode.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.lbl_Mode.Location = New System.Drawing.Point(436, 27)
+        Me.lbl_Mode.Name = "lbl_Mode"
+        Me.lbl_Mode.Size = New System.Drawing.Size(32, 13)
+        Me.lbl_Mode.TabIndex = 7
+        Me.lbl_Mode.Text = "Add"
+        '
+        'label7
+        '
+        Me.label7.AutoSize = True
+        Me.label7.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.label7.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label7.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.label7.Location = New System.Drawing.Point(381, 27)
+        Me.label7.Name = "label7"
+        Me.label7.Size = New System.Drawing.Size(49, 13)
+        Me.label7.TabIndex = 6
+        Me.label7.Text = "Mode :"
+        '
+        'label6
+        '
+        Me.label6.AutoSize = True
+        Me.label6.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.label6.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label6.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.label6.Location = New System.Drawing.Point(362, 25)
+        Me.label6.Name = "label6"
+        Me.label6.Size = New System.Drawing.Size(16, 16)
+        Me.label6.TabIndex = 5
+        Me.label6.Text = "|"
+        '
+        'label3
+        '
+        Me.label3.AutoSize = True
+        Me.label3.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.label3.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label3.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.label3.Location = New System.Drawing.Point(6, 5)
+        Me.label3.Name = "label3"
+        Me.label3.Size = New System.Drawing.Size(147, 18)
+        Me.label3.TabIndex = 4
+        Me.label3.Text = "Purchase Drugs"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.Label4.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label4.Location = New System.Drawing.Point(117, 27)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(217, 13)
+        Me.Label4.TabIndex = 3
+        Me.Label4.Text = "Enter Drugs Purchase Lists Here"
+        '
+        'toolStrip1
+        '
+        Me.toolStrip1.ImageScalingSize = New System.Drawing.Size(24, 24)
+        Me.toolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btn_Add, Me.side1, Me.btn_Edit, Me.side2, Me.btn_Delete, Me.side3, Me.btn_Refresh, Me.side4, Me.btn_Cancel, Me.toolStripSeparator7, Me.btn_close})
+        Me.toolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.toolStrip1.Name = "toolStrip1"
+        Me.toolStrip1.Size = New System.Drawing.Size(670, 31)
+        Me.toolStrip1.TabIndex = 33
+        Me.toolStrip1.Text = "toolStrip1"
+        '
+        'btn_Add
+        '
+        Me.btn_Add.Image = CType(resources.GetObject("btn_Add.Image"), System.Drawing.Image)
+        Me.btn_Add.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btn_Add.Name = "btn_Add"
+        Me.btn_Add.Size = New System.Drawing.Size(60, 28)
+        Me.btn_Add.Text = "&Add "
+        '
+        'side1
+        '
+        Me.side1.Name = "side1"
+        Me.side1.Size = New System.Drawing.Size(6, 31)
+        '
+        'btn_Edit
+        '
+        Me.btn_Edit.Enabled = False
+        Me.btn_Edit.Image = CType(resources.GetObject("btn_Edit.Image"), System.Drawing.Image)
+        Me.btn_Edit.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btn_Edit.Name = "btn_Edit"
+        Me.btn_Edit.Size = New System.Drawing.Size(55, 28)
+        Me.btn_Edit.Text = "&Edit"
+        '
+        'side2
+        '
+        Me.side2.Name = "side2"
+        Me.side2.Size = New System.Drawing.Size(6, 31)
+        '
+        'btn_Delete
+        '
+        Me.btn_Delete.Enabled = False
+        Me.btn_Delete.Image = CType(resources.GetObject("btn_Delete.Image"), System.Drawing.Image)
+        Me.btn_Delete.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btn_Delete.Name = "btn_Delete"
+        Me.btn_Delete.Size = New System.Drawing.Size(68, 28)
+        Me.btn_Delete.Text = "&Delete"
+        Me.btn_Delete.ToolTipText = "Delete"
+        '
+        'side3
+        '
+        Me.side3.Name = "side3"
+        Me.side3.Size = New System.Drawing.Size(6, 31)
+        '
+        'btn_Refresh
+        '
+        Me.btn_Refresh.Image = CType(resources.GetObject("btn_Refresh.Image"), System.Drawing.Image)
+        Me.btn_Refresh.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btn_Refresh.Name = "btn_Refresh"
+        Me.btn_Refresh.Size = New System.Drawing.Size(74, 28)
+        Me.btn_Refresh.Text = "&Refresh"
+        '
+        'side4
+        '
+        Me.side4.Name = "side4"
+        Me.side4.Size = New System.Drawing.Size(6, 31)
+        '
+        'btn_Cancel
+        '
+        Me.btn_Cancel.Image = CType(resources.GetObject("btn_Cancel.Image"), System.Drawing.Image)
+        Me.btn_Cancel.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btn_Cancel.Name = "btn_Cancel"
+        Me.btn_Cancel.Size = New System.Drawing.Size(71, 28)
+        Me.btn_Cancel.Text = "&Cancel"
+        '
+        'toolStripSeparator7
+        '
+        Me.toolStripSeparator7.Name = "toolStripSeparator7"
+        Me.toolStripSeparator7.Size = New System.Drawing.Size(6, 31)
+        '
+        'btn_close
+        '
+        Me.btn_close.Image = CType(resources.GetObject("btn_close.Image"), System.Drawing.Image)
+        Me.btn_close.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btn_close.Name = "btn_close"
+        Me.btn_close.Size = New System.Drawing.Size(64, 28)
+        Me.btn_close.Text = "&Close"
+        '
+        'Panel2
+        '
+        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel2.Controls.Add(Me.Panel8)
+        Me.Panel2.Controls.Add(Me.Panel7)
+        Me.Panel2.Controls.Add(Me.Panel6)
+        Me.Panel2.Location = New System.Drawing.Point(684, 8)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(468, 495)
+        Me.Panel2.TabIndex = 1
+        '
+        'Panel8
+        '
+        Me.Panel8.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Panel8.Controls.Add(Me.txtRecordNo)
+        Me.Panel8.Controls.Add(Me.lvSearchDrugsList)
+        Me.Panel8.Location = New System.Drawing.Point(3, 142)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(460, 348)
+        Me.Panel8.TabIndex = 40
+        '
+        'txtRecordNo
+        '
+        Me.txtRecordNo.Location = New System.Drawing.Point(484, 186)
+        Me.txtRecordNo.Name = "txtRecordNo"
+        Me.txtRecordNo.Size = New System.Drawing.Size(100, 20)
+        Me.txtRecordNo.TabIndex = 2
+        Me.txtRecordNo.Visible = False
+        '
+        'lvSearchDrugsList
+        '
+        Me.lvSearchDrugsList.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lvSearchDrugsList.FullRowSelect = True
+        Me.lvSearchDrugsList.GridLines = True
+        Me.lvSearchDrugsList.Location = New System.Drawing.Point(8, 3)
+        Me.lvSearchDrugsList.Name = "lvSearchDrugsList"
+        Me.lvSearchDrugsList.Size = New System.Drawing.Size(445, 341)
+        Me.lvSearchDrugsList.TabIndex = 1
+        Me.lvSearchDrugsList.UseCompatibleStateImageBehavior = False
+        Me.lvSearchDrugsList.View = System.Windows.Forms.View.Details
+        '
+        'Panel7
+        '
+        Me.Panel7.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.Panel7.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel7.Controls.Add(Me.txtSearchDrugName)
+        Me.Panel7.Controls.Add(Me.cmbPackages)
+        Me.Panel7.Controls.Add(Me.cmbAlphabet)
+        Me.Panel7.Controls.Add(Me.Label34)
+        Me.Panel7.Controls.Add(Me.txtSearchDrugCode)
+        Me.Panel7.Controls.Add(Me.Label35)
+        Me.Panel7.Controls.Add(Me.Label36)
+        Me.Panel7.Location = New System.Drawing.Point(3, 49)
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(460, 87)
+        Me.Panel7.TabIndex = 39
+        '
+        'txtSearchDrugName
+        '
+        Me.txtSearchDrugName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtSearchDrugName.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtSearchDrugName.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.txtSearchDrugName.Location = New System.Drawing.Point(187, 21)
+        Me.txtSearchDrugName.Name = "txtSearchDrugName"
+        Me.txtSearchDrugName.Size = New System.Drawing.Size(265, 23)
+        Me.txtSearchDrugName.TabIndex = 33
+        '
+        'cmbPackages
+        '
+        Me.cmbPackages.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbPackages.Enabled = False
+        Me.cmbPackages.FormattingEnabled = True
+        Me.cmbPackages.Location = New System.Drawing.Point(260, 50)
+        Me.cmbPackages.Name = "cmbPackages"
+        Me.cmbPackages.Size = New System.Drawing.Size(192, 21)
+        Me.cmbPackages.TabIndex = 36
+        '
+        'cmbAlphabet
+        '
+        Me.cmbAlphabet.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbAlphabet.FormattingEnabled = True
+        Me.cmbAlphabet.Items.AddRange(New Object() {"", "Price Not Set", "Drugs Used with Package"})
+        Me.cmbAlphabet.Location = New System.Drawing.Point(75, 50)
+        Me.cmbAlphabet.Name = "cmbAlphabet"
+        Me.cmbAlphabet.Size = New System.Drawing.Size(179, 21)
+        Me.cmbAlphabet.TabIndex = 36
+        '
+        'Label34
+        '
+        Me.Label34.AutoSize = True
+        Me.Label34.BackColor = System.Drawing.Color.Transparent
+        Me.Label34.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label34.ForeColor = System.Drawing.Color.Black
+        Me.Label34.Location = New System.Drawing.Point(185, 5)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(69, 13)
+        Me.Label34.TabIndex = 34
+        Me.Label34.Text = "Drug Name"
+        Me.Label34.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtSearchDrugCode
+        '
+        Me.txtSearchDrugCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtSearchDrugCode.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtSearchDrugCode.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.txtSearchDrugCode.Location = New System.Drawing.Point(7, 21)
+        Me.txtSearchDrugCode.Name = "txtSearchDrugCode"
+        Me.txtSearchDrugCode.Size = New System.Drawing.Size(174, 23)
+        Me.txtSearchDrugCode.TabIndex = 33
+        '
+        'Label35
+        '
+        Me.Label35.AutoSize = True
+        Me.Label35.BackColor = System.Drawing.Color.Transparent
+        Me.Label35.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label35.ForeColor = System.Drawing.Color.Black
+        Me.Label35.Location = New System.Drawing.Point(4, 53)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(63, 13)
+        Me.Label35.TabIndex = 34
+        Me.Label35.Text = "Search By"
+        '
+        'Label36
+        '
+        Me.Label36.AutoSize = True
+        Me.Label36.BackColor = System.Drawing.Color.Transparent
+        Me.Label36.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label36.ForeColor = System.Drawing.Color.Black
+        Me.Label36.Location = New System.Drawing.Point(8, 4)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(65, 13)
+        Me.Label36.TabIndex = 34
+        Me.Label36.Text = "Drug Code"
+        Me.Label36.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Panel6
+        '
+        Me.Panel6.BackgroundImage = Global.Eye_Hospital.My.Resources.Resources.title_form
+        Me.Panel6.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Panel6.Controls.Add(Me.Label27)
+        Me.Panel6.Controls.Add(Me.Label33)
+        Me.Panel6.Location = New System.Drawing.Point(-1, -1)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(468, 44)
+        Me.Panel6.TabIndex = 36
+        '
+        'Label27
+        '
+        Me.Label27.AutoSize = True
+        Me.Label27.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.Label27.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label27.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label27.Location = New System.Drawing.Point(8, 6)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(69, 18)
+        Me.Label27.TabIndex = 4
+        Me.Label27.Text = "Search"
+        '
+        'Label33
+        '
+        Me.Label33.AutoSize = True
+        Me.Label33.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
+        Me.Label33.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label33.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label33.Location = New System.Drawing.Point(9, 26)
+        Me.Label33.Name = "Label33"
+        Me.Label33.Size = New System.Drawing.Size(94, 13)
+        Me.Label33.TabIndex = 3
+        Me.Label33.Text = "Search Drugs"
+        '
+        'lvPurchaseRegister
+        '
+        Me.lvPurchaseRegister.Location = New System.Drawing.Point(6, 509)
+        Me.lvPurchaseRegister.Name = "lvPurchaseRegister"
+        Me.lvPurchaseRegister.Size = New System.Drawing.Size(1146, 77)
+        Me.lvPurchaseRegister.TabIndex = 127
+        Me.lvPurchaseRegister.UseCompatibleStateImageBehavior = False
+        '
+        'err1
+        '
+        Me.err1.ContainerControl = Me
+        '
+        'frmDrugPurchase
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1164, 596)
+        Me.Controls.Add(Me.lvPurchaseRegister)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Panel1)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "frmDrugPurchase"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Purchase Drugs"
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.Panel5.ResumeLayout(False)
+        Me.Panel5.PerformLayout()
+        Me.btn_Link.ResumeLayout(False)
+        Me.btn_Link.PerformLayout()
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel4.PerformLayout()
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        Me.toolStrip1.ResumeLayout(False)
+        Me.toolStrip1.PerformLayout()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel8.ResumeLayout(False)
+        Me.Panel8.PerformLayout()
+        Me.Panel7.ResumeLayout(False)
+        Me.Panel7.PerformLayout()
+        Me.Panel6.ResumeLayout(False)
+        Me.Panel6.PerformLayout()
+        CType(Me.err1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Private WithEvents toolStrip1 As System.Windows.Forms.ToolStrip
+    Private WithEvents btn_Add As System.Windows.Forms.ToolStripButton
+    Private WithEvents side1 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents btn_Edit As System.Windows.Forms.ToolStripButton
+    Private WithEvents side2 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents btn_Delete As System.Windows.Forms.ToolStripButton
+    Private WithEvents side3 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents btn_Refresh As System.Windows.Forms.ToolStripButton
+    Private WithEvents side4 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents btn_Cancel As System.Windows.Forms.ToolStripButton
+    Private WithEvents toolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents btn_close As System.Windows.Forms.ToolStripButton
+    Private WithEvents Panel3 As System.Windows.Forms.Panel
+    Private WithEvents label9 As System.Windows.Forms.Label
+    Private WithEvents lbl_Mode As System.Windows.Forms.Label
+    Private WithEvents label7 As System.Windows.Forms.Label
+    Private WithEvents label6 As System.Windows.Forms.Label
+    Private WithEvents label3 As System.Windows.Forms.Label
+    Private WithEvents Label4 As System.Windows.Forms.Label
+    Private WithEvents btn_Link As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_Drug_Code As System.Windows.Forms.TextBox
+    Friend WithEvents txtUOM_Details As System.Windows.Forms.TextBox
+    Friend WithEvents txtIndent_No As System.Windows.Forms.TextBox
+    Friend WithEvents txtRecordID As System.Windows.Forms.TextBox
+    Private WithEvents Label15 As System.Windows.Forms.Label
+    Private WithEvents cmbManufacturer As System.Windows.Forms.ComboBox
+    Private WithEvents Label2 As System.Windows.Forms.Label
+    Private WithEvents Label10 As System.Windows.Forms.Label
+    Private WithEvents Label5 As System.Windows.Forms.Label
+    Private WithEvents Label1 As System.Windows.Forms.Label
+    Private WithEvents label11 As System.Windows.Forms.Label
+    Friend WithEvents dtp_Indent_Date As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txt_Drug_Name As System.Windows.Forms.TextBox
+    Private WithEvents Label19 As System.Windows.Forms.Label
+    Private WithEvents cmbSupplier As System.Windows.Forms.ComboBox
+    Private WithEvents Label12 As System.Windows.Forms.Label
+    Private WithEvents Label20 As System.Windows.Forms.Label
+    Private WithEvents cmbBatch_No As System.Windows.Forms.ComboBox
+    Private WithEvents Label21 As System.Windows.Forms.Label
+    Private WithEvents Label22 As System.Windows.Forms.Label
+    Private WithEvents cmbUOM As System.Windows.Forms.ComboBox
+    Private WithEvents cmbPriceCat As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents btnAdd As System.Windows.Forms.Button
+    Private WithEvents Label31 As System.Windows.Forms.Label
+    Private WithEvents Label30 As System.Windows.Forms.Label
+    Private WithEvents Label24 As System.Windows.Forms.Label
+    Private WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents txtAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtUnitPurchased As System.Windows.Forms.TextBox
+    Friend WithEvents txtMRPPerUnit As System.Windows.Forms.TextBox
+    Friend WithEvents txtRatePerUnit As System.Windows.Forms.TextBox
+    Friend WithEvents LK_A_Unit_Stock As System.Windows.Forms.LinkLabel
+    Private WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents LK_New_Unit_Stock As System.Windows.Forms.LinkLabel
+    Private WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents LK_New_Retail_Stock As System.Windows.Forms.LinkLabel
+    Private WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents LK_A_Retail_Stock As System.Windows.Forms.LinkLabel
+    Private WithEvents Label13 As System.Windows.Forms.Label
+    Private WithEvents Label18 As System.Windows.Forms.Label
+    Private WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents txtMRPPerPcs As System.Windows.Forms.TextBox
+    Friend WithEvents txtRatePerPcs As System.Windows.Forms.TextBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Private WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents LK_Grand_Total As System.Windows.Forms.LinkLabel
+    Private WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents txtAmountPaid As System.Windows.Forms.TextBox
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Private WithEvents Label26 As System.Windows.Forms.Label
+    Private WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents txtDue As System.Windows.Forms.TextBox
+    Friend WithEvents txtDiscount As System.Windows.Forms.TextBox
+    Friend WithEvents lvPurchasedItems As System.Windows.Forms.ListView
+    Friend WithEvents lvPurchaseRegister As System.Windows.Forms.ListView
+    Private WithEvents Panel6 As System.Windows.Forms.Panel
+    Private WithEvents Label27 As System.Windows.Forms.Label
+    Private WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents txtSearchDrugName As System.Windows.Forms.TextBox
+    Friend WithEvents cmbPackages As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAlphabet As System.Windows.Forms.ComboBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents txtSearchDrugCode As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Private WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents txtRecordNo As System.Windows.Forms.TextBox
+    Private WithEvents lvSearchDrugsList As System.Windows.Forms.ListView
+    Friend WithEvents err1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents txtDefRetailQtyPerUnit As System.Windows.Forms.TextBox
+End Class
