@@ -220,10 +220,9 @@ Public Class EmailRpt
             Dim Email As New System.Net.Mail.MailMessage
             SmtpServer.UseDefaultCredentials = False
             SmtpServer.Credentials = New Net.NetworkCredential("reports@clinic-mailer.example", "YOUR_SMTP_PASSWORD")
-            SmtpServer.Port = 587
-            ' Port 587 with EnableSsl upgrades the connection to TLS after it connects.
-            SmtpServer.EnableSsl = True
-            SmtpServer.Host = "smtp.gmail.com"
+            SmtpServer.Port = My.Settings.SmtpPort
+            SmtpServer.EnableSsl = My.Settings.SmtpSsl
+            SmtpServer.Host = My.Settings.SmtpHost
 
             Email = New System.Net.Mail.MailMessage
             Email.From = New System.Net.Mail.MailAddress("reports@clinic-mailer.example", PC.Hospital_Name & " Software")

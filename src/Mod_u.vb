@@ -2,7 +2,7 @@ Imports System.Data.SqlServerCe
 Imports MySql.Data.MySqlClient
 Module Mod_u
 
-    Public conn_ls As New MySqlConnection("Server=203.0.113.10; Port=3306;Database=license_db; UID=YOUR_DB_USER;PASSWORD=YOUR_DB_PASSWORD;Connect Timeout = 10000000;pooling=true;Allow Zero Datetime=True")
+    Public conn_ls As New MySqlConnection(My.Settings.LicenceServer)
     Public PC_Ref_No As String = P.Get_ID()
 
     Public Function dt_licence() As DataTable

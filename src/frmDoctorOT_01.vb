@@ -5,7 +5,7 @@ Public Class frmDoctorOT_01
     ''' One connection is shared by every handler. Writes open it only when it is closed and close
     ''' it afterwards.
     ''' </summary>
-    Dim Connnayan_hospital As New SqlCeConnection(cn)
+    Dim Connnayan_hospital As New SqlCeConnection(MCP.cn())
 
     ''' <summary>
     ''' This resets the form to Add mode and reloads the chamber grid and the patient list for the

@@ -1,6 +1,6 @@
 Imports System.Data.SqlServerCe
 Public Class frmDrugsList
-    Dim Connnayan_hospital As New System.Data.SqlServerCe.SqlCeConnection(cn)
+    Dim Connnayan_hospital As New System.Data.SqlServerCe.SqlCeConnection(MCP.cn())
 
     Private Sub frmDrugsList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Refresh_LV()

@@ -5,7 +5,7 @@ Public Class frmEmployeeAttendence
     ''' This one connection is shared by every handler. Each command opens it only if it is closed,
     ''' and closes it again afterwards.
     ''' </summary>
-    Dim Connnayan_hospital As New SqlCeConnection(cn)
+    Dim Connnayan_hospital As New SqlCeConnection(MCP.cn())
     Private Sub frmEmployeeAttendence_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Emp_Group()
         Refresh_LV()

@@ -6,7 +6,7 @@ Public Class frmMiscelleniousPrice
     ''' One connection serves every query on this form; writes open it and close it again after
     ''' success.
     ''' </summary>
-    Dim Connnayan_hospital As SqlCeConnection = New SqlCeConnection(cn)
+    Dim Connnayan_hospital As SqlCeConnection = New SqlCeConnection(MCP.cn())
 
 
     Private Sub frmMiscelleniousPrice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -4,7 +4,7 @@ Public Class frmPatientFollowup
     ''' <summary>
     ''' A single connection is shared by every handler on this form.
     ''' </summary>
-    Dim Connnayan_hospital As New SqlCeConnection(cn)
+    Dim Connnayan_hospital As New SqlCeConnection(MCP.cn())
 
 
     Private Sub frmPatientFollowup_Load(sender As Object, e As EventArgs) Handles MyBase.Load

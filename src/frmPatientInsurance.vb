@@ -6,7 +6,7 @@ Imports System.Data.SqlServerCe
 ''' pick one.
 ''' </summary>
 Public Class frmPatientInsurance
-    Dim Connnayan_hospital As New System.Data.SqlServerCe.SqlCeConnection(cn)
+    Dim Connnayan_hospital As New System.Data.SqlServerCe.SqlCeConnection(MCP.cn())
 
 
     Private Sub frmPatientInsurance_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -115,7 +115,7 @@ Public Class frmTrialRegistration
                 ProgressBar1.Value = 75
 
                 ' This ListView is never shown. It only carries the recipient rows to
-                ' MCP.sendmail, with columns group number, name and email.
+                ' EmailRpt.sendmail, with columns group number, name and email.
                 Dim objListView As ListView
                 objListView = New ListView
                 objListView.View = View.Details
@@ -141,7 +141,7 @@ Public Class frmTrialRegistration
 
                 ' Email_Meaasge is built here, which includes a call to MCP.GetExternalIp before
                 ' sending.
-                MCP.sendmail(objListView, "New User (" & txtCompanyName.Text & ") has registered.", Email_Meaasge(), ListBox1)
+                EmailRpt.sendmail(objListView, "New User (" & txtCompanyName.Text & ") has registered.", Email_Meaasge(), ListBox1)
                 ProgressBar1.Value = 85
 
                 ' If sendmail throws, control jumps to the Catch below. Default data and the

@@ -1,7 +1,7 @@
 Imports System.Data.SqlServerCe
 
 Public Class frmUserRole
-    Dim Connnayan_hospital As New SqlCeConnection(cn)
+    Dim Connnayan_hospital As New SqlCeConnection(MCP.cn())
     Private Sub btn_G_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_G_Add.Click
         Try
             If Validate_Entry() = True Then

@@ -1,0 +1,99 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Data.SqlServerCe
+
+<Assembly: Apartment(Threading.ApartmentState.STA)>
+
+''' <summary>
+''' What every test shares: a scratch copy of the program's database, the answers to the program's
+''' message boxes, and the errors its event handlers raise.
+''' </summary>
+Public Module TestSupport
+
+    ''' <summary>The text of each message box the program showed since the last UseScratchDatabase.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>Button captions ("Yes", "No", "OK") to press on the next message boxes; the first button when empty.</summary>
+    Public ReadOnly Answers As New Queue(Of String)
+    ''' <summary>Exceptions that escaped the program's event handlers.</summary>
+    Public ReadOnly Errors As New List(Of Exception)
+
+    Private template As String
+    Private WithEvents boxTimer As Timer
+
+    ''' <summary>
+    ''' Points the program at a fresh database file (made once by clsDB with all tables and the
+    ''' default data, then copied for each test) and starts answering its message boxes.
+    ''' </summary>
+    Public Sub UseScratchDatabase()
+        Dim root As String = Path.Combine(Path.GetTempPath(), "ehms-tests")
+        If template Is Nothing Then
+            Dim first As String = Path.Combine(root, "template-" & Guid.NewGuid().ToString("N")) & "/"
+            PointAt(first)
+            StartAnswering()
+            clsDB.Create_DB()
+            clsDB.Create_All_Tables()
+            clsDB.Insert_Default_Data()
+            template = first & DB_Name
+        End If
+        Dim dir As String = Path.Combine(root, Guid.NewGuid().ToString("N")) & "/"
+        Directory.CreateDirectory(dir)
+        File.Copy(template, dir & DB_Name)
+        PointAt(dir)
+        Messages.Clear()
+        Answers.Clear()
+        Errors.Clear()
+        StartAnswering()
+    End Sub
+
+    Private Sub PointAt(ByVal dir As String)
+        DB_Path = dir
+        Conn_String = "Data Source=" & DB_Path & DB_Name & ";"
+        cn = New SqlCeConnection(Conn_String)
+        Report_Directory = dir & "Reports/"
+    End Sub
+
+    Private Sub StartAnswering()
+        If boxTimer Is Nothing Then
+            AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
+            boxTimer = New Timer With {.Interval = 50}
+        End If
+        boxTimer.Start()
+    End Sub
+
+    Private Sub boxTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles boxTimer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name <> "MessageBoxForm" OrElse Not f.Visible Then Continue For
+            Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Messages.Add(CStr(text.GetValue(f)))
+            Dim wanted As String = If(Answers.Count > 0, Answers.Dequeue(), Nothing)
+            Dim buttons = f.Controls.OfType(Of Button)().ToList()
+            Dim pick = buttons.FirstOrDefault(Function(b) wanted IsNot Nothing AndAlso b.Text.Replace("&", "") = wanted)
+            If pick Is Nothing Then pick = buttons.First()
+            pick.PerformClick()
+        Next
+    End Sub
+
+    ''' <summary>Lets the program's pending window messages and timers run.</summary>
+    Public Sub Pump(Optional ByVal milliseconds As Integer = 100)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While Now < until
+    End Sub
+
+    ''' <summary>Rows the program's database returns for a query.</summary>
+    Public Function Query(ByVal sql As String) As DataTable
+        Return MCP_CE.GetDataTable(sql, New SqlCeConnection(Conn_String))
+    End Function
+
+    ''' <summary>Closes every form the test left open.</summary>
+    Public Sub CloseForms()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Close()
+            f.Dispose()
+        Next
+        Application.DoEvents()
+    End Sub
+
+End Module
