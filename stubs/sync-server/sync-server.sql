@@ -1,0 +1,853 @@
+-- Stands in for the hospital's MySQL server that clsSync.Sync_DB sends the local rows to
+-- (MCP.cnServer()). Makes, on the local MariaDB, the database ehms_sync with the tables Sync_DB
+-- sends: the names and columns of clsDB.vb's CREATE TABLE builders, the first column numbered by
+-- the server (Sync_DB leaves it out of its INSERT). The program's account ehms_sync may insert
+-- and select there, nothing more. Safe to run again: what exists is kept.
+-- Load as MariaDB's root: mysql < sync-server.sql
+
+CREATE DATABASE IF NOT EXISTS ehms_sync CHARACTER SET utf8mb4;
+USE ehms_sync;
+
+CREATE TABLE IF NOT EXISTS `b_blog_category` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `cat_id` VARCHAR(50) DEFAULT NULL,
+  `category_name` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `b_blog_content` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `cat_id` VARCHAR(50) DEFAULT NULL,
+  `cat_name` VARCHAR(100) DEFAULT NULL,
+  `user_id` VARCHAR(100) DEFAULT NULL,
+  `title` VARCHAR(150) DEFAULT NULL,
+  `content` VARCHAR(400) DEFAULT NULL,
+  `written_by` VARCHAR(100) DEFAULT NULL,
+  `post_date` DATETIME DEFAULT NULL,
+  `entry_time` VARCHAR(100) DEFAULT NULL,
+  `publish` VARCHAR(50) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_ac_head` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `group_code` VARCHAR(100) DEFAULT NULL,
+  `group_name` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_ac_sub_head` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `group_name` VARCHAR(100) DEFAULT NULL,
+  `head_name` VARCHAR(100) DEFAULT NULL,
+  `sub_head` VARCHAR(100) DEFAULT NULL,
+  `sub_head_name` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_area` (
+  `slno` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `area_name` VARCHAR(100) NOT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_druglists` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `alphabet` VARCHAR(10) DEFAULT NULL,
+  `serial` INT DEFAULT NULL,
+  `drug_code` VARCHAR(100) DEFAULT NULL,
+  `drug_name` VARCHAR(150) DEFAULT NULL,
+  `generic_name` VARCHAR(300) DEFAULT NULL,
+  `brand_name` VARCHAR(300) DEFAULT NULL,
+  `used_for` VARCHAR(400) DEFAULT NULL,
+  `source` VARCHAR(200) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_email_group` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `group_name` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_expenses` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `expenses` VARCHAR(150) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_frame_filter` (
+  `slno` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `filter` VARCHAR(100) DEFAULT NULL,
+  `filter_value` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_frame_names` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `frame_code` VARCHAR(100) DEFAULT NULL,
+  `frame_name` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_ins_company` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `company_name` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_ins_policy_type` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `policy_type` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_ins_type` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `insurance_type` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_lens` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `lens_code` VARCHAR(100) DEFAULT NULL,
+  `lens_name` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_lens_diopter` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `dioptor` VARCHAR(50) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_manufacturer_company` (
+  `slno` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `company_code` VARCHAR(100) DEFAULT NULL,
+  `company_name` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_medicine_unit` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `unit_name` VARCHAR(100) DEFAULT NULL,
+  `quantity_per_unit` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_miscellaneous_group` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `group_name` VARCHAR(100) NOT NULL,
+  `allow_sale` VARCHAR(10) NOT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_miscellaneous_items` (
+  `slno` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `group_name` VARCHAR(100) DEFAULT NULL,
+  `serial` INT DEFAULT NULL,
+  `item_code` VARCHAR(100) DEFAULT NULL,
+  `item_name` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_ot_status` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `ot_status` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_package_list` (
+  `slno` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `package_code` VARCHAR(100) DEFAULT NULL,
+  `package_name` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_package_price` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `package_code` VARCHAR(100) DEFAULT NULL,
+  `package_name` VARCHAR(100) DEFAULT NULL,
+  `price` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_patient_type` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `patient_type` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_services` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `service_name` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `m_user_role` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `role_name` VARCHAR(100) NOT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_attendance` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `serial` INT DEFAULT NULL,
+  `emp_group` VARCHAR(50) DEFAULT NULL,
+  `emp_id` VARCHAR(50) DEFAULT NULL,
+  `emp_name` VARCHAR(100) DEFAULT NULL,
+  `attendance_date` DATETIME DEFAULT NULL,
+  `attendance_time` VARCHAR(100) DEFAULT NULL,
+  `status` VARCHAR(20) DEFAULT NULL,
+  `remarks` VARCHAR(150) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_billing` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `bill_to` VARCHAR(100) DEFAULT NULL,
+  `mrd_no` VARCHAR(100) DEFAULT NULL,
+  `invoice_no` VARCHAR(100) DEFAULT NULL,
+  `bill_date` DATETIME DEFAULT NULL,
+  `total` INT DEFAULT NULL,
+  `discount` INT DEFAULT NULL,
+  `advance` INT DEFAULT NULL,
+  `balance` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_billing_items` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `bill_date` DATETIME DEFAULT NULL,
+  `invoice_no` VARCHAR(100) DEFAULT NULL,
+  `mrd_no` VARCHAR(100) DEFAULT NULL,
+  `patient_name` VARCHAR(100) DEFAULT NULL,
+  `slno` INT DEFAULT NULL,
+  `item_type` VARCHAR(100) DEFAULT NULL,
+  `item_code` VARCHAR(100) DEFAULT NULL,
+  `particular` VARCHAR(200) DEFAULT NULL,
+  `batch_no` VARCHAR(100) DEFAULT NULL,
+  `rate` INT DEFAULT NULL,
+  `uom` VARCHAR(50) DEFAULT NULL,
+  `quantity` INT DEFAULT NULL,
+  `amount` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_dchamber` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `exm_date` DATETIME DEFAULT NULL,
+  `doctor_id` VARCHAR(50) DEFAULT NULL,
+  `doctor_name` VARCHAR(100) DEFAULT NULL,
+  `serial` INT DEFAULT NULL,
+  `mrd_no` VARCHAR(100) DEFAULT NULL,
+  `patient_name` VARCHAR(100) DEFAULT NULL,
+  `in_time` VARCHAR(50) DEFAULT NULL,
+  `founds` VARCHAR(50) DEFAULT NULL,
+  `disc` VARCHAR(100) DEFAULT NULL,
+  `cdr` VARCHAR(100) DEFAULT NULL,
+  `macula` VARCHAR(100) DEFAULT NULL,
+  `vessels` VARCHAR(100) DEFAULT NULL,
+  `periphery` VARCHAR(100) DEFAULT NULL,
+  `investigation` VARCHAR(250) DEFAULT NULL,
+  `ot_require` VARCHAR(10) DEFAULT NULL,
+  `advice` VARCHAR(250) DEFAULT NULL,
+  `remarks` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_drugs` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `drug_code` VARCHAR(100) DEFAULT NULL,
+  `drug_name` VARCHAR(120) DEFAULT NULL,
+  `batch_no` VARCHAR(100) DEFAULT NULL,
+  `manufacturer` VARCHAR(100) DEFAULT NULL,
+  `uom` VARCHAR(100) DEFAULT NULL,
+  `retail_quantity_per_unit` INT DEFAULT NULL,
+  `unit_stock_balance` INT DEFAULT NULL,
+  `retail_stock_balance` INT DEFAULT NULL,
+  `alert_value` INT DEFAULT NULL,
+  `mfg_date` VARCHAR(100) DEFAULT NULL,
+  `exp_date` VARCHAR(100) DEFAULT NULL,
+  `exp_month` INT DEFAULT NULL,
+  `exp_year` INT DEFAULT NULL,
+  `price_updated` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_drugs_price` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `drug_code` VARCHAR(100) DEFAULT NULL,
+  `drug_name` VARCHAR(120) DEFAULT NULL,
+  `batch_no` VARCHAR(100) DEFAULT NULL,
+  `manufacturer` VARCHAR(100) DEFAULT NULL,
+  `uom` VARCHAR(100) DEFAULT NULL,
+  `uom_qty` INT DEFAULT NULL,
+  `price_cat` INT DEFAULT NULL,
+  `cost_per_unit` INT DEFAULT NULL,
+  `mrp_per_unit` INT DEFAULT NULL,
+  `profit_per_unit` INT DEFAULT NULL,
+  `cost_per_pcs` INT DEFAULT NULL,
+  `mrp_per_pcs` INT DEFAULT NULL,
+  `profit_per_pcs` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_drugs_with_packages` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `package_code` VARCHAR(100) DEFAULT NULL,
+  `package_name` VARCHAR(100) DEFAULT NULL,
+  `serial` INT DEFAULT NULL,
+  `drug_code` VARCHAR(100) DEFAULT NULL,
+  `drug_name` VARCHAR(100) DEFAULT NULL,
+  `instruction` VARCHAR(200) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_drugstock_entry` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `indent_no` VARCHAR(50) DEFAULT NULL,
+  `purchase_date` DATETIME DEFAULT NULL,
+  `serial` INT DEFAULT NULL,
+  `item_code` VARCHAR(50) DEFAULT NULL,
+  `item_name` VARCHAR(100) DEFAULT NULL,
+  `manufacturer` VARCHAR(100) DEFAULT NULL,
+  `batch_no` VARCHAR(100) DEFAULT NULL,
+  `rate` INT DEFAULT NULL,
+  `mrp` INT DEFAULT NULL,
+  `quantity` INT DEFAULT NULL,
+  `uom` VARCHAR(100) DEFAULT NULL,
+  `total` INT DEFAULT NULL,
+  `supplier_id` VARCHAR(50) DEFAULT NULL,
+  `supplier_name` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_email_list` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `group_name` VARCHAR(100) DEFAULT NULL,
+  `person_name` VARCHAR(100) DEFAULT NULL,
+  `email_id` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_employee_list` (
+  `slno` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `emp_id` VARCHAR(100) DEFAULT NULL,
+  `emp_group` VARCHAR(100) DEFAULT NULL,
+  `emp_name` VARCHAR(100) DEFAULT NULL,
+  `designation` VARCHAR(100) DEFAULT NULL,
+  `address` VARCHAR(100) DEFAULT NULL,
+  `city` VARCHAR(100) DEFAULT NULL,
+  `email` VARCHAR(100) DEFAULT NULL,
+  `contact_no` VARCHAR(100) DEFAULT NULL,
+  `joining_date` DATETIME DEFAULT NULL,
+  `date_of_birth` DATETIME DEFAULT NULL,
+  `anniversary_date` DATETIME DEFAULT NULL,
+  `remarks` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_feedback` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `pc_ref_no` VARCHAR(100) DEFAULT NULL,
+  `feedback_date` VARCHAR(100) DEFAULT NULL,
+  `type` VARCHAR(50) DEFAULT NULL,
+  `name` VARCHAR(100) DEFAULT NULL,
+  `designation` VARCHAR(100) DEFAULT NULL,
+  `contact_no` VARCHAR(100) DEFAULT NULL,
+  `email_id` VARCHAR(100) DEFAULT NULL,
+  `feedback_title` VARCHAR(100) DEFAULT NULL,
+  `feedback` VARCHAR(250) DEFAULT NULL,
+  `status` VARCHAR(50) DEFAULT NULL,
+  `status_remarks` VARCHAR(250) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_frame_price` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `frame_code` VARCHAR(100) DEFAULT NULL,
+  `frame_name` VARCHAR(120) DEFAULT NULL,
+  `price_cat` INT DEFAULT NULL,
+  `cost_per_pcs` INT DEFAULT NULL,
+  `mrp_per_pcs` INT DEFAULT NULL,
+  `profit_per_pcs` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_framestock_entry` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `indent_no` VARCHAR(50) DEFAULT NULL,
+  `supplier_id` VARCHAR(100) DEFAULT NULL,
+  `supplier_name` VARCHAR(100) DEFAULT NULL,
+  `serial` INT DEFAULT NULL,
+  `purchase_date` DATETIME DEFAULT NULL,
+  `frame_code` VARCHAR(100) DEFAULT NULL,
+  `frame_name` VARCHAR(100) DEFAULT NULL,
+  `frame_type` VARCHAR(100) DEFAULT NULL,
+  `shape` VARCHAR(100) DEFAULT NULL,
+  `material` VARCHAR(100) DEFAULT NULL,
+  `style` VARCHAR(100) DEFAULT NULL,
+  `rate` INT DEFAULT NULL,
+  `mrp` INT DEFAULT NULL,
+  `quantity` INT DEFAULT NULL,
+  `total` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_framestocks` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `frame_code` VARCHAR(100) DEFAULT NULL,
+  `frame_name` VARCHAR(100) DEFAULT NULL,
+  `type` VARCHAR(100) DEFAULT NULL,
+  `shape` VARCHAR(100) DEFAULT NULL,
+  `material` VARCHAR(100) DEFAULT NULL,
+  `style` VARCHAR(100) DEFAULT NULL,
+  `available_quantity` INT DEFAULT NULL,
+  `alert_value` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL,
+  `price_updated` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_fy_expenses` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `fy` VARCHAR(100) DEFAULT NULL,
+  `fy_month` VARCHAR(100) DEFAULT NULL,
+  `group_name` VARCHAR(100) DEFAULT NULL,
+  `head_name` VARCHAR(200) DEFAULT NULL,
+  `sub_group` VARCHAR(100) DEFAULT NULL,
+  `sub_head_name` VARCHAR(200) DEFAULT NULL,
+  `expense_date` DATETIME DEFAULT NULL,
+  `expense_details` VARCHAR(100) DEFAULT NULL,
+  `amount` INT DEFAULT NULL,
+  `pc_ref_no` VARCHAR(100) DEFAULT NULL,
+  `user_id` VARCHAR(100) DEFAULT NULL,
+  `remarks` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_lens_dioptor_stock` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `lens_code` VARCHAR(50) DEFAULT NULL,
+  `lens_name` VARCHAR(150) DEFAULT NULL,
+  `dioptor` VARCHAR(50) DEFAULT NULL,
+  `uom` VARCHAR(100) DEFAULT NULL,
+  `retail_quantity_per_unit` INT DEFAULT NULL,
+  `unit_stock_balance` INT DEFAULT NULL,
+  `retail_stock_balance` INT DEFAULT NULL,
+  `alert_value` INT DEFAULT NULL,
+  `price_updated` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_lens_price` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `lens_code` VARCHAR(100) DEFAULT NULL,
+  `lens_name` VARCHAR(120) DEFAULT NULL,
+  `diopter` VARCHAR(50) DEFAULT NULL,
+  `uom` VARCHAR(100) DEFAULT NULL,
+  `uom_qty` INT DEFAULT NULL,
+  `price_cat` INT DEFAULT NULL,
+  `cost_per_unit` INT DEFAULT NULL,
+  `mrp_per_unit` INT DEFAULT NULL,
+  `profit_per_unit` INT DEFAULT NULL,
+  `cost_per_pcs` INT DEFAULT NULL,
+  `mrp_per_pcs` INT DEFAULT NULL,
+  `profit_per_pcs` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_lensstock_entry` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `indent_no` VARCHAR(50) DEFAULT NULL,
+  `serial` INT DEFAULT NULL,
+  `purchase_date` DATETIME DEFAULT NULL,
+  `lens_code` VARCHAR(50) DEFAULT NULL,
+  `lens_name` VARCHAR(150) DEFAULT NULL,
+  `supplier_id` VARCHAR(100) DEFAULT NULL,
+  `supplier_name` VARCHAR(100) DEFAULT NULL,
+  `dioptor` VARCHAR(10) DEFAULT NULL,
+  `p_rate` INT DEFAULT NULL,
+  `mrp` INT DEFAULT NULL,
+  `uom` VARCHAR(100) DEFAULT NULL,
+  `quantity_purchased` INT DEFAULT NULL,
+  `amount` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_meeting_details` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `meeting_date` DATETIME DEFAULT NULL,
+  `meeting_subject` VARCHAR(150) DEFAULT NULL,
+  `time_period` VARCHAR(100) DEFAULT NULL,
+  `participants` VARCHAR(200) DEFAULT NULL,
+  `meeting_summary` VARCHAR(500) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_miscellaneous_price` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `item_category` VARCHAR(100) DEFAULT NULL,
+  `item_code` VARCHAR(100) DEFAULT NULL,
+  `item_name` VARCHAR(100) DEFAULT NULL,
+  `uom` VARCHAR(100) DEFAULT NULL,
+  `uom_quantity` INT DEFAULT NULL,
+  `price_cat` INT DEFAULT NULL,
+  `cost_per_unit` INT DEFAULT NULL,
+  `mrp_per_unit` INT DEFAULT NULL,
+  `profit_per_unit` INT DEFAULT NULL,
+  `cost_per_pcs` INT DEFAULT NULL,
+  `mrp_per_pcs` INT DEFAULT NULL,
+  `profit_per_pcs` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_miscellaneous_stock` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `item_category` VARCHAR(100) DEFAULT NULL,
+  `serial` INT DEFAULT NULL,
+  `item_code` VARCHAR(100) DEFAULT NULL,
+  `item_name` VARCHAR(100) DEFAULT NULL,
+  `uom` VARCHAR(100) DEFAULT NULL,
+  `quantity_per_unit` INT DEFAULT NULL,
+  `unit_stock_bal` INT DEFAULT NULL,
+  `retail_stock_bal` INT DEFAULT NULL,
+  `alert_value` INT DEFAULT NULL,
+  `price_updated` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_new_medicine` (
+  `slno` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `item_code` VARCHAR(50) DEFAULT NULL,
+  `item_name` VARCHAR(100) DEFAULT NULL,
+  `batch_no` VARCHAR(100) DEFAULT NULL,
+  `uom` VARCHAR(100) DEFAULT NULL,
+  `mfg_date` DATETIME DEFAULT NULL,
+  `exp_date` DATETIME DEFAULT NULL,
+  `alert_value` INT DEFAULT NULL,
+  `quantity_available` INT DEFAULT NULL,
+  `exp_month` INT DEFAULT NULL,
+  `exp_year` INT DEFAULT NULL,
+  `mfg_month` INT DEFAULT NULL,
+  `mfg_year` INT DEFAULT NULL,
+  `cost_price` INT DEFAULT NULL,
+  `mrp` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_optical` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `opt_date` DATETIME DEFAULT NULL,
+  `optical_person` VARCHAR(100) DEFAULT NULL,
+  `serial` INT DEFAULT NULL,
+  `order_no` VARCHAR(100) DEFAULT NULL,
+  `mrd_no` VARCHAR(100) DEFAULT NULL,
+  `patient_name` VARCHAR(100) DEFAULT NULL,
+  `re_dsph` VARCHAR(100) DEFAULT NULL,
+  `re_dcyl` VARCHAR(100) DEFAULT NULL,
+  `re_axis` VARCHAR(100) DEFAULT NULL,
+  `le_dsph` VARCHAR(100) DEFAULT NULL,
+  `le_dcyl` VARCHAR(100) DEFAULT NULL,
+  `le_axis` VARCHAR(100) DEFAULT NULL,
+  `re_add` VARCHAR(100) DEFAULT NULL,
+  `le_add` VARCHAR(100) DEFAULT NULL,
+  `re_pd` VARCHAR(100) DEFAULT NULL,
+  `le_pd` VARCHAR(100) DEFAULT NULL,
+  `tpd` VARCHAR(100) DEFAULT NULL,
+  `lens_type` VARCHAR(100) DEFAULT NULL,
+  `frame_type` VARCHAR(100) DEFAULT NULL,
+  `lab` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_optometrist` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `mrd_no` VARCHAR(100) DEFAULT NULL,
+  `opt_date` DATETIME DEFAULT NULL,
+  `in_time` VARCHAR(50) DEFAULT NULL,
+  `optometrist_id` VARCHAR(50) DEFAULT NULL,
+  `optometrist_name` VARCHAR(50) DEFAULT NULL,
+  `re_unaided` VARCHAR(50) DEFAULT NULL,
+  `le_unaided` VARCHAR(20) DEFAULT NULL,
+  `re_glass` VARCHAR(20) DEFAULT NULL,
+  `le_glass` VARCHAR(20) DEFAULT NULL,
+  `re_pinhole` VARCHAR(20) DEFAULT NULL,
+  `le_pinhole` VARCHAR(20) DEFAULT NULL,
+  `co` VARCHAR(20) DEFAULT NULL,
+  `complain_type` VARCHAR(220) DEFAULT NULL,
+  `other_complain` VARCHAR(100) DEFAULT NULL,
+  `examination` VARCHAR(100) DEFAULT NULL,
+  `ant_segment` VARCHAR(20) DEFAULT NULL,
+  `eom` VARCHAR(20) DEFAULT NULL,
+  `coverage` VARCHAR(20) DEFAULT NULL,
+  `re_dsph` VARCHAR(20) DEFAULT NULL,
+  `re_dcyl` VARCHAR(20) DEFAULT NULL,
+  `re_axis` VARCHAR(20) DEFAULT NULL,
+  `re_vision` VARCHAR(20) DEFAULT NULL,
+  `le_dsph` VARCHAR(20) DEFAULT NULL,
+  `le_dcyl` VARCHAR(20) DEFAULT NULL,
+  `le_axis` VARCHAR(20) DEFAULT NULL,
+  `le_vision` VARCHAR(20) DEFAULT NULL,
+  `re_add` VARCHAR(20) DEFAULT NULL,
+  `le_add` VARCHAR(20) DEFAULT NULL,
+  `re_pd` VARCHAR(20) DEFAULT NULL,
+  `le_pd` VARCHAR(20) DEFAULT NULL,
+  `npd` VARCHAR(20) DEFAULT NULL,
+  `tnr` VARCHAR(50) DEFAULT NULL,
+  `tnl` VARCHAR(50) DEFAULT NULL,
+  `syrr` VARCHAR(50) DEFAULT NULL,
+  `syrl` VARCHAR(50) DEFAULT NULL,
+  `us` VARCHAR(50) DEFAULT NULL,
+  `dilateR` VARCHAR(50) DEFAULT NULL,
+  `dilateL` VARCHAR(50) DEFAULT NULL,
+  `re_nct` VARCHAR(50) DEFAULT NULL,
+  `le_nct` VARCHAR(50) DEFAULT NULL,
+  `re_at` VARCHAR(50) DEFAULT NULL,
+  `le_at` VARCHAR(50) DEFAULT NULL,
+  `re_st` VARCHAR(50) DEFAULT NULL,
+  `le_st` VARCHAR(50) DEFAULT NULL,
+  `bp` VARCHAR(50) DEFAULT NULL,
+  `past_history` VARCHAR(200) DEFAULT NULL,
+  `remarks` VARCHAR(150) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_ot` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `ot_date` DATETIME DEFAULT NULL,
+  `slno` INT DEFAULT NULL,
+  `mrd_no` VARCHAR(50) DEFAULT NULL,
+  `patient_name` VARCHAR(100) DEFAULT NULL,
+  `doctor_name` VARCHAR(100) DEFAULT NULL,
+  `in_time` VARCHAR(50) DEFAULT NULL,
+  `operated_eye` VARCHAR(100) DEFAULT NULL,
+  `systemic_diseases` VARCHAR(100) DEFAULT NULL,
+  `surgical_procedure` VARCHAR(200) DEFAULT NULL,
+  `special_precautions` VARCHAR(100) DEFAULT NULL,
+  `discharge_time` VARCHAR(100) DEFAULT NULL,
+  `advice` VARCHAR(250) DEFAULT NULL,
+  `remarks` VARCHAR(150) DEFAULT NULL,
+  `package_name` VARCHAR(100) DEFAULT NULL,
+  `package_price` INT DEFAULT NULL,
+  `status` VARCHAR(20) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_otcounselling` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `counselling_date` DATETIME DEFAULT NULL,
+  `counsellor_id` VARCHAR(100) DEFAULT NULL,
+  `counsellor_name` VARCHAR(100) DEFAULT NULL,
+  `serial` INT DEFAULT NULL,
+  `mrd_no` VARCHAR(50) DEFAULT NULL,
+  `patient_name` VARCHAR(100) DEFAULT NULL,
+  `in_time` VARCHAR(50) DEFAULT NULL,
+  `package_decided` VARCHAR(100) DEFAULT NULL,
+  `package_price` INT DEFAULT NULL,
+  `date_finalized` DATETIME DEFAULT NULL,
+  `remarks` VARCHAR(150) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_patient` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `patient_type` VARCHAR(50) DEFAULT NULL,
+  `serial_no` INT DEFAULT NULL,
+  `sex` VARCHAR(50) DEFAULT NULL,
+  `enquiry_date` DATETIME DEFAULT NULL,
+  `enq_time` VARCHAR(50) DEFAULT NULL,
+  `mrd_no` VARCHAR(100) DEFAULT NULL,
+  `patient_name` VARCHAR(100) DEFAULT NULL,
+  `marital_status` VARCHAR(100) DEFAULT NULL,
+  `gurdian_name` VARCHAR(100) DEFAULT NULL,
+  `address` VARCHAR(200) DEFAULT NULL,
+  `area_locality` VARCHAR(100) DEFAULT NULL,
+  `contact_no` VARCHAR(100) DEFAULT NULL,
+  `age` INT DEFAULT NULL,
+  `occupation` VARCHAR(100) DEFAULT NULL,
+  `insurance` VARCHAR(10) DEFAULT NULL,
+  `insurance_details` VARCHAR(100) DEFAULT NULL,
+  `refered_by` VARCHAR(100) DEFAULT NULL,
+  `refered_for` VARCHAR(100) DEFAULT NULL,
+  `rbsy_no` VARCHAR(100) DEFAULT NULL,
+  `services` VARCHAR(100) DEFAULT NULL,
+  `doctor_name` VARCHAR(100) DEFAULT NULL,
+  `remarks` VARCHAR(250) DEFAULT NULL,
+  `entry_time` DATETIME DEFAULT NULL,
+  `package_name` VARCHAR(100) DEFAULT NULL,
+  `package_price` VARCHAR(50) DEFAULT NULL,
+  `invoice_no` VARCHAR(100) DEFAULT NULL,
+  `advance_payment` INT DEFAULT NULL,
+  `payment_mode` VARCHAR(100) DEFAULT NULL,
+  `current_status` VARCHAR(100) DEFAULT NULL,
+  `receptionist` VARCHAR(100) DEFAULT NULL,
+  `sales_executive` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_patient_followup` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `mrd_no` VARCHAR(100) DEFAULT NULL,
+  `patient_name` VARCHAR(100) DEFAULT NULL,
+  `followup_date` DATETIME DEFAULT NULL,
+  `followup_by` VARCHAR(100) DEFAULT NULL,
+  `call_details` VARCHAR(350) DEFAULT NULL,
+  `next_followup_date` DATETIME DEFAULT NULL,
+  `status` VARCHAR(100) DEFAULT NULL,
+  `remarks` VARCHAR(350) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_patient_insurance` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `mrd_no` VARCHAR(100) DEFAULT NULL,
+  `patient_name` VARCHAR(100) DEFAULT NULL,
+  `insurance_type` VARCHAR(100) DEFAULT NULL,
+  `insurance_company` VARCHAR(100) DEFAULT NULL,
+  `policy_type` VARCHAR(100) DEFAULT NULL,
+  `policy_no` VARCHAR(100) DEFAULT NULL,
+  `insurance_validity` VARCHAR(100) DEFAULT NULL,
+  `policy_amount` INT DEFAULT NULL,
+  `policy_holder_name` VARCHAR(100) DEFAULT NULL,
+  `relation` VARCHAR(100) DEFAULT NULL,
+  `sum_insured` INT DEFAULT NULL,
+  `company_pay` VARCHAR(100) DEFAULT NULL,
+  `company_pay_details` VARCHAR(100) DEFAULT NULL,
+  `date` DATETIME DEFAULT NULL,
+  `claim_amount` INT DEFAULT NULL,
+  `claim_submitted` VARCHAR(100) DEFAULT NULL,
+  `pc_ref_no` VARCHAR(100) DEFAULT NULL,
+  `user_id` VARCHAR(100) DEFAULT NULL,
+  `remarks` VARCHAR(200) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_pcbtest` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `pcb_by` VARCHAR(100) DEFAULT NULL,
+  `pcb_date` DATETIME DEFAULT NULL,
+  `mrd_no` VARCHAR(50) DEFAULT NULL,
+  `in_time` VARCHAR(50) DEFAULT NULL,
+  `tnr` VARCHAR(50) DEFAULT NULL,
+  `tnl` VARCHAR(50) DEFAULT NULL,
+  `syrr` VARCHAR(50) DEFAULT NULL,
+  `syrl` VARCHAR(50) DEFAULT NULL,
+  `us` VARCHAR(50) DEFAULT NULL,
+  `dilate` VARCHAR(50) DEFAULT NULL,
+  `bp` VARCHAR(50) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_purchase_miscellaneous_items` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `indent_no` VARCHAR(100) DEFAULT NULL,
+  `purchase_date` DATETIME DEFAULT NULL,
+  `serial` INT DEFAULT NULL,
+  `item_category` VARCHAR(100) DEFAULT NULL,
+  `item_code` VARCHAR(100) DEFAULT NULL,
+  `item_name` VARCHAR(100) DEFAULT NULL,
+  `supplier_id` VARCHAR(100) DEFAULT NULL,
+  `supplier_name` VARCHAR(100) DEFAULT NULL,
+  `uom` VARCHAR(100) DEFAULT NULL,
+  `uom_qty` INT DEFAULT NULL,
+  `purchase_rate` INT DEFAULT NULL,
+  `mrp` INT DEFAULT NULL,
+  `quantity` INT DEFAULT NULL,
+  `amount` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_purchase_register` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `purchase_date` DATETIME DEFAULT NULL,
+  `supplier_id` VARCHAR(100) DEFAULT NULL,
+  `supplier_name` VARCHAR(100) DEFAULT NULL,
+  `serial` INT DEFAULT NULL,
+  `indent_no` VARCHAR(100) DEFAULT NULL,
+  `item_type` VARCHAR(100) DEFAULT NULL,
+  `item_purchased` INT DEFAULT NULL,
+  `purchase_value` INT DEFAULT NULL,
+  `amount_paid` INT DEFAULT NULL,
+  `discount` INT DEFAULT NULL,
+  `due` INT DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_role_permission` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `role_name` VARCHAR(100) DEFAULT NULL,
+  `module` VARCHAR(100) DEFAULT NULL,
+  `submodule` VARCHAR(100) DEFAULT NULL,
+  `can_add` VARCHAR(50) DEFAULT NULL,
+  `can_edit` VARCHAR(50) DEFAULT NULL,
+  `can_delete` VARCHAR(50) DEFAULT NULL,
+  `see_report` VARCHAR(50) DEFAULT NULL,
+  `see_online_reports` VARCHAR(50) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_timesheet` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `date` DATETIME DEFAULT NULL,
+  `emp_group` VARCHAR(100) DEFAULT NULL,
+  `emp_id` VARCHAR(100) DEFAULT NULL,
+  `emp_name` VARCHAR(100) DEFAULT NULL,
+  `serial` INT DEFAULT NULL,
+  `task_id` INT DEFAULT NULL,
+  `task_details` VARCHAR(250) DEFAULT NULL,
+  `time_period` VARCHAR(100) DEFAULT NULL,
+  `work_place` VARCHAR(100) DEFAULT NULL,
+  `status` VARCHAR(50) DEFAULT NULL,
+  `activity_summary` VARCHAR(250) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_to_do_list` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `date` DATETIME DEFAULT NULL,
+  `emp_group` VARCHAR(100) DEFAULT NULL,
+  `emp_id` VARCHAR(100) DEFAULT NULL,
+  `emp_name` VARCHAR(100) DEFAULT NULL,
+  `priority` VARCHAR(100) DEFAULT NULL,
+  `task` VARCHAR(350) DEFAULT NULL,
+  `status` VARCHAR(50) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `t_users` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `users_group` VARCHAR(100) DEFAULT NULL,
+  `user_id` VARCHAR(100) DEFAULT NULL,
+  `user_name` VARCHAR(100) NOT NULL,
+  `designation` VARCHAR(64) DEFAULT NULL,
+  `full_name` VARCHAR(255) NOT NULL,
+  `email` VARCHAR(255) NOT NULL,
+  `mobile` VARCHAR(255) NOT NULL,
+  `password` VARCHAR(64) NOT NULL,
+  `active` VARCHAR(50) DEFAULT NULL,
+  `token` VARCHAR(100) DEFAULT NULL,
+  `last_login` DATETIME DEFAULT NULL,
+  `message` VARCHAR(200) DEFAULT NULL,
+  `close_app` VARCHAR(10) DEFAULT NULL,
+  `show_url` VARCHAR(200) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `w_web_contents` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `category_id` INT DEFAULT NULL,
+  `category_name` VARCHAR(100) DEFAULT NULL,
+  `title` VARCHAR(200) DEFAULT NULL,
+  `content` VARCHAR(400) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE TABLE IF NOT EXISTS `w_webcontent_category` (
+  `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  `category_name` VARCHAR(100) DEFAULT NULL,
+  `sync` INT DEFAULT NULL
+);
+
+CREATE OR REPLACE USER 'ehms_sync'@'127.0.0.1' IDENTIFIED BY 'ehms_sync_pw';
+GRANT SELECT, INSERT ON ehms_sync.* TO 'ehms_sync'@'127.0.0.1';
