@@ -46,7 +46,7 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Server=127.0.0.1;Port=3306;Database=license_db;UID=ehms_licence;PASSWORD=ehms_licence;pooling=true;Allow Zero Datetime=True")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Server=127.0.0.1;Port=3306;Database=license_db;UID=ehms_licence;PASSWORD=ehms_licence_pw;Connect Timeout = 10000000;pooling=true;Allow Zero Datetime=True")>  _
         Public ReadOnly Property LicenceServer() As String
             Get
                 Return CType(Me("LicenceServer"),String)
@@ -55,7 +55,7 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Server=127.0.0.1;Port=3306;Database=ehms_sync;UID=ehms_sync;PASSWORD=ehms_sync")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Server=127.0.0.1;Port=3306;Database=ehms_sync;UID=ehms_sync;PASSWORD=ehms_sync_pw")>  _
         Public ReadOnly Property SyncServer() As String
             Get
                 Return CType(Me("SyncServer"),String)
