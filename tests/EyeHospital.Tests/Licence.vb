@@ -43,7 +43,13 @@ Public Class Licence
                 "GRANT ALL ON ehms_test_licence.* TO 'ehms_test'@'127.0.0.1';")
         SetKey(365)
         conn_ls = New MySqlConnection(Scratch)
-        Assert.That(PC.Hospital_Name, [Is].EqualTo(Hospital))
+        Assert.That(HospitalName(), [Is].EqualTo(Hospital))
     End Sub
+
+    ''' <summary>Mono runs a module's initialiser when it compiles a method that names it, so PC is named apart.</summary>
+    <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
+    Private Shared Function HospitalName() As String
+        Return PC.Hospital_Name
+    End Function
 
 End Class
