@@ -282,8 +282,8 @@ Partial Public Class Home
     End Sub
 
     Private Sub PDFMargeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PDFMargeToolStripMenuItem.Click
-        PDFMarge.MdiParent = Me
-        PDFMarge.Show()
+        addpdf.MdiParent = Me
+        addpdf.Show()
 
     End Sub
 
