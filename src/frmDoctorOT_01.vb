@@ -621,11 +621,11 @@ Public Class frmDoctorOT_01
             Exit Sub
         End If
         Dim lvlist As ListViewItem = lvPatientList.SelectedItems(0)
-        ' Subitems 6, 7 and 19 follow the column order from clsLV.Patient_Records, so each row
-        ' needs at least 20 subitems.
+        ' Subitems 6, 7 and 21 follow the column order from clsLV.Patient_Records, so each row
+        ' needs at least 22 subitems.
         txtMRDNo.Text = lvlist.SubItems(6).Text
         txtPatientName.Text = lvlist.SubItems(7).Text
-        cmbDoctorName.Text = lvlist.SubItems(19).Text
+        cmbDoctorName.Text = lvlist.SubItems(21).Text
         ' The serial is taken from t_dchamber rows with the same exam date as dtpDate, so changing
         ' the date before picking a patient changes the serial.
         txtSerial.Text = GetCountPlus1("t_dchamber", " where CONVERT(nvarchar(15), exm_date, 106)  = '" & dtpDate.Value.ToString("dd MMM yyyy") & "'", Me.Connnayan_hospital)

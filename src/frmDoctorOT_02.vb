@@ -35,24 +35,24 @@ Public Class frmDoctorOT_02
         If lvPatientList.SelectedItems.Count = 0 Then Exit Sub
         Dim lvItems As ListViewItem = lvPatientList.SelectedItems(0)
         MCP.ClearAll(Me)
-        ' Indexes 5, 6 and 18 follow the column order lvPatientList is filled with. A change to
+        ' Indexes 6, 7 and 21 follow the column order lvPatientList is filled with. A change to
         ' that layout shifts these fields.
-        txtMRDNo.Text = lvItems.SubItems(5).Text
-        txtPatientName.Text = lvItems.SubItems(6).Text
-        cmbDoctorName.Text = lvItems.SubItems(18).Text
+        txtMRDNo.Text = lvItems.SubItems(6).Text
+        txtPatientName.Text = lvItems.SubItems(7).Text
+        cmbDoctorName.Text = lvItems.SubItems(21).Text
         ' Style 106 renders the date as "dd mon yyyy". The match is therefore by day only, and the
         ' time part of ot_date is ignored.
         txtSerial.Text = MCP_CE.GetCountPlus1("t_ot", " where CONVERT(nvarchar(15), ot_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy") & "'", Connnayan_hospital)
-        clsLV.Show_Patient_Details(dtpDate.Value.ToString("dd MMM yyyy"), lvItems.SubItems(5).Text, ListView1, Connnayan_hospital)
+        clsLV.Show_Patient_Details(dtpDate.Value.ToString("dd MMM yyyy"), lvItems.SubItems(6).Text, ListView1, Connnayan_hospital)
         txtRecordID.Text = Format(MCP_CE.GetMaxIDPlus1("id", "t_ot", Connnayan_hospital, Nothing), "000")
         Dim DT As New DataTable
-        ' The first counselling row returned sets the package. The second query narrows to that
+        ' The latest counselling row sets the package. The second query narrows to that
         ' package to read its price.
-        DT = MCP_CE.GetDataTable("Select * from t_otcounselling where mrd_no = '" & Replace(lvItems.SubItems(5).Text, "'", "''") & "' order by 'id' desc", Connnayan_hospital)
+        DT = MCP_CE.GetDataTable("Select * from t_otcounselling where mrd_no = '" & Replace(lvItems.SubItems(6).Text, "'", "''") & "' order by id desc", Connnayan_hospital)
         If DT.Rows.Count >= 1 Then
             cmbPackageName.Text = DT.Rows(0)("package_decided")
             DT.Dispose()
-            DT = MCP_CE.GetDataTable("Select * from t_otcounselling where mrd_no = '" & Replace(lvItems.SubItems(5).Text, "'", "''") & "' and package_decided = '" & Replace(cmbPackageName.Text, "'", "''") & "' order by 'id' desc", Connnayan_hospital)
+            DT = MCP_CE.GetDataTable("Select * from t_otcounselling where mrd_no = '" & Replace(lvItems.SubItems(6).Text, "'", "''") & "' and package_decided = '" & Replace(cmbPackageName.Text, "'", "''") & "' order by id desc", Connnayan_hospital)
             cmbPackagePrice.Text = DT.Rows(0)("package_price")
         End If
         txtInTime.Focus()

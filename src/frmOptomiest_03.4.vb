@@ -126,19 +126,19 @@ Partial Public Class frmOptomiest_03
         txtRemarks.Text = item.SubItems(88).Text
     End Sub
 
-    Private Sub btn_Refresh_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Refresh_Click(sender As Object, e As EventArgs) Handles btn_Refresh.Click
         ' The form is cleared first and the list reloaded after it, so the list is rebuilt while
         ' the form is empty.
         MCP.ClearAll(Me)
         Refresh_LV()
     End Sub
 
-    Private Sub btn_Cancel_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Cancel_Click(sender As Object, e As EventArgs) Handles btn_Cancel.Click
         MCP.ClearAll(Me)
         Refresh_LV()
     End Sub
 
-    Private Sub btn_close_Click(sender As Object, e As EventArgs)
+    Private Sub btn_close_Click(sender As Object, e As EventArgs) Handles btn_close.Click
         Me.Close()
     End Sub
 

@@ -448,17 +448,17 @@ Public Class frmPatientInsurance
         ' Each search box replaces the other filters, so only one criterion applies at a time
         ' besides the date. Doubling quotes keeps the literal intact: a'b is sent as a''b. Like
         ' with a trailing % matches by prefix, so an empty box matches every row.
-        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy"), " where a.mrd_no Like '" & Replace(txt_S_MRDNo.Text, "'", "''") & "%'", lv_patients, Connnayan_hospital)
+        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy"), " and a.mrd_no Like '" & Replace(txt_S_MRDNo.Text, "'", "''") & "%'", lv_patients, Connnayan_hospital)
     End Sub
 
     Private Sub txt_S_MobileNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_S_MobileNo.TextChanged
-        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy"), " where a.contact_no Like '" & Replace(txt_S_MobileNo.Text, "'", "''") & "%'", lv_patients, Connnayan_hospital)
+        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy"), " and a.contact_no Like '" & Replace(txt_S_MobileNo.Text, "'", "''") & "%'", lv_patients, Connnayan_hospital)
     End Sub
 
     Private Sub cmb_S_have_insurance_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_S_have_insurance.SelectedIndexChanged
         ' The blank first item sends a.insurance = '', so it selects rows whose value is empty
         ' rather than clearing the filter.
-        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy"), " where a.insurance = '" & Replace(cmb_S_have_insurance.Text, "'", "''") & "'", lv_patients, Connnayan_hospital)
+        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy"), " and a.insurance = '" & Replace(cmb_S_have_insurance.Text, "'", "''") & "'", lv_patients, Connnayan_hospital)
     End Sub
 
     Private Sub lv_patients_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lv_patients.SelectedIndexChanged

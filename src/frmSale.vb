@@ -167,7 +167,7 @@ Public Class frmSale
         item = New ListViewItem(arr)
         lvParam.Items.Add(item)
         arr(0) = "Retail Quantity / Unit"
-        arr(1) = tbl.Rows(0).Item("Retail Quantity Per Unit").ToString
+        arr(1) = tbl.Rows(0).Item("Quantity Per Unit").ToString
         item = New ListViewItem(arr)
         lvParam.Items.Add(item)
         arr(0) = "Unit Stock Balance"
@@ -310,11 +310,11 @@ Public Class frmSale
         lvParam.Items.Add(item)
 
         arr(0) = "Unit of Measurment"
-        arr(1) = tbl.Rows(0).Item("Unit of Measurment").ToString
+        arr(1) = tbl.Rows(0).Item("Uom").ToString
         item = New ListViewItem(arr)
         lvParam.Items.Add(item)
         arr(0) = "Retail Quantity / Unit"
-        arr(1) = tbl.Rows(0).Item("Retail Quantity / Unit").ToString
+        arr(1) = tbl.Rows(0).Item("Retail Quantity Per Unit").ToString
         item = New ListViewItem(arr)
         lvParam.Items.Add(item)
         arr(0) = "Unit Stock Balance"

@@ -35,12 +35,12 @@ Public Class frmSeeReport
             lvParm.Items.Clear()
             Dim SI As Integer
             With lv_t_patient.SelectedItems(0)
-                txtMrdNo.Text = .SubItems(5).Text
-                txtPatientName.Text = .SubItems(6).Text
+                txtMrdNo.Text = .SubItems(6).Text
+                txtPatientName.Text = .SubItems(7).Text
                 Fill_lvParm(0, "Report Name", "Patient Entry")
-                Fill_lvParm(1, "MRD No", .SubItems(5).Text)
+                Fill_lvParm(1, "MRD No", .SubItems(6).Text)
                 Fill_lvParm(2, "Date", dtpDate.Value.ToString("dd MMM yyyy"))
-                Fill_lvParm(3, "Patient Name", .SubItems(6).Text)
+                Fill_lvParm(3, "Patient Name", .SubItems(7).Text)
                 Fill_lvParm(4, "Invoice No", cmbInvoiceNo.Text)
 
                 ' MRD no and date are read back from lvParm rows 1 and 2, which were written just
