@@ -1,0 +1,130 @@
+Imports System.Reflection
+Imports System.Data.SqlServerCe
+
+''' <summary>
+''' The patient-flow jobs (J08-J17) run as a user runs them: a patient registered for today, each
+''' screen opened, filled, saved and printed, the database and the preview read back.
+''' </summary>
+Public Class PatientFlowTests
+
+    <SetUp> Public Sub SetUp()
+        UseScratchDatabase()
+    End Sub
+
+    <TearDown> Public Sub TearDown()
+        CloseForms()
+    End Sub
+
+    ''' <summary>
+    ''' A visit as reception (frmPatientEntry) writes it: today, the day's next serial, status
+    ''' 'Step I - Reception'.
+    ''' </summary>
+    Private Shared Sub Register(ByVal mrd As String, ByVal name As String, Optional ByVal doctor As String = "Dr. Sample Doctor A",
+                                Optional ByVal contact As String = "9800000001")
+        Dim con As New SqlCeConnection(Conn_String)
+        Dim cmd As New SqlCeCommand("Insert into t_patient(patient_type, serial_no, sex, enquiry_date, enq_time, mrd_no, patient_name, marital_status, gurdian_name, address, area_locality, contact_no, age, occupation, insurance, insurance_details, refered_by, refered_for, rbsy_no, services, doctor_name, remarks, entry_time, package_name, package_price, invoice_no, advance_payment, payment_mode, current_status, receptionist, sales_executive) " &
+                                    "Values (@patient_type, @serial_no, @sex, @enquiry_date, @enq_time, @mrd_no, @patient_name, @marital_status, @gurdian_name, @address, @area_locality, @contact_no, @age, @occupation, @insurance, @insurance_details, @refered_by, @refered_for, @rbsy_no, @services, @doctor_name, @remarks, @entry_time, @package_name, @package_price, @invoice_no, @advance_payment, @payment_mode, @current_status, @receptionist, @sales_executive)", con)
+        Dim values As Object() = {"NEW", Query("Select * from t_patient").Rows.Count + 1, "Female", Now, Now.ToString("h:mm tt"), mrd, name, "Married", "Guardian of " & name, "12 Lake Road", "SALT LAKE", contact, 52, "Teacher", "No", "",
+                                  "Dr. Sample Referrer A", "Paying", "", "OPD", doctor, "", Now, "DOCTORS CHECK UP", "200", "", 200, "CASH", "Step I - Reception", "Sample Receptionist", ""}
+        Dim names As String() = {"patient_type", "serial_no", "sex", "enquiry_date", "enq_time", "mrd_no", "patient_name", "marital_status", "gurdian_name", "address", "area_locality", "contact_no", "age", "occupation", "insurance", "insurance_details",
+                                 "refered_by", "refered_for", "rbsy_no", "services", "doctor_name", "remarks", "entry_time", "package_name", "package_price", "invoice_no", "advance_payment", "payment_mode", "current_status", "receptionist", "sales_executive"}
+        For i As Integer = 0 To names.Length - 1
+            cmd.Parameters.AddWithValue("@" & names(i), values(i))
+        Next
+        con.Open()
+        cmd.ExecuteNonQuery()
+        con.Close()
+    End Sub
+
+    ''' <summary>A control or toolbar button of a form by its name, also a Private one.</summary>
+    Private Shared Function Ctl(ByVal f As Form, ByVal name As String) As Object
+        Return f.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(f)
+    End Function
+
+    ''' <summary>Clicks the row of a list that shows the text; fails when no row does.</summary>
+    Private Shared Sub Pick(ByVal lv As ListView, ByVal text As String)
+        Dim row = lv.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = text))
+        lv.SelectedItems.Clear()
+        row.Selected = True
+        Pump()
+    End Sub
+
+    Private Shared Function Shows(ByVal lv As ListView, ByVal text As String) As Boolean
+        Return lv.Items.Cast(Of ListViewItem)().Any(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = text))
+    End Function
+
+    ''' <summary>The text the open preview's report viewer shows.</summary>
+    Private Shared Function Preview() As String
+        Pump()
+        Return Application.OpenForms.OfType(Of frmPreview)().Single().ReportViewer1.Controls(0).Text
+    End Function
+
+    ''' <summary>Picks the saved exam on the second page, then goes back to the toolbar's page.</summary>
+    Private Shared Sub Exams(ByVal f As frmOptomiest_03)
+        f.TabControl1.SelectedTab = f.TabPage2 : Pump()
+        Pick(f.lv_t_optom_1, "MRD-801")
+        f.TabControl1.SelectedTab = f.TabPage1 : Pump()
+    End Sub
+
+    <Test> Public Sub J08_OptometristExam()
+        Register("MRD-801", "Asha Roy")
+        Dim f As New frmOptomiest_03
+        f.Show() : Pump()
+        Pick(f.lvPatientList, "MRD-801")
+        Assert.That(f.txtPatientName.Text, [Is].EqualTo("Asha Roy"))
+
+        ' No optometrist: refused, with the message and the error icon.
+        f.Button1.PerformClick() : Pump()
+        Assert.That(Messages, Has.Member("Plz. Select Optometrist Name"))
+        Assert.That(f.err1.GetError(f.cmbOptomiestName), [Is].EqualTo("This field is required."))
+        Assert.That(f.TabControl1.SelectedTab, [Is].SameAs(f.TabPage1))
+
+        f.cmbOptomiestName.Text = "Dr. Sample Optometrist"
+        f.chk_Pain.Checked = True
+        f.Button1.PerformClick() : Pump()
+        Assert.That(f.TabControl1.SelectedTab, [Is].SameAs(f.TabPage2))
+        f.txtReDsph.Text = "-1.25"
+        f.txtRemarks.Text = "first look"
+        Answers.Enqueue("Yes")
+        f.btnSave.PerformClick() : Pump()
+        Dim exam = Query("Select * from t_optom_1")
+        Assert.That(exam.Rows.Count, [Is].EqualTo(1))
+        Assert.That(exam.Rows(0)("optomiest_name"), [Is].EqualTo("Dr. Sample Optometrist"))
+        Assert.That(exam.Rows(0)("type_of_complain"), [Is].EqualTo("Pain"))
+        Assert.That(Query("Select current_status from t_patient where mrd_no = 'MRD-801'").Rows(0)(0), [Is].EqualTo("Step II - Optometrist"))
+        Assert.That(f.IsDisposed)
+        Assert.That(Preview(), Does.Contain("MRD-801").And.Contain("first look").And.Contain("-1.25"))
+
+        ' Reopened: the patient has left the reception list; the exam is listed. Cancel leaves it.
+        f = New frmOptomiest_03
+        f.Show() : Pump()
+        Assert.That(Shows(f.lvPatientList, "MRD-801"), [Is].False)
+        Exams(f)
+        Assert.That(Ctl(f, "lbl_Mode").Text, [Is].EqualTo("Edit / Delete"))
+        Ctl(f, "btn_Cancel").PerformClick() : Pump()
+        Assert.That(Ctl(f, "lbl_Mode").Text, [Is].EqualTo("Add"))
+        Assert.That(f.txtMrdNo.Text, [Is].Empty)
+
+        ' Edit and print while the preview is still open: it shows the edited exam.
+        Exams(f)
+        f.txtRemarks.Text = "second look"
+        Answers.Enqueue("Yes")
+        Ctl(f, "btn_Edit").PerformClick() : Pump()
+        Assert.That(Query("Select remarks from t_optom_1").Rows(0)(0), [Is].EqualTo("second look"))
+        Assert.That(Preview(), Does.Contain("second look").And.Not.Contain("first look"))
+
+        ' Delete, Refresh and Close.
+        f = New frmOptomiest_03
+        f.Show() : Pump()
+        Exams(f)
+        Ctl(f, "btn_Delete").PerformClick() : Pump()
+        Assert.That(Query("Select * from t_optom_1").Rows.Count, [Is].EqualTo(0))
+        f.txtRemarks.Text = "not saved"
+        Ctl(f, "btn_Refresh").PerformClick() : Pump()
+        Assert.That(f.txtRemarks.Text, [Is].Empty)
+        Ctl(f, "btn_close").PerformClick() : Pump()
+        Assert.That(f.IsDisposed)
+        Assert.That(Errors, [Is].Empty)
+    End Sub
+
+End Class
