@@ -66,6 +66,29 @@ Public Class PatientFlowTests
         f.TabControl1.SelectedTab = f.TabPage1 : Pump()
     End Sub
 
+    ''' <summary>Step II: the optometrist saves an exam for the patient, without printing.</summary>
+    Private Shared Sub SeenByOptometrist(ByVal mrd As String)
+        Dim f As New frmOptomiest_03
+        f.Show() : Pump()
+        Pick(f.lvPatientList, mrd)
+        f.cmbOptomiestName.Text = "Dr. Sample Optometrist"
+        f.Button1.PerformClick() : Pump()
+        Answers.Enqueue("No")
+        f.btnSave.PerformClick() : Pump()
+        f.Close()
+    End Sub
+
+    ''' <summary>Step III: the doctor of the registration saves an exam, without printing.</summary>
+    Private Shared Sub SeenByDoctor(ByVal mrd As String)
+        Dim f As New frmDoctorOT_01
+        f.Show() : Pump()
+        Pick(Ctl(f, "lvPatientList"), mrd)
+        f.txtInTime.Text = "10:30 AM"
+        Answers.Enqueue("No")
+        Ctl(f, "btn_Add").PerformClick() : Pump()
+        f.Close()
+    End Sub
+
     <Test> Public Sub J08_OptometristExam()
         Register("MRD-801", "Asha Roy")
         Dim f As New frmOptomiest_03
@@ -124,6 +147,83 @@ Public Class PatientFlowTests
         Assert.That(f.txtRemarks.Text, [Is].Empty)
         Ctl(f, "btn_close").PerformClick() : Pump()
         Assert.That(f.IsDisposed)
+        Assert.That(Errors, [Is].Empty)
+    End Sub
+
+    <Test> Public Sub J09_DoctorChamber()
+        Register("MRD-901", "Bikash Sen", "Dr. Sample Doctor B")
+        SeenByOptometrist("MRD-901")
+        Dim f As New frmDoctorOT_01
+        f.Show() : Pump()
+        Pick(Ctl(f, "lvPatientList"), "MRD-901")
+        Assert.That(f.cmbDoctorName.Text, [Is].EqualTo("Dr. Sample Doctor B"))
+        f.txtInTime.Text = "10:30 AM"
+        f.txtFounds.Text = "Clear media"
+        f.txtAdvice.Text = "Review after one week"
+        f.btnAddToList.PerformClick()
+        f.cmbOTRequire.Text = "Yes"
+        Answers.Enqueue("Yes")
+        Ctl(f, "btn_Add").PerformClick() : Pump()
+        Dim exam = Query("Select * from t_dchamber").Rows(0)
+        Assert.That(exam("doctor_id"), [Is].EqualTo("DOC002"))
+        Assert.That(exam("doctor_name"), [Is].EqualTo("Dr. Sample Doctor B"))
+        Assert.That(exam("advice"), Does.Contain("Review after one week"))
+        Assert.That(Query("Select current_status from t_patient where mrd_no = 'MRD-901'").Rows(0)(0), [Is].EqualTo("Step III - Doctor"))
+        Assert.That(Preview(), Does.Contain("MRD-901").And.Contain("Dr. Sample Doctor B").And.Contain("Clear media"))
+        Assert.That(Errors, [Is].Empty)
+    End Sub
+
+    <Test> Public Sub J11_Optical()
+        Register("MRD-1101", "Chandra Das")
+        SeenByOptometrist("MRD-1101")
+        SeenByDoctor("MRD-1101")
+        Dim f As New frmOptical_01
+        f.Show() : Pump()
+        Pick(Ctl(f, "lvPatientList"), "MRD-1101")
+        Assert.That(f.txtPatientName.Text, [Is].EqualTo("Chandra Das"))
+        f.txtRE_DSPH.Text = "-1.00" : f.txtRE_DCYL.Text = "-0.50" : f.txtRE_AXIS.Text = "90"
+        f.txtLE_DSPH.Text = "-1.25" : f.txtLE_DCYL.Text = "-0.25" : f.txtLE_AXIS.Text = "80"
+        f.txtLensType.Text = "Bifocal"
+        Ctl(f, "btn_Add").PerformClick() : Pump()
+        Assert.That(f.err1.GetError(f.txtOrderNo), [Is].EqualTo("This field is required."))
+        f.txtOrderNo.Text = "ORD-77"
+        Answers.Enqueue("Yes")
+        Ctl(f, "btn_Add").PerformClick() : Pump()
+        Dim order = Query("Select * from t_optical").Rows(0)
+        Assert.That(order("order_no"), [Is].EqualTo("ORD-77"))
+        Assert.That(order("le_axis"), [Is].EqualTo("80"))
+        Assert.That(Query("Select current_status from t_patient where mrd_no = 'MRD-1101'").Rows(0)(0), [Is].EqualTo("Step V - Optical"))
+        Assert.That(Preview(), Does.Contain("MRD-1101").And.Contain("ORD-77").And.Contain("Bifocal"))
+        Assert.That(Errors, [Is].Empty)
+    End Sub
+
+    <Test> Public Sub J13_FollowUp()
+        Register("MRD-1301", "Dipa Ghosh")
+        Dim f As New frmPatientFollowup
+        f.Show() : Pump()
+        Pick(Ctl(f, "lvPatientList"), "MRD-1301")
+        Ctl(f, "cmbFollowupBy").Text = "Sample Receptionist"
+        Ctl(f, "cmbStatus").Text = "Open"
+        Ctl(f, "btn_Add").PerformClick() : Pump()
+        Assert.That(f.err1.GetError(f.txtCallDetails), [Is].EqualTo("This field is required."))
+        f.txtCallDetails.Text = "Asked to come for review"
+        f.dtpNextFollowupDate.Value = Today.AddDays(7)
+        Ctl(f, "btn_Add").PerformClick() : Pump()
+        Assert.That(Messages, Has.Member("Record Save"))
+        Dim calls = Query("Select * from t_patient_followup")
+        Assert.That(calls.Rows.Count, [Is].EqualTo(1))
+        Assert.That(calls.Rows(0)("mrd_no"), [Is].EqualTo("MRD-1301"))
+        Assert.That(calls.Rows(0)("followup_by"), [Is].EqualTo("Sample Receptionist"))
+        Assert.That(CDate(calls.Rows(0)("next_followup_date")).Date, [Is].EqualTo(Today.AddDays(7)))
+
+        ' The day's calls list it; a row click loads it, Edit changes it.
+        Pick(Ctl(f, "lv_t_patient_followup"), "MRD-1301")
+        f.txtCallDetails.Text = "Came for review"
+        Ctl(f, "cmbStatus").Text = "Close"
+        Ctl(f, "btn_Edit").PerformClick() : Pump()
+        calls = Query("Select * from t_patient_followup")
+        Assert.That(calls.Rows(0)("call_details"), [Is].EqualTo("Came for review"))
+        Assert.That(calls.Rows(0)("status"), [Is].EqualTo("Close"))
         Assert.That(Errors, [Is].Empty)
     End Sub
 
