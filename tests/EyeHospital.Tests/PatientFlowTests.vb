@@ -15,25 +15,32 @@ Public Class PatientFlowTests
         CloseForms()
     End Sub
 
-    ''' <summary>
-    ''' A visit as reception (frmPatientEntry) writes it: today, the day's next serial, status
-    ''' 'Step I - Reception'.
-    ''' </summary>
-    Private Shared Sub Register(ByVal mrd As String, ByVal name As String, Optional ByVal doctor As String = "Dr. Sample Doctor A",
-                                Optional ByVal contact As String = "9800000001")
+    ''' <summary>A parameterised insert of one row; column names and values alternate.</summary>
+    Private Shared Sub Insert(ByVal table As String, ByVal ParamArray columnsAndValues() As Object)
+        Dim names = Enumerable.Range(0, columnsAndValues.Length \ 2).Select(Function(i) CStr(columnsAndValues(2 * i))).ToList()
         Dim con As New SqlCeConnection(Conn_String)
-        Dim cmd As New SqlCeCommand("Insert into t_patient(patient_type, serial_no, sex, enquiry_date, enq_time, mrd_no, patient_name, marital_status, gurdian_name, address, area_locality, contact_no, age, occupation, insurance, insurance_details, refered_by, refered_for, rbsy_no, services, doctor_name, remarks, entry_time, package_name, package_price, invoice_no, advance_payment, payment_mode, current_status, receptionist, sales_executive) " &
-                                    "Values (@patient_type, @serial_no, @sex, @enquiry_date, @enq_time, @mrd_no, @patient_name, @marital_status, @gurdian_name, @address, @area_locality, @contact_no, @age, @occupation, @insurance, @insurance_details, @refered_by, @refered_for, @rbsy_no, @services, @doctor_name, @remarks, @entry_time, @package_name, @package_price, @invoice_no, @advance_payment, @payment_mode, @current_status, @receptionist, @sales_executive)", con)
-        Dim values As Object() = {"NEW", Query("Select * from t_patient").Rows.Count + 1, "Female", Now, Now.ToString("h:mm tt"), mrd, name, "Married", "Guardian of " & name, "12 Lake Road", "SALT LAKE", contact, 52, "Teacher", "No", "",
-                                  "Dr. Sample Referrer A", "Paying", "", "OPD", doctor, "", Now, "DOCTORS CHECK UP", "200", "", 200, "CASH", "Step I - Reception", "Sample Receptionist", ""}
-        Dim names As String() = {"patient_type", "serial_no", "sex", "enquiry_date", "enq_time", "mrd_no", "patient_name", "marital_status", "gurdian_name", "address", "area_locality", "contact_no", "age", "occupation", "insurance", "insurance_details",
-                                 "refered_by", "refered_for", "rbsy_no", "services", "doctor_name", "remarks", "entry_time", "package_name", "package_price", "invoice_no", "advance_payment", "payment_mode", "current_status", "receptionist", "sales_executive"}
-        For i As Integer = 0 To names.Length - 1
-            cmd.Parameters.AddWithValue("@" & names(i), values(i))
+        Dim cmd As New SqlCeCommand("Insert into " & table & "(" & String.Join(", ", names) & ") Values (@" & String.Join(", @", names) & ")", con)
+        For i As Integer = 0 To names.Count - 1
+            cmd.Parameters.AddWithValue("@" & names(i), columnsAndValues(2 * i + 1))
         Next
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
+    End Sub
+
+    ''' <summary>
+    ''' A visit as reception (frmPatientEntry) writes it: today, the day's next serial, status
+    ''' 'Step I - Reception'. The mobile number ends in the MRD's digits.
+    ''' </summary>
+    Private Shared Sub Register(ByVal mrd As String, ByVal name As String, Optional ByVal doctor As String = "Dr. Sample Doctor A",
+                                Optional ByVal insurance As String = "No")
+        Insert("t_patient", "patient_type", "NEW", "serial_no", Query("Select * from t_patient").Rows.Count + 1, "sex", "Female", "enquiry_date", Now,
+               "enq_time", Now.ToString("h:mm tt"), "mrd_no", mrd, "patient_name", name, "marital_status", "Married", "gurdian_name", "Guardian of " & name,
+               "address", "12 Lake Road", "area_locality", "SALT LAKE", "contact_no", "98300" & mrd.Substring(4), "age", 52, "occupation", "Teacher",
+               "insurance", insurance, "insurance_details", "", "refered_by", "Dr. Sample Referrer A", "refered_for", "Paying", "rbsy_no", "",
+               "services", "OPD", "doctor_name", doctor, "remarks", "", "entry_time", Now, "package_name", "DOCTORS CHECK UP", "package_price", "200",
+               "invoice_no", "", "advance_payment", 200, "payment_mode", "CASH", "current_status", "Step I - Reception",
+               "receptionist", "Sample Receptionist", "sales_executive", "")
     End Sub
 
     ''' <summary>A control or toolbar button of a form by its name, also a Private one.</summary>
@@ -224,6 +231,43 @@ Public Class PatientFlowTests
         calls = Query("Select * from t_patient_followup")
         Assert.That(calls.Rows(0)("call_details"), [Is].EqualTo("Came for review"))
         Assert.That(calls.Rows(0)("status"), [Is].EqualTo("Close"))
+        Assert.That(Errors, [Is].Empty)
+    End Sub
+
+    <Test> Public Sub J14_PatientInsurance()
+        Insert("m_ins_type", "insurance_type", "MEDICLAIM")
+        Insert("m_ins_policy_type", "policy_type", "FAMILY FLOATER")
+        Register("MRD-1401", "Esha Paul", insurance:="Yes")
+        Register("MRD-1402", "Farid Ali")
+        Dim f As New frmPatientInsurance
+        f.Show() : Pump()
+        Dim patients As ListView = Ctl(f, "lv_patients")
+        f.txt_S_MRDNo.Text = "MRD-1401" : Pump()
+        Assert.That(Shows(patients, "MRD-1401") AndAlso Not Shows(patients, "MRD-1402"))
+        f.txt_S_MobileNo.Text = "983001402" : Pump()
+        Assert.That(Shows(patients, "MRD-1402") AndAlso Not Shows(patients, "MRD-1401"))
+        f.cmb_S_have_insurance.Text = "Yes" : Pump()
+        Assert.That(Shows(patients, "MRD-1401") AndAlso Not Shows(patients, "MRD-1402"))
+        Pick(patients, "MRD-1401")
+        Assert.That(f.txtPatientName.Text, [Is].EqualTo("Esha Paul"))
+
+        Ctl(f, "cmbInsuranceType").Text = "MEDICLAIM"
+        Ctl(f, "cmbInsuranceCompany").Text = "RAKSHA TPA PVT LTD"
+        Ctl(f, "cmbPolicyType").Text = "FAMILY FLOATER"
+        f.txtPolicyNo.Text = "POL-55"
+        f.txtInsuranceValidity.Text = "31 Mar 2027"
+        f.txtPolicyHolderName.Text = "Esha Paul"
+        f.txtPolicyAmount.Text = "300000"
+        f.txtSumInsured.Text = "300000"
+        f.txtClaimAmount.Text = "25000"
+        Ctl(f, "btn_Add").PerformClick() : Pump()
+        Assert.That(Messages, Has.Member("Record Save"))
+        Dim policy = Query("Select * from t_patient_insurance").Rows(0)
+        Assert.That(policy("mrd_no"), [Is].EqualTo("MRD-1401"))
+        Assert.That(policy("insurance_type"), [Is].EqualTo("MEDICLAIM"))
+        Assert.That(policy("policy_type"), [Is].EqualTo("FAMILY FLOATER"))
+        Assert.That(policy("claim_amount"), [Is].EqualTo(25000))
+        Assert.That(Shows(Ctl(f, "lv_t_patient_insurance"), "POL-55"))
         Assert.That(Errors, [Is].Empty)
     End Sub
 
