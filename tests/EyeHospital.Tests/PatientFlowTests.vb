@@ -271,4 +271,68 @@ Public Class PatientFlowTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
+    ''' <summary>One item of each kind in stock, with one price, as the stock and price screens write them.</summary>
+    Private Shared Sub Stock()
+        Insert("t_drugs", "drug_code", "D01", "drug_name", "TIMOLET EYE DROPS", "batch_no", "B7", "manufacturer", "SUN", "uom", "BOX", "retail_quantity_per_unit", 10,
+               "unit_stock_balance", 10, "retail_stock_balance", 100, "alert_value", 5, "mfg_date", "01 Jan 2026", "exp_date", "01 Jan 2028", "exp_month", 1, "exp_year", 2028, "price_updated", 1)
+        Insert("t_drugs_price", "drug_code", "D01", "drug_name", "TIMOLET EYE DROPS", "batch_no", "B7", "manufacturer", "SUN", "uom", "BOX", "uom_qty", 10, "price_cat", 1,
+               "cost_per_unit", 400, "mrp_per_unit", 500, "profit_per_unit", 100, "cost_per_pcs", 40, "mrp_per_pcs", 50, "profit_per_pcs", 10)
+        Insert("t_lens_dioptor_stock", "lens_code", "L01", "lens_name", "CR39 SINGLE VISION", "dioptor", "-1.25", "uom", "PAIR", "retail_quantity_per_unit", 2,
+               "unit_stock_balance", 5, "retail_stock_balance", 10, "alert_value", 1, "price_updated", 1)
+        Insert("t_lens_price", "lens_code", "L01", "lens_name", "CR39 SINGLE VISION", "diopter", "-1.25", "uom", "PAIR", "uom_qty", 2, "price_cat", 1,
+               "cost_per_unit", 600, "mrp_per_unit", 800, "profit_per_unit", 200, "cost_per_pcs", 300, "mrp_per_pcs", 400, "profit_per_pcs", 100)
+        Insert("t_framestocks", "frame_code", "F01", "frame_name", "TITAN HALF RIM", "type", "HALF RIM", "shape", "OVAL", "material", "METAL", "style", "MEN",
+               "available_quantity", 3, "alert_value", 1, "price_updated", 1)
+        Insert("t_frame_price", "frame_code", "F01", "frame_name", "TITAN HALF RIM", "price_cat", 1, "cost_per_pcs", 700, "mrp_per_pcs", 900, "profit_per_pcs", 200)
+        Insert("t_miscellaneous_stock", "item_category", "ACCESSORIES", "serial", 1, "item_code", "M01", "item_name", "LENS CLEANER", "uom", "BOX",
+               "quantity_per_unit", 12, "unit_stock_bal", 4, "retail_stock_bal", 48, "alert_value", 1, "price_updated", 1)
+        Insert("t_miscellaneous_price", "item_category", "ACCESSORIES", "item_code", "M01", "item_name", "LENS CLEANER", "uom", "BOX", "uom_quantity", 12, "price_cat", 1,
+               "cost_per_unit", 600, "mrp_per_unit", 720, "profit_per_unit", 120, "cost_per_pcs", 50, "mrp_per_pcs", 60, "profit_per_pcs", 10)
+    End Sub
+
+    ''' <summary>Finds a stock item by its code, picks it and adds the quantity to the bill.</summary>
+    Private Shared Sub Sell(ByVal f As frmSale, ByVal kind As String, ByVal code As String, ByVal quantity As Integer)
+        f.cmbS_ItemType.Text = kind : Pump()
+        f.txtSearchText.Text = code : Pump()
+        Pick(f.lvItemList, code)
+        Assert.That(f.txtRate.Text, [Is].Not.Empty, kind & " rate")
+        f.txtQuantity.Text = CStr(quantity)
+        f.btnAddToList.PerformClick() : Pump()
+    End Sub
+
+    <Test> Public Sub J16_BillDrugLensFrameAndItem()
+        Stock()
+        Register("MRD-1601", "Gita Bose")
+        Dim f As New frmSale
+        f.Show() : Pump()
+        Pick(f.lvPatientList, "MRD-1601")
+        Assert.That(f.txtBillTo.Text, [Is].EqualTo("Gita Bose"))
+        Dim invoice As String = f.txtInvoiceNo.Text
+        Sell(f, "Drugs", "D01", 2)
+        Sell(f, "Lens", "L01", 1)
+        Sell(f, "Frame", "F01", 1)
+        Sell(f, "Miscellaneous", "M01", 3)
+        Assert.That(f.lvPurchased.Items.Count, [Is].EqualTo(4))
+        f.cmbPaymentMode.Text = "CASH"
+        f.txtDiscount.Text = "10"
+        f.txtAdvance.Text = "500"
+        Answers.Enqueue("Yes")
+        f.btnSave.PerformClick() : Pump()
+
+        Dim items = Query("Select * from t_billing_items order by slno")
+        Assert.That(items.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("item_code"))), [Is].EqualTo({"D01", "L01", "F01", "M01"}))
+        Assert.That(items.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("quantity"))), [Is].EqualTo({2, 1, 1, 3}))
+        Dim total As Integer = items.Rows.Cast(Of DataRow)().Sum(Function(r) CInt(r("amount")))
+        Dim bill = Query("Select * from t_billing").Rows(0)
+        Assert.That(bill("invoice_no"), [Is].EqualTo(invoice))
+        Assert.That(CInt(bill("total")), [Is].EqualTo(total))
+        Assert.That(CInt(bill("balance")), [Is].EqualTo(-(total - 10 - 500)))
+        Assert.That(Query("Select retail_stock_balance from t_drugs").Rows(0)(0), [Is].EqualTo(98))
+        Assert.That(Query("Select retail_stock_balance from t_lens_dioptor_stock").Rows(0)(0), [Is].EqualTo(9))
+        Assert.That(Query("Select available_quantity from t_framestocks").Rows(0)(0), [Is].EqualTo(2))
+        Assert.That(Query("Select retail_stock_bal from t_miscellaneous_stock").Rows(0)(0), [Is].EqualTo(45))
+        Assert.That(Preview(), Does.Contain(invoice).And.Contain("TIMOLET EYE DROPS").And.Contain("TITAN HALF RIM").And.Contain("LENS CLEANER").And.Contain("txttotalAmount: " & total))
+        Assert.That(Errors, [Is].Empty)
+    End Sub
+
 End Class
