@@ -100,8 +100,9 @@ Public Class frmSale
         End Select
         cmbSearchBy.DataSource = arr
 
-        ' Index 1 selects the first real search field, since index 0 of each list is blank.
-        cmbSearchBy.SelectedIndex = 1
+        ' Index 1 selects the first real search field, since index 0 of each list is blank. The
+        ' blank type (also set when the form is cleared) has no search fields.
+        If arr IsNot Nothing Then cmbSearchBy.SelectedIndex = 1
     End Sub
 
     Private Sub lvItemList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvItemList.SelectedIndexChanged

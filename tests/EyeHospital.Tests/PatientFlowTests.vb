@@ -335,4 +335,42 @@ Public Class PatientFlowTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
+    <Test> Public Sub J17_DueCollectionAndReceipt()
+        Stock()
+        Register("MRD-1701", "Hari Nath")
+        Dim sale As New frmSale
+        sale.Show() : Pump()
+        Pick(sale.lvPatientList, "MRD-1701")
+        Dim invoice As String = sale.txtInvoiceNo.Text
+        Sell(sale, "Frame", "F01", 1)
+        Dim total As Integer = CInt(sale.txtTotal.Text)
+        sale.cmbPaymentMode.Text = "CASH"
+        sale.txtAdvance.Text = "200"
+        Answers.Enqueue("No")
+        sale.btnSave.PerformClick() : Pump()
+        Assert.That(sale.lvPurchased.Items.Count = 0 AndAlso sale.txtMrdNo.Text = "" AndAlso sale.cmbS_ItemType.Text = "")
+        sale.Close()
+
+        Dim f As New frmBalanceSheet
+        f.Show() : Pump()
+        f.txtInvoiceNo.Text = invoice : Pump()
+        Assert.That(f.txtMrdNo.Text, [Is].EqualTo("MRD-1701"))
+        Assert.That(f.txtPatientName.Text, [Is].EqualTo("Hari Nath"))
+        Assert.That(f.txtDue.Text, [Is].EqualTo(CStr(total - 200)))
+        Assert.That(f.cmbMode.Text, [Is].EqualTo("Receive"))
+        f.cmbPaymentMode.Text = "CARD"
+        f.txtCreditAmount.Text = CStr(total - 200)
+        Assert.That(f.txtBalance.Text, [Is].EqualTo("0"))
+        Answers.Enqueue("Yes")
+        Ctl(f, "btn_Add").PerformClick() : Pump()
+
+        Dim paid = Query("Select * from t_balance where invoice_no = '" & invoice & "' order by id desc").Rows(0)
+        Assert.That(paid("credit_amount"), [Is].EqualTo(total - 200))
+        Assert.That(paid("payment_mode"), [Is].EqualTo("CARD"))
+        Assert.That(paid("due"), [Is].EqualTo(0))
+        Assert.That(CInt(paid("balance")), [Is].EqualTo(0))
+        Assert.That(Preview(), Does.Contain("txtInvoiceNo: " & invoice).And.Contain("TITAN HALF RIM").And.Contain("txtPayment: " & total).And.Contain("txtRemBal: 0"))
+        Assert.That(Errors, [Is].Empty)
+    End Sub
+
 End Class
