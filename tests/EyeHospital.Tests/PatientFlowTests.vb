@@ -271,6 +271,31 @@ Public Class PatientFlowTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
+    <Test> Public Sub J15_PrintReports()
+        Stock()
+        Register("MRD-1501", "Ira Sen")
+        SeenByOptometrist("MRD-1501")
+        SeenByDoctor("MRD-1501")
+        Dim invoice As String = Bill("MRD-1501", "Drugs", "D01", 20)
+
+        Dim f As New frmSeeReport
+        f.Show() : Pump()
+        Pick(f.lv_t_patient, "MRD-1501")
+        Assert.That(f.txtPatientName.Text, [Is].EqualTo("Ira Sen"))
+        Dim viewer As Control = f.ReportViewer1.Controls(0)
+        f.cmbReport.Text = "Optomiest Report"
+        f.btnSeeReport.PerformClick() : Pump()
+        Assert.That(viewer.Text, Does.Contain("t_optom_1: 1 row(s)").And.Contain("Dr. Sample Optometrist"))
+        f.cmbReport.Text = "Doctor Chember"
+        f.btnSeeReport.PerformClick() : Pump()
+        Assert.That(viewer.Text, Does.Contain("t_dchamber: 1 row(s)").And.Contain("Dr. Sample Doctor A"))
+        f.cmbInvoiceNo.Text = invoice
+        f.cmbReport.Text = "Billing"
+        f.btnSeeReport.PerformClick() : Pump()
+        Assert.That(viewer.Text, Does.Contain("txtInvoiceNo: " & invoice).And.Contain("TIMOLET EYE DROPS").And.Contain("txtPatientName: Ira Sen"))
+        Assert.That(Errors, [Is].Empty)
+    End Sub
+
     ''' <summary>One item of each kind in stock, with one price, as the stock and price screens write them.</summary>
     Private Shared Sub Stock()
         Insert("t_drugs", "drug_code", "D01", "drug_name", "TIMOLET EYE DROPS", "batch_no", "B7", "manufacturer", "SUN", "uom", "BOX", "retail_quantity_per_unit", 10,
@@ -299,6 +324,25 @@ Public Class PatientFlowTests
         f.txtQuantity.Text = CStr(quantity)
         f.btnAddToList.PerformClick() : Pump()
     End Sub
+
+    ''' <summary>
+    ''' Bills one piece of a stock item to the patient, paid in part, and answers No to the print:
+    ''' the form is cleared for the next bill. Returns the invoice number.
+    ''' </summary>
+    Private Shared Function Bill(ByVal mrd As String, ByVal kind As String, ByVal code As String, ByVal paid As Integer) As String
+        Dim f As New frmSale
+        f.Show() : Pump()
+        Pick(f.lvPatientList, mrd)
+        Dim invoice As String = f.txtInvoiceNo.Text
+        Sell(f, kind, code, 1)
+        f.cmbPaymentMode.Text = "CASH"
+        f.txtAdvance.Text = CStr(paid)
+        Answers.Enqueue("No")
+        f.btnSave.PerformClick() : Pump()
+        Assert.That(f.lvPurchased.Items.Count = 0 AndAlso f.txtMrdNo.Text = "" AndAlso f.cmbS_ItemType.Text = "")
+        f.Close()
+        Return invoice
+    End Function
 
     <Test> Public Sub J16_BillDrugLensFrameAndItem()
         Stock()
@@ -338,18 +382,8 @@ Public Class PatientFlowTests
     <Test> Public Sub J17_DueCollectionAndReceipt()
         Stock()
         Register("MRD-1701", "Hari Nath")
-        Dim sale As New frmSale
-        sale.Show() : Pump()
-        Pick(sale.lvPatientList, "MRD-1701")
-        Dim invoice As String = sale.txtInvoiceNo.Text
-        Sell(sale, "Frame", "F01", 1)
-        Dim total As Integer = CInt(sale.txtTotal.Text)
-        sale.cmbPaymentMode.Text = "CASH"
-        sale.txtAdvance.Text = "200"
-        Answers.Enqueue("No")
-        sale.btnSave.PerformClick() : Pump()
-        Assert.That(sale.lvPurchased.Items.Count = 0 AndAlso sale.txtMrdNo.Text = "" AndAlso sale.cmbS_ItemType.Text = "")
-        sale.Close()
+        Dim invoice As String = Bill("MRD-1701", "Frame", "F01", 200)
+        Dim total As Integer = Query("Select total from t_billing").Rows(0)(0)
 
         Dim f As New frmBalanceSheet
         f.Show() : Pump()
