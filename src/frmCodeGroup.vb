@@ -110,12 +110,12 @@ Public Class frmCodeGroup
         ' selected.
         If Me.lv_m_ac_head.SelectedItems.Count = 0 Then Exit Sub
         With Me.lv_m_ac_head.SelectedItems(0)
+            ' Setting this text can raise cmbGroup_SelectedIndexChanged, which resets lbl_Mode and
+            ' txt_G_Record_ID, so they are set after it.
+            Me.cmbGroup.Text = .SubItems(1).Text
             Me.lbl_Mode.Text = "Edit / Delete"
             ' Sub-item order follows the query columns: id, group_code, group_name.
             Me.txt_G_Record_ID.Text = .SubItems(0).Text
-            ' Setting this text can raise cmbGroup_SelectedIndexChanged, which resets lbl_Mode and
-            ' txt_G_Record_ID that were set just above.
-            Me.cmbGroup.Text = .SubItems(1).Text
             Me.txtGroupName.Text = .SubItems(2).Text
         End With
     End Sub
@@ -252,12 +252,12 @@ Public Class frmCodeGroup
     Private Sub lv_m_ac_sub_head_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lv_m_ac_sub_head.SelectedIndexChanged
         If Me.lv_m_ac_sub_head.SelectedItems.Count = 0 Then Exit Sub
         With Me.lv_m_ac_sub_head.SelectedItems(0)
+            ' Setting this text can raise cmbGroupName_SelectedIndexChanged, which rewrites the
+            ' record id, sub-head and head name and resets lbl_Mode. The lines below then set them
+            ' again from the row.
+            Me.cmbGroupName.Text = .SubItems(1).Text
             Me.lbl_Mode.Text = "Edit / Delete"
             Me.txtRecordID.Text = .SubItems(0).Text
-            ' Setting this text can raise cmbGroupName_SelectedIndexChanged, which rewrites the
-            ' record id, sub-head and head name and resets lbl_Mode. The lines below then set head
-            ' name, sub-head and sub-head name again from the row.
-            Me.cmbGroupName.Text = .SubItems(1).Text
             Me.txtHeadName.Text = .SubItems(2).Text
             Me.txtSubHead.Text = .SubItems(3).Text
             Me.txtSubHeadName.Text = .SubItems(4).Text

@@ -1,4 +1,4 @@
-Imports MySql.Data.MySqlClient
+Imports System.Data.SqlServerCe
 Imports System.IO
 
 Public Class frmExcuteQuery
@@ -19,10 +19,7 @@ Public Class frmExcuteQuery
 
     Private Sub btnExcuteQuery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExcuteQuery.Click
         Try
-            Dim cn As New MySqlConnection(MCP.cn())
-            cn.Open()
-            Dim cmmd As New MySqlCommand(txtSQL.Text, cn)
-            cmmd.ExecuteNonQuery()
+            MCP_CE.ExcuteQuery(txtSQL.Text, New SqlCeConnection(MCP.cn()))
             MsgBox("Done")
 
         Catch ex As Exception

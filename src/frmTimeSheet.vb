@@ -261,8 +261,6 @@ Public Class frmTimeSheet
             .Columns(5).Width = 100
             .Columns(6).Width = 100
             .Columns(7).Width = 100
-            ' Width 0 keeps column 8 loaded but hidden.
-            .Columns(8).Width = 0
         End With
     End Sub
 
