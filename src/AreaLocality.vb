@@ -1,0 +1,111 @@
+Imports System.Data.SqlServerCe
+
+Public Class AreaLocality
+    Dim Connnayan_hospital As New SqlCeConnection(MCP.cn())
+
+    Private Sub AreaLocality_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Refresh_LV()
+    End Sub
+
+    Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
+        Try
+            If Validate_Entry() = True Then
+                Dim cmd As New SqlCeCommand
+                cmd.CommandText = "Insert into m_area(area_name) Values (@area_name)"
+                cmd.Connection = Connnayan_hospital
+                With cmd.Parameters
+                    .AddWithValue("@area_name", txtAreaName.Text)
+                End With
+                If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+                cmd.ExecuteNonQuery()
+                Connnayan_hospital.Close()
+                MsgBox("Record Save")
+                ClearAll(Me)
+                Refresh_LV()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message & ex.ToString)
+        End Try
+    End Sub
+
+    Private Sub btn_Edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Edit.Click
+        Try
+            If lbl_Mode.Text = "Edit / Delete" Then
+                If Validate_Entry() = True Then
+                    Dim cmd As New SqlCeCommand
+                    cmd.CommandText = "UPDATE m_area  SET  area_name= @area_name where  slno = @slno"
+                    cmd.Connection = Connnayan_hospital
+                    With cmd.Parameters
+                        .AddWithValue("@area_name", txtAreaName.Text)
+                        .AddWithValue("@slno", CInt(Val(txtRecordID.Text)))
+                    End With
+                    If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+                    cmd.ExecuteNonQuery()
+                    Connnayan_hospital.Close()
+                    MsgBox("Record updated successfully.")
+                    ClearAll(Me)
+                    Refresh_LV()
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message & ex.ToString)
+        End Try
+    End Sub
+
+    Private Sub btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delete.Click
+        If lbl_Mode.Text = "Edit / Delete" Then
+            ExcuteQuery("delete from m_area where slno = " & Val(txtRecordID.Text) & "", Connnayan_hospital)
+            ClearAll(Me)
+            Refresh_LV()
+        End If
+    End Sub
+
+    Sub Refresh_LV()
+        lbl_Mode.Text = "Add"
+        txtRecordID.Text = Format(GetMaxIDPlus1("slno", "m_area", Connnayan_hospital, Nothing), "000")
+        Fill_ListView(STRSQL.m_area(Nothing), "Record ID", lv_m_area, Connnayan_hospital)
+        With lv_m_area
+            .Columns(0).Width = 60
+            .Columns(1).Width = 350
+        End With
+    End Sub
+
+    Private Sub lv_m_area_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lv_m_area.SelectedIndexChanged
+        If lv_m_area.SelectedItems.Count <> 0 Then
+            Dim Item As ListViewItem = lv_m_area.SelectedItems(0)
+            lbl_Mode.Text = "Edit / Delete"
+            txtRecordID.Text = Item.SubItems(0).Text
+            txtAreaName.Text = Item.SubItems(1).Text
+        End If
+    End Sub
+
+    Private Sub btn_Refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Refresh.Click
+        ClearAll(Me)
+        Refresh_LV()
+    End Sub
+
+    Private Sub btn_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Cancel.Click
+        ClearAll(Me)
+        Refresh_LV()
+    End Sub
+
+    Private Sub btn_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_close.Click
+        Me.Close()
+    End Sub
+
+    Function Check_txtAreaName() As Boolean
+        Dim passed As Boolean = False
+        If txtAreaName.Text.Length > 0 Then
+            err1.SetError(txtAreaName, String.Empty)
+            passed = True
+        Else
+            err1.SetError(txtAreaName, "This field is required.")
+        End If
+        Return passed
+    End Function
+
+    Function Validate_Entry() As Boolean
+        If Check_txtAreaName() = False Then Return False
+        Return True
+    End Function
+End Class

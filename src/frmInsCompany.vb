@@ -1,0 +1,111 @@
+Imports System.Data.SqlServerCe
+
+Public Class frmInsCompany
+    Dim Connnayan_hospital As New SqlCeConnection(MCP.cn())
+
+    Private Sub frmInsCompany_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Refresh_LV()
+    End Sub
+
+    Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
+        Try
+            If Validate_Entry() = True Then
+                Dim cmd As New SqlCeCommand
+                cmd.CommandText = "Insert into m_ins_company(company_name) Values (@company_name)"
+                cmd.Connection = Connnayan_hospital
+                With cmd.Parameters
+                    .AddWithValue("@company_name", txtCompanyName.Text)
+                End With
+                If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+                cmd.ExecuteNonQuery()
+                Connnayan_hospital.Close()
+                MsgBox("Record Save")
+                ClearAll(Me)
+                Refresh_LV()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message & ex.ToString)
+        End Try
+    End Sub
+
+    Private Sub btn_Edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Edit.Click
+        Try
+            If lbl_Mode.Text = "Edit / Delete" Then
+                If Validate_Entry() = True Then
+                    Dim cmd As New SqlCeCommand
+                    cmd.CommandText = "UPDATE m_ins_company  SET  company_name= @company_name where  id = @id"
+                    cmd.Connection = Connnayan_hospital
+                    With cmd.Parameters
+                        .AddWithValue("@company_name", txtCompanyName.Text)
+                        .AddWithValue("@id", CInt(Val(txtRecordID.Text)))
+                    End With
+                    If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+                    cmd.ExecuteNonQuery()
+                    Connnayan_hospital.Close()
+                    MsgBox("Record updated successfully.")
+                    ClearAll(Me)
+                    Refresh_LV()
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message & ex.ToString)
+        End Try
+    End Sub
+
+    Private Sub btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delete.Click
+        If lbl_Mode.Text = "Edit / Delete" Then
+            ExcuteQuery("delete from m_ins_company where id = " & Val(txtRecordID.Text) & "", Connnayan_hospital)
+            ClearAll(Me)
+            Refresh_LV()
+        End If
+    End Sub
+
+    Sub Refresh_LV()
+        lbl_Mode.Text = "Add"
+        txtRecordID.Text = Format(GetMaxIDPlus1("id", "m_ins_company", Connnayan_hospital, Nothing), "000")
+        Fill_ListView(STRSQL.m_ins_company(Nothing), "Record ID", lv_m_ins_company, Connnayan_hospital)
+        With lv_m_ins_company
+            .Columns(0).Width = 60
+            .Columns(1).Width = 350
+        End With
+    End Sub
+
+    Private Sub lv_m_ins_company_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lv_m_ins_company.SelectedIndexChanged
+        If lv_m_ins_company.SelectedItems.Count <> 0 Then
+            Dim Item As ListViewItem = lv_m_ins_company.SelectedItems(0)
+            lbl_Mode.Text = "Edit / Delete"
+            txtRecordID.Text = Item.SubItems(0).Text
+            txtCompanyName.Text = Item.SubItems(1).Text
+        End If
+    End Sub
+
+    Private Sub btn_Refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Refresh.Click
+        ClearAll(Me)
+        Refresh_LV()
+    End Sub
+
+    Private Sub btn_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Cancel.Click
+        ClearAll(Me)
+        Refresh_LV()
+    End Sub
+
+    Private Sub btn_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_close.Click
+        Me.Close()
+    End Sub
+
+    Function Check_txtCompanyName() As Boolean
+        Dim passed As Boolean = False
+        If txtCompanyName.Text.Length > 0 Then
+            err1.SetError(txtCompanyName, String.Empty)
+            passed = True
+        Else
+            err1.SetError(txtCompanyName, "This field is required.")
+        End If
+        Return passed
+    End Function
+
+    Function Validate_Entry() As Boolean
+        If Check_txtCompanyName() = False Then Return False
+        Return True
+    End Function
+End Class

@@ -1,0 +1,111 @@
+Imports System.Data.SqlServerCe
+
+Public Class frmSurgicalProcedure
+    Dim Connnayan_hospital As New SqlCeConnection(MCP.cn())
+
+    Private Sub frmSurgicalProcedure_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Refresh_LV()
+    End Sub
+
+    Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
+        Try
+            If Validate_Entry() = True Then
+                Dim cmd As New SqlCeCommand
+                cmd.CommandText = "Insert into m_surgical_procedure(surgical_procedure) Values (@surgical_procedure)"
+                cmd.Connection = Connnayan_hospital
+                With cmd.Parameters
+                    .AddWithValue("@surgical_procedure", txtSurgicalProcedure.Text)
+                End With
+                If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+                cmd.ExecuteNonQuery()
+                Connnayan_hospital.Close()
+                MsgBox("Record Save")
+                ClearAll(Me)
+                Refresh_LV()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message & ex.ToString)
+        End Try
+    End Sub
+
+    Private Sub btn_Edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Edit.Click
+        Try
+            If lbl_Mode.Text = "Edit / Delete" Then
+                If Validate_Entry() = True Then
+                    Dim cmd As New SqlCeCommand
+                    cmd.CommandText = "UPDATE m_surgical_procedure  SET  surgical_procedure= @surgical_procedure where  id = @id"
+                    cmd.Connection = Connnayan_hospital
+                    With cmd.Parameters
+                        .AddWithValue("@surgical_procedure", txtSurgicalProcedure.Text)
+                        .AddWithValue("@id", CInt(Val(txtRecordID.Text)))
+                    End With
+                    If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+                    cmd.ExecuteNonQuery()
+                    Connnayan_hospital.Close()
+                    MsgBox("Record updated successfully.")
+                    ClearAll(Me)
+                    Refresh_LV()
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message & ex.ToString)
+        End Try
+    End Sub
+
+    Private Sub btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delete.Click
+        If lbl_Mode.Text = "Edit / Delete" Then
+            ExcuteQuery("delete from m_surgical_procedure where id = " & Val(txtRecordID.Text) & "", Connnayan_hospital)
+            ClearAll(Me)
+            Refresh_LV()
+        End If
+    End Sub
+
+    Sub Refresh_LV()
+        lbl_Mode.Text = "Add"
+        txtRecordID.Text = Format(GetMaxIDPlus1("id", "m_surgical_procedure", Connnayan_hospital, Nothing), "000")
+        Fill_ListView(STRSQL.m_surgical_procedure(Nothing), "Record ID", lv_m_surgical_procedure, Connnayan_hospital)
+        With lv_m_surgical_procedure
+            .Columns(0).Width = 60
+            .Columns(1).Width = 350
+        End With
+    End Sub
+
+    Private Sub lv_m_surgical_procedure_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lv_m_surgical_procedure.SelectedIndexChanged
+        If lv_m_surgical_procedure.SelectedItems.Count <> 0 Then
+            Dim Item As ListViewItem = lv_m_surgical_procedure.SelectedItems(0)
+            lbl_Mode.Text = "Edit / Delete"
+            txtRecordID.Text = Item.SubItems(0).Text
+            txtSurgicalProcedure.Text = Item.SubItems(1).Text
+        End If
+    End Sub
+
+    Private Sub btn_Refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Refresh.Click
+        ClearAll(Me)
+        Refresh_LV()
+    End Sub
+
+    Private Sub btn_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Cancel.Click
+        ClearAll(Me)
+        Refresh_LV()
+    End Sub
+
+    Private Sub btn_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_close.Click
+        Me.Close()
+    End Sub
+
+    Function Check_txtSurgicalProcedure() As Boolean
+        Dim passed As Boolean = False
+        If txtSurgicalProcedure.Text.Length > 0 Then
+            err1.SetError(txtSurgicalProcedure, String.Empty)
+            passed = True
+        Else
+            err1.SetError(txtSurgicalProcedure, "This field is required.")
+        End If
+        Return passed
+    End Function
+
+    Function Validate_Entry() As Boolean
+        If Check_txtSurgicalProcedure() = False Then Return False
+        Return True
+    End Function
+End Class
