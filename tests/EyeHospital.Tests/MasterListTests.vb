@@ -40,6 +40,11 @@ Public Class MasterListTests
         Return lv.Items.Cast(Of ListViewItem)().Any(Function(i) i.SubItems(column).Text = text)
     End Function
 
+    ''' <summary>A control of another screen, by its name.</summary>
+    Private Shared Function Find(ByVal f As Form, ByVal name As String) As ComboBox
+        Return DirectCast(f.Controls.Find(name, True)(0), ComboBox)
+    End Function
+
     Private Shared Function Count(ByVal sql As String) As Integer
         Return Query(sql).Rows.Count
     End Function
@@ -279,7 +284,7 @@ Public Class MasterListTests
         Dim sale As New frmSale
         sale.Show()
         Pump()
-        Assert.That(sale.cmbPaymentMode.Items.Contains("UPI"), Iz.True)
+        Assert.That(Find(sale, "cmbPaymentMode").Items.Contains("UPI"), Iz.True)
     End Sub
 
     <Test> Public Sub NewInsuranceTypeAndCompanyAreOfferedInPatientInsurance()
@@ -296,8 +301,8 @@ Public Class MasterListTests
         Dim p As New frmPatientInsurance
         p.Show()
         Pump()
-        Assert.That(p.cmbInsuranceType.Items.Contains("GROUP MEDICLAIM"), Iz.True)
-        Assert.That(p.cmbInsuranceCompany.Items.Contains("TEST TPA LTD"), Iz.True)
+        Assert.That(Find(p, "cmbInsuranceType").Items.Contains("GROUP MEDICLAIM"), Iz.True)
+        Assert.That(Find(p, "cmbInsuranceCompany").Items.Contains("TEST TPA LTD"), Iz.True)
     End Sub
 
     <Test> Public Sub NewEmployeeIsOfferedInTimeSheet()
@@ -310,9 +315,9 @@ Public Class MasterListTests
         Dim ts As New frmTimeSheet
         ts.Show()
         Pump()
-        ts.cmbEmpGroup.Text = "Doctor"
+        Find(ts, "cmbEmpGroup").Text = "Doctor"
         Pump()
-        Assert.That(ts.cmbEmpName.Items.Cast(Of KeyValuePair(Of String, String))().Contains(New KeyValuePair(Of String, String)("DOC010", "Dr. New Doctor")), Iz.True)
+        Assert.That(Find(ts, "cmbEmpName").Items.Cast(Of KeyValuePair(Of String, String))().Contains(New KeyValuePair(Of String, String)("DOC010", "Dr. New Doctor")), Iz.True)
     End Sub
 
 End Class
