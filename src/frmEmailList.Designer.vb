@@ -107,7 +107,7 @@ Partial Class frmEmailList
         Me.GroupBox1.Controls.Add(Me.lv_m_email_group)
         Me.GroupBox1.Location = New System.Drawing.Point(12, 3)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(400, 459)
+        Me.GroupBox1.Size = New System.Drawing.Size(460, 459)
         Me.GroupBox1.TabIndex = 0
         Me.GroupBox1.TabStop = False
         '
@@ -117,7 +117,7 @@ Partial Class frmEmailList
         Me.ToolStrip2.ImageScalingSize = New System.Drawing.Size(24, 24)
         Me.ToolStrip2.Location = New System.Drawing.Point(3, 16)
         Me.ToolStrip2.Name = "ToolStrip2"
-        Me.ToolStrip2.Size = New System.Drawing.Size(394, 31)
+        Me.ToolStrip2.Size = New System.Drawing.Size(454, 31)
         Me.ToolStrip2.TabIndex = 0
         Me.ToolStrip2.Text = "ToolStrip2"
         '
@@ -206,7 +206,7 @@ Partial Class frmEmailList
         Me.Panel1.Controls.Add(Me.Label16)
         Me.Panel1.Location = New System.Drawing.Point(3, 50)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(394, 44)
+        Me.Panel1.Size = New System.Drawing.Size(454, 44)
         Me.Panel1.TabIndex = 1
         '
         'lbl_Mode_01
@@ -215,7 +215,7 @@ Partial Class frmEmailList
         Me.lbl_Mode_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
         Me.lbl_Mode_01.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_Mode_01.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.lbl_Mode_01.Location = New System.Drawing.Point(314, 27)
+        Me.lbl_Mode_01.Location = New System.Drawing.Point(374, 27)
         Me.lbl_Mode_01.Name = "lbl_Mode_01"
         Me.lbl_Mode_01.Size = New System.Drawing.Size(32, 13)
         Me.lbl_Mode_01.TabIndex = 7
@@ -227,7 +227,7 @@ Partial Class frmEmailList
         Me.Label4.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
         Me.Label4.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label4.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.Label4.Location = New System.Drawing.Point(259, 27)
+        Me.Label4.Location = New System.Drawing.Point(319, 27)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(49, 13)
         Me.Label4.TabIndex = 6
@@ -239,7 +239,7 @@ Partial Class frmEmailList
         Me.Label14.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(206, Byte), Integer), CType(CType(104, Byte), Integer))
         Me.Label14.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label14.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.Label14.Location = New System.Drawing.Point(240, 25)
+        Me.Label14.Location = New System.Drawing.Point(300, 25)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(16, 16)
         Me.Label14.TabIndex = 5
@@ -278,7 +278,7 @@ Partial Class frmEmailList
         Me.GroupBox4.Controls.Add(Me.txtGroupName)
         Me.GroupBox4.Location = New System.Drawing.Point(6, 100)
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(388, 64)
+        Me.GroupBox4.Size = New System.Drawing.Size(448, 64)
         Me.GroupBox4.TabIndex = 2
         Me.GroupBox4.TabStop = False
         '
@@ -318,7 +318,7 @@ Partial Class frmEmailList
         Me.txtGroupName.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtGroupName.Location = New System.Drawing.Point(84, 30)
         Me.txtGroupName.Name = "txtGroupName"
-        Me.txtGroupName.Size = New System.Drawing.Size(298, 22)
+        Me.txtGroupName.Size = New System.Drawing.Size(358, 22)
         Me.txtGroupName.TabIndex = 1
         '
         'Panel4
@@ -329,7 +329,7 @@ Partial Class frmEmailList
         Me.Panel4.Controls.Add(Me.Label20)
         Me.Panel4.Location = New System.Drawing.Point(3, 168)
         Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(394, 44)
+        Me.Panel4.Size = New System.Drawing.Size(454, 44)
         Me.Panel4.TabIndex = 3
         '
         'Label19
@@ -363,7 +363,7 @@ Partial Class frmEmailList
         Me.lv_m_email_group.GridLines = True
         Me.lv_m_email_group.Location = New System.Drawing.Point(13, 218)
         Me.lv_m_email_group.Name = "lv_m_email_group"
-        Me.lv_m_email_group.Size = New System.Drawing.Size(375, 235)
+        Me.lv_m_email_group.Size = New System.Drawing.Size(435, 235)
         Me.lv_m_email_group.TabIndex = 4
         Me.lv_m_email_group.UseCompatibleStateImageBehavior = False
         Me.lv_m_email_group.View = System.Windows.Forms.View.Details
@@ -375,7 +375,7 @@ Partial Class frmEmailList
         Me.GroupBox2.Controls.Add(Me.GroupBox3)
         Me.GroupBox2.Controls.Add(Me.Panel3)
         Me.GroupBox2.Controls.Add(Me.lv_t_email_list)
-        Me.GroupBox2.Location = New System.Drawing.Point(418, 3)
+        Me.GroupBox2.Location = New System.Drawing.Point(478, 3)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(560, 459)
         Me.GroupBox2.TabIndex = 1
@@ -689,7 +689,7 @@ Partial Class frmEmailList
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(990, 474)
+        Me.ClientSize = New System.Drawing.Size(1050, 474)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.GroupBox2)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)

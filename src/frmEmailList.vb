@@ -71,7 +71,7 @@ Public Class frmEmailList
         Fill_ListView(STRSQL.m_email_group(Nothing), "Record ID", lv_m_email_group, Connnayan_hospital)
         With lv_m_email_group
             .Columns(0).Width = 60
-            .Columns(1).Width = 290
+            .Columns(1).Width = 350
         End With
         Fill_Combo_Single_Item(cmbGroupName, "group_name", "m_email_group", "", Connnayan_hospital)
     End Sub
