@@ -22,14 +22,14 @@ Public Class EmailRpt
 
         Dim PE, rb, pg, tp, sw As Integer
         PE = dt_Report.Rows.Count
-        rb = (From a In dt_Report Where a.Field(Of String)("Refered For") = "RSBY").ToList.Count
-        pg = (From a In dt_Report Where a.Field(Of String)("Refered For") = "Paying").ToList.Count
-        tp = (From a In dt_Report Where a.Field(Of String)("Refered For") = "TPA").ToList.Count
-        sw = (From a In dt_Report Where a.Field(Of String)("Refered For") = "Swasthya Sathi").ToList.Count
+        rb = (From a In dt_Report Where a.Field(Of String)("For") = "RSBY").ToList.Count
+        pg = (From a In dt_Report Where a.Field(Of String)("For") = "Paying").ToList.Count
+        tp = (From a In dt_Report Where a.Field(Of String)("For") = "TPA").ToList.Count
+        sw = (From a In dt_Report Where a.Field(Of String)("For") = "Swasthya Sathi").ToList.Count
         sb.AppendLine("<p style=""text-align: center;""><span style=""color: #808080;""><strong>OPD Details of " & DateTimePicker1.Value.ToString("dd MMM yyyy") & " :-</strong></span></p><hr/>")
         sb.AppendLine("<p><strong>Total Patient Registration :</strong> " & PE & " , <strong>RBSY</strong> (" & rb & "), <strong>Paying</strong> (" & pg & "), <strong>TPA</strong> (" & tp & "), <strong>Swasthya Sathi</strong> (" & sw & ")</p>")
-        rbsy = (From a In dt_Report Where a.Field(Of String)("Have Insurance") = "Yes").ToList.Count
-        Paying = (From a In dt_Report Where a.Field(Of String)("Have Insurance") = "No").ToList.Count
+        rbsy = (From a In dt_Report Where a.Field(Of String)("Insurance") = "Yes").ToList.Count
+        Paying = (From a In dt_Report Where a.Field(Of String)("Insurance") = "No").ToList.Count
         sb.AppendLine("<p><strong>Patients  :- </strong><strong>With Insurance :</strong> (" & rbsy & ") , <strong>Without Insurance</strong> (" & Paying & ")</p>")
 
         sb.AppendLine("<p><strong>Reffer By  :- </strong>")
@@ -173,9 +173,9 @@ Public Class EmailRpt
         Dim ob, ar, db As Integer
         ' These columns must hold non-null Int32 values, or Field throws. A day with no bills sums
         ' to 0.
-        ob = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Bill Amount"))
-        ar = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Paid"))
-        db = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Due Amount"))
+        ob = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Total"))
+        ar = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Advance"))
+        db = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Balance"))
         sb.AppendLine("<p><strong>Total Billing  :- Rs. " & ob & "</strong>, <strong>Amount Received  :- Rs. " & ar & "</strong>, <strong>Due  :- Rs. " & db & "</strong></p>")
 
         sql = " where a.bill_date = '" & DateTimePicker1.Value.ToString("dd MMM yyyy") & "'"

@@ -192,6 +192,11 @@ Partial Public Class Home
 
     End Sub
 
+    Private Sub SyncDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SyncDatabaseToolStripMenuItem.Click
+        Sync_DB.MdiParent = Me
+        Sync_DB.Show()
+    End Sub
+
     Private Sub showreport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles showreport.Click
         ' The value of PC.Dashboard_URL is handed to the shell, which opens it with whatever
         ' program is registered for it. Nothing here catches a failed launch, so the exception

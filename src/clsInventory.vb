@@ -218,7 +218,7 @@ Public Class clsInventory
                 End Select
 
                 ExcelExport.DataSetToExcel(dsSet, directory, FName)
-                Return Report_Directory & FName & ".xlsx"
+                Return directory & FName & ".xlsx"
             Else
                 Return ""
             End If

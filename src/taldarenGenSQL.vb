@@ -77,9 +77,9 @@ Public Class taldarenGenSQL
     End Sub
 
     Public Shared Function CreateInsertCommand(ByVal row As DataRow) As MySqlCommand
-        Dim table As DataTable = row.Table
-        ' Removes the first column from the row's own table, so later uses of that table see one
-        ' column fewer.
+        ' A copy of the row's table without its first column (the local id), so the row's own
+        ' table keeps all its columns for the next row.
+        Dim table As DataTable = row.Table.Clone()
         table.Columns.RemoveAt(0)
 
         Dim command As New MySqlCommand(BuildInsertSQL(table))
