@@ -317,7 +317,7 @@ Partial Class frmTimeSheet
         '
         Me.cmbEmpGroup.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbEmpGroup.FormattingEnabled = True
-        Me.cmbEmpGroup.Items.AddRange(New Object() {"", "Doctor", "Nurse", "Optometrist", "Management", "Accountant", "Counsellor", "Supplier", "Referrer", "DEO", "Reception", "Tele Caller", "Others"})
+        Me.cmbEmpGroup.Items.AddRange(New Object() {"", "Doctor", "Nurse", "Optometrist", "Management", "Accountant", "Counsellor", "Supplier", "Referrer", "DEO", "Receptionist", "Tele Caller", "Others"})
         Me.cmbEmpGroup.Location = New System.Drawing.Point(11, 79)
         Me.cmbEmpGroup.Name = "cmbEmpGroup"
         Me.cmbEmpGroup.Size = New System.Drawing.Size(82, 21)
@@ -646,7 +646,7 @@ Partial Class frmTimeSheet
         '
         Me.cmbS_Group.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbS_Group.FormattingEnabled = True
-        Me.cmbS_Group.Items.AddRange(New Object() {"", "Doctor", "Nurse", "Optometrist", "Management", "Accountant", "Counsellor", "Supplier", "Referrer", "DEO", "Reception", "Tele Caller", "Others"})
+        Me.cmbS_Group.Items.AddRange(New Object() {"", "Doctor", "Nurse", "Optometrist", "Management", "Accountant", "Counsellor", "Supplier", "Referrer", "DEO", "Receptionist", "Tele Caller", "Others"})
         Me.cmbS_Group.Location = New System.Drawing.Point(127, 21)
         Me.cmbS_Group.Name = "cmbS_Group"
         Me.cmbS_Group.Size = New System.Drawing.Size(135, 21)
