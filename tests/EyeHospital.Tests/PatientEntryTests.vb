@@ -177,4 +177,79 @@ Public Class PatientEntryTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
+    ''' <summary>A control of a screen, found by its name (the step screens keep theirs Private).</summary>
+    Private Function Find(Of T As Control)(ByVal f As Form, ByVal name As String) As T
+        Return DirectCast(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>Saves the screen's record with its toolbar's Add and prints it.</summary>
+    Private Sub SaveAndPrint(ByVal f As Form)
+        Answers.Enqueue("Yes")
+        DirectCast(Find(Of ToolStrip)(f, "toolStrip1").Items("btn_Add"), ToolStripButton).PerformClick()
+        Pump()
+    End Sub
+
+    ''' <summary>Picks the patient in the screen's list of the patients waiting for its step.</summary>
+    Private Sub Pick(ByVal f As Form, ByVal mrd As String)
+        f.Show()
+        Pump()
+        Dim list = Find(Of ListView)(f, "lvPatientList")
+        Assert.That(list.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(6).Text), [Is].EqualTo({mrd}), f.Name)
+        list.Items(0).Selected = True
+    End Sub
+
+    Private Function Status() As String
+        Return CStr(Query("Select current_status from t_patient").Rows(0)(0))
+    End Function
+
+    <Test, Ignore("Waits for issue 13: frmDoctorOT_01.vb:628 (doctor read from column 19), frmDoctorOT_02.vb:40-42,46,51,55 (columns 5, 6, 18), frmPreview.vb:6-8 (report built in Load only)")>
+    Public Sub APatientRegisteredAtReceptionGoesThroughEveryStep()
+        Dim mrd As String = Register("Asha Roy", "9830000001")
+
+        Dim optom As New frmOptomiest_03()
+        Pick(optom, mrd)
+        optom.cmbOptomiestName.Text = "Dr. Sample Optometrist"
+        SaveAndPrint(optom)
+        Assert.That(Status(), [Is].EqualTo("Step II - Optometrist"))
+        Assert.That(Shown(), Does.Contain("t_optom_1: 1 row(s)").And.Contain("mrd_no: " & mrd))
+
+        Dim doctor As New frmDoctorOT_01()
+        Pick(doctor, mrd)
+        Assert.That(doctor.cmbDoctorName.Text, [Is].EqualTo("Dr. Sample Doctor A"))
+        doctor.txtInTime.Text = "10:30 AM"
+        SaveAndPrint(doctor)
+        Assert.That(Status(), [Is].EqualTo("Step III - Doctor"))
+        Assert.That(Shown(), Does.Contain("t_dchamber: 1 row(s)").And.Contain("doctor_name: Dr. Sample Doctor A"))
+
+        Dim counsel As New frmOTConsulling_01()
+        Pick(counsel, mrd)
+        counsel.cmbCounsellorName.Text = "Sample Counsellor"
+        counsel.cmbPackageName.Text = "CATARACT SURGERY WITH INDIAN IOL"
+        counsel.cmbPackagePrice.Text = "3500"
+        SaveAndPrint(counsel)
+        Assert.That(Status(), [Is].EqualTo("Step IV - OT Counselling"))
+        Assert.That(Shown(), Does.Contain("t_otcounselling: 1 row(s)").And.Contain("package_price: 3500"))
+
+        Dim optical As New frmOptical_01()
+        Pick(optical, mrd)
+        optical.txtOrderNo.Text = "ORD-1"
+        SaveAndPrint(optical)
+        Assert.That(Status(), [Is].EqualTo("Step V - Optical"))
+        Assert.That(Shown(), Does.Contain("t_optical: 1 row(s)").And.Contain("order_no: ORD-1"))
+
+        Dim ot As New frmDoctorOT_02()
+        Pick(ot, mrd)
+        Assert.That({ot.txtMRDNo.Text, ot.cmbPackageName.Text, ot.cmbPackagePrice.Text}, [Is].EqualTo({mrd, "CATARACT SURGERY WITH INDIAN IOL", "3500"}))
+        ot.cmbDoctorName.Text = "Dr. Sample Doctor A"
+        ot.txtInTime.Text = "9:00 AM"
+        ot.cmbStatus.SelectedIndex = 1
+        ot.txtAdvice.Text = "Avoid water in the eye"
+        ot.btnAddToList.PerformClick()
+        SaveAndPrint(ot)
+        Assert.That(Status(), [Is].EqualTo("Step VII - OT Discharge"))
+        Assert.That(Shown(), Does.Contain("t_ot: 1 row(s)").And.Contain("mrd_no: " & mrd))
+        Assert.That(Errors, [Is].Empty)
+        Assert.That(Messages.Where(Function(m) m <> "Record Saved. Do you want to print it ?"), [Is].Empty)
+    End Sub
+
 End Class
