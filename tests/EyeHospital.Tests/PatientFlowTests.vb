@@ -29,18 +29,27 @@ Public Class PatientFlowTests
     End Sub
 
     ''' <summary>
-    ''' A visit as reception (frmPatientEntry) writes it: today, the day's next serial, status
-    ''' 'Step I - Reception'. The mobile number ends in the MRD's digits.
+    ''' Registers a visit at reception (frmPatientEntry) under the MRD number typed in, and answers
+    ''' No to the print. The mobile number ends in the MRD's digits.
     ''' </summary>
     Private Shared Sub Register(ByVal mrd As String, ByVal name As String, Optional ByVal doctor As String = "Dr. Sample Doctor A",
                                 Optional ByVal insurance As String = "No")
-        Insert("t_patient", "patient_type", "NEW", "serial_no", Query("Select * from t_patient").Rows.Count + 1, "sex", "Female", "enquiry_date", Now,
-               "enq_time", Now.ToString("h:mm tt"), "mrd_no", mrd, "patient_name", name, "marital_status", "Married", "gurdian_name", "Guardian of " & name,
-               "address", "12 Lake Road", "area_locality", "SALT LAKE", "contact_no", "98300" & mrd.Substring(4), "age", 52, "occupation", "Teacher",
-               "insurance", insurance, "insurance_details", "", "refered_by", "Dr. Sample Referrer A", "refered_for", "Paying", "rbsy_no", "",
-               "services", "OPD", "doctor_name", doctor, "remarks", "", "entry_time", Now, "package_name", "DOCTORS CHECK UP", "package_price", "200",
-               "invoice_no", "", "advance_payment", 200, "payment_mode", "CASH", "current_status", "Step I - Reception",
-               "receptionist", "Sample Receptionist", "sales_executive", "")
+        Dim f As New frmPatientEntry
+        f.Show() : Pump()
+        f.txtMRDNo.Text = mrd
+        f.txtPatientName.Text = name
+        f.cmbSex.Text = "Female"
+        f.txtAge.Text = "52"
+        f.txtContactNo.Text = "98300" & mrd.Substring(4)
+        f.cmbInsurance.Text = insurance
+        f.cmbDoctorName.Text = doctor
+        f.cmbPackageName.Text = "DOCTORS CHECK UP"
+        f.cmbPackagePrice.Text = "200"
+        f.cmbPaymentMode.Text = "CASH"
+        Answers.Enqueue("No")
+        f.btn_Add.PerformClick() : Pump()
+        f.Close()
+        Assert.That(Query("Select current_status from t_patient where mrd_no = '" & mrd & "'").Rows(0)(0), [Is].EqualTo("Step I - Reception"))
     End Sub
 
     ''' <summary>A control or toolbar button of a form by its name, also a Private one.</summary>
