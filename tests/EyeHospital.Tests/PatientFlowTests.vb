@@ -213,6 +213,50 @@ Public Class PatientFlowTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
+    <Test> Public Sub J12_OTAndDischarge()
+        Register("MRD-1201", "Jaya Roy")
+        SeenByOptometrist("MRD-1201")
+        SeenByDoctor("MRD-1201")
+        Dim c As New frmOTConsulling_01
+        c.Show() : Pump()
+        Pick(c.lvPatientList, "MRD-1201")
+        c.cmbCounsellorName.Text = "Sample Counsellor"
+        c.cmbPackageName.Text = "CATARACT SURGERY WITH INDIAN IOL"
+        c.cmbPackagePrice.Text = "3500"
+        Answers.Enqueue("No")
+        c.btn_Add.PerformClick() : Pump()
+        c.Close()
+
+        ' Home opens the OT screen as its default instance, which Find Advice adds to.
+        Dim f As frmDoctorOT_02 = Eye_Hospital.My.MyProject.Forms.frmDoctorOT_02
+        f.Show() : Pump()
+        Pick(Ctl(f, "lvPatientList"), "MRD-1201")
+        Assert.That({f.txtMRDNo.Text, f.txtPatientName.Text, f.cmbDoctorName.Text, f.cmbPackageName.Text, f.cmbPackagePrice.Text},
+                    [Is].EqualTo({"MRD-1201", "Jaya Roy", "Dr. Sample Doctor A", "CATARACT SURGERY WITH INDIAN IOL", "3500"}))
+        f.txtInTime.Text = "9:00 AM"
+        f.cmbStatus.Text = "DOING WELL"
+        f.cmbOperatedEye.Text = "Right Eye"
+        f.btnFindAdvice.PerformClick() : Pump()
+        Dim finder As frmFindAdvice = Application.OpenForms.OfType(Of frmFindAdvice)().Single()
+        Pick(finder.lvAdviceList, "DIABETIC DIET")
+        finder.btnSelect.PerformClick() : Pump()
+        Answers.Enqueue("Yes")
+        Ctl(f, "btn_Add").PerformClick() : Pump()
+
+        Dim ot = Query("Select * from t_ot").Rows(0)
+        Assert.That({ot("mrd_no"), ot("patient_name"), ot("doctor_name"), ot("package_name"), ot("package_price"), ot("status")},
+                    [Is].EqualTo({"MRD-1201", "Jaya Roy", "Dr. Sample Doctor A", "CATARACT SURGERY WITH INDIAN IOL", 3500, "DOING WELL"}))
+        Assert.That(ot("advice"), Does.Contain("DIABETIC DIET"))
+        Assert.That(Query("Select current_status from t_patient where mrd_no = 'MRD-1201'").Rows(0)(0), [Is].EqualTo("Step VII - OT Discharge"))
+        Assert.That(Preview(), Does.Contain("t_ot: 1 row(s)").And.Contain("MRD-1201").And.Contain("DIABETIC DIET"))
+
+        ' Discharged, the patient has left the OT screen's list.
+        f = Eye_Hospital.My.MyProject.Forms.frmDoctorOT_02
+        f.Show() : Pump()
+        Assert.That(Shows(Ctl(f, "lvPatientList"), "MRD-1201"), [Is].False)
+        Assert.That(Errors, [Is].Empty)
+    End Sub
+
     <Test> Public Sub J13_FollowUp()
         Register("MRD-1301", "Dipa Ghosh")
         Dim f As New frmPatientFollowup
