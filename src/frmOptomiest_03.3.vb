@@ -353,11 +353,14 @@ Partial Public Class frmOptomiest_03
 
 #Region "REFRESH LVW"
     ''' <summary>
-    ''' Puts the form back into Add mode. It proposes the next record ID and the next serial for the
-    ''' chosen day, then reloads the list with that day's records only.
+    ''' Puts the form back into Add mode, with Save and Add usable again. It proposes the next record
+    ''' ID and the next serial for the chosen day, then reloads the list with that day's records
+    ''' only.
     ''' </summary>
     Sub Refresh_LV()
         lbl_Mode.Text = "Add"
+        btnSave.Enabled = True
+        btn_Add.Enabled = True
         ' The next ID is padded to at least three digits: 7 shows as "007", and 1234 stays "1234".
         txtRecordID.Text = Format(MCP_CE.GetMaxIDPlus1("id", "t_optom_1", Connnayan_hospital, Nothing), "000")
         ' The serial counts the records already on the chosen date, plus 1. With 3 records that

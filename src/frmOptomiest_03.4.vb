@@ -12,8 +12,8 @@ Partial Public Class frmOptomiest_03
         If lv_t_optom_1.SelectedItems.Count = 0 Then
             Exit Sub
         End If
-        ' Save and add are switched off while a saved exam is shown. Nothing in this handler
-        ' switches them back on.
+        ' Save and add are switched off while a saved exam is shown. Refresh_LV switches them
+        ' back on.
         btnSave.Enabled = False
         btn_Add.Enabled = False
 

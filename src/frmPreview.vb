@@ -133,7 +133,7 @@ Public Class frmPreview
             'DUE COLLECTION
         ElseIf lvParm.Items(0).SubItems(2).Text = "Due Collection" Then
             Dim SB As New System.Text.StringBuilder
-            dt = MCP_CE.GetDataTable("Select * from t_billing_items where mrd_no = '" & SqlEscape(lvParm.Items(1).SubItems(2).Text) & "' and CONVERT(nvarchar(15)," & "bill_date" & ", 106) = '" & SqlEscape(lvParm.Items(2).SubItems(2).Text) & "' and invoice_no = '" & SqlEscape(lvParm.Items(4).SubItems(2).Text) & "'", Connnayan_hospital)
+            dt = MCP_CE.GetDataTable("Select * from t_billing_items where mrd_no = '" & SqlEscape(lvParm.Items(1).SubItems(2).Text) & "' and invoice_no = '" & SqlEscape(lvParm.Items(4).SubItems(2).Text) & "'", Connnayan_hospital)
             dt.TableName = "t_billing_items"
             ds.Tables.Add(dt)
 

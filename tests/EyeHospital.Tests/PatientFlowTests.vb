@@ -141,7 +141,7 @@ Public Class PatientFlowTests
         Exams(f)
         Assert.That(Ctl(f, "lbl_Mode").Text, [Is].EqualTo("Edit / Delete"))
         Ctl(f, "btn_Cancel").PerformClick() : Pump()
-        Assert.That(Ctl(f, "lbl_Mode").Text, [Is].EqualTo("Add"))
+        Assert.That(Ctl(f, "lbl_Mode").Text = "Add" AndAlso Ctl(f, "btn_Add").Enabled AndAlso f.btnSave.Enabled)
         Assert.That(f.txtMrdNo.Text, [Is].Empty)
 
         ' Edit and print while the preview is still open: it shows the edited exam.
@@ -438,8 +438,10 @@ Public Class PatientFlowTests
         Dim invoice As String = Bill("MRD-1701", "Frame", "F01", 200)
         Dim total As Integer = Query("Select total from t_billing").Rows(0)(0)
 
+        ' The due is collected three days later.
         Dim f As New frmBalanceSheet
         f.Show() : Pump()
+        Ctl(f, "dtpPaymentDate").Value = Today.AddDays(3)
         f.txtInvoiceNo.Text = invoice : Pump()
         Assert.That(f.txtMrdNo.Text, [Is].EqualTo("MRD-1701"))
         Assert.That(f.txtPatientName.Text, [Is].EqualTo("Hari Nath"))
@@ -456,7 +458,7 @@ Public Class PatientFlowTests
         Assert.That(paid("payment_mode"), [Is].EqualTo("CARD"))
         Assert.That(paid("due"), [Is].EqualTo(0))
         Assert.That(CInt(paid("balance")), [Is].EqualTo(0))
-        Assert.That(Preview(), Does.Contain("txtInvoiceNo: " & invoice).And.Contain("TITAN HALF RIM").And.Contain("txtPayment: " & total).And.Contain("txtRemBal: 0"))
+        Assert.That(Preview(), Does.Contain("txtInvoiceNo: " & invoice).And.Contain("TITAN HALF RIM").And.Contain("txttotalAmount: " & total).And.Contain("txtPayment: " & total - 200).And.Contain("txtRemBal: 0"))
         Assert.That(Errors, [Is].Empty)
     End Sub
 
