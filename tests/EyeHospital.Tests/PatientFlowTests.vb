@@ -2,8 +2,8 @@ Imports System.Reflection
 Imports System.Data.SqlServerCe
 
 ''' <summary>
-''' The patient-flow jobs (J08-J17) run as a user runs them: a patient registered for today, each
-''' screen opened, filled, saved and printed, the database and the preview read back.
+''' The patient-flow jobs (J08-J17) run as a user runs them: patients registered at reception
+''' today, each screen opened, filled, saved and printed, the database and the preview read back.
 ''' </summary>
 Public Class PatientFlowTests
 
@@ -65,6 +65,7 @@ Public Class PatientFlowTests
         Pump()
     End Sub
 
+    ''' <summary>Whether a row of the list shows the text.</summary>
     Private Shared Function Shows(ByVal lv As ListView, ByVal text As String) As Boolean
         Return lv.Items.Cast(Of ListViewItem)().Any(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = text))
     End Function
