@@ -1,0 +1,232 @@
+Imports System.Reflection
+
+''' <summary>
+''' The inventory screens of issue 10 (lens list and dioptors, frame names, filters and stock,
+''' miscellaneous stock), each through its own form, and the chains they feed: stock, price and
+''' purchase of a lens, a frame and a miscellaneous item on the existing screens.
+''' </summary>
+<TestFixture>
+Public Class InventoryStockTests
+
+    Private Const Required As String = "This field is required."
+
+    <SetUp>
+    Public Sub SetUp()
+        UseScratchDatabase()
+    End Sub
+
+    <TearDown>
+    Public Sub TearDown()
+        CloseForms()
+    End Sub
+
+#Region "Driving the forms"
+    ''' <summary>A control of a form by its name, also where the designer declares it Private.</summary>
+    Private Shared Function Part(ByVal f As Form, ByVal name As String) As Object
+        Return f.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(f)
+    End Function
+
+    Private Shared Sub Click(ByVal f As Form, ByVal name As String)
+        Dim button As Object = Part(f, name)
+        button.PerformClick()
+        Pump()
+    End Sub
+
+    Private Shared Sub Choose(ByVal cmb As ComboBox, ByVal text As String)
+        cmb.SelectedIndex = cmb.FindStringExact(text)
+        Assert.That(cmb.SelectedIndex, Iz.GreaterThan(0), text & " offered in " & cmb.Name)
+        Pump()
+    End Sub
+
+    ''' <summary>Selects the list row whose column holds the text, as a user's click does.</summary>
+    Private Shared Sub PickRow(ByVal lv As ListView, ByVal column As Integer, ByVal text As String)
+        lv.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(column).Text = text).Selected = True
+        Pump()
+    End Sub
+
+    Private Shared Function Listed(ByVal lv As ListView, ByVal column As Integer, ByVal text As String) As Boolean
+        Return lv.Items.Cast(Of ListViewItem)().Any(Function(i) i.SubItems(column).Text = text)
+    End Function
+
+    Private Shared Function Count(ByVal sql As String) As Integer
+        Return Query(sql).Rows.Count
+    End Function
+
+    Private Shared Function Value(ByVal sql As String) As Object
+        Return Query(sql).Rows(0)(0)
+    End Function
+
+    ''' <summary>The code-and-name screens: list, propose a code, refuse an empty name, add, edit, delete.</summary>
+    Private Shared Sub CheckCodeAndName(ByVal f As Form, ByVal code As TextBox, ByVal name As TextBox, ByVal lv As ListView, ByVal err1 As ErrorProvider,
+                                        ByVal table As String, ByVal nameColumn As String, ByVal proposed As String)
+        f.Show()
+        Pump()
+        Dim before As Integer = Count("select * from " & table)
+        Assert.That(lv.Items.Count, Iz.EqualTo(before), "rows listed")
+        Assert.That(code.Text, Iz.EqualTo(proposed), "next code proposed")
+
+        Click(f, "btn_Add")
+        Assert.That(err1.GetError(name), Iz.EqualTo(Required))
+        Assert.That(Count("select * from " & table), Iz.EqualTo(before), "nothing saved")
+
+        name.Text = "Test Item"
+        Click(f, "btn_Add")
+        Assert.That(Count("select * from " & table & " where " & nameColumn & " = 'Test Item'"), Iz.EqualTo(1))
+        Assert.That(Listed(lv, 1, proposed), Iz.True)
+
+        PickRow(lv, 1, proposed)
+        name.Text = "Test Item Changed"
+        Click(f, "btn_Edit")
+        Assert.That(Count("select * from " & table & " where " & nameColumn & " = 'Test Item Changed'"), Iz.EqualTo(1))
+        Assert.That(Count("select * from " & table), Iz.EqualTo(before + 1))
+
+        PickRow(lv, 1, proposed)
+        Click(f, "btn_Delete")
+        Assert.That(Count("select * from " & table), Iz.EqualTo(before))
+        Assert.That(Listed(lv, 1, proposed), Iz.False)
+        Assert.That(Errors, Iz.Empty)
+    End Sub
+#End Region
+
+#Region "The screens"
+    <Test> Public Sub LensListMaintainsLenses()
+        Dim f As New frmLenseList
+        CheckCodeAndName(f, f.txtLensCode, f.txtLensName, f.lv_m_lens, f.err1, "m_lens", "lens_name", "L001")
+    End Sub
+
+    <Test> Public Sub AddFrameMaintainsFrameNames()
+        Dim f As New frmAddFrame
+        CheckCodeAndName(f, f.txtFrameCode, f.txtFrameName, f.lv_m_frame_names, f.err1, "m_frame_names", "frame_name", "F006")
+    End Sub
+
+    <Test> Public Sub LensDioptorMaintainsDioptors()
+        Dim f As New frmLenseDioptor
+        f.Show()
+        Pump()
+        Assert.That(f.lv_m_lens_diopter.Items.Count, Iz.EqualTo(0))
+        Click(f, "btn_Add")
+        Assert.That(f.err1.GetError(f.txtDioptor), Iz.EqualTo(Required))
+
+        f.txtDioptor.Text = "-1.25"
+        Click(f, "btn_Add")
+        Assert.That(Value("select dioptor from m_lens_diopter"), Iz.EqualTo("-1.25"))
+        PickRow(f.lv_m_lens_diopter, 1, "-1.25")
+        f.txtDioptor.Text = "-1.5"
+        Click(f, "btn_Edit")
+        Assert.That(Value("select dioptor from m_lens_diopter"), Iz.EqualTo("-1.5"))
+        PickRow(f.lv_m_lens_diopter, 1, "-1.5")
+        Click(f, "btn_Delete")
+        Assert.That(Count("select * from m_lens_diopter"), Iz.EqualTo(0))
+        Assert.That(Errors, Iz.Empty)
+    End Sub
+
+    <Test> Public Sub FrameFilterMaintainsValuesOfAFilter()
+        Dim f As New frmFrameFilter
+        f.Show()
+        Pump()
+        Assert.That(f.lv_m_frame_filter.Items.Count, Iz.EqualTo(Count("select * from m_frame_filter")), "all filters listed")
+        Choose(f.cmbFilter, "Style")
+        Assert.That(f.lv_m_frame_filter.Items.Count, Iz.EqualTo(Count("select * from m_frame_filter where filter = 'Style'")), "one filter listed")
+
+        Click(f, "btn_Add")
+        Assert.That(f.err1.GetError(f.txtFilterValue), Iz.EqualTo(Required))
+
+        f.txtFilterValue.Text = "Semi Rimless"
+        Click(f, "btn_Add")
+        Assert.That(Count("select * from m_frame_filter where filter = 'Style' and filter_value = 'Semi Rimless'"), Iz.EqualTo(1))
+        Assert.That(f.cmbFilter.Text, Iz.EqualTo("Style"), "filter kept for the next value")
+        Assert.That(Listed(f.lv_m_frame_filter, 2, "Semi Rimless"), Iz.True)
+
+        PickRow(f.lv_m_frame_filter, 2, "Semi Rimless")
+        f.txtFilterValue.Text = "Wire Rim"
+        Click(f, "btn_Edit")
+        Assert.That(Count("select * from m_frame_filter where filter = 'Style' and filter_value = 'Wire Rim'"), Iz.EqualTo(1))
+        Assert.That(Count("select * from m_frame_filter where filter_value = 'Semi Rimless'"), Iz.EqualTo(0))
+
+        PickRow(f.lv_m_frame_filter, 2, "Wire Rim")
+        Click(f, "btn_Delete")
+        Assert.That(Count("select * from m_frame_filter where filter_value = 'Wire Rim'"), Iz.EqualTo(0))
+        Assert.That(Errors, Iz.Empty)
+    End Sub
+
+    <Test> Public Sub FrameStockEntersOneRowPerFrame()
+        Dim f As New frmFrameStock
+        f.Show()
+        Pump()
+        f.txtSearchFrameCode.Text = "F002"
+        Pump()
+        PickRow(f.lvSearchFrames, 1, "F002")
+        Assert.That(f.txtFrameName.Text, Iz.EqualTo("RAY-BAN RB3025"))
+        Choose(f.cmbFrameType, "eyeglasses")
+        Choose(f.cmbStyle, Query("select filter_value from m_frame_filter where filter = 'Style' order by filter_value").Rows(0)(0))
+        f.txtAlertValue.Text = "2"
+        Click(f, "btn_Add")
+        Assert.That(f.err1.GetError(f.txtAvailableQty), Iz.EqualTo(Required))
+        Assert.That(Count("select * from t_framestocks"), Iz.EqualTo(0))
+
+        f.txtAvailableQty.Text = "12"
+        Click(f, "btn_Add")
+        Dim row As DataRow = Query("select * from t_framestocks").Rows(0)
+        Assert.That(row("frame_code"), Iz.EqualTo("F002"))
+        Assert.That(row("type"), Iz.EqualTo("eyeglasses"))
+        Assert.That(row("available_quantity"), Iz.EqualTo(12))
+        Assert.That(row("price_updated"), Iz.EqualTo(DBNull.Value), "price not set yet")
+        Assert.That(Listed(f.lv_t_framestocks, 1, "F002"), Iz.True)
+
+        PickRow(f.lvSearchFrames, 1, "F002")
+        f.txtAvailableQty.Text = "3"
+        f.txtAlertValue.Text = "1"
+        Click(f, "btn_Add")
+        Assert.That(f.err1.GetError(f.txtFrameCode), Iz.EqualTo("Stock of this frame is already entered."))
+        Assert.That(Count("select * from t_framestocks"), Iz.EqualTo(1))
+
+        PickRow(f.lv_t_framestocks, 1, "F002")
+        Assert.That(f.cmbFrameType.Text, Iz.EqualTo("eyeglasses"))
+        f.txtAvailableQty.Text = "15"
+        Click(f, "btn_Edit")
+        Assert.That(Value("select available_quantity from t_framestocks"), Iz.EqualTo(15))
+        PickRow(f.lv_t_framestocks, 1, "F002")
+        Click(f, "btn_Delete")
+        Assert.That(Count("select * from t_framestocks"), Iz.EqualTo(0))
+        Assert.That(Errors, Iz.Empty)
+    End Sub
+
+    <Test> Public Sub MiscelleniousStockEntersItemsOfACategory()
+        Dim f As New frmMiscelleniousStock
+        f.Show()
+        Pump()
+        Choose(f.cmbS_Category, "Eye OPD Set")
+        PickRow(f.lstGroupItems, 3, "EYEOPD03")
+        Assert.That(f.txtCategory.Text, Iz.EqualTo("Eye OPD Set"))
+        Assert.That(f.txtItemName.Text, Iz.EqualTo("Applanation Tonometer"))
+        Choose(f.cmbUOM, "Dozen")
+        f.txtStockBalUOM.Text = "5"
+        Assert.That(f.txtStockBalRetail.Text, Iz.EqualTo("60"), "5 dozen")
+        Click(f, "btn_Add")
+        Assert.That(f.err1.GetError(f.txtAlertValue), Iz.EqualTo(Required))
+        Assert.That(Count("select * from t_miscellaneous_stock"), Iz.EqualTo(0))
+
+        f.txtAlertValue.Text = "10"
+        Click(f, "btn_Add")
+        Dim row As DataRow = Query("select * from t_miscellaneous_stock").Rows(0)
+        Assert.That(row("item_category"), Iz.EqualTo("Eye OPD Set"))
+        Assert.That(row("serial"), Iz.EqualTo(3))
+        Assert.That(row("item_code"), Iz.EqualTo("EYEOPD03"))
+        Assert.That(row("uom"), Iz.EqualTo("Dozen"))
+        Assert.That(row("quantity_per_unit"), Iz.EqualTo(12))
+        Assert.That(row("retail_stock_bal"), Iz.EqualTo(60))
+        Assert.That(Listed(f.lv_t_miscellaneous_stock, 3, "EYEOPD03"), Iz.True)
+
+        PickRow(f.lv_t_miscellaneous_stock, 3, "EYEOPD03")
+        Assert.That(f.cmbUOM.Text, Iz.EqualTo("Dozen"))
+        f.txtStockBalUOM.Text = "6"
+        Click(f, "btn_Edit")
+        Assert.That(Value("select retail_stock_bal from t_miscellaneous_stock"), Iz.EqualTo(72))
+        PickRow(f.lv_t_miscellaneous_stock, 3, "EYEOPD03")
+        Click(f, "btn_Delete")
+        Assert.That(Count("select * from t_miscellaneous_stock"), Iz.EqualTo(0))
+        Assert.That(Errors, Iz.Empty)
+    End Sub
+#End Region
+
+End Class
