@@ -59,9 +59,9 @@ Public Class frmDrugPurchase
                     For i As Integer = 0 To dt.Rows.Count - 1
                         Select Case i
                             Case dt.Rows.Count - 1
-                                sb.Append("'" & Chr(34) & SqlText(Convert.ToString(dt.Rows(i)("Drug Code"))) & Chr(34) & "'")
+                                sb.Append("'" & SqlText(Convert.ToString(dt.Rows(i)("Drug Code"))) & "'")
                             Case Else
-                                sb.Append("'" & Chr(34) & SqlText(Convert.ToString(dt.Rows(i)("Drug Code"))) & Chr(34) & "'" & ",")
+                                sb.Append("'" & SqlText(Convert.ToString(dt.Rows(i)("Drug Code"))) & "'" & ",")
                         End Select
                     Next
                     ' An empty result leaves the builder empty, so no "IN ()" query is ever sent.
@@ -113,7 +113,7 @@ Public Class frmDrugPurchase
     Private Sub frmDrugPurchase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Fill_Combo(cmbManufacturer, "company_code", "company_name", "m_manufacturer_company", "", Connnayan_hospital)
         Fill_Combo(cmbSupplier, "emp_id", "emp_name", "t_employee_list", " where emp_group = 'Supplier'", Connnayan_hospital)
-        Fill_Combo(cmbUOM, "quantity_per_unit", "unit_name", "m_medicine_unit", "", Connnayan_hospital)
+        Fill_Combo(cmbUOM, "id", "unit_name", "m_medicine_unit", "", Connnayan_hospital)
         lvPurchasedItems_columns()
         ' Record ID and indent number come from the same max-id-plus-one value on
         ' t_purchase_register. If that value is 42, the indent is "I042". Past 999 the "000"
@@ -150,10 +150,10 @@ Public Class frmDrugPurchase
     End Sub
 
     Private Sub cmbUOM_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbUOM.SelectedIndexChanged
-        ' The item key is quantity_per_unit, as loaded in frmDrugPurchase_Load. Index 0 is treated
+        ' The item key is the unit's id, as loaded in frmDrugPurchase_Load. Index 0 is treated
         ' as no UOM chosen.
         If cmbUOM.SelectedIndex > 0 Then
-            txtUOM_Details.Text = "Retail Quantity / Unit = " & CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key
+            txtUOM_Details.Text = "Retail Quantity / Unit = " & MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital)
         Else
             txtUOM_Details.Text = ""
         End If
@@ -173,7 +173,7 @@ Public Class frmDrugPurchase
     Sub Refresh_Stock_Bal()
         Try
             ' Val returns a Double; storing it in an Integer rounds away any fraction.
-            Dim curr_uom_quantity As Integer = Val(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key)
+            Dim curr_uom_quantity As Integer = MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital)
             Dim retail_stock_qty_per_unit As Integer = Val(txtDefRetailQtyPerUnit.Text)
             Dim new_retail_stock As Integer
             new_retail_stock = Val(LK_A_Retail_Stock.Text) + (Val(txtUnitPurchased.Text) * curr_uom_quantity)
@@ -188,7 +188,8 @@ Public Class frmDrugPurchase
     ''' <summary>
     ''' The column order fixes the sub-item indexes that saving relies on: 0 serial, 1 code, 2 name,
     ''' 3 manufacturer, 4 batch, 5 UOM, 6 quantity per unit, 7 rate, 8 MRP, 9 quantity purchased, 10
-    ''' total. This is called only at load; a second call would add the columns again.
+    ''' total, 11 rate and 12 MRP per piece. This is called only at load; a second call would add the
+    ''' columns again.
     ''' </summary>
     Sub lvPurchasedItems_columns()
         lvPurchasedItems.View = View.Details
@@ -205,6 +206,8 @@ Public Class frmDrugPurchase
         lvPurchasedItems.Columns.Add("MRP", 50)
         lvPurchasedItems.Columns.Add("Quantity Purchased", 100)
         lvPurchasedItems.Columns.Add("Total Amount", 100)
+        lvPurchasedItems.Columns.Add("Rate Per Pcs", 80)
+        lvPurchasedItems.Columns.Add("MRP Per Pcs", 80)
         lvPurchasedItems.Items.Clear()
     End Sub
 
@@ -533,7 +536,7 @@ Public Class frmDrugPurchase
     End Sub
     Sub Add_Item_To_List()
         ' The order must match the columns set in lvPurchasedItems_columns.
-        Dim listitems(10) As String
+        Dim listitems(12) As String
         listitems(0) = ""
         listitems(1) = txt_Drug_Code.Text
         listitems(2) = txt_Drug_Name.Text
@@ -541,11 +544,13 @@ Public Class frmDrugPurchase
         listitems(4) = cmbBatch_No.Text
         listitems(5) = cmbUOM.Text
         ' Stores the UOM's quantity per unit; Update_Drug_Stock multiplies by it.
-        listitems(6) = CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key
+        listitems(6) = MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital)
         listitems(7) = txtRatePerUnit.Text
         listitems(8) = txtMRPPerUnit.Text
         listitems(9) = txtUnitPurchased.Text
         listitems(10) = txtAmount.Text
+        listitems(11) = txtRatePerPcs.Text
+        listitems(12) = txtMRPPerPcs.Text
 
         Dim lvItem As New ListViewItem(listitems)
         lvPurchasedItems.Items.Add(lvItem)
@@ -781,13 +786,13 @@ Public Class frmDrugPurchase
                 Dim entry_count = From order In dt.AsEnumerable Where order.Field(Of String)("Unit of Measurment") = lvPurchasedItems.Items(i).SubItems(5).Text = True _
                And order.Field(Of Integer)("Cost / Unit") = lvPurchasedItems.Items(i).SubItems(7).Text = True _
                And order.Field(Of Integer)("MRP / Unit") = lvPurchasedItems.Items(i).SubItems(8).Text = True
-                Select order.Field(Of String)("Retail Quantity / Unit")
+                Select order.Field(Of Integer)("Uom Qty")
                 Dim cnt As Integer = entry_count.ToList.Count
                 Select Case cnt
                     Case 1
                         Exit Sub
                     Case Else
-                        Dim curr_price_cat As Integer = dt.Compute("MAX(Price Category)", "")
+                        Dim curr_price_cat As Integer = dt.Compute("MAX([Price Category])", "")
                         Insert_into_t_drugs_price(i, curr_price_cat + 1)
                         Exit Sub
                 End Select
@@ -803,8 +808,6 @@ Public Class frmDrugPurchase
 
     Sub Insert_into_t_drugs_price(ByVal i As Integer, ByVal price_cat As Integer)
         Try
-            ' Inserts only when Validate_Entry passes for the fields on the form at that moment.
-            If Validate_Entry() = True Then
                 Dim cmdInsert As New SqlCeCommand
                 cmdInsert.CommandText = "Insert into t_drugs_price(drug_code, drug_name, batch_no, manufacturer, uom, uom_qty, price_cat, cost_per_unit, mrp_per_unit, profit_per_unit, cost_per_pcs, mrp_per_pcs, profit_per_pcs) " & _
                          "Values (@drug_code, @drug_name, @batch_no, @manufacturer, @uom, @uom_qty, @price_cat, @cost_per_unit, @mrp_per_unit, @profit_per_unit, @cost_per_pcs, @mrp_per_pcs, @profit_per_pcs)"
@@ -821,16 +824,15 @@ Public Class frmDrugPurchase
                     .AddWithValue("@mrp_per_unit", lvPurchasedItems.Items(i).SubItems(8).Text)
                     ' Profit is MRP minus cost, e.g. 150 − 120 = 30.
                     .AddWithValue("@profit_per_unit", Val(Val(lvPurchasedItems.Items(i).SubItems(8).Text) - Val(lvPurchasedItems.Items(i).SubItems(7).Text)))
-                    .AddWithValue("@cost_per_pcs", txtRatePerPcs.Text)
-                    .AddWithValue("@mrp_per_pcs", txtMRPPerPcs.Text)
-                    .AddWithValue("@profit_per_pcs", Val(txtMRPPerPcs.Text - Val(txtRatePerPcs.Text)))
+                    .AddWithValue("@cost_per_pcs", lvPurchasedItems.Items(i).SubItems(11).Text)
+                    .AddWithValue("@mrp_per_pcs", lvPurchasedItems.Items(i).SubItems(12).Text)
+                    .AddWithValue("@profit_per_pcs", Val(lvPurchasedItems.Items(i).SubItems(12).Text) - Val(lvPurchasedItems.Items(i).SubItems(11).Text))
                 End With
 
                 If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
                 cmdInsert.ExecuteNonQuery()
                 Connnayan_hospital.Close()
 
-            End If
         Catch ex As Exception
             MsgBox(ex.Message & ex.ToString)
         End Try
@@ -847,7 +849,7 @@ Public Class frmDrugPurchase
         ClearAll(Me)
         Fill_Combo(cmbManufacturer, "company_code", "company_name", "m_manufacturer_company", "", Connnayan_hospital)
         Fill_Combo(cmbSupplier, "emp_id", "emp_name", "t_employee_list", " where emp_group = 'Supplier'", Connnayan_hospital)
-        Fill_Combo(cmbUOM, "quantity_per_unit", "unit_name", "m_medicine_unit", "", Connnayan_hospital)
+        Fill_Combo(cmbUOM, "id", "unit_name", "m_medicine_unit", "", Connnayan_hospital)
         txtRecordID.Text = GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital)
         txtIndent_No.Text = "I" & Format(GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital), "000")
         clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtp_Indent_Date.Value.ToString("dd MMM yyyy") & "'", lvPurchaseRegister, Connnayan_hospital)

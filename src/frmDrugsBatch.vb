@@ -164,20 +164,20 @@ Public Class frmDrugsBatch
     Private Sub txtSearchDrugCode_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtSearchDrugCode.TextChanged
         ' The same exact-code filter is applied to both lists, so the lower list shows only
         ' batches of that code.
-        MCP_CE.Fill_ListView(STRSQL.t_drugs(" where a.drug_code = '" & Replace(Me.txtSearchDrugCode.Text, "'", "''") & "'"), "Record ID", lvSearchDrugsList, Connnayan_hospital)
+        MCP_CE.Fill_ListView(STRSQL.m_druglists(" where a.drug_code = '" & Replace(Me.txtSearchDrugCode.Text, "'", "''") & "'"), "Record ID", lvSearchDrugsList, Connnayan_hospital)
         MCP_CE.Fill_ListView(STRSQL.t_drugs(" where a.drug_code = '" & Replace(Me.txtSearchDrugCode.Text, "'", "''") & "'"), "Record ID", lvDrugsList, Connnayan_hospital)
     End Sub
     Private Sub txtSearchDrugName_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtSearchDrugName.TextChanged
 
         ' The pattern matches any name containing the typed text. An empty box matches every drug.
-        MCP_CE.Fill_ListView(STRSQL.t_drugs(" where a.drug_name Like '%" & Replace(Me.txtSearchDrugName.Text, "'", "''") & "%'"), "Record ID", lvSearchDrugsList, Connnayan_hospital)
+        MCP_CE.Fill_ListView(STRSQL.m_druglists(" where a.drug_name Like '%" & Replace(Me.txtSearchDrugName.Text, "'", "''") & "%'"), "Record ID", lvSearchDrugsList, Connnayan_hospital)
     End Sub
     Private Sub lvSearchDrugsList_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles lvSearchDrugsList.SelectedIndexChanged
         If lvSearchDrugsList.SelectedItems.Count = 0 Then Exit Sub
         Dim LV As ListViewItem = lvSearchDrugsList.SelectedItems(0)
         With LV
-            ' Columns 3 and 4 must hold code and name in every query that fills lvSearchDrugsList,
-            ' including the m_druglists one used by the alphabet filter.
+            ' Columns 3 and 4 hold code and name: every query that fills lvSearchDrugsList reads
+            ' m_druglists.
             txtDrugCode.Text = .SubItems(3).Text
             txtDrugName.Text = .SubItems(4).Text
             clsLV.Drugs_List(" where a.drug_code = '" & Replace(.SubItems(3).Text, "'", "''") & "'", lvDrugsList, Connnayan_hospital)

@@ -40,7 +40,7 @@ Public Class frmDrugsPrice
         ' This is an exact match, so a partly typed code empties both lists. Doubling single
         ' quotes keeps the text inside the SQL literal.
         clsLV.Drugs_List(" where a.drug_code  = '" & txtSearchDrugCode.Text.Replace("'", "''") & "'", lvSearchDrugsList, connnayan_hospital)
-        clsLV.Drugs_List(" where a.drug_code  = '" & txtSearchDrugCode.Text.Replace("'", "''") & "'", lvDrugsList, connnayan_hospital)
+        clsLV.t_drugs_price(" where a.drug_code  = '" & txtSearchDrugCode.Text.Replace("'", "''") & "'", lvDrugsList, connnayan_hospital)
     End Sub
 
     Private Sub txtSearchDrugName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearchDrugName.TextChanged
@@ -92,9 +92,9 @@ Public Class frmDrugsPrice
 
     Private Sub cmbUOM_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbUOM.SelectedIndexChanged
         If cmbUOM.SelectedIndex > 0 Then
-            ' The Key is quantity_per_unit, per the Fill_Combo call on Load. Index 0 counts as no
+            ' The Key is the unit's id, per the Fill_Combo call on Load. Index 0 counts as no
             ' selection and clears the details.
-            txtUOM_Details.Text = "Retail Quantity / Unit = " & CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key
+            txtUOM_Details.Text = "Retail Quantity / Unit = " & MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), connnayan_hospital)
         Else
             txtUOM_Details.Text = ""
         End If
@@ -144,10 +144,10 @@ Public Class frmDrugsPrice
                     .AddWithValue("@drug_name", txtDrugName.Text)
                     .AddWithValue("@batch_no", txtBatchNo.Text)
                     .AddWithValue("@manufacturer", cmbManufacturer.Text)
-                    ' The Value is unit_name and the Key is quantity_per_unit. This follows the
-                    ' field order passed to Fill_Combo on Load.
+                    ' The Value is unit_name and the Key is the unit's id, whose quantity per unit
+                    ' is looked up. This follows the field order passed to Fill_Combo on Load.
                     .AddWithValue("@uom", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Value)
-                    .AddWithValue("@uom_qty", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key)
+                    .AddWithValue("@uom_qty", MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), connnayan_hospital))
                     .AddWithValue("@price_cat", txtPrice_cat.Text)
                     .AddWithValue("@cost_per_unit", txtCostPerUnit.Text)
                     .AddWithValue("@mrp_per_unit", txtMRP_per_Unit.Text)
@@ -197,7 +197,7 @@ Public Class frmDrugsPrice
                 .AddWithValue("@batch_no", txtBatchNo.Text)
                 .AddWithValue("@manufacturer", cmbManufacturer.Text)
                 .AddWithValue("@uom", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Value)
-                .AddWithValue("@uom_qty", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key)
+                .AddWithValue("@uom_qty", MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), connnayan_hospital))
                 .AddWithValue("@price_cat", txtPrice_cat.Text)
                 .AddWithValue("@cost_per_unit", txtCostPerUnit.Text)
                 .AddWithValue("@mrp_per_unit", txtMRP_per_Unit.Text)
@@ -275,7 +275,7 @@ Public Class frmDrugsPrice
     Private Sub frmDrugsPrice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call Refresh_LV()
         MCP_CE.Fill_Combo(cmbManufacturer, "company_code", "company_name", "m_manufacturer_company", "", connnayan_hospital)
-        MCP_CE.Fill_Combo(cmbUOM, "quantity_per_unit", "unit_name", "m_medicine_unit", "", connnayan_hospital)
+        MCP_CE.Fill_Combo(cmbUOM, "id", "unit_name", "m_medicine_unit", "", connnayan_hospital)
     End Sub
 
     Private Sub cmbPackages_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPackages.SelectedIndexChanged

@@ -88,7 +88,7 @@ Public Class frmFramePurchase
     ' "I007" and 1234 gives "I1234".
     txtIndentNo.Text = "I" & Format(MCP_CE.GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital, Nothing), "000")
     '' Register
-    clsLV.t_purchase_register(" where DATE_FORMAT(a.purchase_date, ""%W, %M %d, %Y"") = '" & dtpPurchaseDate.Value.ToString("D") & "'", lvPurchaseRegister, Connnayan_hospital)
+    clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchaseDate.Value.ToString("dd MMM yyyy") & "'", lvPurchaseRegister, Connnayan_hospital)
     MCP_CE.Fill_Combo_Single_Item(cmbStyle, "filter_value", "m_frame_filter", " where filter = 'Style'", Connnayan_hospital)
     MCP_CE.Fill_Combo_Single_Item(cmbFrameType, "filter_value", "m_frame_filter", " where filter = 'Type'", Connnayan_hospital)
     MCP_CE.Fill_Combo_Single_Item(cmbMaterial, "filter_value", "m_frame_filter", " where filter = 'Material'", Connnayan_hospital)
@@ -146,7 +146,7 @@ Public Class frmFramePurchase
       txtRecordID.Text = MCP_CE.GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital, Nothing)
       txtIndentNo.Text = "I" & Format(MCP_CE.GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital, Nothing), "000")
       '' Register
-      clsLV.t_purchase_register(" where DATE_FORMAT(a.purchase_date, ""%W, %M %d, %Y"") = '" & dtpPurchaseDate.Value.ToString("D") & "'", lvPurchaseRegister, Connnayan_hospital)
+      clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchaseDate.Value.ToString("dd MMM yyyy") & "'", lvPurchaseRegister, Connnayan_hospital)
     End If
   End Sub
   Public Sub Insert_t_purchase_register()
@@ -261,7 +261,7 @@ Public Class frmFramePurchase
             Exit Sub
           Case Else
             ' This runs for zero or several matches. With categories 1, 2 and 3 the new one is 4.
-            Price_Cat = dt.Compute("MAX([Price Category])", "")
+            Price_Cat = dt.Compute("MAX([Price Cat])", "")
             Insert_into_t_frame_price(i, Price_Cat + 1)
         End Select
       Else

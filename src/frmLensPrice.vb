@@ -18,7 +18,7 @@ Public Class frmLensPrice
 
         Reset_Tab_Index()
         Refresh_LV()
-        MCP_CE.Fill_Combo(cmbUOM, "quantity_per_unit", "unit_name", "m_medicine_unit", "", Connnayan_hospital)
+        MCP_CE.Fill_Combo(cmbUOM, "id", "unit_name", "m_medicine_unit", "", Connnayan_hospital)
         MCP_CE.Fill_Combo_Single_Item(cmbDiopter, "dioptor", "m_lens_diopter", "", Connnayan_hospital)
 
         ' At start the search list shows only stock rows that have no price yet.
@@ -42,10 +42,10 @@ Public Class frmLensPrice
                     .AddWithValue("@lens_code", txtLensCode.Text)
                     .AddWithValue("@lens_name", txtLensName.Text)
                     .AddWithValue("@diopter", cmbDiopter.Text)
-                    ' cmbUOM holds KeyValuePair(Of String, String) items. Value goes to uom and
-                    ' Key to uom_qty. Validate_Entry checks only the combo text, not SelectedItem.
+                    ' cmbUOM holds unit id (Key) and name (Value) pairs. Value goes to uom and the
+                    ' id's quantity per unit to uom_qty. Validate_Entry checks only the combo text.
                     .AddWithValue("@uom", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Value)
-                    .AddWithValue("@uom_qty", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key)
+                    .AddWithValue("@uom_qty", MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital))
                     .AddWithValue("@price_cat", txtPrice_cat.Text)
                     .AddWithValue("@cost_per_unit", txtCostPerUnit.Text)
                     .AddWithValue("@mrp_per_unit", txtMRP_per_Unit.Text)
@@ -105,7 +105,7 @@ Public Class frmLensPrice
                         .AddWithValue("@lens_name", txtLensName.Text)
                         .AddWithValue("@diopter", cmbDiopter.Text)
                         .AddWithValue("@uom", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Value)
-                        .AddWithValue("@uom_qty", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key)
+                        .AddWithValue("@uom_qty", MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital))
 
                         .AddWithValue("@price_cat", txtPrice_cat.Text)
                         .AddWithValue("@cost_per_unit", txtCostPerUnit.Text)
@@ -563,9 +563,9 @@ Public Class frmLensPrice
         ' Index 0 and no selection (-1) both clear the details text.
         If cmbUOM.SelectedIndex > 0 Then '' EXCLUDE INDEX 0
 
-            ' Key is shown as the retail quantity per unit. For example, Key "10" gives "Retail
-            ' Quantity / Unit = 10".
-            txtUOM_Details.Text = "Retail Quantity / Unit = " & CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key
+            ' The quantity per unit of Key (the unit's id) is shown. For example, a unit of 10
+            ' gives "Retail Quantity / Unit = 10".
+            txtUOM_Details.Text = "Retail Quantity / Unit = " & MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital)
 
         Else
             txtUOM_Details.Text = ""

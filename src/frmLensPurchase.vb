@@ -35,11 +35,11 @@ Public Class frmLensPurchase
 
     Sub Add_Item_To_List()
         ' Column order is a contract. Later code reads SubItems by index: 1 code, 2 name, 3
-        ' diopter, 4 UOM name, 5 retail quantity per unit (the UOM item's Key), 7 rate per unit, 8
+        ' diopter, 4 UOM name, 5 retail quantity per unit (of the UOM item's Key), 7 rate per unit, 8
         ' MRP per unit, 9 rate per piece, 10 MRP per piece, 11 units purchased, 12 amount. The
         ' serial is left blank here and filled by the loop below.
         Dim lvItem As New ListViewItem(New String() {"", txtLensCode.Text, txtLensName.Text, _
-                                                     cmbDiopter.Text, cmbUOM.Text, CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key, _
+                                                     cmbDiopter.Text, cmbUOM.Text, MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital), _
                                                      cmbPriceCat.Text, _
                                                      txtRatePerUnit.Text, txtMRPPerUnit.Text, _
                                                      txtRatePerPcs.Text, txtMRPPerPcs.Text, _
@@ -94,7 +94,6 @@ Public Class frmLensPurchase
             txtLensName.Text = selItem.SubItems(2).Text
             cmbDiopter.Text = selItem.SubItems(3).Text
             cmbUOM.Text = selItem.SubItems(4).Text
-            cmbUOM.Text = selItem.SubItems(5).Text
             cmbPriceCat.Text = selItem.SubItems(6).Text
             txtRatePerUnit.Text = selItem.SubItems(7).Text
             txtMRPPerUnit.Text = selItem.SubItems(8).Text
@@ -111,9 +110,9 @@ Public Class frmLensPurchase
         lvPurchasedItems_columns()
 
         Fill_Combo(cmbSupplier, "emp_id", "emp_name", "t_employee_list", " where emp_group = 'Supplier'", Connnayan_hospital)
-        ' The code reads each UOM item's Key as the retail quantity per unit and its display text
-        ' as the unit name.
-        Fill_Combo(cmbUOM, "quantity_per_unit", "unit_name", "m_medicine_unit", "", Connnayan_hospital)
+        ' The code reads each UOM item's Key as the unit's id, whose retail quantity per unit is
+        ' looked up, and its display text as the unit name.
+        Fill_Combo(cmbUOM, "id", "unit_name", "m_medicine_unit", "", Connnayan_hospital)
 
         txtRecordID.Text = GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital, Nothing)
         ' Record ID and indent number come from the same next id. The indent is "I" plus that id
@@ -161,7 +160,7 @@ Public Class frmLensPurchase
     Sub Refresh_Stock_Bal()
         Try
             Dim selItem1 As KeyValuePair(Of String, String) = CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String))
-            Dim uom As Integer = Val(selItem1.Key)
+            Dim uom As Integer = MCP_CE.Qty_Per_Unit(CInt(selItem1.Key), Connnayan_hospital)
             ' Val results are stored in Integer variables, so fractional values are rounded before
             ' use.
             Dim rtl_qty_per_unit As Integer = Val(txtDefRetailQtyPerUnit.Text)
@@ -499,7 +498,7 @@ Public Class frmLensPurchase
     Private Sub cmbUOM_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbUOM.SelectedIndexChanged
         ' Index 0 is treated like no selection, so the first UOM entry shows no details.
         If cmbUOM.SelectedIndex > 0 Then
-            txtUOM_Details.Text = "Retail Quantity / Unit = " & CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key
+            txtUOM_Details.Text = "Retail Quantity / Unit = " & MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital)
         Else
             txtUOM_Details.Text = ""
         End If

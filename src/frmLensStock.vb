@@ -9,7 +9,7 @@ Public Class frmLensStock
         Reset_Tab_Index()
         Me.SelectNextControl(Me, True, True, True, True)
         Refresh_LV()
-        MCP_CE.Fill_Combo(cmbUOM, "quantity_per_unit", "unit_name", "m_medicine_unit", "", Connnayan_hospital)
+        MCP_CE.Fill_Combo(cmbUOM, "id", "unit_name", "m_medicine_unit", "", Connnayan_hospital)
         MCP_CE.Fill_Combo_Single_Item(cmbDioptor, "dioptor", "m_lens_diopter", "", Connnayan_hospital)
         Search_Lens("")
     End Sub
@@ -26,10 +26,10 @@ Public Class frmLensStock
                         .AddWithValue("@lens_code", txtLensCode.Text)
                         .AddWithValue("@lens_name", txtLensName.Text)
                         .AddWithValue("@dioptor", cmbDioptor.Text)
-                        ' The selected UOM pair is split: Value is stored as uom and Key as
-                        ' retail_quantity_per_unit.
+                        ' The selected UOM pair is split: Value is stored as uom, and the quantity
+                        ' per unit of the Key (the unit's id) as retail_quantity_per_unit.
                         .AddWithValue("@uom", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Value)
-                        .AddWithValue("@retail_quantity_per_unit", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key)
+                        .AddWithValue("@retail_quantity_per_unit", MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital))
                         .AddWithValue("@unit_stock_balance", txtStockBalUOM.Text)
                         .AddWithValue("@retail_stock_balance", txtStockBalRetail.Text)
                         .AddWithValue("@alert_value", txtAlertValue.Text)
@@ -69,7 +69,7 @@ Public Class frmLensStock
                             .AddWithValue("@lens_name", txtLensName.Text)
                             .AddWithValue("@dioptor", cmbDioptor.Text)
                             .AddWithValue("@uom", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Value)
-                            .AddWithValue("@retail_quantity_per_unit", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key)
+                            .AddWithValue("@retail_quantity_per_unit", MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital))
                             .AddWithValue("@unit_stock_balance", txtStockBalUOM.Text)
                             .AddWithValue("@retail_stock_balance", txtStockBalRetail.Text)
                             .AddWithValue("@alert_value", txtAlertValue.Text)
@@ -315,7 +315,7 @@ Public Class frmLensStock
     Private Sub cmbUOM_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbUOM.SelectedIndexChanged
         ' Index 0 is treated as no selection and clears the details text.
         If cmbUOM.SelectedIndex > 0 Then
-            txtUOM_Details.Text = "Retail Quantity / Unit = " & CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key
+            txtUOM_Details.Text = "Retail Quantity / Unit = " & MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital)
         Else
             txtUOM_Details.Text = ""
         End If
@@ -324,9 +324,9 @@ Public Class frmLensStock
     Private Sub txtStockBalUOM_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtStockBalUOM.TextChanged
         If txtStockBalUOM.Text.Length > 0 Then
             ' Typing a unit balance overwrites the retail balance with unit balance × retail
-            ' quantity per unit; for example 5 units at a key of "10" gives 50. Val reads only the
-            ' leading number of each string.
-            txtStockBalRetail.Text = Val(txtStockBalUOM.Text) * Val(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key)
+            ' quantity per unit; for example 5 units of a unit holding 10 gives 50. Val reads only
+            ' the leading number of the string.
+            txtStockBalRetail.Text = Val(txtStockBalUOM.Text) * MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital)
         End If
 
     End Sub

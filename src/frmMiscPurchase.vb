@@ -66,9 +66,9 @@ Public Class frmMiscPurchase
         f(4) = CType(cmbSupplierName.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Key
         f(5) = CType(cmbSupplierName.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Value
         f(6) = CType(cmbUom.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Value
-        ' Column 7 receives the UOM combo's Key. The save steps read this column back as uom_qty
-        ' and as the retail multiplier for stock.
-        f(7) = CType(cmbUom.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Key
+        ' Column 7 receives the quantity per unit of the UOM combo's Key (the unit's id). The save
+        ' steps read this column back as uom_qty and as the retail multiplier for stock.
+        f(7) = CType(MCP_CE.Qty_Per_Unit(CType(cmbUom.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Key, Connnayan_hospital), String)
         f(8) = cmbPriceCat.Text
         f(9) = txtRatePerUnit.Text
         f(10) = txtMRPPerUnit.Text

@@ -197,9 +197,9 @@ Public Class frmMiscellenious
         End If
         ' Sub-item order must match the list columns: record number, group, serial, code, name.
         With lstGroupItems.SelectedItems(0)
+            cmbGroupName.Text = .SubItems(1).Text
             lbl_Mode.Text = "Edit / Delete"
             txtRecordNo.Text = .SubItems(0).Text
-            cmbGroupName.Text = .SubItems(1).Text
             txtSerial.Text = .SubItems(2).Text
             txtItemCode.Text = .SubItems(3).Text
             txtItemName.Text = .SubItems(4).Text
