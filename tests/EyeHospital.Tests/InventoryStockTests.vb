@@ -86,6 +86,11 @@ Public Class InventoryStockTests
         Assert.That(Listed(lv, 1, proposed), Iz.False)
         Assert.That(Errors, Iz.Empty)
     End Sub
+    ''' <summary>No handler failed and no message box told of an error.</summary>
+    Private Shared Sub NoFailures()
+        Assert.That(Errors, Iz.Empty)
+        Assert.That(Messages.Where(Function(m) m <> "Record Save" AndAlso m <> "Record updated successfully."), Iz.Empty)
+    End Sub
 #End Region
 
 #Region "The screens"
@@ -226,6 +231,159 @@ Public Class InventoryStockTests
         Click(f, "btn_Delete")
         Assert.That(Count("select * from t_miscellaneous_stock"), Iz.EqualTo(0))
         Assert.That(Errors, Iz.Empty)
+    End Sub
+#End Region
+
+#Region "The chains they feed"
+    <Test> Public Sub LensWithDioptorGetsStockPriceAndIsBought()
+        Dim lens As New frmLenseList
+        lens.Show()
+        Pump()
+        lens.txtLensName.Text = "Bifocal Kryptok"
+        Click(lens, "btn_Add")
+        Dim dioptor As New frmLenseDioptor
+        dioptor.Show()
+        Pump()
+        dioptor.txtDioptor.Text = "2.5"
+        Click(dioptor, "btn_Add")
+
+        Dim stock As New frmLensStock
+        stock.Show()
+        Pump()
+        PickRow(Part(stock, "lvSearchLens"), 1, "L001")
+        Choose(Part(stock, "cmbDioptor"), "2.5")
+        Choose(Part(stock, "cmbUOM"), "Dozen")
+        stock.txtStockBalUOM.Text = "4"
+        stock.txtAlertValue.Text = "1"
+        Click(stock, "btn_Add")
+        Dim row As DataRow = Query("select * from t_lens_dioptor_stock").Rows(0)
+        Assert.That(row("lens_name"), Iz.EqualTo("Bifocal Kryptok"))
+        Assert.That(row("retail_quantity_per_unit"), Iz.EqualTo(12))
+        Assert.That(row("retail_stock_balance"), Iz.EqualTo(48))
+
+        Dim price As New frmLensPrice
+        price.Show()
+        Pump()
+        PickRow(Part(price, "lvSearchLensList"), 1, "L001")
+        price.txtCostPerUnit.Text = "600"
+        price.txtMRP_per_Unit.Text = "900"
+        price.txtRetail_Cost.Text = "50"
+        price.txtRetail_MRP.Text = "75"
+        Click(price, "btn_Add")
+        row = Query("select * from t_lens_price").Rows(0)
+        Assert.That(row("diopter"), Iz.EqualTo("2.5"))
+        Assert.That(row("uom_qty"), Iz.EqualTo(12))
+        Assert.That(row("price_cat"), Iz.EqualTo(1))
+        Assert.That(Value("select price_updated from t_lens_dioptor_stock"), Iz.EqualTo(1))
+
+        Dim buy As New frmLensPurchase
+        buy.Show()
+        Pump()
+        PickRow(Part(buy, "lvSearchLens"), 1, "L001")
+        Assert.That(buy.txtRatePerUnit.Text, Iz.EqualTo("600"), "price category 1 offered")
+        Choose(Part(buy, "cmbSupplier"), "Sample Supplier")
+        buy.txtUnitPurchased.Text = "3"
+        Click(buy, "btnAdd")
+        buy.txtAmountPaid.Text = "1800"
+        Click(buy, "btnSave")
+        row = Query("select * from t_lens_dioptor_stock").Rows(0)
+        Assert.That(row("unit_stock_balance"), Iz.EqualTo(7))
+        Assert.That(row("retail_stock_balance"), Iz.EqualTo(84), "3 dozen more")
+        Assert.That(Value("select quantity_purchased from t_lensstock_entry where lens_code = 'L001'"), Iz.EqualTo(3))
+        Assert.That(Value("select purchase_value from t_purchase_register where item_type = 'Lens'"), Iz.EqualTo(1800))
+        Assert.That(Count("select * from t_lens_price"), Iz.EqualTo(1), "same price, no new category")
+        NoFailures()
+    End Sub
+
+    <Test> Public Sub FrameGetsStockPriceAndIsBought()
+        Dim frame As New frmAddFrame
+        frame.Show()
+        Pump()
+        frame.txtFrameName.Text = "Titan Eye+ T100"
+        Click(frame, "btn_Add")
+
+        Dim stock As New frmFrameStock
+        stock.Show()
+        Pump()
+        PickRow(stock.lvSearchFrames, 1, "F006")
+        Choose(stock.cmbFrameType, "eyeglasses")
+        stock.txtAvailableQty.Text = "10"
+        stock.txtAlertValue.Text = "2"
+        Click(stock, "btn_Add")
+
+        Dim price As New frmFramePrice
+        price.Show()
+        Pump()
+        PickRow(Part(price, "lv_t_framestocks"), 1, "F006")
+        Assert.That(price.txt_Retail_Stock_Bal.Text, Iz.EqualTo("10"))
+        price.txtCostPerPcs.Text = "1200"
+        price.txtMrpPerPcs.Text = "1500"
+        Click(price, "btn_Add")
+        Assert.That(Value("select profit_per_pcs from t_frame_price where frame_code = 'F006' and price_cat = 1"), Iz.EqualTo(300))
+        Assert.That(Value("select price_updated from t_framestocks"), Iz.EqualTo(1))
+
+        Dim buy As New frmFramePurchase
+        buy.Show()
+        Pump()
+        PickRow(Part(buy, "lvSearchFrames"), 1, "F006")
+        Assert.That(buy.txtRate.Text, Iz.EqualTo("1200"), "price category 1 offered")
+        Choose(Part(buy, "cmbSupplierName"), "Sample Supplier")
+        buy.txtQuantity.Text = "4"
+        Click(buy, "btnAdd")
+        buy.txtAmountPaid.Text = "4800"
+        Click(buy, "btnSave")
+        Assert.That(Value("select available_quantity from t_framestocks"), Iz.EqualTo(14))
+        Assert.That(Value("select total from t_framestock_entry where frame_code = 'F006'"), Iz.EqualTo(4800))
+        Assert.That(Value("select purchase_value from t_purchase_register where item_type = 'Frame'"), Iz.EqualTo(4800))
+        Assert.That(Count("select * from t_frame_price"), Iz.EqualTo(1), "same price, no new category")
+        NoFailures()
+    End Sub
+
+    <Test> Public Sub MiscelleniousItemGetsStockPriceAndIsBought()
+        Dim stock As New frmMiscelleniousStock
+        stock.Show()
+        Pump()
+        Choose(stock.cmbS_Category, "Eye OPD Set")
+        PickRow(stock.lstGroupItems, 3, "EYEOPD05")
+        Choose(stock.cmbUOM, "Dozen")
+        stock.txtStockBalUOM.Text = "2"
+        stock.txtAlertValue.Text = "1"
+        Click(stock, "btn_Add")
+
+        Dim price As New frmMiscelleniousPrice
+        price.Show()
+        Pump()
+        Choose(price.cmbS_ItemCategory, "Eye OPD Set")
+        PickRow(Part(price, "lstGroupItems"), 3, "EYEOPD05")
+        Assert.That(price.txt_Retail_Stock_Bal.Text, Iz.EqualTo("24"))
+        price.txtCostPerUnit.Text = "240"
+        price.txtMrpPerUnit.Text = "360"
+        price.txtCostPerPcs.Text = "20"
+        price.txtMrpPerPcs.Text = "30"
+        Click(price, "btn_Add")
+        Dim row As DataRow = Query("select * from t_miscellaneous_price").Rows(0)
+        Assert.That(row("item_code"), Iz.EqualTo("EYEOPD05"))
+        Assert.That(row("uom_quantity"), Iz.EqualTo(12))
+        Assert.That(row("price_cat"), Iz.EqualTo(1))
+
+        Dim buy As New frmMiscPurchase
+        buy.Show()
+        Pump()
+        Choose(Part(buy, "cmbS_Category"), "Eye OPD Set")
+        PickRow(Part(buy, "lstGroupItems"), 3, "EYEOPD05")
+        Assert.That(buy.txtRatePerUnit.Text, Iz.EqualTo("240"), "price category 1 offered")
+        Choose(Part(buy, "cmbSupplierName"), "Sample Supplier")
+        buy.txtQuantity.Text = "3"
+        Click(buy, "btnAdd")
+        buy.txtAmountPaid.Text = "720"
+        Click(buy, "btnSave")
+        row = Query("select * from t_miscellaneous_stock").Rows(0)
+        Assert.That(row("unit_stock_bal"), Iz.EqualTo(5))
+        Assert.That(row("retail_stock_bal"), Iz.EqualTo(60), "3 dozen more")
+        Assert.That(Value("select quantity from t_purchase_miscellaneous_items where item_code = 'EYEOPD05'"), Iz.EqualTo(3))
+        Assert.That(Value("select purchase_value from t_purchase_register where item_type = 'Miscellaneous'"), Iz.EqualTo(720))
+        Assert.That(Count("select * from t_miscellaneous_price"), Iz.EqualTo(1), "same price, no new category")
+        NoFailures()
     End Sub
 #End Region
 
