@@ -134,14 +134,14 @@ Public Class frmDrugsList
         If lvDrugsList.SelectedItems.Count <> 0 Then
             Dim i As ListViewItem
             i = lvDrugsList.SelectedItems(0)
-            lbl_Mode.Text = "Edit / Delete"
             ' The subitem indexes assume the list columns come in the order id, alphabet, serial,
             ' drug_code, drug_name, generic_name, brand_name, used_for, source.
             txtRecordNo.Text = i.SubItems(0).Text
-            ' Setting the letter can raise SelectedIndexChanged, which overwrites the serial and
-            ' code with the next free values. The two lines after it restore the stored ones, so
+            ' Setting the letter can raise SelectedIndexChanged, which resets the mode and overwrites
+            ' the serial and code with the next free values. The three lines after it set them, so
             ' this line must stay before them.
             cmbAlphabet.Text = i.SubItems(1).Text
+            lbl_Mode.Text = "Edit / Delete"
             txtSlNo.Text = i.SubItems(2).Text
             txtDrugCode.Text = i.SubItems(3).Text
             txtDrugName.Text = i.SubItems(4).Text
