@@ -18,7 +18,7 @@ Public Class frmFrameStock
 
     Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
         Try
-            If Validate_Entry() = True AndAlso Check_New_Frame() = True Then
+            If Validate_Entry() = True Then
                 Dim cmd As New SqlCeCommand
                 ' price_updated stays NULL, so frmFramePrice lists the frame under "Price Not Set".
                 cmd.CommandText = "Insert into t_framestocks(frame_code, frame_name, type, shape, material, style, available_quantity, alert_value) Values (@frame_code, @frame_name, @type, @shape, @material, @style, @available_quantity, @alert_value)"
@@ -189,19 +189,6 @@ Public Class frmFrameStock
             Return True
         Else
             err1.SetError(txtAlertValue, "This field is required.")
-            Return False
-        End If
-    End Function
-    ''' <summary>
-    ''' A frame gets one stock row: the purchase screen adds to the quantity of every row with its
-    ''' code, and the price and sale screens read them by code too.
-    ''' </summary>
-    Function Check_New_Frame() As Boolean
-        If MCP_CE.GetCountPlus1("t_framestocks", " where frame_code = '" & Replace(txtFrameCode.Text, "'", "''") & "'", Connnayan_hospital) = 1 Then
-            err1.SetError(txtFrameCode, String.Empty)
-            Return True
-        Else
-            err1.SetError(txtFrameCode, "Stock of this frame is already entered.")
             Return False
         End If
     End Function

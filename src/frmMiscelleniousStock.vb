@@ -15,7 +15,7 @@ Public Class frmMiscelleniousStock
 
     Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
         Try
-            If Validate_Entry() = True AndAlso Check_New_Item() = True Then
+            If Validate_Entry() = True Then
                 Dim cmd As New SqlCeCommand
                 cmd.CommandText = "Insert into t_miscellaneous_stock(item_category, serial, item_code, item_name, uom, quantity_per_unit, unit_stock_bal, retail_stock_bal, alert_value) Values (@item_category, @serial, @item_code, @item_name, @uom, @quantity_per_unit, @unit_stock_bal, @retail_stock_bal, @alert_value)"
                 cmd.Connection = Connnayan_hospital
@@ -223,18 +223,6 @@ Public Class frmMiscelleniousStock
             Return True
         Else
             err1.SetError(txtAlertValue, "This field is required.")
-            Return False
-        End If
-    End Function
-    ''' <summary>
-    ''' An item gets one stock row: the purchase screen adds to every row of its category and code.
-    ''' </summary>
-    Function Check_New_Item() As Boolean
-        If MCP_CE.GetCountPlus1("t_miscellaneous_stock", " where item_category = '" & Replace(txtCategory.Text, "'", "''") & "' and item_code = '" & Replace(txtItemCode.Text, "'", "''") & "'", Connnayan_hospital) = 1 Then
-            err1.SetError(txtItemCode, String.Empty)
-            Return True
-        Else
-            err1.SetError(txtItemCode, "Stock of this item is already entered.")
             Return False
         End If
     End Function

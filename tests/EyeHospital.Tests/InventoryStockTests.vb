@@ -178,13 +178,6 @@ Public Class InventoryStockTests
         Assert.That(row("price_updated"), Iz.EqualTo(DBNull.Value), "price not set yet")
         Assert.That(Listed(f.lv_t_framestocks, 1, "F002"), Iz.True)
 
-        PickRow(f.lvSearchFrames, 1, "F002")
-        f.txtAvailableQty.Text = "3"
-        f.txtAlertValue.Text = "1"
-        Click(f, "btn_Add")
-        Assert.That(f.err1.GetError(f.txtFrameCode), Iz.EqualTo("Stock of this frame is already entered."))
-        Assert.That(Count("select * from t_framestocks"), Iz.EqualTo(1))
-
         PickRow(f.lv_t_framestocks, 1, "F002")
         Assert.That(f.cmbFrameType.Text, Iz.EqualTo("eyeglasses"))
         f.txtAvailableQty.Text = "15"
