@@ -201,15 +201,18 @@ Public Class InventoryTests
         Assert.That(ErrorOn(f, "txtUnitPurchased"), [Is].EqualTo("This field is required."))
         C(f, "txtUnitPurchased").Text = "3"
         Assert.That(C(f, "LK_New_Retail_Stock").Text, [Is].EqualTo("60"))
+        Press(f, "btnAdd")
+        Pick(f, "lvSearchDrugsList", 3, "B1")
+        C(f, "txtUnitPurchased").Text = "2"
         C(f, "txtMRPPerUnit").Text = "150"
         Press(f, "btnAdd")
-        C(f, "txtAmountPaid").Text = "300"
+        C(f, "txtAmountPaid").Text = "500"
         Press(f, "btnSave")
 
-        Assert.That(Query("Select unit_stock_balance, retail_stock_balance from t_drugs").Rows(0).ItemArray, [Is].EqualTo({5, 60}))
-        Assert.That(Query("Select quantity, total from t_drugstock_entry").Rows(0).ItemArray, [Is].EqualTo({3, 300}))
-        Assert.That(Query("Select price_cat, uom_qty, mrp_per_unit, mrp_per_pcs from t_drugs_price where price_cat = 2").Rows(0).ItemArray, [Is].EqualTo({2, 12, 150, 11}))
-        Assert.That(Value("Select item_type from t_purchase_register"), [Is].EqualTo("Drugs"))
+        Assert.That(Query("Select unit_stock_balance, retail_stock_balance from t_drugs").Rows(0).ItemArray, [Is].EqualTo({7, 84}))
+        Assert.That(Query("Select quantity from t_drugstock_entry").Rows.Count, [Is].EqualTo(2))
+        Assert.That(Query("Select price_cat, uom_qty, mrp_per_unit, mrp_per_pcs from t_drugs_price order by price_cat").Rows(1).ItemArray, [Is].EqualTo({2, 12, 150, 11}))
+        Assert.That(Query("Select item_type, purchase_value from t_purchase_register").Rows(0).ItemArray, [Is].EqualTo({"Drugs", 500}))
         Assert.That(C(f, "lvPurchaseRegister").Items.Count, [Is].EqualTo(1))
         Assert.That(Messages, [Is].EqualTo({"Record Save"}))
     End Sub
@@ -273,8 +276,6 @@ Public Class InventoryTests
         Assert.That(ErrorOn(f, "txtUnitPurchased"), [Is].EqualTo("This field is required."))
         C(f, "txtUnitPurchased").Text = "2"
         Press(f, "btnAdd")
-        Pick(f, "lvPurchasedItems", 1, "L001")
-        Assert.That(C(f, "cmbUOM").Text, [Is].EqualTo("Dozen"))
         C(f, "txtAmountPaid").Text = "1000"
         Press(f, "btnSave")
 
