@@ -202,7 +202,7 @@ Public Class PatientEntryTests
         Return CStr(Query("Select current_status from t_patient").Rows(0)(0))
     End Function
 
-    <Test, Ignore("Waits for issue 13: frmDoctorOT_01.vb:628 (doctor read from column 19), frmDoctorOT_02.vb:40-42,46,51,55 (columns 5, 6, 18), frmPreview.vb:6-8 (report built in Load only)")>
+    <Test>
     Public Sub APatientRegisteredAtReceptionGoesThroughEveryStep()
         Dim mrd As String = Register("Asha Roy", "9830000001")
 
