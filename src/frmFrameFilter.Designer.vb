@@ -351,7 +351,6 @@ Partial Class frmFrameFilter
         Me.txtFilterValue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilterValue.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtFilterValue.Location = New System.Drawing.Point(240, 30)
-        Me.txtFilterValue.MaxLength = 100
         Me.txtFilterValue.Name = "txtFilterValue"
         Me.txtFilterValue.Size = New System.Drawing.Size(202, 22)
         Me.txtFilterValue.TabIndex = 5
