@@ -58,7 +58,11 @@ Public Class frmEmailList
 
     Private Sub btn_G_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_G_Delete.Click
         If lbl_Mode_01.Text = "Edit / Delete" Then
-            ExcuteQuery("delete from m_email_group where id = " & Val(txt_G_Record_ID.Text) & "", Connnayan_hospital)
+            Dim cmd As New SqlCeCommand("delete from m_email_group where id = @id", Connnayan_hospital)
+            cmd.Parameters.AddWithValue("@id", CInt(Val(txt_G_Record_ID.Text)))
+            If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+            cmd.ExecuteNonQuery()
+            Connnayan_hospital.Close()
             ClearAll(Me)
             Refresh_G_LV()
             Refresh_LV("")
@@ -175,7 +179,11 @@ Public Class frmEmailList
     Private Sub btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delete.Click
         If lbl_Mode.Text = "Edit / Delete" Then
             Dim X As String = cmbGroupName.Text
-            ExcuteQuery("delete from t_email_list where id = " & Val(txtRecordID.Text) & "", Connnayan_hospital)
+            Dim cmd As New SqlCeCommand("delete from t_email_list where id = @id", Connnayan_hospital)
+            cmd.Parameters.AddWithValue("@id", CInt(Val(txtRecordID.Text)))
+            If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+            cmd.ExecuteNonQuery()
+            Connnayan_hospital.Close()
             ClearAll(Me)
             Refresh_G_LV()
             cmbGroupName.Text = X

@@ -58,7 +58,11 @@ Public Class frmFrameFilter
 
     Private Sub btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delete.Click
         If lbl_Mode.Text = "Edit / Delete" Then
-            MCP_CE.ExcuteQuery("delete from m_frame_filter where slno = " & Val(txtRecordID.Text) & "", Connnayan_hospital)
+            Dim cmd As New SqlCeCommand("delete from m_frame_filter where slno = @slno", Connnayan_hospital)
+            cmd.Parameters.AddWithValue("@slno", CInt(Val(txtRecordID.Text)))
+            If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+            cmd.ExecuteNonQuery()
+            Connnayan_hospital.Close()
             Clear_Keep_Filter()
         End If
     End Sub
