@@ -160,7 +160,7 @@ Public Class frmMiscelleniousStock
 
     Private Sub txtStockBalUOM_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtStockBalUOM.TextChanged
         ' The retail stock is the units times the unit's quantity, for example 5 dozen give 60.
-        If txtStockBalUOM.Text.Length > 0 AndAlso cmbUOM.SelectedIndex > 0 Then
+        If txtStockBalUOM.Text.Length > 0 Then
             Dim KVP As KeyValuePair(Of String, String) = cmbUOM.SelectedItem
             txtStockBalRetail.Text = Val(txtStockBalUOM.Text) * MCP_CE.Qty_Per_Unit(CInt(KVP.Key), Connnayan_hospital)
         End If
