@@ -72,7 +72,11 @@ Public Class frmMiscelleniousStock
 
     Private Sub btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delete.Click
         If lbl_Mode.Text = "Edit / Delete" Then
-            MCP_CE.ExcuteQuery("delete from t_miscellaneous_stock where id = " & Val(txtRecordID.Text) & "", Connnayan_hospital)
+            Dim cmd As New SqlCeCommand("delete from t_miscellaneous_stock where id = @id", Connnayan_hospital)
+            cmd.Parameters.AddWithValue("@id", CInt(Val(txtRecordID.Text)))
+            If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+            cmd.ExecuteNonQuery()
+            Connnayan_hospital.Close()
             MCP.ClearAll(Me)
             Refresh_LV()
         End If
@@ -156,7 +160,7 @@ Public Class frmMiscelleniousStock
 
     Private Sub txtStockBalUOM_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtStockBalUOM.TextChanged
         ' The retail stock is the units times the unit's quantity, for example 5 dozen give 60.
-        If txtStockBalUOM.Text.Length > 0 AndAlso cmbUOM.SelectedIndex > 0 Then
+        If txtStockBalUOM.Text.Length > 0 Then
             Dim KVP As KeyValuePair(Of String, String) = cmbUOM.SelectedItem
             txtStockBalRetail.Text = Val(txtStockBalUOM.Text) * MCP_CE.Qty_Per_Unit(CInt(KVP.Key), Connnayan_hospital)
         End If
