@@ -154,7 +154,7 @@ Public Class InventoryStockTests
         Assert.That(Errors, Iz.Empty)
     End Sub
 
-    <Test> Public Sub FrameStockEntersOneRowPerFrame()
+    <Test> Public Sub FrameStockListsAddsEditsAndDeletes()
         Dim f As New frmFrameStock
         f.Show()
         Pump()
