@@ -214,55 +214,68 @@ Partial Public Class Home
     End Sub
 
     Private Sub DrugStockBalanceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DrugStockBalanceToolStripMenuItem.Click
-
+        frmCommingSoon.MdiParent = Me
+        frmCommingSoon.Show()
     End Sub
 
     Private Sub LowStockDrugsReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LowStockDrugsReportToolStripMenuItem.Click
-
+        frmCommingSoon.MdiParent = Me
+        frmCommingSoon.Show()
     End Sub
 
     Private Sub ExpireInCurrentMonthToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExpireInCurrentMonthToolStripMenuItem.Click
-
+        frmCommingSoon.MdiParent = Me
+        frmCommingSoon.Show()
     End Sub
 
     Private Sub DrugsExpireInNextMonthToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DrugsExpireInNextMonthToolStripMenuItem.Click
-
+        frmCommingSoon.MdiParent = Me
+        frmCommingSoon.Show()
     End Sub
 
     Private Sub DrugsExpireAfter1MonthToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DrugsExpireAfter1MonthToolStripMenuItem.Click
-
+        frmCommingSoon.MdiParent = Me
+        frmCommingSoon.Show()
     End Sub
 
     Private Sub DrugsExpireAfter2MonthToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DrugsExpireAfter2MonthToolStripMenuItem.Click
-
+        frmCommingSoon.MdiParent = Me
+        frmCommingSoon.Show()
     End Sub
 
     Private Sub LensStockReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LensStockReportToolStripMenuItem.Click
-
+        frmCommingSoon.MdiParent = Me
+        frmCommingSoon.Show()
     End Sub
 
     Private Sub LowLensStockBalanceReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LowLensStockBalanceReportToolStripMenuItem.Click
-
+        frmCommingSoon.MdiParent = Me
+        frmCommingSoon.Show()
     End Sub
 
     Private Sub FrameStockBalanceReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FrameStockBalanceReportToolStripMenuItem.Click
-
+        frmCommingSoon.MdiParent = Me
+        frmCommingSoon.Show()
     End Sub
 
     Private Sub LowFrameStockReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LowFrameStockReportToolStripMenuItem.Click
-
+        frmCommingSoon.MdiParent = Me
+        frmCommingSoon.Show()
     End Sub
 
     Private Sub MiscellaneousStockBalanceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MiscellaneousStockBalanceToolStripMenuItem.Click
-
+        frmCommingSoon.MdiParent = Me
+        frmCommingSoon.Show()
     End Sub
 
     Private Sub LowMiscellaneousStockReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LowMiscellaneousStockReportToolStripMenuItem.Click
-
+        frmCommingSoon.MdiParent = Me
+        frmCommingSoon.Show()
     End Sub
 
     Private Sub PatientPaymentsDetailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatientPaymentsDetailsToolStripMenuItem.Click
-
+        frmCommingSoon.MdiParent = Me
+        frmCommingSoon.Show()
     End Sub
 
     Private Sub BlogCategoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlogCategoryToolStripMenuItem.Click
