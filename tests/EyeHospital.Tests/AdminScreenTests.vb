@@ -150,7 +150,7 @@ Public Class AdminScreenTests
         Next
         For Each b In {"insert into t_balance (payment_date, mrd_no, invoice_no, payment_mode, bill_amount, discount, credit_amount, debit_amount, advance, due, balance) values (@d, 'MRD1', 'INV1', 'Cash', 15000, 0, 10000, 0, 0, 5000, 5000)",
                        "insert into t_billing_items (bill_date, invoice_no, mrd_no, patient_name, item_type, particular, rate, quantity, amount) values (@d, 'INV1', 'MRD1', 'Asha', 'Package', 'Phaco', 15000, 1, 15000)",
-                       "insert into t_attendance (serial, emp_group, emp_id, emp_name, attendance_date, attendance_time, status) values (1, 'Nurse', 'NUR001', 'Sample Nurse', @d, '09:00', 'Present')"}
+                       "insert into t_attendance (serial, emp_group, emp_id, emp_name, attendance_date, attendance_time, status, remarks) values (1, 'Nurse', 'NUR001', 'Sample Nurse', @d, '09:00', 'Present', '')"}
             Dim cmd As New SqlCeCommand(b, cn)
             cmd.Parameters.AddWithValue("@d", Now)
             cn.Open() : cmd.ExecuteNonQuery() : cn.Close()
