@@ -57,7 +57,11 @@ Public Class frmBlogCategory
     Private Sub btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delete.Click
         If Me.lbl_Mode.Text = "Edit / Delete" Then
             If Me.Validate_Entry = True Then
-                MCP_CE.ExcuteQuery("delete from b_blog_category where id = " & Val(Me.txtRecordID.Text) & "", Me.Connnayan_hospital)
+                Dim cmd As New SqlCeCommand("delete from b_blog_category where id = @id", Me.Connnayan_hospital)
+                cmd.Parameters.AddWithValue("@id", CInt(Val(Me.txtRecordID.Text)))
+                If Me.Connnayan_hospital.State = ConnectionState.Closed Then Me.Connnayan_hospital.Open()
+                cmd.ExecuteNonQuery()
+                Me.Connnayan_hospital.Close()
                 Call MCP.ClearAll(Me)
                 Call Refresh_LV("")
             End If

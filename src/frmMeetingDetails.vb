@@ -71,7 +71,11 @@ Public Class frmMeetingDetails
     Private Sub btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delete.Click
         If lbl_Mode.Text = "Edit / Delete" Then
             If Validate_Entry() Then
-                MCP_CE.ExcuteQuery("delete from t_meeting_details where id = " & Val(txtRecordID.Text) & "", Connnayan_hospital)
+                Dim cmd As New SqlCeCommand("delete from t_meeting_details where id = @id", Connnayan_hospital)
+                cmd.Parameters.AddWithValue("@id", CInt(Val(txtRecordID.Text)))
+                If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+                cmd.ExecuteNonQuery()
+                Connnayan_hospital.Close()
                 MCP.ClearAll(Me)
                 Refresh_LV()
             End If
