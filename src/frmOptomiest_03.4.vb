@@ -12,8 +12,8 @@ Partial Public Class frmOptomiest_03
         If lv_t_optom_1.SelectedItems.Count = 0 Then
             Exit Sub
         End If
-        ' Save and add are switched off while a saved exam is shown. Nothing in this handler
-        ' switches them back on.
+        ' Save and add are switched off while a saved exam is shown. Refresh_LV switches them
+        ' back on.
         btnSave.Enabled = False
         btn_Add.Enabled = False
 
@@ -126,19 +126,19 @@ Partial Public Class frmOptomiest_03
         txtRemarks.Text = item.SubItems(88).Text
     End Sub
 
-    Private Sub btn_Refresh_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Refresh_Click(sender As Object, e As EventArgs) Handles btn_Refresh.Click
         ' The form is cleared first and the list reloaded after it, so the list is rebuilt while
         ' the form is empty.
         MCP.ClearAll(Me)
         Refresh_LV()
     End Sub
 
-    Private Sub btn_Cancel_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Cancel_Click(sender As Object, e As EventArgs) Handles btn_Cancel.Click
         MCP.ClearAll(Me)
         Refresh_LV()
     End Sub
 
-    Private Sub btn_close_Click(sender As Object, e As EventArgs)
+    Private Sub btn_close_Click(sender As Object, e As EventArgs) Handles btn_close.Click
         Me.Close()
     End Sub
 

@@ -100,8 +100,9 @@ Public Class frmSale
         End Select
         cmbSearchBy.DataSource = arr
 
-        ' Index 1 selects the first real search field, since index 0 of each list is blank.
-        cmbSearchBy.SelectedIndex = 1
+        ' Index 1 selects the first real search field, since index 0 of each list is blank. The
+        ' blank type (also set when the form is cleared) has no search fields.
+        If arr IsNot Nothing Then cmbSearchBy.SelectedIndex = 1
     End Sub
 
     Private Sub lvItemList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvItemList.SelectedIndexChanged
@@ -167,7 +168,7 @@ Public Class frmSale
         item = New ListViewItem(arr)
         lvParam.Items.Add(item)
         arr(0) = "Retail Quantity / Unit"
-        arr(1) = tbl.Rows(0).Item("Retail Quantity Per Unit").ToString
+        arr(1) = tbl.Rows(0).Item("Quantity Per Unit").ToString
         item = New ListViewItem(arr)
         lvParam.Items.Add(item)
         arr(0) = "Unit Stock Balance"
@@ -310,11 +311,11 @@ Public Class frmSale
         lvParam.Items.Add(item)
 
         arr(0) = "Unit of Measurment"
-        arr(1) = tbl.Rows(0).Item("Unit of Measurment").ToString
+        arr(1) = tbl.Rows(0).Item("Uom").ToString
         item = New ListViewItem(arr)
         lvParam.Items.Add(item)
         arr(0) = "Retail Quantity / Unit"
-        arr(1) = tbl.Rows(0).Item("Retail Quantity / Unit").ToString
+        arr(1) = tbl.Rows(0).Item("Retail Quantity Per Unit").ToString
         item = New ListViewItem(arr)
         lvParam.Items.Add(item)
         arr(0) = "Unit Stock Balance"
