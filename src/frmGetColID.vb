@@ -9,17 +9,14 @@ Public Class frmGetColID
 
     Private Sub frmGetColID_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = PC.Hospital_Name & " - Get Table ID"
-        ' SQL Server Compact lists its tables in INFORMATION_SCHEMA.TABLES; its stand-in here keeps
-        ' the database in SQLite, which has none, so the tables and columns are read from SQLite's
-        ' own catalogue.
-        MCP_CE.Fill_Combo_Single_Item(cmbTable, "name", "sqlite_master", " where type = 'table' and name <> 'sqlite_sequence'", Connnayan_hospital)
+        MCP_CE.Fill_Combo_Single_Item(cmbTable, "TABLE_NAME", "INFORMATION_SCHEMA.TABLES", "", Connnayan_hospital)
     End Sub
 
     Private Sub cmbTable_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTable.SelectedIndexChanged
         txtNextID.Text = ""
         lvColumns.Items.Clear()
         If cmbTable.Text = "" Then Exit Sub
-        MCP_CE.Fill_ListView("Select name as [Column Name], type as [Data Type], cid + 1 as [Position] from pragma_table_info('" & cmbTable.Text.Replace("'", "''") & "') order by cid", "Column Name", lvColumns, Connnayan_hospital)
+        MCP_CE.Fill_ListView("Select COLUMN_NAME as [Column Name], DATA_TYPE as [Data Type], ORDINAL_POSITION as [Position] from INFORMATION_SCHEMA.COLUMNS where TABLE_NAME = '" & cmbTable.Text.Replace("'", "''") & "' order by ORDINAL_POSITION", "Column Name", lvColumns, Connnayan_hospital)
         With lvColumns
             .Columns(0).Width = 250
             .Columns(1).Width = 150

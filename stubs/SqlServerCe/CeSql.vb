@@ -14,6 +14,7 @@ Friend Module CeSql
     Private ReadOnly Identity As New Regex("\bint\s+not\s+null\s+identity\s*\(\s*\d+\s*,\s*\d+\s*\)\s*primary\s+key", RegexOptions.IgnoreCase)
     Private ReadOnly DateTimeType As New Regex("\bdatetime\b", RegexOptions.IgnoreCase)
     Private ReadOnly NVarChar As New Regex("\bnvarchar\s*\(\s*\d+\s*\)", RegexOptions.IgnoreCase)
+    Private ReadOnly Catalog As New Regex("\binformation_schema\.(tables|columns)\b", RegexOptions.IgnoreCase)
     Private ReadOnly Reseed As New Regex("^\s*alter\s+table\s+\[?(\w+)\]?\s+alter\s+column\s+\[?\w+\]?\s+identity\s*\(\s*1\s*,\s*1\s*\)\s*$", RegexOptions.IgnoreCase)
 
     Sub New()
@@ -52,6 +53,7 @@ Friend Module CeSql
                 End If
             End If
             s = ConvertCall.Replace(s, "CE_CONVERT($1,")
+            s = Catalog.Replace(s, AddressOf CatalogView)
             If creating Then
                 s = Identity.Replace(s, "INTEGER NOT NULL PRIMARY KEY AUTOINCREMENT")
                 s = DateTimeType.Replace(s, "datetime COLLATE CEDATE")
@@ -60,6 +62,14 @@ Friend Module CeSql
             parts(i) = s
         Next
         Return String.Concat(parts) & limit
+    End Function
+
+    ''' <summary>SQL Server Compact's INFORMATION_SCHEMA views of the tables and their columns, from SQLite's catalogue.</summary>
+    Private Function CatalogView(m As Match) As String
+        If m.Groups(1).Value.ToLowerInvariant() = "tables" Then
+            Return "(SELECT name AS TABLE_NAME FROM sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite%')"
+        End If
+        Return "(SELECT t.name AS TABLE_NAME, c.name AS COLUMN_NAME, c.type AS DATA_TYPE, c.cid + 1 AS ORDINAL_POSITION FROM sqlite_master t, pragma_table_info(t.name) c WHERE t.type = 'table')"
     End Function
 
     ''' <summary>int columns (the key too) as Int32, datetime as Date, everything else as String.</summary>
