@@ -45,7 +45,7 @@ Public Class DailyReportTests
         f.btnSend.PerformClick()
 
         Assert.That(Messages, [Is].EqualTo({"Done"}))
-        Dim mail As String = Directory.GetFiles(MailDir()).Select(Function(m) File.ReadAllText(m)).Last(Function(m) m.Contains("owner@hospital.example"))
+        Dim mail As String = Directory.GetFiles(MailDir()).OrderBy(Function(m) File.GetLastWriteTimeUtc(m)).Select(Function(m) File.ReadAllText(m)).Last(Function(m) m.Contains("owner@hospital.example"))
         Assert.That(Directory.GetFiles(MailDir()).Length, [Is].EqualTo(before + 1))
         Assert.That(mail, Does.Contain(day.ToString("dd_MMM_yyyy") & ".xlsx").And.Contain("purchase_register_" & day.ToString("dd_MMM_yyyy") & ".xlsx"))
         Assert.That(mail, Does.Contain("Total Patient Registration :</strong> 1").And.Contain("Paying</strong> (1)").And.Contain("Total Billing  :- Rs. 1500"))
