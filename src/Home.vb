@@ -9,12 +9,6 @@ Partial Public Class Home
     ''' SqlCeConnection does not open the database file, so this line alone reads or writes no data.
     ''' </summary>
     Dim Connnayan_hospital As New SqlCeConnection(MCP.cn())
-    ''' <summary>
-    ''' The connection string is read once, when the form is constructed, and kept for the life of
-    ''' this instance. This is a separate object from the local connection because a SqlCeConnection
-    ''' holds one connection string and one open or closed state.
-    ''' </summary>
-    Dim ConnServer As New SqlCeConnection(MCP.cnServer())
 
     ''' <summary>
     ''' Every control field below stays Nothing until InitializeComponent assigns it. No code that
