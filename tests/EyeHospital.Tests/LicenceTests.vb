@@ -1,4 +1,6 @@
 Imports System.Data.SqlServerCe
+Imports System.Runtime.CompilerServices
+Imports MySql.Data.MySqlClient
 
 ''' <summary>
 ''' The licence screens (J01-J05): start, trial registration, obtain new key, active licence info,
@@ -14,8 +16,83 @@ Public Class LicenceTests
 
     <TearDown> Public Sub TearDown()
         CloseForms()
+        UseLicenceServer(Licence.Scratch)
         Licence.SetKey(365)
         Licence.RootSql("DELETE FROM ehms_test_licence.t_update_link;")
+    End Sub
+
+    ''' <summary>J01: the licence stand-in holds no key for this machine, so the start goes to trial registration.</summary>
+    <Test> Public Sub StartWithoutAKeyOpensTrialRegistration()
+        UseLicenceServer(Global.Eye_Hospital.My.Settings.LicenceServer)
+        Dim f As New frmWelcome
+        f.Show()
+        Pump(500)
+        Assert.That(f.Visible, [Is].False)
+        Assert.That(Application.OpenForms.OfType(Of frmTrialRegistration)().Single().Visible, [Is].True)
+        Assert.That(Application.OpenForms.OfType(Of Home)(), [Is].Empty)
+    End Sub
+
+    ''' <summary>J01: behind the check the key's dates and days are shown, the progress runs and Home opens.</summary>
+    <Test> Public Sub StartWithAnActiveKeyOpensHome()
+        Licence.SetKey(30, 10)
+        Dim f As New frmWelcome
+        f.Show()
+        Pump(300)
+        Assert.That(f.lblLicenseKey.Text, [Is].EqualTo("Licence Key : TEST-KEY-30"))
+        Assert.That(f.lblActivation_Date.Text, [Is].EqualTo(Today.AddDays(-10).ToString("D")))
+        Assert.That(f.lblExpiryDate.Text, [Is].EqualTo(Today.AddDays(20).ToString("D")))
+        Assert.That(f.lblKeyValidity.Text, [Is].EqualTo("30 Days"))
+        Assert.That(f.lblRemainingDays.Text, [Is].EqualTo("19 Days").Or.EqualTo("20 Days"))
+        Assert.That(f.lblLicensedTo.Text, [Is].EqualTo("Licensed To : " & Licence.Hospital))
+        Assert.That(f.lblLicenseStatus.Text, [Is].EqualTo("License Status : Active"))
+        Pump(4000)
+        Assert.That(f.ProgressBar1.Value, [Is].EqualTo(100))
+        Assert.That(f.Visible, [Is].False)
+        Dim shown = Application.OpenForms.OfType(Of Home)().Single()
+        Assert.That(shown.Visible, [Is].True)
+        Assert.That(shown.Text, [Is].EqualTo(Licence.Hospital))
+        Assert.That(Errors, [Is].Empty)
+    End Sub
+
+    ''' <summary>J01: an expired key is shown InActive with no days left, and the start stops at its close button.</summary>
+    <Test> Public Sub StartWithAnExpiredKeyStops()
+        Licence.SetKey(30, 40)
+        Dim f As New frmWelcome
+        f.Show()
+        Pump(3500)
+        Assert.That(f.lblLicenseStatus.Text, [Is].EqualTo("License Status : InActive"))
+        Assert.That(f.lblRemainingDays.Text, [Is].EqualTo("0 Days"))
+        Assert.That(f.btnClose.Visible, [Is].True)
+        Assert.That(f.Visible, [Is].True)
+        Assert.That(Application.OpenForms.OfType(Of Home)(), [Is].Empty)
+    End Sub
+
+    ''' <summary>J02: an empty required field gets its error icon and nothing is registered.</summary>
+    <Test> Public Sub TrialRegistrationMarksAnEmptyRequiredField()
+        Dim f As New frmTrialRegistration
+        f.Show()
+        FillRegistration(f)
+        f.txtAddressLine2.Text = ""
+        f.btnRegistration.PerformClick()
+        Pump()
+        Assert.That(f.err1.GetError(f.txtAddressLine2), [Is].EqualTo("This field is required."))
+        Assert.That(f.ProgressBar1.Value, [Is].EqualTo(5))
+        Assert.That(Messages, [Is].Empty)
+    End Sub
+
+    ''' <summary>J02: the licence stand-in refuses a complete registration; the refusal is shown and the local database stays.</summary>
+    <Test> Public Sub TrialRegistrationIsRefusedByTheLicenceServer()
+        UseLicenceServer(Global.Eye_Hospital.My.Settings.LicenceServer)
+        Dim f As New frmTrialRegistration
+        f.Show()
+        FillRegistration(f)
+        f.btnRegistration.PerformClick()
+        Pump()
+        Assert.That(Messages.Single(), Does.StartWith("INSERT command denied"))
+        Assert.That(f.Visible, [Is].True)
+        Assert.That(f.ProgressBar1.Value, [Is].EqualTo(5))
+        Assert.That(IO.File.Exists(DB_Path & DB_Name), [Is].True)
+        Assert.That(Query("select * from t_license_key").Rows.Count, [Is].EqualTo(0))
     End Sub
 
     ''' <summary>J03: a key newer than the local one on the licence server comes into the local t_license_key.</summary>
@@ -78,6 +155,26 @@ Public Class LicenceTests
         Assert.That(Shown(f, "labelDescription"), Does.StartWith("V9.0.0.0 is now available. You have version 1.0.0.0 installed."))
         Assert.That(f.txtReleaseNotes.Text, [Is].EqualTo("Faster billing."))
         Assert.That(f.btnUpdate.Enabled, [Is].True)
+    End Sub
+
+    Private Sub FillRegistration(ByVal f As frmTrialRegistration)
+        f.txtCompanyName.Text = "Lakeside Eye Clinic"
+        f.txtAddressLine1.Text = "4 Mill Lane"
+        f.txtAddressLine2.Text = "Old Town"
+        f.txtCity.Text = "Springfield"
+        f.txtState.Text = "West"
+        f.txtPinCode.Text = "700001"
+        f.txtCountry.Text = "India"
+        f.txtContactPersonName.Text = "R. Sen"
+        f.txtContactNumber.Text = "9000000001"
+        f.txtEmail.Text = "desk@lakeside.example"
+        f.cmbHowComeToKnow.SelectedIndex = 1
+    End Sub
+
+    ''' <summary>Points the program at a licence server (Mono runs Mod_u's initialiser when a method naming it is compiled).</summary>
+    <MethodImpl(MethodImplOptions.NoInlining)>
+    Private Shared Sub UseLicenceServer(ByVal connection As String)
+        conn_ls = New MySqlConnection(connection)
     End Sub
 
     ''' <summary>The text of a control the form's designer keeps private.</summary>
