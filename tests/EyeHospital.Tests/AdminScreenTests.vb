@@ -126,18 +126,9 @@ Public Class AdminScreenTests
         Assert.That(f.txtNextID.Text, [Is].EqualTo("6"))
     End Sub
 
-    <Test>
-    Public Sub J72_DBUtility_Opens_In_Its_Frame()
-        Dim f = Open(Of frmDBUtility)()
-        Assert.That(f.UcForm22.Visible And f.UcForm22.BackgroundImage IsNot Nothing, [Is].True)
-        f.UcForm22.btnClose.PerformClick()
-        Pump()
-        Assert.That(f.IsDisposed, [Is].True)
-    End Sub
-
     ''' <summary>
-    ''' Two patients and a bill of today, put in the program's tables (the patient and sale
-    ''' screens are other parts), then the dashboard's pages.
+    ''' Two patients and a bill of today, put straight into the program's tables, then the
+    ''' dashboard's pages and its e-mail report.
     ''' </summary>
     <Test>
     Public Sub J62_Dashboard_Pages_Fill_Their_Panels()

@@ -25,6 +25,24 @@ Public Class DatabaseTests
         conn.Close()
     End Sub
 
+    <Test> Public Sub DBUtilityBacksUpAndCreatesTheDatabase()
+        Dim f As New frmDBUtility()
+        f.Show()
+        Pump()
+        Assert.That(f.UcForm22.BackgroundImage, [Is].Not.Null)
+        f.Button2.PerformClick()
+        Assert.That(IO.File.Exists(DB_Path & DB_Name), [Is].False)
+        Assert.That(IO.Directory.GetFiles(DB_Path & "Backup", "*.old").Length, [Is].EqualTo(1))
+        f.Button2.PerformClick()
+        f.Button1.PerformClick()
+        Assert.That(Messages, [Is].EqualTo({"Database Deleted Successfully.", "Database Does not Exist", "Done"}))
+        Assert.That(Query("Select * from INFORMATION_SCHEMA.TABLES").Rows.Count, [Is].EqualTo(75))
+        Assert.That(Get_Field_Values("emp_name", "t_employee_list", " where emp_id = 'DOC001'", conn), [Is].Not.Empty)
+        f.UcForm22.btnClose.PerformClick()
+        Pump()
+        Assert.That(f.IsDisposed, [Is].True)
+    End Sub
+
     <Test> Public Sub NextIdsAndCountsComeFromTheTables()
         Dim areas As Integer = Query("Select * from m_area").Rows.Count
         Assert.That(areas, [Is].GreaterThan(0))
