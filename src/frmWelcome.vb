@@ -15,6 +15,9 @@ Public Class frmWelcome
         lblRemainingDays.Text = ""
         lblLicensedTo.Text = ""
         lblLicenseStatus.Text = ""
+        ' Under Mono the picture box, docked later, covers the two buttons unless they are raised.
+        Button1.BringToFront()
+        btnClose.BringToFront()
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
