@@ -17,13 +17,6 @@ Public Class AdminScreenTests
         CloseForms()
     End Sub
 
-    Private Shared Function Open(Of T As {Form, New})() As T
-        Dim f As New T
-        f.Show()
-        Pump()
-        Return f
-    End Function
-
     Private Shared Sub Fill_User(ByVal f As frmAddUser)
         f.cmbUsersGroup.Text = "Manager"
         f.txtUserID.Text = "U01"

@@ -1,5 +1,4 @@
 Imports System.Data.SqlServerCe
-Imports System.Reflection
 
 ''' <summary>
 ''' The reception, administration and accounts screens (issue 15), each driven through its own form
@@ -15,18 +14,6 @@ Public Class AdminTests
         CloseForms()
     End Sub
 
-    ''' <summary>A control of a form by its field name, the form's Private ones included.</summary>
-    Private Shared Function Ctl(ByVal f As Form, ByVal name As String) As Object
-        Return f.GetType().GetProperty(name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f, Nothing)
-    End Function
-
-    ''' <summary>Clicks the row of a list that shows the given text, as a user picks it.</summary>
-    Private Shared Sub Pick(ByVal lv As ListView, ByVal text As String)
-        Dim row As ListViewItem = lv.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = text))
-        row.Selected = True
-        Pump(50)
-    End Sub
-
     <Test> Public Sub EmployeeAttendance()
         Dim f As New frmEmployeeAttendence
         f.Show()
@@ -40,12 +27,12 @@ Public Class AdminTests
         Assert.That(rows.Rows.Count, [Is].EqualTo(1))
         Assert.That(rows.Rows(0).ItemArray, [Is].EqualTo(New Object() {1, "NUR001", "Sample Nurse", "P"}))
 
-        Pick(Ctl(f, "lstv_AttEmp"), "Sample Nurse")
+        PickRow(Ctl(f, "lstv_AttEmp"), 4, "Sample Nurse")
         Ctl(f, "comStatus").Text = "L"
         Ctl(f, "btn_Edit").PerformClick()
         Assert.That(Query("select status from t_attendance").Rows(0)(0), [Is].EqualTo("L"))
 
-        Pick(Ctl(f, "lstv_AttEmp"), "Sample Nurse")
+        PickRow(Ctl(f, "lstv_AttEmp"), 4, "Sample Nurse")
         Ctl(f, "btn_Delete").PerformClick()
         Assert.That(Query("select * from t_attendance").Rows.Count, [Is].EqualTo(0))
         Assert.That(Errors, [Is].Empty)
@@ -65,7 +52,7 @@ Public Class AdminTests
         f.Show()
         Pump()
         Assert.That(Errors, [Is].Empty)
-        Pick(Ctl(f, "lvTaskLists"), "Sterilise the OT kit")
+        PickRow(Ctl(f, "lvTaskLists"), 6, "Sterilise the OT kit")
         Assert.That(f.txtTaskId.Text, [Is].EqualTo(CStr(taskId)))
         Ctl(f, "cmbEmpGroup").Text = "Nurse"
         Ctl(f, "cmbEmpName").Text = "Sample Nurse"
@@ -78,11 +65,11 @@ Public Class AdminTests
         Dim rows As DataTable = Query("select task_id, task_details, emp_id, status, activity_summary from t_timesheet")
         Assert.That(rows.Rows(0).ItemArray, [Is].EqualTo(New Object() {taskId, "Sterilise the OT kit", "NUR001", "Completed", "Kit sterilised"}))
 
-        Pick(Ctl(f, "lv_t_timesheet"), "Kit sterilised")
+        PickRow(Ctl(f, "lv_t_timesheet"), 11, "Kit sterilised")
         f.txtActivitySummary.Text = "Kit sterilised and packed"
         Ctl(f, "btn_Edit").PerformClick()
         Assert.That(Query("select activity_summary from t_timesheet").Rows(0)(0), [Is].EqualTo("Kit sterilised and packed"))
-        Pick(Ctl(f, "lv_t_timesheet"), "Kit sterilised and packed")
+        PickRow(Ctl(f, "lv_t_timesheet"), 11, "Kit sterilised and packed")
         Ctl(f, "btn_Delete").PerformClick()
         Assert.That(Query("select * from t_timesheet").Rows.Count, [Is].EqualTo(0))
         Assert.That(Errors, [Is].Empty)
@@ -96,7 +83,7 @@ Public Class AdminTests
         Assert.That(f.err1.GetError(f.txtRoleName), [Is].EqualTo("This field is required."))
         f.txtRoleName.Text = "Cashier"
         Ctl(f, "btn_G_Add").PerformClick()
-        Pick(Ctl(f, "lv_m_user_role"), "Cashier")
+        PickRow(Ctl(f, "lv_m_user_role"), 1, "Cashier")
         f.txtRoleName.Text = "Head Cashier"
         Ctl(f, "btn_G_Edit").PerformClick()
         Assert.That(Query("select role_name from m_user_role").Rows.Cast(Of DataRow).Select(Function(r) r(0)), Has.Member("Head Cashier").And.No.Member("Cashier"))
@@ -112,15 +99,15 @@ Public Class AdminTests
         Ctl(f, "btn_Add").PerformClick()
         Assert.That(Query("select role_name, module, submodule, can_add, can_edit from t_role_permission").Rows(0).ItemArray,
                     [Is].EqualTo(New Object() {"Head Cashier", "Accounts", "Insurance", "Yes", "No"}))
-        Pick(f.lv_t_role_permission, "Insurance")
+        PickRow(f.lv_t_role_permission, 3, "Insurance")
         f.cmbCanEdit.Text = "Yes"
         Ctl(f, "btn_Edit").PerformClick()
         Assert.That(Query("select can_edit from t_role_permission").Rows(0)(0), [Is].EqualTo("Yes"))
-        Pick(f.lv_t_role_permission, "Insurance")
+        PickRow(f.lv_t_role_permission, 3, "Insurance")
         Ctl(f, "btn_Delete").PerformClick()
         Assert.That(Query("select * from t_role_permission").Rows.Count, [Is].EqualTo(0))
 
-        Pick(Ctl(f, "lv_m_user_role"), "Head Cashier")
+        PickRow(Ctl(f, "lv_m_user_role"), 1, "Head Cashier")
         Ctl(f, "btn_G_Delete").PerformClick()
         Assert.That(Query("select * from m_user_role where role_name = 'Head Cashier'").Rows.Count, [Is].EqualTo(0))
         Assert.That(Errors, [Is].Empty)
@@ -135,11 +122,11 @@ Public Class AdminTests
         Assert.That(f.err1.GetError(f.txtGroupName), [Is].EqualTo("This field is required."))
         f.txtGroupName.Text = "Diagnostics"
         Ctl(f, "btn_G_Add").PerformClick()
-        Pick(Ctl(f, "lv_m_ac_head"), "Diagnostics")
+        PickRow(Ctl(f, "lv_m_ac_head"), 2, "Diagnostics")
         f.txtGroupName.Text = "Diagnostic Supplies"
         Ctl(f, "btn_G_Edit").PerformClick()
         Assert.That(Query("select group_name from m_ac_head where group_code = 'D'").Rows(0)(0), [Is].EqualTo("Diagnostic Supplies"))
-        Pick(Ctl(f, "lv_m_ac_head"), "Diagnostic Supplies")
+        PickRow(Ctl(f, "lv_m_ac_head"), 2, "Diagnostic Supplies")
         Ctl(f, "btn_G_Delete").PerformClick()
         Assert.That(Query("select * from m_ac_head where group_code = 'D'").Rows.Count, [Is].EqualTo(0))
 
@@ -148,11 +135,11 @@ Public Class AdminTests
         Assert.That(f.txtHeadName.Text, [Is].EqualTo("Business Travel"))
         f.txtSubHeadName.Text = "Taxi"
         Ctl(f, "btn_Add").PerformClick()
-        Pick(Ctl(f, "lv_m_ac_sub_head"), "Taxi")
+        PickRow(Ctl(f, "lv_m_ac_sub_head"), 4, "Taxi")
         f.txtSubHeadName.Text = "Taxi Fares"
         Ctl(f, "btn_Edit").PerformClick()
         Assert.That(Query("select sub_head, sub_head_name from m_ac_sub_head where sub_head = 'B.7'").Rows(0)(1), [Is].EqualTo("Taxi Fares"))
-        Pick(Ctl(f, "lv_m_ac_sub_head"), "Taxi Fares")
+        PickRow(Ctl(f, "lv_m_ac_sub_head"), 4, "Taxi Fares")
         Ctl(f, "btn_Delete").PerformClick()
         Assert.That(Query("select * from m_ac_sub_head where sub_head = 'B.7'").Rows.Count, [Is].EqualTo(0))
         Assert.That(Errors, [Is].Empty)
@@ -166,7 +153,7 @@ Public Class AdminTests
         Assert.That(Ctl(f, "cmbFy").Text, [Is].EqualTo("2026-27"))
         Assert.That(Ctl(f, "cmbFyMonth").Text, [Is].EqualTo("Dec-2026"))
         f.cmb_S_Head.Text = "B"
-        Pick(Ctl(f, "lv_m_ac_sub_head"), "Fuel")
+        PickRow(Ctl(f, "lv_m_ac_sub_head"), 4, "Fuel")
         Assert.That(f.txtSubHeadName.Text, [Is].EqualTo("Fuel"))
         f.txtExpenseDetails.Text = "Ambulance diesel"
         Ctl(f, "btn_Add").PerformClick()
@@ -176,11 +163,11 @@ Public Class AdminTests
         Dim rows As DataTable = Query("select fy, fy_month, group_name, head_name, sub_group, sub_head_name, amount from t_fy_expenses")
         Assert.That(rows.Rows(0).ItemArray, [Is].EqualTo(New Object() {"2026-27", "Dec-2026", "B", "Business Travel", "B.1", "Fuel", 2500}))
 
-        Pick(Ctl(f, "lv_t_fy_expenses"), "Ambulance diesel")
+        PickRow(Ctl(f, "lv_t_fy_expenses"), 8, "Ambulance diesel")
         f.txtAmount.Text = "2700"
         Ctl(f, "btn_Edit").PerformClick()
         Assert.That(Query("select amount from t_fy_expenses").Rows(0)(0), [Is].EqualTo(2700))
-        Pick(Ctl(f, "lv_t_fy_expenses"), "Ambulance diesel")
+        PickRow(Ctl(f, "lv_t_fy_expenses"), 8, "Ambulance diesel")
         Ctl(f, "btn_Delete").PerformClick()
         Assert.That(Query("select * from t_fy_expenses").Rows.Count, [Is].EqualTo(0))
         Assert.That(Errors, [Is].Empty)

@@ -1,27 +1,15 @@
 Imports System.IO
-Imports System.Data.SqlServerCe
 Imports MySql.Data.MySqlClient
 
 ''' <summary>Report > Send Daily Report (frmSync) and Report > Sync Database (Sync_DB), against the mail and sync stand-ins.</summary>
 Public Class DailyReportTests
 
-    Private conn As SqlCeConnection
-
     <SetUp> Public Sub SetUp()
         UseScratchDatabase()
-        conn = New SqlCeConnection(MCP.cn())
     End Sub
 
     <TearDown> Public Sub TearDown()
         CloseForms()
-    End Sub
-
-    Private Sub Run(ByVal sql As String, ParamArray values() As Object)
-        Dim cmd As New SqlCeCommand(sql, conn)
-        For i As Integer = 0 To values.Length - 1
-            cmd.Parameters.AddWithValue("@p" & i, values(i))
-        Next
-        conn.Open() : cmd.ExecuteNonQuery() : conn.Close()
     End Sub
 
     Private Shared Function MailDir() As String
@@ -30,11 +18,11 @@ Public Class DailyReportTests
 
     <Test> Public Sub TheDaysReportIsMailedWithBothWorkbooks()
         Dim day As Date = Date.Today
-        Run("Insert into t_patient (patient_name, mrd_no, sex, age, refered_for, insurance, doctor_name, enquiry_date, current_status) Values ('Asha', 'MRD-1', 'Female', 40, 'Paying', 'No', 'Dr. Rao', @p0, 'Step I - Reception')", day)
-        Run("Insert into t_billing (bill_to, mrd_no, invoice_no, bill_date, total, discount, advance, balance) Values ('Asha', 'MRD-1', 'INV-1', @p0, 1500, 0, 1000, 500)", day)
-        Run("Insert into t_purchase_register (purchase_date, supplier_id, supplier_name, serial, indent_no, item_type, item_purchased, purchase_value, amount_paid, discount, due) Values (@p0, 'SUP001', 'Supplier', 1, 'IND-1', 'Frame', 2, 800, 800, 0, 0)", day)
-        Run("Insert into t_email_list (group_name, person_name, email_id) Values ('Owners', 'Owner', 'owner@hospital.example')")
-        Run("Insert into m_email_group (group_name) Values ('Owners')")
+        Insert("t_patient", "patient_name", "Asha", "mrd_no", "MRD-1", "sex", "Female", "age", 40, "refered_for", "Paying", "insurance", "No", "doctor_name", "Dr. Rao", "enquiry_date", day, "current_status", "Step I - Reception")
+        Insert("t_billing", "bill_to", "Asha", "mrd_no", "MRD-1", "invoice_no", "INV-1", "bill_date", day, "total", 1500, "discount", 0, "advance", 1000, "balance", 500)
+        Insert("t_purchase_register", "purchase_date", day, "supplier_id", "SUP001", "supplier_name", "Supplier", "serial", 1, "indent_no", "IND-1", "item_type", "Frame", "item_purchased", 2, "purchase_value", 800, "amount_paid", 800, "discount", 0, "due", 0)
+        Insert("t_email_list", "group_name", "Owners", "person_name", "Owner", "email_id", "owner@hospital.example")
+        Insert("m_email_group", "group_name", "Owners")
         Dim before As Integer = If(Directory.Exists(MailDir()), Directory.GetFiles(MailDir()).Length, 0)
 
         Dim f As New frmSync()
@@ -52,8 +40,8 @@ Public Class DailyReportTests
     End Sub
 
     <Test> Public Sub SyncSendsEachNewRowOnce()
-        Run("Insert into m_area (area_name) Values ('Burnpur')")
-        Run("Insert into m_area (area_name) Values ('Kulti')")
+        Insert("m_area", "area_name", "Burnpur")
+        Insert("m_area", "area_name", "Kulti")
         Dim local As Integer = Query("Select * from m_area").Rows.Count
         Dim server = Function() CInt(MySqlHelper.ExecuteScalar(MCP.cnServer(), "select count(*) from m_area"))
         Dim onServer As Integer = server()

@@ -15,14 +15,7 @@ Public Class DatabaseTests
     End Sub
 
     Private Sub AddPatient(ByVal mrd As String, ByVal name As String, ByVal enquiry As Date)
-        Dim cmd As New SqlCeCommand("Insert into t_patient (patient_name, mrd_no, serial_no, enquiry_date, current_status) Values (@patient_name, @mrd_no, @serial_no, @enquiry_date, 'Step I - Reception')", conn)
-        cmd.Parameters.AddWithValue("@patient_name", name)
-        cmd.Parameters.AddWithValue("@mrd_no", mrd)
-        cmd.Parameters.AddWithValue("@serial_no", 1)
-        cmd.Parameters.AddWithValue("@enquiry_date", enquiry)
-        conn.Open()
-        cmd.ExecuteNonQuery()
-        conn.Close()
+        Insert("t_patient", "patient_name", name, "mrd_no", mrd, "serial_no", 1, "enquiry_date", enquiry, "current_status", "Step I - Reception")
     End Sub
 
     <Test> Public Sub DBUtilityBacksUpAndCreatesTheDatabase()

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The inventory screens of issue 10 (lens list and dioptors, frame names, filters and stock,
 ''' miscellaneous stock), each through its own form, and the chains they feed: stock, price and
@@ -21,40 +19,11 @@ Public Class InventoryStockTests
     End Sub
 
 #Region "Driving the forms"
-    ''' <summary>A control of a form by its name, also where the designer declares it Private.</summary>
-    Private Shared Function Part(ByVal f As Form, ByVal name As String) As Object
-        Return f.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(f)
-    End Function
-
-    Private Shared Sub Click(ByVal f As Form, ByVal name As String)
-        Dim button As Object = Part(f, name)
-        button.PerformClick()
-        Pump()
-    End Sub
-
     Private Shared Sub Choose(ByVal cmb As ComboBox, ByVal text As String)
         cmb.SelectedIndex = cmb.FindStringExact(text)
         Assert.That(cmb.SelectedIndex, Iz.GreaterThan(0), text & " offered in " & cmb.Name)
         Pump()
     End Sub
-
-    ''' <summary>Selects the list row whose column holds the text, as a user's click does.</summary>
-    Private Shared Sub PickRow(ByVal lv As ListView, ByVal column As Integer, ByVal text As String)
-        lv.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(column).Text = text).Selected = True
-        Pump()
-    End Sub
-
-    Private Shared Function Listed(ByVal lv As ListView, ByVal column As Integer, ByVal text As String) As Boolean
-        Return lv.Items.Cast(Of ListViewItem)().Any(Function(i) i.SubItems(column).Text = text)
-    End Function
-
-    Private Shared Function Count(ByVal sql As String) As Integer
-        Return Query(sql).Rows.Count
-    End Function
-
-    Private Shared Function Value(ByVal sql As String) As Object
-        Return Query(sql).Rows(0)(0)
-    End Function
 
     ''' <summary>The code-and-name screens: list, propose a code, refuse an empty name, add, edit, delete.</summary>
     Private Shared Sub CheckCodeAndName(ByVal f As Form, ByVal code As TextBox, ByVal name As TextBox, ByVal lv As ListView, ByVal err1 As ErrorProvider,
@@ -243,9 +212,9 @@ Public Class InventoryStockTests
         Dim stock As New frmLensStock
         stock.Show()
         Pump()
-        PickRow(Part(stock, "lvSearchLens"), 1, "L001")
-        Choose(Part(stock, "cmbDioptor"), "2.5")
-        Choose(Part(stock, "cmbUOM"), "Dozen")
+        PickRow(Ctl(stock, "lvSearchLens"), 1, "L001")
+        Choose(Ctl(stock, "cmbDioptor"), "2.5")
+        Choose(Ctl(stock, "cmbUOM"), "Dozen")
         stock.txtStockBalUOM.Text = "4"
         stock.txtAlertValue.Text = "1"
         Click(stock, "btn_Add")
@@ -257,7 +226,7 @@ Public Class InventoryStockTests
         Dim price As New frmLensPrice
         price.Show()
         Pump()
-        PickRow(Part(price, "lvSearchLensList"), 1, "L001")
+        PickRow(Ctl(price, "lvSearchLensList"), 1, "L001")
         price.txtCostPerUnit.Text = "600"
         price.txtMRP_per_Unit.Text = "900"
         price.txtRetail_Cost.Text = "50"
@@ -272,9 +241,9 @@ Public Class InventoryStockTests
         Dim buy As New frmLensPurchase
         buy.Show()
         Pump()
-        PickRow(Part(buy, "lvSearchLens"), 1, "L001")
+        PickRow(Ctl(buy, "lvSearchLens"), 1, "L001")
         Assert.That(buy.txtRatePerUnit.Text, Iz.EqualTo("600"), "price category 1 offered")
-        Choose(Part(buy, "cmbSupplier"), "Sample Supplier")
+        Choose(Ctl(buy, "cmbSupplier"), "Sample Supplier")
         buy.txtUnitPurchased.Text = "3"
         Click(buy, "btnAdd")
         buy.txtAmountPaid.Text = "1800"
@@ -307,7 +276,7 @@ Public Class InventoryStockTests
         Dim price As New frmFramePrice
         price.Show()
         Pump()
-        PickRow(Part(price, "lv_t_framestocks"), 1, "F006")
+        PickRow(Ctl(price, "lv_t_framestocks"), 1, "F006")
         Assert.That(price.txt_Retail_Stock_Bal.Text, Iz.EqualTo("10"))
         price.txtCostPerPcs.Text = "1200"
         price.txtMrpPerPcs.Text = "1500"
@@ -318,9 +287,9 @@ Public Class InventoryStockTests
         Dim buy As New frmFramePurchase
         buy.Show()
         Pump()
-        PickRow(Part(buy, "lvSearchFrames"), 1, "F006")
+        PickRow(Ctl(buy, "lvSearchFrames"), 1, "F006")
         Assert.That(buy.txtRate.Text, Iz.EqualTo("1200"), "price category 1 offered")
-        Choose(Part(buy, "cmbSupplierName"), "Sample Supplier")
+        Choose(Ctl(buy, "cmbSupplierName"), "Sample Supplier")
         buy.txtQuantity.Text = "4"
         Click(buy, "btnAdd")
         buy.txtAmountPaid.Text = "4800"
@@ -347,7 +316,7 @@ Public Class InventoryStockTests
         price.Show()
         Pump()
         Choose(price.cmbS_ItemCategory, "Eye OPD Set")
-        PickRow(Part(price, "lstGroupItems"), 3, "EYEOPD05")
+        PickRow(Ctl(price, "lstGroupItems"), 3, "EYEOPD05")
         Assert.That(price.txt_Retail_Stock_Bal.Text, Iz.EqualTo("24"))
         price.txtCostPerUnit.Text = "240"
         price.txtMrpPerUnit.Text = "360"
@@ -362,10 +331,10 @@ Public Class InventoryStockTests
         Dim buy As New frmMiscPurchase
         buy.Show()
         Pump()
-        Choose(Part(buy, "cmbS_Category"), "Eye OPD Set")
-        PickRow(Part(buy, "lstGroupItems"), 3, "EYEOPD05")
+        Choose(Ctl(buy, "cmbS_Category"), "Eye OPD Set")
+        PickRow(Ctl(buy, "lstGroupItems"), 3, "EYEOPD05")
         Assert.That(buy.txtRatePerUnit.Text, Iz.EqualTo("240"), "price category 1 offered")
-        Choose(Part(buy, "cmbSupplierName"), "Sample Supplier")
+        Choose(Ctl(buy, "cmbSupplierName"), "Sample Supplier")
         buy.txtQuantity.Text = "3"
         Click(buy, "btnAdd")
         buy.txtAmountPaid.Text = "720"

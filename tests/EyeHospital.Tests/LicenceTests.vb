@@ -131,7 +131,7 @@ Public Class LicenceTests
     <Test> Public Sub CheckForUpdateWithNoVersionRecorded()
         Dim f As New frmUpdateCheck
         f.Show()
-        Assert.That(Shown(f, "labelUpdate"), [Is].EqualTo("No new update is available!"))
+        Assert.That(Ctl(f, "labelUpdate").Text, [Is].EqualTo("No new update is available!"))
         Assert.That(f.btnUpdate.Enabled, [Is].False)
     End Sub
 
@@ -141,7 +141,7 @@ Public Class LicenceTests
                         "VALUES ('V1.0.0.0', 'Eye Hospital Managment System', 'First release.', 'http://127.0.0.1:9/ehms.update');")
         Dim f As New frmUpdateCheck
         f.Show()
-        Assert.That(Shown(f, "labelUpdate"), [Is].EqualTo("No new update is available!"))
+        Assert.That(Ctl(f, "labelUpdate").Text, [Is].EqualTo("No new update is available!"))
         Assert.That(f.btnUpdate.Enabled, [Is].False)
     End Sub
 
@@ -151,8 +151,8 @@ Public Class LicenceTests
                         "VALUES ('V9.0.0.0', 'Eye Hospital Managment System', 'Faster billing.', 'http://127.0.0.1:9/ehms.update');")
         Dim f As New frmUpdateCheck
         f.Show()
-        Assert.That(Shown(f, "labelUpdate"), [Is].EqualTo("A new version of Eye Hospital Managment System is available!"))
-        Assert.That(Shown(f, "labelDescription"), Does.StartWith("V9.0.0.0 is now available. You have version 1.0.0.0 installed."))
+        Assert.That(Ctl(f, "labelUpdate").Text, [Is].EqualTo("A new version of Eye Hospital Managment System is available!"))
+        Assert.That(Ctl(f, "labelDescription").Text, Does.StartWith("V9.0.0.0 is now available. You have version 1.0.0.0 installed."))
         Assert.That(f.txtReleaseNotes.Text, [Is].EqualTo("Faster billing."))
         Assert.That(f.btnUpdate.Enabled, [Is].True)
     End Sub
@@ -176,10 +176,5 @@ Public Class LicenceTests
     Private Shared Sub UseLicenceServer(ByVal connection As String)
         conn_ls = New MySqlConnection(connection)
     End Sub
-
-    ''' <summary>The text of a control the form's designer keeps private.</summary>
-    Private Function Shown(ByVal f As Form, ByVal name As String) As String
-        Return f.Controls.Find(name, True)(0).Text
-    End Function
 
 End Class

@@ -15,40 +15,6 @@ Public Class MasterListTests
         CloseForms()
     End Sub
 
-    Private Shared Sub Click(ByVal f As Form, ByVal name As String)
-        For Each ts As ToolStrip In AllControls(f).OfType(Of ToolStrip)()
-            If ts.Items.ContainsKey(name) Then
-                ts.Items(name).PerformClick()
-                Pump()
-                Return
-            End If
-        Next
-        Assert.Fail("no button " & name)
-    End Sub
-
-    Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
-    End Function
-
-    ''' <summary>Selects the list row whose column holds the text, as a user's click does.</summary>
-    Private Shared Sub PickRow(ByVal lv As ListView, ByVal column As Integer, ByVal text As String)
-        lv.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(column).Text = text).Selected = True
-        Pump()
-    End Sub
-
-    Private Shared Function Listed(ByVal lv As ListView, ByVal column As Integer, ByVal text As String) As Boolean
-        Return lv.Items.Cast(Of ListViewItem)().Any(Function(i) i.SubItems(column).Text = text)
-    End Function
-
-    ''' <summary>A control of another screen, by its name.</summary>
-    Private Shared Function Find(ByVal f As Form, ByVal name As String) As ComboBox
-        Return DirectCast(f.Controls.Find(name, True)(0), ComboBox)
-    End Function
-
-    Private Shared Function Count(ByVal sql As String) As Integer
-        Return Query(sql).Rows.Count
-    End Function
-
     ''' <summary>The one-field screens: list, refuse empty, add, edit, delete.</summary>
     Private Shared Sub CheckOneField(ByVal f As Form, ByVal box As TextBox, ByVal lv As ListView, ByVal err1 As ErrorProvider, ByVal table As String, ByVal column As String)
         f.Show()
@@ -284,7 +250,7 @@ Public Class MasterListTests
         Dim sale As New frmSale
         sale.Show()
         Pump()
-        Assert.That(Find(sale, "cmbPaymentMode").Items.Contains("UPI"), Iz.True)
+        Assert.That(Ctl(sale, "cmbPaymentMode").Items.Contains("UPI"), Iz.True)
     End Sub
 
     <Test> Public Sub NewInsuranceTypeAndCompanyAreOfferedInPatientInsurance()
@@ -301,8 +267,8 @@ Public Class MasterListTests
         Dim p As New frmPatientInsurance
         p.Show()
         Pump()
-        Assert.That(Find(p, "cmbInsuranceType").Items.Contains("GROUP MEDICLAIM"), Iz.True)
-        Assert.That(Find(p, "cmbInsuranceCompany").Items.Contains("TEST TPA LTD"), Iz.True)
+        Assert.That(Ctl(p, "cmbInsuranceType").Items.Contains("GROUP MEDICLAIM"), Iz.True)
+        Assert.That(Ctl(p, "cmbInsuranceCompany").Items.Contains("TEST TPA LTD"), Iz.True)
     End Sub
 
     <Test> Public Sub NewEmployeeIsOfferedInTimeSheet()
@@ -315,9 +281,9 @@ Public Class MasterListTests
         Dim ts As New frmTimeSheet
         ts.Show()
         Pump()
-        Find(ts, "cmbEmpGroup").Text = "Doctor"
+        Ctl(ts, "cmbEmpGroup").Text = "Doctor"
         Pump()
-        Assert.That(Find(ts, "cmbEmpName").Items.Cast(Of KeyValuePair(Of String, String))().Contains(New KeyValuePair(Of String, String)("DOC010", "Dr. New Doctor")), Iz.True)
+        Assert.That(CType(Ctl(ts, "cmbEmpName"), ComboBox).Items.Cast(Of KeyValuePair(Of String, String))().Contains(New KeyValuePair(Of String, String)("DOC010", "Dr. New Doctor")), Iz.True)
     End Sub
 
 End Class

@@ -14,11 +14,6 @@ Public Class PatientEntryTests
         CloseForms()
     End Sub
 
-    ''' <summary>The text the report window shows.</summary>
-    Private Function Shown() As String
-        Return Eye_Hospital.My.MyProject.Forms.frmPreview.ReportViewer1.Controls(0).Text
-    End Function
-
     ''' <summary>Fills the reception form with one patient, under the MRD number the form proposes.</summary>
     Private Sub Fill(ByVal f As frmPatientEntry, ByVal name As String, ByVal contact As String)
         f.txtPatientName.Text = name
@@ -76,7 +71,7 @@ Public Class PatientEntryTests
         Assert.That({rows(1)("mrd_no"), rows(1)("package_name"), rows(1)("package_price"), rows(1)("advance_payment"), rows(1)("invoice_no")},
                     [Is].EqualTo({mrd, "DOCTORS CHECK UP", "200", 100, invoice}))
         Assert.That(f.IsDisposed)
-        Assert.That(Shown(), Does.Contain("patient_name: Bina Das").And.Contain("invoice_no: " & invoice).And.Contain("Rate: 200") _
+        Assert.That(Preview(), Does.Contain("patient_name: Bina Das").And.Contain("invoice_no: " & invoice).And.Contain("Rate: 200") _
                     .And.Contain("Discount: 20").And.Contain("Advance: 100").And.Contain("Due: 80").And.Contain("payment_mode: CASH"))
 
         f = New frmPatientEntry()
@@ -144,7 +139,7 @@ Public Class PatientEntryTests
         Dim row = Query("Select counsellor_id, counsellor_name, mrd_no, package_decided, package_price from t_otcounselling").Rows(0)
         Assert.That(row.ItemArray, [Is].EqualTo({"CSLR001", "Sample Counsellor", mrd, "CATARACT SURGERY WITH INDIAN IOL", 3500}))
         Assert.That(Query("Select current_status from t_patient").Rows(0)(0), [Is].EqualTo("Step IV - OT Counselling"))
-        Assert.That(Shown(), Does.Contain("package_decided: CATARACT SURGERY WITH INDIAN IOL").And.Contain("mrd_no: " & mrd))
+        Assert.That(Preview(), Does.Contain("package_decided: CATARACT SURGERY WITH INDIAN IOL").And.Contain("mrd_no: " & mrd))
         Assert.That(Errors, [Is].Empty)
     End Sub
 
@@ -177,23 +172,17 @@ Public Class PatientEntryTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
-    ''' <summary>A control of a screen, found by its name (the step screens keep theirs Private).</summary>
-    Private Function Find(Of T As Control)(ByVal f As Form, ByVal name As String) As T
-        Return DirectCast(f.Controls.Find(name, True)(0), T)
-    End Function
-
     ''' <summary>Saves the screen's record with its toolbar's Add and prints it.</summary>
     Private Sub SaveAndPrint(ByVal f As Form)
         Answers.Enqueue("Yes")
-        DirectCast(Find(Of ToolStrip)(f, "toolStrip1").Items("btn_Add"), ToolStripButton).PerformClick()
-        Pump()
+        Click(f, "btn_Add")
     End Sub
 
     ''' <summary>Picks the patient in the screen's list of the patients waiting for its step.</summary>
     Private Sub Pick(ByVal f As Form, ByVal mrd As String)
         f.Show()
         Pump()
-        Dim list = Find(Of ListView)(f, "lvPatientList")
+        Dim list As ListView = Ctl(f, "lvPatientList")
         Assert.That(list.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(6).Text), [Is].EqualTo({mrd}), f.Name)
         list.Items(0).Selected = True
     End Sub
@@ -211,7 +200,7 @@ Public Class PatientEntryTests
         optom.cmbOptomiestName.Text = "Dr. Sample Optometrist"
         SaveAndPrint(optom)
         Assert.That(Status(), [Is].EqualTo("Step II - Optometrist"))
-        Assert.That(Shown(), Does.Contain("t_optom_1: 1 row(s)").And.Contain("mrd_no: " & mrd))
+        Assert.That(Preview(), Does.Contain("t_optom_1: 1 row(s)").And.Contain("mrd_no: " & mrd))
 
         Dim doctor As New frmDoctorOT_01()
         Pick(doctor, mrd)
@@ -219,7 +208,7 @@ Public Class PatientEntryTests
         doctor.txtInTime.Text = "10:30 AM"
         SaveAndPrint(doctor)
         Assert.That(Status(), [Is].EqualTo("Step III - Doctor"))
-        Assert.That(Shown(), Does.Contain("t_dchamber: 1 row(s)").And.Contain("doctor_name: Dr. Sample Doctor A"))
+        Assert.That(Preview(), Does.Contain("t_dchamber: 1 row(s)").And.Contain("doctor_name: Dr. Sample Doctor A"))
 
         Dim counsel As New frmOTConsulling_01()
         Pick(counsel, mrd)
@@ -228,14 +217,14 @@ Public Class PatientEntryTests
         counsel.cmbPackagePrice.Text = "3500"
         SaveAndPrint(counsel)
         Assert.That(Status(), [Is].EqualTo("Step IV - OT Counselling"))
-        Assert.That(Shown(), Does.Contain("t_otcounselling: 1 row(s)").And.Contain("package_price: 3500"))
+        Assert.That(Preview(), Does.Contain("t_otcounselling: 1 row(s)").And.Contain("package_price: 3500"))
 
         Dim optical As New frmOptical_01()
         Pick(optical, mrd)
         optical.txtOrderNo.Text = "ORD-1"
         SaveAndPrint(optical)
         Assert.That(Status(), [Is].EqualTo("Step V - Optical"))
-        Assert.That(Shown(), Does.Contain("t_optical: 1 row(s)").And.Contain("order_no: ORD-1"))
+        Assert.That(Preview(), Does.Contain("t_optical: 1 row(s)").And.Contain("order_no: ORD-1"))
 
         Dim ot As New frmDoctorOT_02()
         Pick(ot, mrd)
@@ -247,7 +236,7 @@ Public Class PatientEntryTests
         ot.btnAddToList.PerformClick()
         SaveAndPrint(ot)
         Assert.That(Status(), [Is].EqualTo("Step VII - OT Discharge"))
-        Assert.That(Shown(), Does.Contain("t_ot: 1 row(s)").And.Contain("mrd_no: " & mrd))
+        Assert.That(Preview(), Does.Contain("t_ot: 1 row(s)").And.Contain("mrd_no: " & mrd))
         Assert.That(Errors, [Is].Empty)
         Assert.That(Messages.Where(Function(m) m <> "Record Saved. Do you want to print it ?"), [Is].Empty)
     End Sub

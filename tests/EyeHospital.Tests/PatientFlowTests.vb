@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Data.SqlServerCe
-
 ''' <summary>
 ''' The patient-flow jobs (J08-J17) run as a user runs them: patients registered at reception
 ''' today, each screen opened, filled, saved and printed, the database and the preview read back.
@@ -13,19 +10,6 @@ Public Class PatientFlowTests
 
     <TearDown> Public Sub TearDown()
         CloseForms()
-    End Sub
-
-    ''' <summary>A parameterised insert of one row; column names and values alternate.</summary>
-    Private Shared Sub Insert(ByVal table As String, ByVal ParamArray columnsAndValues() As Object)
-        Dim names = Enumerable.Range(0, columnsAndValues.Length \ 2).Select(Function(i) CStr(columnsAndValues(2 * i))).ToList()
-        Dim con As New SqlCeConnection(Conn_String)
-        Dim cmd As New SqlCeCommand("Insert into " & table & "(" & String.Join(", ", names) & ") Values (@" & String.Join(", @", names) & ")", con)
-        For i As Integer = 0 To names.Count - 1
-            cmd.Parameters.AddWithValue("@" & names(i), columnsAndValues(2 * i + 1))
-        Next
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
     End Sub
 
     ''' <summary>
@@ -52,34 +36,15 @@ Public Class PatientFlowTests
         Assert.That(Query("Select current_status from t_patient where mrd_no = '" & mrd & "'").Rows(0)(0), [Is].EqualTo("Step I - Reception"))
     End Sub
 
-    ''' <summary>A control or toolbar button of a form by its name, also a Private one.</summary>
-    Private Shared Function Ctl(ByVal f As Form, ByVal name As String) As Object
-        Return f.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(f)
-    End Function
-
-    ''' <summary>Clicks the row of a list that shows the text; fails when no row does.</summary>
-    Private Shared Sub Pick(ByVal lv As ListView, ByVal text As String)
-        Dim row = lv.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = text))
-        lv.SelectedItems.Clear()
-        row.Selected = True
-        Pump()
-    End Sub
-
     ''' <summary>Whether a row of the list shows the text.</summary>
     Private Shared Function Shows(ByVal lv As ListView, ByVal text As String) As Boolean
         Return lv.Items.Cast(Of ListViewItem)().Any(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = text))
     End Function
 
-    ''' <summary>The text the open preview's report viewer shows.</summary>
-    Private Shared Function Preview() As String
-        Pump()
-        Return Application.OpenForms.OfType(Of frmPreview)().Single().ReportViewer1.Controls(0).Text
-    End Function
-
     ''' <summary>Picks the saved exam on the second page, then goes back to the toolbar's page.</summary>
     Private Shared Sub Exams(ByVal f As frmOptomiest_03)
         f.TabControl1.SelectedTab = f.TabPage2 : Pump()
-        Pick(f.lv_t_optom_1, "MRD-801")
+        PickRow(f.lv_t_optom_1, 5, "MRD-801")
         f.TabControl1.SelectedTab = f.TabPage1 : Pump()
     End Sub
 
@@ -87,7 +52,7 @@ Public Class PatientFlowTests
     Private Shared Sub SeenByOptometrist(ByVal mrd As String)
         Dim f As New frmOptomiest_03
         f.Show() : Pump()
-        Pick(f.lvPatientList, mrd)
+        PickRow(f.lvPatientList, 6, mrd)
         f.cmbOptomiestName.Text = "Dr. Sample Optometrist"
         f.Button1.PerformClick() : Pump()
         Answers.Enqueue("No")
@@ -99,7 +64,7 @@ Public Class PatientFlowTests
     Private Shared Sub SeenByDoctor(ByVal mrd As String)
         Dim f As New frmDoctorOT_01
         f.Show() : Pump()
-        Pick(Ctl(f, "lvPatientList"), mrd)
+        PickRow(Ctl(f, "lvPatientList"), 6, mrd)
         f.txtInTime.Text = "10:30 AM"
         Answers.Enqueue("No")
         Ctl(f, "btn_Add").PerformClick() : Pump()
@@ -110,7 +75,7 @@ Public Class PatientFlowTests
         Register("MRD-801", "Asha Roy")
         Dim f As New frmOptomiest_03
         f.Show() : Pump()
-        Pick(f.lvPatientList, "MRD-801")
+        PickRow(f.lvPatientList, 6, "MRD-801")
         Assert.That(f.txtPatientName.Text, [Is].EqualTo("Asha Roy"))
 
         ' No optometrist: refused, with the message and the error icon.
@@ -172,7 +137,7 @@ Public Class PatientFlowTests
         SeenByOptometrist("MRD-901")
         Dim f As New frmDoctorOT_01
         f.Show() : Pump()
-        Pick(Ctl(f, "lvPatientList"), "MRD-901")
+        PickRow(Ctl(f, "lvPatientList"), 6, "MRD-901")
         Assert.That(f.cmbDoctorName.Text, [Is].EqualTo("Dr. Sample Doctor B"))
         f.txtInTime.Text = "10:30 AM"
         f.txtFounds.Text = "Clear media"
@@ -196,7 +161,7 @@ Public Class PatientFlowTests
         SeenByDoctor("MRD-1101")
         Dim f As New frmOptical_01
         f.Show() : Pump()
-        Pick(Ctl(f, "lvPatientList"), "MRD-1101")
+        PickRow(Ctl(f, "lvPatientList"), 6, "MRD-1101")
         Assert.That(f.txtPatientName.Text, [Is].EqualTo("Chandra Das"))
         f.txtRE_DSPH.Text = "-1.00" : f.txtRE_DCYL.Text = "-0.50" : f.txtRE_AXIS.Text = "90"
         f.txtLE_DSPH.Text = "-1.25" : f.txtLE_DCYL.Text = "-0.25" : f.txtLE_AXIS.Text = "80"
@@ -220,7 +185,7 @@ Public Class PatientFlowTests
         SeenByDoctor("MRD-1201")
         Dim c As New frmOTConsulling_01
         c.Show() : Pump()
-        Pick(c.lvPatientList, "MRD-1201")
+        PickRow(c.lvPatientList, 6, "MRD-1201")
         c.cmbCounsellorName.Text = "Sample Counsellor"
         c.cmbPackageName.Text = "CATARACT SURGERY WITH INDIAN IOL"
         c.cmbPackagePrice.Text = "3500"
@@ -231,7 +196,7 @@ Public Class PatientFlowTests
         ' Home opens the OT screen as its default instance, which Find Advice adds to.
         Dim f As frmDoctorOT_02 = Eye_Hospital.My.MyProject.Forms.frmDoctorOT_02
         f.Show() : Pump()
-        Pick(Ctl(f, "lvPatientList"), "MRD-1201")
+        PickRow(Ctl(f, "lvPatientList"), 6, "MRD-1201")
         Assert.That({f.txtMRDNo.Text, f.txtPatientName.Text, f.cmbDoctorName.Text, f.cmbPackageName.Text, f.cmbPackagePrice.Text},
                     [Is].EqualTo({"MRD-1201", "Jaya Roy", "Dr. Sample Doctor A", "CATARACT SURGERY WITH INDIAN IOL", "3500"}))
         f.txtInTime.Text = "9:00 AM"
@@ -239,7 +204,7 @@ Public Class PatientFlowTests
         f.cmbOperatedEye.Text = "Right Eye"
         f.btnFindAdvice.PerformClick() : Pump()
         Dim finder As frmFindAdvice = Application.OpenForms.OfType(Of frmFindAdvice)().Single()
-        Pick(finder.lvAdviceList, "DIABETIC DIET")
+        PickRow(finder.lvAdviceList, 1, "DIABETIC DIET")
         finder.btnSelect.PerformClick() : Pump()
         Answers.Enqueue("Yes")
         Ctl(f, "btn_Add").PerformClick() : Pump()
@@ -262,7 +227,7 @@ Public Class PatientFlowTests
         Register("MRD-1301", "Dipa Ghosh")
         Dim f As New frmPatientFollowup
         f.Show() : Pump()
-        Pick(Ctl(f, "lvPatientList"), "MRD-1301")
+        PickRow(Ctl(f, "lvPatientList"), 6, "MRD-1301")
         Ctl(f, "cmbFollowupBy").Text = "Sample Receptionist"
         Ctl(f, "cmbStatus").Text = "Open"
         Ctl(f, "btn_Add").PerformClick() : Pump()
@@ -278,7 +243,7 @@ Public Class PatientFlowTests
         Assert.That(CDate(calls.Rows(0)("next_followup_date")).Date, [Is].EqualTo(Today.AddDays(7)))
 
         ' The day's calls list it; a row click loads it, Edit changes it.
-        Pick(Ctl(f, "lv_t_patient_followup"), "MRD-1301")
+        PickRow(Ctl(f, "lv_t_patient_followup"), 1, "MRD-1301")
         f.txtCallDetails.Text = "Came for review"
         Ctl(f, "cmbStatus").Text = "Close"
         Ctl(f, "btn_Edit").PerformClick() : Pump()
@@ -302,7 +267,7 @@ Public Class PatientFlowTests
         Assert.That(Shows(patients, "MRD-1402") AndAlso Not Shows(patients, "MRD-1401"))
         f.cmb_S_have_insurance.Text = "Yes" : Pump()
         Assert.That(Shows(patients, "MRD-1401") AndAlso Not Shows(patients, "MRD-1402"))
-        Pick(patients, "MRD-1401")
+        PickRow(patients, 6, "MRD-1401")
         Assert.That(f.txtPatientName.Text, [Is].EqualTo("Esha Paul"))
 
         Ctl(f, "cmbInsuranceType").Text = "MEDICLAIM"
@@ -334,7 +299,7 @@ Public Class PatientFlowTests
 
         Dim f As New frmSeeReport
         f.Show() : Pump()
-        Pick(f.lv_t_patient, "MRD-1501")
+        PickRow(f.lv_t_patient, 6, "MRD-1501")
         Assert.That(f.txtPatientName.Text, [Is].EqualTo("Ira Sen"))
         Dim viewer As Control = f.ReportViewer1.Controls(0)
         f.cmbReport.Text = "Optomiest Report"
@@ -373,7 +338,7 @@ Public Class PatientFlowTests
     Private Shared Sub Sell(ByVal f As frmSale, ByVal kind As String, ByVal code As String, ByVal quantity As Integer)
         f.cmbS_ItemType.Text = kind : Pump()
         f.txtSearchText.Text = code : Pump()
-        Pick(f.lvItemList, code)
+        PickRow(f.lvItemList, If(kind = "Miscellaneous", 3, 1), code)
         Assert.That(f.txtRate.Text, [Is].Not.Empty, kind & " rate")
         f.txtQuantity.Text = CStr(quantity)
         f.btnAddToList.PerformClick() : Pump()
@@ -386,7 +351,7 @@ Public Class PatientFlowTests
     Private Shared Function Bill(ByVal mrd As String, ByVal kind As String, ByVal code As String, ByVal paid As Integer) As String
         Dim f As New frmSale
         f.Show() : Pump()
-        Pick(f.lvPatientList, mrd)
+        PickRow(f.lvPatientList, 6, mrd)
         Dim invoice As String = f.txtInvoiceNo.Text
         Sell(f, kind, code, 1)
         f.cmbPaymentMode.Text = "CASH"
@@ -403,7 +368,7 @@ Public Class PatientFlowTests
         Register("MRD-1601", "Gita Bose")
         Dim f As New frmSale
         f.Show() : Pump()
-        Pick(f.lvPatientList, "MRD-1601")
+        PickRow(f.lvPatientList, 6, "MRD-1601")
         Assert.That(f.txtBillTo.Text, [Is].EqualTo("Gita Bose"))
         Dim invoice As String = f.txtInvoiceNo.Text
         Sell(f, "Drugs", "D01", 2)

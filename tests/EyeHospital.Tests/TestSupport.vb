@@ -96,4 +96,65 @@ Public Module TestSupport
         Application.DoEvents()
     End Sub
 
+    ''' <summary>A control or toolbar button of a form by its field name, the form's Private ones included.</summary>
+    Public Function Ctl(ByVal f As Form, ByVal name As String) As Object
+        Return f.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(f)
+    End Function
+
+    ''' <summary>A new form of the type, shown.</summary>
+    Public Function Open(Of T As {Form, New})() As T
+        Dim f As New T
+        f.Show()
+        Pump()
+        Return f
+    End Function
+
+    ''' <summary>Clicks a button or toolbar button of a form by its name.</summary>
+    Public Sub Click(ByVal f As Form, ByVal name As String)
+        Ctl(f, name).PerformClick()
+        Pump()
+    End Sub
+
+    ''' <summary>Selects, as a user's click does, the first row of a list whose column holds the text; fails when no row does.</summary>
+    Public Sub PickRow(ByVal lv As ListView, ByVal column As Integer, ByVal text As String)
+        Dim row As ListViewItem = lv.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(column).Text = text)
+        lv.SelectedItems.Clear()
+        row.Selected = True
+        Pump()
+    End Sub
+
+    ''' <summary>Whether a row of the list holds the text in the column.</summary>
+    Public Function Listed(ByVal lv As ListView, ByVal column As Integer, ByVal text As String) As Boolean
+        Return lv.Items.Cast(Of ListViewItem)().Any(Function(i) i.SubItems(column).Text = text)
+    End Function
+
+    ''' <summary>The number of rows a query returns.</summary>
+    Public Function Count(ByVal sql As String) As Integer
+        Return Query(sql).Rows.Count
+    End Function
+
+    ''' <summary>The single value of a query.</summary>
+    Public Function Value(ByVal sql As String) As Object
+        Return Query(sql).Rows(0)(0)
+    End Function
+
+    ''' <summary>A parameterised insert of one row; column names and values alternate.</summary>
+    Public Sub Insert(ByVal table As String, ByVal ParamArray columnsAndValues() As Object)
+        Dim names = Enumerable.Range(0, columnsAndValues.Length \ 2).Select(Function(i) CStr(columnsAndValues(2 * i))).ToList()
+        Dim con As New SqlCeConnection(Conn_String)
+        Dim cmd As New SqlCeCommand("Insert into " & table & "(" & String.Join(", ", names) & ") Values (@" & String.Join(", @", names) & ")", con)
+        For i As Integer = 0 To names.Count - 1
+            cmd.Parameters.AddWithValue("@" & names(i), columnsAndValues(2 * i + 1))
+        Next
+        con.Open()
+        cmd.ExecuteNonQuery()
+        con.Close()
+    End Sub
+
+    ''' <summary>The text the open preview's report viewer shows.</summary>
+    Public Function Preview() As String
+        Pump()
+        Return Application.OpenForms.OfType(Of frmPreview)().Single().ReportViewer1.Controls(0).Text
+    End Function
+
 End Module
