@@ -157,16 +157,15 @@ Public Class AdminScreenTests
         Assert.That(Messages, [Is].Empty)
 
         ' Send Email Report mails the page shown to the chosen group (the mail stand-in keeps it).
-        Dim mails As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("EYEHOSPITAL_MAIL_DIR"), "/tmp/eyehospital-mail"), "new")
-        Dim before As Integer = IO.Directory.GetFiles(mails).Length
+        Dim before As Integer = MailsTo("dashboard@hospital.example").Count
         Dim add As New SqlCeCommand("insert into t_email_list (group_name, person_name, email_id) values ('Group1', 'Owner', 'dashboard@hospital.example')", cn)
         cn.Open() : add.ExecuteNonQuery() : cn.Close()
         f.cmbEmailGroup.Text = "Group1"
         f.btnSendEmailReport.PerformClick()
         Assert.That(Messages, [Is].EqualTo({"Done"}))
-        Dim mail As String = IO.Directory.GetFiles(mails).OrderBy(Function(m) IO.File.GetLastWriteTimeUtc(m)).Select(Function(m) IO.File.ReadAllText(m)).Last()
-        Assert.That(IO.Directory.GetFiles(mails).Length, [Is].EqualTo(before + 1))
-        Assert.That(mail, Does.Contain("dashboard@hospital.example").And.Contain("Phaco"))
+        Dim mails = MailsTo("dashboard@hospital.example")
+        Assert.That(mails.Count, [Is].EqualTo(before + 1))
+        Assert.That(mails.Last(), Does.Contain("Phaco"))
     End Sub
 
 End Class

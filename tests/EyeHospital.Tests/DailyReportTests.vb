@@ -12,10 +12,6 @@ Public Class DailyReportTests
         CloseForms()
     End Sub
 
-    Private Shared Function MailDir() As String
-        Return Path.Combine(If(Environment.GetEnvironmentVariable("EYEHOSPITAL_MAIL_DIR"), "/tmp/eyehospital-mail"), "new")
-    End Function
-
     <Test> Public Sub TheDaysReportIsMailedWithBothWorkbooks()
         Dim day As Date = Date.Today
         Insert("t_patient", "patient_name", "Asha", "mrd_no", "MRD-1", "sex", "Female", "age", 40, "refered_for", "Paying", "insurance", "No", "doctor_name", "Dr. Rao", "enquiry_date", day, "current_status", "Step I - Reception")
@@ -23,7 +19,7 @@ Public Class DailyReportTests
         Insert("t_purchase_register", "purchase_date", day, "supplier_id", "SUP001", "supplier_name", "Supplier", "serial", 1, "indent_no", "IND-1", "item_type", "Frame", "item_purchased", 2, "purchase_value", 800, "amount_paid", 800, "discount", 0, "due", 0)
         Insert("t_email_list", "group_name", "Owners", "person_name", "Owner", "email_id", "owner@hospital.example")
         Insert("m_email_group", "group_name", "Owners")
-        Dim before As Integer = If(Directory.Exists(MailDir()), Directory.GetFiles(MailDir()).Length, 0)
+        Dim before As Integer = MailsTo("owner@hospital.example").Count
 
         Dim f As New frmSync()
         f.Show()
@@ -33,8 +29,9 @@ Public Class DailyReportTests
         f.btnSend.PerformClick()
 
         Assert.That(Messages, [Is].EqualTo({"Done"}))
-        Dim mail As String = Directory.GetFiles(MailDir()).OrderBy(Function(m) File.GetLastWriteTimeUtc(m)).Select(Function(m) File.ReadAllText(m)).Last(Function(m) m.Contains("owner@hospital.example"))
-        Assert.That(Directory.GetFiles(MailDir()).Length, [Is].EqualTo(before + 1))
+        Dim mails = MailsTo("owner@hospital.example")
+        Assert.That(mails.Count, [Is].EqualTo(before + 1))
+        Dim mail As String = mails.Last()
         Assert.That(mail, Does.Contain(day.ToString("dd_MMM_yyyy") & ".xlsx").And.Contain("purchase_register_" & day.ToString("dd_MMM_yyyy") & ".xlsx"))
         Assert.That(mail, Does.Contain("Total Patient Registration :</strong> 1").And.Contain("Paying</strong> (1)").And.Contain("Total Billing  :- Rs. 1500"))
     End Sub

@@ -157,4 +157,10 @@ Public Module TestSupport
         Return Application.OpenForms.OfType(Of frmPreview)().Single().ReportViewer1.Controls(0).Text
     End Function
 
+    ''' <summary>The mails the mail stand-in kept for an address, oldest first.</summary>
+    Public Function MailsTo(ByVal address As String) As List(Of String)
+        Dim dir As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("EYEHOSPITAL_MAIL_DIR"), "/tmp/eyehospital-mail"), "new")
+        Return IO.Directory.GetFiles(dir).OrderBy(Function(m) IO.File.GetLastWriteTimeUtc(m)).Select(Function(m) IO.File.ReadAllText(m)).Where(Function(m) m.Contains(address)).ToList()
+    End Function
+
 End Module
