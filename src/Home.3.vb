@@ -199,9 +199,10 @@ Partial Public Class Home
 
     Private Sub showreport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles showreport.Click
         ' The value of PC.Dashboard_URL is handed to the shell, which opens it with whatever
-        ' program is registered for it. Nothing here catches a failed launch, so the exception
-        ' leaves this click handler.
-        Process.Start(PC.Dashboard_URL)
+        ' program is registered for it; under Mono on Linux, whose shell opens no address,
+        ' xdg-open does that. Nothing here catches a failed launch, so the exception leaves
+        ' this click handler.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", PC.Dashboard_URL) Else Process.Start(PC.Dashboard_URL)
 
     End Sub
 
@@ -322,9 +323,9 @@ Partial Public Class Home
     End Sub
 
     Private Sub CalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculatorToolStripMenuItem.Click
-        ' The shell resolves "calc" through the system path. A failed launch is not caught here
-        ' either.
-        Process.Start("calc")
+        ' The shell resolves the system's calculator through the system path: "calc", or the X
+        ' calculator "xcalc" on Linux. A failed launch is not caught here either.
+        Process.Start(If(Environment.OSVersion.Platform = PlatformID.Unix, "xcalc", "calc"))
     End Sub
 
     Private Sub HindiTypingTutorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HindiTypingTutorToolStripMenuItem.Click

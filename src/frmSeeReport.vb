@@ -250,8 +250,9 @@ Public Class frmSeeReport
         Show_Report("PDF")
     End Sub
     Private Sub btnExport2Excel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport2Excel.Click
-        ' The dashboard address opens in the shell's default handler for it.
-        Process.Start(PC.Dashboard_URL())
+        ' The dashboard address opens in the shell's default handler for it (xdg-open under
+        ' Mono on Linux, whose shell opens no address).
+        If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", PC.Dashboard_URL()) Else Process.Start(PC.Dashboard_URL())
     End Sub
     Private Sub frmSeeReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy"), "", lv_t_patient, Connnayan_hospital)

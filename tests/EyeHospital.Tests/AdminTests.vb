@@ -227,4 +227,16 @@ Public Class AdminTests
         Assert.That(f.txtSellCommand.Text, [Is].EqualTo("attrib -h -r -s /s /d " & drives(0) & "*.*"))
     End Sub
 
+    <Test> Public Sub CalculatorStartsTheSystemsCalculator()
+        Dim before = Process.GetProcessesByName("xcalc").Select(Function(p) p.Id).ToList()
+        Dim h As New Home()
+        h.Show()
+        Pump()
+        h.CalculatorToolStripMenuItem.PerformClick()
+        Pump(1500)
+        Dim started = Process.GetProcessesByName("xcalc").Where(Function(p) Not before.Contains(p.Id)).ToList()
+        Assert.That(started.Count, [Is].EqualTo(1))
+        started(0).Kill()
+    End Sub
+
 End Class
