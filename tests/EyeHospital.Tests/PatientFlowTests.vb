@@ -317,8 +317,7 @@ Public Class PatientFlowTests
 
     <Test> Public Sub J64_SeeOnlineReportHandsTheDashboardToTheBrowser()
         ' A browser that notes the address it is handed; xdg-open finds it through BROWSER.
-        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "ehms-tests", Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(dir)
+        Dim dir As String = ScratchFolder()
         Dim seen As String = IO.Path.Combine(dir, "seen")
         Dim browser As String = IO.Path.Combine(dir, "browser")
         IO.File.WriteAllText(browser, "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & seen & "'" & vbLf)

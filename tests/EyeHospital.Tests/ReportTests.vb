@@ -41,8 +41,7 @@ Public Class ReportTests
     End Sub
 
     <Test> Public Sub PdfJoinerJoinsEveryPageOfTheChosenFiles()
-        Dim dir As String = Path.Combine(Path.GetTempPath(), "ehms-tests", Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(dir)
+        Dim dir As String = ScratchFolder()
         Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Dim files As New List(Of String)
         For Each pages In {2, 3}

@@ -20,6 +20,13 @@ Public Module TestSupport
     Private template As String
     Private WithEvents boxTimer As Timer
 
+    ''' <summary>A new empty folder under the tests' temporary folder.</summary>
+    Public Function ScratchFolder() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ehms-tests", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Return dir
+    End Function
+
     ''' <summary>
     ''' Points the program at a fresh database file (made once by clsDB with all tables and the
     ''' default data, then copied for each test) and starts answering its message boxes.
@@ -35,8 +42,7 @@ Public Module TestSupport
             clsDB.Insert_Default_Data()
             template = first & DB_Name
         End If
-        Dim dir As String = Path.Combine(root, Guid.NewGuid().ToString("N")) & "/"
-        Directory.CreateDirectory(dir)
+        Dim dir As String = ScratchFolder() & "/"
         File.Copy(template, dir & DB_Name)
         PointAt(dir)
         Messages.Clear()
