@@ -15,7 +15,7 @@ Public Class EmailRpt
         Dim ds As New DataSet
         Dim dt_Report As New DataTable
         Dim sql As String
-        sql = " where enquiry_date = '" & DateTimePicker1.Value.ToString("dd MMM yyyy") & "'"
+        sql = " where CONVERT(nvarchar(15), enquiry_date, 106) = '" & DateTimePicker1.Value.ToString("dd MMM yyyy") & "'"
         dt_Report = MCP_CE.GetDataTable(STRSQL.t_patient(sql), Connnayan_hospital)
         dt_Report.TableName = "Patient Entry"
         ds.Tables.Add(dt_Report)
@@ -161,7 +161,7 @@ Public Class EmailRpt
 
         ' Billing is filtered on bill_date, so its totals can cover patients who registered on
         ' other days.
-        sql = " where a.bill_date = '" & DateTimePicker1.Value.ToString("dd MMM yyyy") & "'"
+        sql = " where CONVERT(nvarchar(15), a.bill_date, 106) = '" & DateTimePicker1.Value.ToString("dd MMM yyyy") & "'"
         ' Reassigning dt_Report leaves the patient table in ds, because ds keeps its own
         ' reference.
         dt_Report = MCP_CE.GetDataTable(STRSQL.t_billing(sql), Connnayan_hospital)
@@ -178,7 +178,7 @@ Public Class EmailRpt
         db = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Balance"))
         sb.AppendLine("<p><strong>Total Billing  :- Rs. " & ob & "</strong>, <strong>Amount Received  :- Rs. " & ar & "</strong>, <strong>Due  :- Rs. " & db & "</strong></p>")
 
-        sql = " where a.bill_date = '" & DateTimePicker1.Value.ToString("dd MMM yyyy") & "'"
+        sql = " where CONVERT(nvarchar(15), a.bill_date, 106) = '" & DateTimePicker1.Value.ToString("dd MMM yyyy") & "'"
         dt_Report = MCP_CE.GetDataTable(STRSQL.t_billing_items(sql), Connnayan_hospital)
         dt_Report.TableName = "Sales_Items"
         ds.Tables.Add(dt_Report)

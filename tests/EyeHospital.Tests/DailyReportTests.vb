@@ -13,8 +13,9 @@ Public Class DailyReportTests
     End Sub
 
     <Test> Public Sub TheDaysReportIsMailedWithBothWorkbooks()
-        Dim day As Date = Date.Today
+        Dim day As Date = Now
         Insert("t_patient", "patient_name", "Asha", "mrd_no", "MRD-1", "sex", "Female", "age", 40, "refered_for", "Paying", "insurance", "No", "doctor_name", "Dr. Rao", "enquiry_date", day, "current_status", "Step I - Reception")
+        Insert("t_patient", "patient_name", "Bina", "mrd_no", "MRD-2", "sex", "Female", "age", 35, "refered_for", "Paying", "insurance", "No", "doctor_name", "Dr. Rao", "enquiry_date", day, "current_status", "Step I - Reception")
         Insert("t_billing", "bill_to", "Asha", "mrd_no", "MRD-1", "invoice_no", "INV-1", "bill_date", day, "total", 1500, "discount", 0, "advance", 1000, "balance", 500)
         Insert("t_purchase_register", "purchase_date", day, "supplier_id", "SUP001", "supplier_name", "Supplier", "serial", 1, "indent_no", "IND-1", "item_type", "Frame", "item_purchased", 2, "purchase_value", 800, "amount_paid", 800, "discount", 0, "due", 0)
         Insert("t_email_list", "group_name", "Owners", "person_name", "Owner", "email_id", "owner@hospital.example")
@@ -33,7 +34,7 @@ Public Class DailyReportTests
         Assert.That(mails.Count, [Is].EqualTo(before + 1))
         Dim mail As String = mails.Last()
         Assert.That(mail, Does.Contain(day.ToString("dd_MMM_yyyy") & ".xlsx").And.Contain("purchase_register_" & day.ToString("dd_MMM_yyyy") & ".xlsx"))
-        Assert.That(mail, Does.Contain("Total Patient Registration :</strong> 1").And.Contain("Paying</strong> (1)").And.Contain("Total Billing  :- Rs. 1500"))
+        Assert.That(mail, Does.Contain("Total Patient Registration :</strong> 2").And.Contain("Paying</strong> (2)").And.Contain("Total Billing  :- Rs. 1500"))
     End Sub
 
     <Test> Public Sub SyncSendsEachNewRowOnce()
