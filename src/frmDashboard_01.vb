@@ -61,7 +61,7 @@ Public Class frmDashboard_01
     ''' <summary>
     ''' lblTo.Visible is the mode flag: hidden means one day, shown means a range. A single day is
     ''' matched as text in style 106 ("dd mon yyyy"), so the .NET format here has to produce the
-    ''' same text. A range uses style 126, whose yyyy-mm-dd prefix sorts like a date. For the 1st to
+    ''' same text. A range uses style 126 cut to yyyy-mm-dd, which sorts like a date. For the 1st to
     ''' the 5th of a month the filter reads between 'yyyy-MM-01' and 'yyyy-MM-05', with both ends
     ''' included.
     ''' </summary>
@@ -71,7 +71,7 @@ Public Class frmDashboard_01
         If lblTo.Visible = False Then
             Return " where CONVERT(nvarchar(15), " + Date_Field + ", 106)  = '" + dtpForDate.Value.ToString("dd MMM yyyy") + "'"
         ElseIf lblTo.Visible = status Then
-            Return " where CONVERT(nvarchar(15), " + Date_Field + ", 126) between '" + dtpForDate.Value.ToString("yyyy-MM-dd") + "' and '" + dtpToDate.Value.ToString("yyyy-MM-dd") + "'"
+            Return " where CONVERT(nvarchar(10), " + Date_Field + ", 126) between '" + dtpForDate.Value.ToString("yyyy-MM-dd") + "' and '" + dtpToDate.Value.ToString("yyyy-MM-dd") + "'"
         Else
             Return Nothing
         End If
@@ -241,9 +241,8 @@ Public Class frmDashboard_01
 
             Next
             Dim dtf_16 As New DataTable
-            ' CopyToDataTable throws when dtf has no rows, so a period without bills ends in the
-            ' Catch.
-            dtf_16 = dtf.AsEnumerable().Distinct(DataRowComparer.Default).CopyToDataTable()
+            ' CopyToDataTable throws on no rows, so a period without bills keeps the empty dtf.
+            dtf_16 = If(dtf.Rows.Count = 0, dtf, dtf.AsEnumerable().Distinct(DataRowComparer.Default).CopyToDataTable())
 
             Dim view As DataView
             view = New DataView(dtf_16)

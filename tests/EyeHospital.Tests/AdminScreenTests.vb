@@ -166,6 +166,17 @@ Public Class AdminScreenTests
         Dim mails = MailsTo("dashboard@hospital.example")
         Assert.That(mails.Count, [Is].EqualTo(before + 1))
         Assert.That(mails.Last(), Does.Contain("Phaco"))
+
+        ' "This Month" counts today's patients; a page over a day without bills stays empty.
+        f.cmbReportFor.Text = "This Month"
+        f.btnHome.PerformClick()
+        Pump()
+        Assert.That(f.UcPanel1.lv.Items(0).SubItems(1).Text, [Is].EqualTo("2"))
+        f.cmbReportFor.Text = "Yesterday"
+        f.btnReportPageIV.PerformClick()
+        Pump()
+        Assert.That(f.UcPanel2.lv.Items, [Is].Empty)
+        Assert.That(Messages, [Is].EqualTo({"Done"}))
     End Sub
 
 End Class
