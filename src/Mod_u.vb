@@ -19,7 +19,7 @@ Module Mod_u
         Try
             Dim dt As New DataTable
             dt = MCP_MySQL.GetDataTable("SELECT * FROM `t_license_key` where `pc_ref_no`= '" & MySqlHelper.EscapeString(If(PC_Ref_No, "")) & "' order by `id` desc limit 1", conn_ls)
-            If dt.Rows(0).Item("licence_key").ToString <> dt_local.Rows(0).Item("licence_key").ToString Then
+            If dt_local.Rows.Count = 0 OrElse dt.Rows(0).Item("licence_key").ToString <> dt_local.Rows(0).Item("licence_key").ToString Then
 
 
                 Dim Key_Validity As Integer = Val(dt.Rows(0).Item("key_validity"))

@@ -93,7 +93,7 @@ Public Class addpdf
             Me.CombineMultiplePDFs(items, FILE_TO_SAVE)
             ' This still runs when the merge failed, because CombineMultiplePDFs catches its own
             ' errors.
-            System.Diagnostics.Process.Start(FILE_TO_SAVE)
+            If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", FILE_TO_SAVE) Else System.Diagnostics.Process.Start(FILE_TO_SAVE)
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try

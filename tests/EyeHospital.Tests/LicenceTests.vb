@@ -109,6 +109,15 @@ Public Class LicenceTests
         Assert.That(keys.Rows(0)("key_validity"), [Is].EqualTo(365))
         Assert.That(keys.Rows(0)("expiry_date"), [Is].EqualTo(Today.AddDays(365).ToString("D")))
         Assert.That(Messages(0), Does.StartWith("New License Key ( TEST-KEY-365 ) has obtained & Activated."))
+
+        ' A database made by the DB utility (clsDB, as UseScratchDatabase makes it) holds no local key.
+        UseScratchDatabase()
+        Dim g As New frmObtainKey
+        g.Show()
+        g.btnObtainKey.PerformClick()
+        Pump()
+        Assert.That(Messages(0), Does.StartWith("New License Key ( TEST-KEY-365 ) has obtained & Activated."))
+        Assert.That(Value("select licence_key from t_license_key"), [Is].EqualTo("TEST-KEY-365"))
     End Sub
 
     ''' <summary>J04: the active licence's details, counted from its activation date.</summary>

@@ -63,6 +63,7 @@ Public Class ReportTests
         f.Button2.PerformClick()
         Dim output As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "Output.pdf")
         Assert.That(New iTextSharp.text.pdf.PdfReader(output).NumberOfPages, [Is].EqualTo(5))
+        Assert.That(Messages, [Is].Empty)
     End Sub
 
 End Class
