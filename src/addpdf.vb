@@ -87,7 +87,7 @@ Public Class addpdf
 
             ' The output path is fixed, so each join overwrites the previous Output.pdf on the
             ' desktop.
-            Dim FILE_TO_SAVE As String = My.Computer.FileSystem.SpecialDirectories.Desktop + "\" + "Output.pdf"
+            Dim FILE_TO_SAVE As String = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.Desktop, "Output.pdf")
             Dim items() As String
             items = ListBox1.Items.OfType(Of String).ToArray()
             Me.CombineMultiplePDFs(items, FILE_TO_SAVE)

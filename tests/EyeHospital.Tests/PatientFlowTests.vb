@@ -316,27 +316,11 @@ Public Class PatientFlowTests
     End Sub
 
     <Test> Public Sub J64_SeeOnlineReportHandsTheDashboardToTheBrowser()
-        ' A browser that notes the address it is handed; xdg-open finds it through BROWSER.
-        Dim dir As String = ScratchFolder()
-        Dim seen As String = IO.Path.Combine(dir, "seen")
-        Dim browser As String = IO.Path.Combine(dir, "browser")
-        IO.File.WriteAllText(browser, "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & seen & "'" & vbLf)
-        Process.Start("chmod", "+x " & browser).WaitForExit()
-        Environment.SetEnvironmentVariable("BROWSER", browser)
-        Try
-            Register("MRD-1601", "Tara Das")
-            Dim f As New frmSeeReport
-            f.Show() : Pump()
-            PickRow(f.lv_t_patient, 6, "MRD-1601")
-            f.btnExport2Excel.PerformClick()
-            Dim until As Date = Now.AddSeconds(20)
-            Do Until IO.File.Exists(seen) OrElse Now > until
-                Pump()
-            Loop
-            Assert.That(IO.File.ReadAllLines(seen), [Is].EqualTo({"http://dashboard.example"}))
-        Finally
-            Environment.SetEnvironmentVariable("BROWSER", Nothing)
-        End Try
+        Register("MRD-1601", "Tara Das")
+        Dim f As New frmSeeReport
+        f.Show() : Pump()
+        PickRow(f.lv_t_patient, 6, "MRD-1601")
+        Assert.That(HandedToBrowser(AddressOf f.btnExport2Excel.PerformClick), [Is].EqualTo({"http://dashboard.example"}))
     End Sub
 
     ''' <summary>One item of each kind in stock, with one price, as the stock and price screens write them.</summary>

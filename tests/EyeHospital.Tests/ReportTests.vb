@@ -60,8 +60,8 @@ Public Class ReportTests
         Dim f As New addpdf()
         f.Show()
         f.ListBox1.Items.AddRange(files.ToArray())
-        f.Button2.PerformClick()
         Dim output As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "Output.pdf")
+        Assert.That(HandedToBrowser(AddressOf f.Button2.PerformClick), [Is].EqualTo({output}))
         Assert.That(New iTextSharp.text.pdf.PdfReader(output).NumberOfPages, [Is].EqualTo(5))
         Assert.That(Messages, [Is].Empty)
     End Sub

@@ -163,6 +163,26 @@ Public Module TestSupport
         Return Application.OpenForms.OfType(Of frmPreview)().Single().ReportViewer1.Controls(0).Text
     End Function
 
+    ''' <summary>What the program hands to the browser (xdg-open finds a test browser through BROWSER) while the action runs.</summary>
+    Public Function HandedToBrowser(ByVal action As Action) As String()
+        Dim dir As String = ScratchFolder()
+        Dim seen As String = Path.Combine(dir, "seen")
+        Dim browser As String = Path.Combine(dir, "browser")
+        File.WriteAllText(browser, "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & seen & "'" & vbLf)
+        Process.Start("chmod", "+x " & browser).WaitForExit()
+        Environment.SetEnvironmentVariable("BROWSER", browser)
+        Try
+            action()
+            Dim until As Date = Now.AddSeconds(20)
+            Do Until File.Exists(seen) OrElse Now > until
+                Pump()
+            Loop
+            Return If(File.Exists(seen), File.ReadAllLines(seen), {})
+        Finally
+            Environment.SetEnvironmentVariable("BROWSER", Nothing)
+        End Try
+    End Function
+
     ''' <summary>The mails the mail stand-in kept for an address, oldest first.</summary>
     Public Function MailsTo(ByVal address As String) As List(Of String)
         Dim dir As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("EYEHOSPITAL_MAIL_DIR"), "/tmp/eyehospital-mail"), "new")
