@@ -404,18 +404,13 @@ Public Class frmDoctorOT_01
         txtVessels.Text = lvlist.SubItems(12).Text
         txtPeriphery.Text = lvlist.SubItems(13).Text
         Me.lvInvestigationList.Items.Clear()
-        ' Investigation_List writes each entry as "n. text" plus a line break, and CChar keeps
-        ' only the first character of vbNewLine, so the split is at the carriage return. A
-        ' following line feed stays at the front of the next piece, in the number part that is
-        ' thrown away. Only pieces that split on "." into exactly two parts are reloaded, so an
-        ' entry whose text contains a period does not come back. Part 1 keeps the leading space,
-        ' so "1. OCT" reloads as " OCT".
-        Dim oInvestigationList() As String = lvlist.SubItems(14).Text.Split(CChar(vbNewLine))
+        ' Investigation_List writes each entry as "n. text" plus a line break, which may be a
+        ' carriage return, a line feed or both, so the split is at either. The text after the
+        ' first ". " is reloaded, so "1. OCT" reloads as "OCT" and a period in the text stays.
+        Dim oInvestigationList() As String = lvlist.SubItems(14).Text.Split(CChar(vbCr), CChar(vbLf))
         Dim lv As String() = Nothing
         For Each item As String In oInvestigationList
-            lv = item.Split(CChar("."))
-            ' The reloaded text still starts with a space, and that space counts toward the length
-            ' check in Add_Investigation_To_List.
+            lv = item.Split(New String() {". "}, 2, StringSplitOptions.None)
             If lv.Length() = 2 Then Add_Investigation_To_List(lv(1))
 
         Next
@@ -423,12 +418,11 @@ Public Class frmDoctorOT_01
         cmbOTRequire.Text = lvlist.SubItems(15).Text
 
         Me.lvAdviceList.Items.Clear()
-        ' Advice text is parsed the same way as the investigation list above, with the same
-        ' one-period limit per entry.
-        Dim oItemList() As String = lvlist.SubItems(16).Text.Split(CChar(vbNewLine))
+        ' Advice text is parsed the same way as the investigation list above.
+        Dim oItemList() As String = lvlist.SubItems(16).Text.Split(CChar(vbCr), CChar(vbLf))
         Dim listAdvice As String() = Nothing
         For Each item As String In oItemList
-            listAdvice = item.Split(CChar("."))
+            listAdvice = item.Split(New String() {". "}, 2, StringSplitOptions.None)
             If listAdvice.Length() = 2 Then Add_Item_To_List(listAdvice(1))
 
         Next

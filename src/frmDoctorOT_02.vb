@@ -270,13 +270,13 @@ Public Class frmDoctorOT_02
         cmbPackagePrice.Text = lvItems.SubItems(8).Text
         cmbStatus.Text = lvItems.SubItems(9).Text
         lvAdviceList.Items.Clear()
-        ' AppendLine in Advice_List ends each line with Environment.NewLine, so splitting on Cr
-        ' alone leaves a leading line feed on every line after the first.
-        Dim adviceLines() As String = lvItems.SubItems(10).Text.Split(ControlChars.Cr)
+        ' AppendLine in Advice_List ends each line with Environment.NewLine, which may be Cr, Lf
+        ' or both, so the split is at either.
+        Dim adviceLines() As String = lvItems.SubItems(10).Text.Split(ControlChars.Cr, ControlChars.Lf)
         For n As Integer = 0 To adviceLines.Length - 1
-            Dim parts() As String = adviceLines(n).Split("."c)
-            ' Only lines with exactly one period come back. For example, "2. Use drops" splits
-            ' into "2" and " Use drops", and the reloaded text keeps that leading space.
+            Dim parts() As String = adviceLines(n).Split(New String() {". "}, 2, StringSplitOptions.None)
+            ' The text after the first ". " comes back. For example, "2. Use drops. Daily" splits
+            ' into "2" and "Use drops. Daily".
             If parts.Length = 2 Then
                 Add_Item_To_List(parts(1))
             End If

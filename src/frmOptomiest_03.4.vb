@@ -35,7 +35,14 @@ Partial Public Class frmOptomiest_03
         txtPatientName.Text = item.SubItems(6).Text
         txtInTime.Text = item.SubItems(7).Text
 
-        ' Column 8 is not put on the form.
+        ' Column 8 holds the complaints as str_types_of_complain joins them: each box is ticked
+        ' when its text is listed, and what no box names is the "Other" text.
+        Dim complains As New List(Of String)(item.SubItems(8).Text.Split(New String() {", "}, StringSplitOptions.RemoveEmptyEntries))
+        For Each chk As CheckBox In New CheckBox() {chk_Pain, chk_Rednesss, chk_Discharge, chk_Headache, chk_Watering, chk_Photophobia, chk_irritation, chk_itching}
+            chk.Checked = complains.Remove(chk.Text)
+        Next
+        txtOther_Complain.Text = String.Join(", ", complains)
+        chk_other.Checked = complains.Count > 0
         txtPastHistory.Text = item.SubItems(9).Text
         txtCSysMed.Text = item.SubItems(10).Text
         txtCOphMed.Text = item.SubItems(11).Text

@@ -117,8 +117,8 @@ Public Class frmPreview
             param7(4) = New ReportParameter("txtPaymentMode", dtInstant.Rows(0).Item("Payment Mode").ToString)
             param7(5) = New ReportParameter("txtNarration", dtInstant.Rows(0).Item("Narration").ToString)
             ' This is the invoice-level remainder of the latest payment row, e.g. bill 1500 minus
-            ' credit 1000 gives 500.
-            param7(6) = New ReportParameter("txtRemBal", billAmount - CreditAmount)
+            ' discount 100 and credit 1000 gives 400.
+            param7(6) = New ReportParameter("txtRemBal", billAmount - Val(dtInstant.Rows(0).Item("Discount")) - CreditAmount)
             ' Every amount must be a non-null Int32 or Field throws. An empty item table sums to
             ' 0.
             param7(7) = New ReportParameter("txttotalAmount", dt.AsEnumerable().Sum(Function(row) row.Field(Of Int32)("amount")))

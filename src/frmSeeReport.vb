@@ -172,8 +172,9 @@ Public Class frmSeeReport
                 parameters5(3) = New ReportParameter("txtPayment", Payment)
                 parameters5(4) = New ReportParameter("txtPaymentMode", dt1.Rows(0)("Payment Mode").ToString)
                 parameters5(5) = New ReportParameter("txtNarration", dt1.Rows(0)("Narration").ToString)
-                ' The remaining balance is the bill minus this payment: 1500 - 1000 = 500.
-                parameters5(6) = New ReportParameter("txtRemBal", Bill_Amount - Payment)
+                ' The remaining balance is the bill minus its discount and this payment:
+                ' 1500 - 100 - 1000 = 400.
+                parameters5(6) = New ReportParameter("txtRemBal", Bill_Amount - Val(dt1.Rows(0)("Discount")) - Payment)
                 ' Field(Of Int32) requires "amount" to be a non-null Int32 in every row. An
                 ' invoice with no items sums to 0.
                 parameters5(7) = New ReportParameter("txttotalAmount", dt.AsEnumerable().Sum(Function(row) row.Field(Of Int32)("amount")))

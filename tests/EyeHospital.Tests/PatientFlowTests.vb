@@ -86,6 +86,8 @@ Public Class PatientFlowTests
 
         f.cmbOptomiestName.Text = "Dr. Sample Optometrist"
         f.chk_Pain.Checked = True
+        f.chk_Headache.Checked = True
+        f.txtOther_Complain.Text = "Dry eye"
         f.Button1.PerformClick() : Pump()
         Assert.That(f.TabControl1.SelectedTab, [Is].SameAs(f.TabPage2))
         f.txtReDsph.Text = "-1.25"
@@ -95,7 +97,7 @@ Public Class PatientFlowTests
         Dim exam = Query("Select * from t_optom_1")
         Assert.That(exam.Rows.Count, [Is].EqualTo(1))
         Assert.That(exam.Rows(0)("optomiest_name"), [Is].EqualTo("Dr. Sample Optometrist"))
-        Assert.That(exam.Rows(0)("type_of_complain"), [Is].EqualTo("Pain"))
+        Assert.That(exam.Rows(0)("type_of_complain"), [Is].EqualTo("Pain, Headache, Dry eye"))
         Assert.That(Query("Select current_status from t_patient where mrd_no = 'MRD-801'").Rows(0)(0), [Is].EqualTo("Step II - Optometrist"))
         Assert.That(f.IsDisposed)
         Assert.That(Preview(), Does.Contain("MRD-801").And.Contain("first look").And.Contain("-1.25"))
@@ -116,6 +118,7 @@ Public Class PatientFlowTests
         Answers.Enqueue("Yes")
         Ctl(f, "btn_Edit").PerformClick() : Pump()
         Assert.That(Query("Select remarks from t_optom_1").Rows(0)(0), [Is].EqualTo("second look"))
+        Assert.That(Query("Select type_of_complain from t_optom_1").Rows(0)(0), [Is].EqualTo("Pain, Headache, Dry eye"))
         Assert.That(Preview(), Does.Contain("second look").And.Not.Contain("first look"))
 
         ' Delete, Refresh and Close.
@@ -143,6 +146,10 @@ Public Class PatientFlowTests
         f.txtFounds.Text = "Clear media"
         f.txtAdvice.Text = "Review after one week"
         f.btnAddToList.PerformClick()
+        f.txtAdvice.Text = "TAB. PARACETAMOL 500 MG"
+        f.btnAddToList.PerformClick()
+        f.txtInvestigation.Text = "OCT"
+        f.btnAddInvestigation.PerformClick()
         f.cmbOTRequire.Text = "Yes"
         Answers.Enqueue("Yes")
         Ctl(f, "btn_Add").PerformClick() : Pump()
@@ -152,6 +159,15 @@ Public Class PatientFlowTests
         Assert.That(exam("advice"), Does.Contain("Review after one week"))
         Assert.That(Query("Select current_status from t_patient where mrd_no = 'MRD-901'").Rows(0)(0), [Is].EqualTo("Step III - Doctor"))
         Assert.That(Preview(), Does.Contain("MRD-901").And.Contain("Dr. Sample Doctor B").And.Contain("Clear media"))
+
+        ' The saved exam, picked and edited, keeps its investigation and both advice entries.
+        f = New frmDoctorOT_01
+        f.Show() : Pump()
+        PickRow(Ctl(f, "lv_t_dchamber"), 5, "MRD-901")
+        Ctl(f, "btn_Edit").PerformClick() : Pump()
+        Assert.That(Messages, Has.Member("Record updated successfully."))
+        Dim edited = Query("Select * from t_dchamber").Rows(0)
+        Assert.That({edited("investigation"), edited("advice")}, [Is].EqualTo({exam("investigation"), exam("advice")}))
         Assert.That(Errors, [Is].Empty)
     End Sub
 
@@ -206,6 +222,8 @@ Public Class PatientFlowTests
         Dim finder As frmFindAdvice = Application.OpenForms.OfType(Of frmFindAdvice)().Single()
         PickRow(finder.lvAdviceList, 1, "DIABETIC DIET")
         finder.btnSelect.PerformClick() : Pump()
+        f.txtAdvice.Text = "TAB. PARACETAMOL 500 MG"
+        f.btnAddToList.PerformClick()
         Answers.Enqueue("Yes")
         Ctl(f, "btn_Add").PerformClick() : Pump()
 
@@ -220,6 +238,12 @@ Public Class PatientFlowTests
         f = Eye_Hospital.My.MyProject.Forms.frmDoctorOT_02
         f.Show() : Pump()
         Assert.That(Shows(Ctl(f, "lvPatientList"), "MRD-1201"), [Is].False)
+
+        ' The saved discharge, picked and edited, keeps both advice entries.
+        PickRow(Ctl(f, "lvOT"), 4, "MRD-1201")
+        Ctl(f, "btn_Edit").PerformClick() : Pump()
+        Assert.That(Messages, Has.Member("Record updated successfully."))
+        Assert.That(Value("Select advice from t_ot"), [Is].EqualTo(ot("advice")))
         Assert.That(Errors, [Is].Empty)
     End Sub
 
@@ -418,7 +442,18 @@ Public Class PatientFlowTests
         Assert.That(Query("Select retail_stock_balance from t_lens_dioptor_stock").Rows(0)(0), [Is].EqualTo(9))
         Assert.That(Query("Select available_quantity from t_framestocks").Rows(0)(0), [Is].EqualTo(2))
         Assert.That(Query("Select retail_stock_bal from t_miscellaneous_stock").Rows(0)(0), [Is].EqualTo(45))
-        Assert.That(Preview(), Does.Contain(invoice).And.Contain("TIMOLET EYE DROPS").And.Contain("TITAN HALF RIM").And.Contain("LENS CLEANER").And.Contain("txttotalAmount: " & total))
+        Dim due As Integer = Value("Select due from t_balance")
+        Assert.That(due, [Is].EqualTo(total - 10 - 500))
+        Assert.That(Preview(), Does.Contain(invoice).And.Contain("TIMOLET EYE DROPS").And.Contain("TITAN HALF RIM").And.Contain("LENS CLEANER").And.Contain("txttotalAmount: " & total).And.Contain("txtRemBal: " & due))
+
+        ' Reprinted from Print Reports, the bill shows the same due.
+        Dim reprint As New frmSeeReport
+        reprint.Show() : Pump()
+        PickRow(reprint.lv_t_patient, 6, "MRD-1601")
+        reprint.cmbInvoiceNo.Text = invoice
+        reprint.cmbReport.Text = "Billing"
+        reprint.btnSeeReport.PerformClick() : Pump()
+        Assert.That(reprint.ReportViewer1.Controls(0).Text, Does.Contain("txtRemBal: " & due))
         Assert.That(Errors, [Is].Empty)
     End Sub
 
