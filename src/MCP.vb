@@ -18,12 +18,12 @@ Public Class MCP
     End Function
 
     ''' <summary>
-    ''' Empties the text boxes and combo boxes of a form, through all its containers. Labels,
-    ''' list views and date pickers keep what they show.
+    ''' Empties the text boxes, combo boxes and link labels of a form, through all its containers.
+    ''' Labels, list views and date pickers keep what they show.
     ''' </summary>
     Public Shared Sub ClearAll(ByVal ctl As Control)
         For Each c As Control In ctl.Controls
-            If TypeOf c Is TextBoxBase Then
+            If TypeOf c Is TextBoxBase OrElse TypeOf c Is LinkLabel Then
                 c.Text = ""
             ElseIf TypeOf c Is ComboBox Then
                 CType(c, ComboBox).SelectedIndex = -1

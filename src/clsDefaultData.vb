@@ -667,13 +667,11 @@ Public Class clsDefaultData
         cmd.ExecuteNonQuery()
         cmd.CommandText = "INSERT INTO m_package_price ( package_code,package_name,price) VALUES ( 'P017', 'CATARACT SURGERY WITH INDIAN IOL', '4200')"
         cmd.ExecuteNonQuery()
-        ' Join to m_package_list on package_code rather than on name. The names for P018 and P019
-        ' here end in a trailing space that the list rows do not have.
-        cmd.CommandText = "INSERT INTO m_package_price ( package_code,package_name,price) VALUES ( 'P018', 'CATARACT SURGERY WITH FORIEGN IOL ', '10000')"
+        cmd.CommandText = "INSERT INTO m_package_price ( package_code,package_name,price) VALUES ( 'P018', 'CATARACT SURGERY WITH FORIEGN IOL', '10000')"
         cmd.ExecuteNonQuery()
-        cmd.CommandText = "INSERT INTO m_package_price ( package_code,package_name,price) VALUES ( 'P018', 'CATARACT SURGERY WITH FORIEGN IOL ', '12500')"
+        cmd.CommandText = "INSERT INTO m_package_price ( package_code,package_name,price) VALUES ( 'P018', 'CATARACT SURGERY WITH FORIEGN IOL', '12500')"
         cmd.ExecuteNonQuery()
-        cmd.CommandText = "INSERT INTO m_package_price ( package_code,package_name,price) VALUES ( 'P019', 'MICS WITH ALCON ultraSert uv IOL LENS ', '32000')"
+        cmd.CommandText = "INSERT INTO m_package_price ( package_code,package_name,price) VALUES ( 'P019', 'MICS WITH ALCON ultraSert uv IOL LENS', '32000')"
         cmd.ExecuteNonQuery()
         cmd.Dispose()
         cn.Close()

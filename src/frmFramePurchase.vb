@@ -162,7 +162,7 @@ Public Class frmFramePurchase
           ' The serial is one more than the register rows already stored for this date and
           ' supplier, counted before this insert. Two earlier purchases from the same supplier
           ' that day give serial 3.
-          .AddWithValue("@serial", MCP_CE.GetCountPlus1("t_purchase_register", " where purchase_date = '" & dtpPurchaseDate.Value.ToString("D") & "' And supplier_id = '" & DirectCast(cmbSupplierName.SelectedItem, KeyValuePair(Of String, String)).Key & "'", Connnayan_hospital))
+          .AddWithValue("@serial", MCP_CE.GetCountPlus1("t_purchase_register", " where CONVERT(nvarchar(15), purchase_date, 106) = '" & dtpPurchaseDate.Value.ToString("dd MMM yyyy") & "' And supplier_id = '" & DirectCast(cmbSupplierName.SelectedItem, KeyValuePair(Of String, String)).Key & "'", Connnayan_hospital))
           .AddWithValue("@indent_no", txtIndentNo.Text)
           .AddWithValue("@item_type", "Frame")
           ' This is the number of list lines, not the number of pieces bought.
@@ -192,11 +192,13 @@ Public Class frmFramePurchase
   Public Sub Insert_into_t_framestock_entry(ByVal i As Integer)
     Try
       Dim cmd As New SqlCeCommand
-      cmd.CommandText = "Insert into t_framestock_entry(indent_no, frame_code, frame_name, supplier_id,supplier_name, rate, mrp, quantity, total) Values (@indent_no, @frame_code, @frame_name, @supplier_id,@supplier_name, @rate, @mrp, @quantity, @total)"
+      cmd.CommandText = "Insert into t_framestock_entry(indent_no, serial, purchase_date, frame_code, frame_name, supplier_id,supplier_name, rate, mrp, quantity, total) Values (@indent_no, @serial, @purchase_date, @frame_code, @frame_name, @supplier_id,@supplier_name, @rate, @mrp, @quantity, @total)"
       cmd.Connection = Connnayan_hospital
       With cmd
         With .Parameters
           .AddWithValue("@indent_no", lvPurchasedItems.Items(i).SubItems(1).Text)
+          .AddWithValue("@serial", lvPurchasedItems.Items(i).SubItems(0).Text)
+          .AddWithValue("@purchase_date", dtpPurchaseDate.Value)
           .AddWithValue("@frame_code", lvPurchasedItems.Items(i).SubItems(2).Text)
           .AddWithValue("@frame_name", lvPurchasedItems.Items(i).SubItems(3).Text)
           .AddWithValue("@supplier_id", lvPurchasedItems.Items(i).SubItems(4).Text)
@@ -504,5 +506,17 @@ Public Class frmFramePurchase
       txtRate.Text = dt.Rows(0).Item("cost_per_pcs")
       txtMrp.Text = dt.Rows(0).Item("mrp_per_pcs")
     End If
+  End Sub
+  Private Sub btn_Add_Click(sender As Object, e As EventArgs) Handles btn_Add.Click
+    Save_Data()
+  End Sub
+  Private Sub btn_Refresh_Click(sender As Object, e As EventArgs) Handles btn_Refresh.Click
+    MCP.ClearAll(Me)
+  End Sub
+  Private Sub btn_Cancel_Click(sender As Object, e As EventArgs) Handles btn_Cancel.Click
+    MCP.ClearAll(Me)
+  End Sub
+  Private Sub btn_close_Click(sender As Object, e As EventArgs) Handles btn_close.Click
+    Me.Close()
   End Sub
 End Class

@@ -320,8 +320,8 @@ Public Class frmMiscPurchase
                 .AddWithValue("@supplier_id", CType(cmbSupplierName.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Key)
                 .AddWithValue("@supplier_name", CType(cmbSupplierName.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Value)
                 ' The serial comes from MCP_CE.GetCountPlus1 over register rows with the same
-                ' purchase date text and supplier id.
-                .AddWithValue("@serial", MCP_CE.GetCountPlus1("t_purchase_register", " where purchase_date = '" + dtpPurchaseDate.Value.ToString("dd MMM yyyy") + "' And supplier_id = '" + Replace(CType(cmbSupplierName.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Key, "'", "''") + "'", Connnayan_hospital))
+                ' purchase day and supplier id.
+                .AddWithValue("@serial", MCP_CE.GetCountPlus1("t_purchase_register", " where CONVERT(nvarchar(15), purchase_date, 106) = '" + dtpPurchaseDate.Value.ToString("dd MMM yyyy") + "' And supplier_id = '" + Replace(CType(cmbSupplierName.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Key, "'", "''") + "'", Connnayan_hospital))
                 .AddWithValue("@indent_no", txtIndentNo.Text)
                 .AddWithValue("@item_type", "Miscellaneous")
                 .AddWithValue("@item_purchased", lvPurchasedItems.Items.Count)
@@ -678,5 +678,11 @@ Public Class frmMiscPurchase
     Private Sub btn_Add_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_Add.Click
         ' The toolbar Add button saves the whole list, exactly like the Save button.
         Save_Data()
+    End Sub
+    Private Sub btn_Cancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_Cancel.Click
+        MCP.ClearAll(Me)
+    End Sub
+    Private Sub btn_close_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_close.Click
+        Me.Close()
     End Sub
 End Class

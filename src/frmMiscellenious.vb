@@ -298,6 +298,9 @@ Public Class frmMiscellenious
         ClearAll(Me)
         Refresh_LV()
     End Sub
+    Private Sub btn_G_Close_Click(sender As System.Object, e As System.EventArgs) Handles btn_G_Close.Click
+        Me.Close()
+    End Sub
     Private Sub lstGropNames_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles lstGropNames.SelectedIndexChanged
         If lstGropNames.SelectedItems.Count = 0 Then
             Exit Sub

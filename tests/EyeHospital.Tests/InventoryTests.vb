@@ -170,7 +170,15 @@ Public Class InventoryTests
         Assert.That(Query("Select price_cat, uom_qty, mrp_per_unit, mrp_per_pcs from t_drugs_price order by price_cat").Rows(1).ItemArray, [Is].EqualTo({2, 12, 150, 11}))
         Assert.That(Query("Select item_type, purchase_value from t_purchase_register").Rows(0).ItemArray, [Is].EqualTo({"Drugs", 500}))
         Assert.That(Ctl(f, "lvPurchaseRegister").Items.Count, [Is].EqualTo(1))
-        Assert.That(Messages, [Is].EqualTo({"Record Save"}))
+
+        PickRow(Ctl(f, "lvSearchDrugsList"), 3, "B1")
+        Ctl(f, "cmbSupplier").Text = "Sample Supplier"
+        Ctl(f, "txtUnitPurchased").Text = "1"
+        Click(f, "btnAdd")
+        Ctl(f, "txtAmountPaid").Text = "60"
+        Click(f, "btnSave")
+        Assert.That(Query("Select purchase_value, due from t_purchase_register order by id").Rows(1).ItemArray, [Is].EqualTo({100, 40}))
+        Assert.That(Messages, [Is].EqualTo({"Record Save", "Record Save"}))
     End Sub
 
     <Test> Public Sub J50_LensStock()
@@ -285,7 +293,21 @@ Public Class InventoryTests
         Assert.That(Query("Select price_cat, mrp_per_pcs from t_frame_price where price_cat = 2").Rows(0).ItemArray, [Is].EqualTo({2, 1250}))
         Assert.That(Value("Select item_type from t_purchase_register"), [Is].EqualTo("Frame"))
         Assert.That(Ctl(f, "lvPurchaseRegister").Items.Count, [Is].EqualTo(1))
-        Assert.That(Messages, [Is].EqualTo({"Record Save"}))
+
+        PickRow(Ctl(f, "lvSearchFrames"), 1, "F001")
+        Ctl(f, "cmbSupplierName").Text = "Sample Supplier"
+        Ctl(f, "txtQuantity").Text = "1"
+        Click(f, "btnAdd")
+        Ctl(f, "txtAmountPaid").Text = "800"
+        Click(f, "btnSave")
+        Assert.That(Query("Select serial, purchase_value from t_purchase_register order by id").Rows(1).ItemArray, [Is].EqualTo({2, 800}))
+        Assert.That(Query("Select serial, CONVERT(nvarchar(15), purchase_date, 106) from t_framestock_entry order by id").Rows(1).ItemArray, [Is].EqualTo({1, Date.Today.ToString("dd MMM yyyy")}))
+        Ctl(f, "txtAmountPaid").Text = "5"
+        Click(f, "btn_Cancel")
+        Assert.That(Ctl(f, "txtAmountPaid").Text, [Is].EqualTo(""))
+        Click(f, "btn_close")
+        Assert.That(f.IsDisposed, [Is].True)
+        Assert.That(Messages, [Is].EqualTo({"Record Save", "Record Save"}))
     End Sub
 
     <Test> Public Sub J58_MiscellaneousGroupsAndItems()
@@ -367,7 +389,21 @@ Public Class InventoryTests
         Assert.That(Query("Select uom_qty, quantity, amount from t_purchase_miscellaneous_items").Rows(0).ItemArray, [Is].EqualTo({12, 2, 200}))
         Assert.That(Query("Select * from t_miscellaneous_price").Rows.Count, [Is].EqualTo(1))
         Assert.That(Value("Select item_type from t_purchase_register"), [Is].EqualTo("Miscellaneous"))
-        Assert.That(Messages, [Is].EqualTo({"Record Save"}))
+
+        Ctl(f, "cmbS_Category").Text = "Eye OPD Set"
+        PickRow(Ctl(f, "lstGroupItems"), 3, "EYEOPD01")
+        Ctl(f, "cmbSupplierName").Text = "Sample Supplier"
+        Ctl(f, "txtQuantity").Text = "1"
+        Click(f, "btnAdd")
+        Ctl(f, "txtAmountPaid").Text = "100"
+        Click(f, "btnSave")
+        Assert.That(Query("Select serial, purchase_value from t_purchase_register order by id").Rows(1).ItemArray, [Is].EqualTo({2, 100}))
+        Ctl(f, "txtAmountPaid").Text = "5"
+        Click(f, "btn_Cancel")
+        Assert.That(Ctl(f, "txtAmountPaid").Text, [Is].EqualTo(""))
+        Click(f, "btn_close")
+        Assert.That(f.IsDisposed, [Is].True)
+        Assert.That(Messages, [Is].EqualTo({"Record Save", "Record Save"}))
     End Sub
 
     <Test> Public Sub J21_PackageListAndPrices()
@@ -394,12 +430,16 @@ Public Class InventoryTests
         PickRow(Ctl(f, "lvPackagePrice"), 1, code)
         Click(f, "btn_Delete_Package_Price")
         Assert.That(Query("Select * from m_package_price where package_code = '" & code & "'").Rows.Count, [Is].EqualTo(0))
+        PickRow(Ctl(f, "lvPackagePrice"), 1, "P019")
+        Ctl(f, "txtPrice").Text = "33000"
+        Click(f, "btn_Edit_Package_Price")
+        Assert.That(Query("Select package_code, package_name from m_package_price where price = 33000").Rows(0).ItemArray, [Is].EqualTo({"P019", "MICS WITH ALCON ultraSert uv IOL LENS"}))
 
         f.TabControl1.SelectedTab = f.TabPage1
         PickRow(Ctl(f, "lvPackageLists"), 1, code)
         Click(f, "btn_Delete")
         Assert.That(Query("Select * from m_package_list where package_code = '" & code & "'").Rows.Count, [Is].EqualTo(0))
-        Assert.That(Messages, [Is].EqualTo({"Record Save", "Record updated successfully.", "Record Save", "Record updated successfully."}))
+        Assert.That(Messages, [Is].EqualTo({"Record Save", "Record updated successfully.", "Record Save", "Record updated successfully.", "Record updated successfully."}))
     End Sub
 
 End Class
