@@ -16,6 +16,7 @@ Public Class addpdf
 
             ' step 2: 
             Dim writer As iTextSharp.text.pdf.PdfCopy = Nothing
+            Dim output As System.IO.FileStream = Nothing
             ' step 3: we open a document
 
             While I < fileNames.Length
@@ -34,7 +35,8 @@ Public Class addpdf
                     ' page size comes from page 1 of that file.
                     document = New iTextSharp.text.Document(reader.GetPageSizeWithRotation(1))
                     ' FileMode.Create replaces any existing outFile.
-                    writer = New iTextSharp.text.pdf.PdfCopy(document, New System.IO.FileStream(outFile, IO.FileMode.Create))
+                    output = New System.IO.FileStream(outFile, IO.FileMode.Create)
+                    writer = New iTextSharp.text.pdf.PdfCopy(document, output)
                     document.Open()
                 End If
                 J = 0
@@ -58,6 +60,7 @@ Public Class addpdf
             ' step 5: we close the document
             If document IsNot Nothing Then
                 document.Close()
+                output.Close()
 
             End If
         Catch ex As Exception

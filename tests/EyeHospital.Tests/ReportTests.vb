@@ -44,26 +44,34 @@ Public Class ReportTests
         Dim dir As String = ScratchFolder()
         Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Dim files As New List(Of String)
-        For Each pages In {2, 3}
-            Dim name As String = Path.Combine(dir, pages & ".pdf")
-            Dim doc As New iTextSharp.text.Document()
-            iTextSharp.text.pdf.PdfWriter.GetInstance(doc, New FileStream(name, FileMode.Create))
-            doc.Open()
-            For p As Integer = 1 To pages
-                doc.NewPage()
-                doc.Add(New iTextSharp.text.Paragraph("page " & p))
-            Next
-            doc.Close()
+        For Each pages In {2, 3, 1, 4}
+            Dim name As String = Path.Combine(dir, files.Count & ".pdf")
+            Using stream As New FileStream(name, FileMode.Create)
+                Dim doc As New iTextSharp.text.Document()
+                iTextSharp.text.pdf.PdfWriter.GetInstance(doc, stream)
+                doc.Open()
+                For p As Integer = 1 To pages
+                    doc.NewPage()
+                    doc.Add(New iTextSharp.text.Paragraph("page " & p))
+                Next
+                doc.Close()
+            End Using
             files.Add(name)
         Next
 
+        ' Two joins in one run of the screen: the second overwrites the first's Output.pdf.
         Dim f As New addpdf()
         f.Show()
-        f.ListBox1.Items.AddRange(files.ToArray())
         Dim output As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "Output.pdf")
-        Assert.That(HandedToBrowser(AddressOf f.Button2.PerformClick), [Is].EqualTo({output}))
-        Assert.That(New iTextSharp.text.pdf.PdfReader(output).NumberOfPages, [Is].EqualTo(5))
-        Assert.That(Messages, [Is].Empty)
+        For Each pick In {({files(0), files(1)}, 5), ({files(1), files(2), files(3)}, 8)}
+            f.ListBox1.Items.Clear()
+            f.ListBox1.Items.AddRange(pick.Item1)
+            Assert.That(HandedToBrowser(AddressOf f.Button2.PerformClick), [Is].EqualTo({output}))
+            Dim reader As New iTextSharp.text.pdf.PdfReader(output)
+            Assert.That(reader.NumberOfPages, [Is].EqualTo(pick.Item2))
+            reader.Close()
+            Assert.That(Messages, [Is].Empty)
+        Next
     End Sub
 
 End Class
