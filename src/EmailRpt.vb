@@ -215,9 +215,10 @@ Public Class EmailRpt
     ''' a missing attachment, stops the send before anything is delivered.
     ''' </summary>
     Public Shared Sub sendmail(ByVal lvEmail_List As ListView, ByVal eMail_Subject As String, ByVal eMail_Body As String, ByVal LstAttachments As ListBox)
+        Dim SmtpServer As System.Net.Mail.SmtpClient = Nothing
+        Dim Email As System.Net.Mail.MailMessage = Nothing
         Try
-            Dim SmtpServer As New System.Net.Mail.SmtpClient()
-            Dim Email As New System.Net.Mail.MailMessage
+            SmtpServer = New System.Net.Mail.SmtpClient()
             SmtpServer.UseDefaultCredentials = False
             SmtpServer.Credentials = New Net.NetworkCredential("reports@clinic-mailer.example", "YOUR_SMTP_PASSWORD")
             SmtpServer.Port = My.Settings.SmtpPort
@@ -244,6 +245,9 @@ Public Class EmailRpt
             MsgBox("Done")
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If Email IsNot Nothing Then Email.Dispose()
+            If SmtpServer IsNot Nothing Then SmtpServer.Dispose()
         End Try
     End Sub
 End Class
