@@ -43,6 +43,8 @@ Public Class MCP_CE
             Return id + 1
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If myconnection.State = ConnectionState.Open Then myconnection.Close()
         End Try
     End Function
 
@@ -61,6 +63,8 @@ Public Class MCP_CE
             Return Qty
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If myconnection.State = ConnectionState.Open Then myconnection.Close()
         End Try
 
     End Function
@@ -96,6 +100,8 @@ Public Class MCP_CE
             Return id + 1
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If myconnection.State = ConnectionState.Open Then myconnection.Close()
         End Try
     End Function
 
@@ -103,7 +109,7 @@ Public Class MCP_CE
         Dim dt_m_item As DataTable
         Try
             dt_m_item = New DataTable
-            dt_m_item = GetDataTable("Select * from " & Table_Name & " where [" & Identity_Column_Name & "] = " & Identity_Field_Vale & " order by [" & Identity_Column_Name & "] Desc", myconnection)
+            dt_m_item = GetDataTable("Select * from " & Table_Name & " where [" & Identity_Column_Name & "] = " & Identity_Field_Vale & Condition & " order by [" & Identity_Column_Name & "] Desc", myconnection)
             If dt_m_item.Rows.Count > 0 Then
                 Return True
             Else
@@ -129,8 +135,8 @@ Public Class MCP_CE
             Combo_Temp.Add(-1, "")
             For i = 0 To (ds.Tables(0).Rows.Count - 1)
                 ValueMember = ds.Tables(0).Rows(i).Item(ValueField)
-                TextMember = ds.Tables(0).Rows(i).Item(TextField)
-                Combo_Temp.Add(ValueMember, TextMember)
+                TextMember = ds.Tables(0).Rows(i).Item(TextField).ToString
+                Combo_Temp(ValueMember) = TextMember
             Next
             Combobox_Name.DataSource = New BindingSource(Combo_Temp, Nothing)
             Combobox_Name.DisplayMember = "Value"
@@ -140,6 +146,8 @@ Public Class MCP_CE
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If myconnection.State = ConnectionState.Open Then myconnection.Close()
         End Try
     End Sub
 
@@ -165,6 +173,8 @@ Public Class MCP_CE
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If myconnection.State = ConnectionState.Open Then myconnection.Close()
         End Try
     End Sub
 
