@@ -35,8 +35,10 @@ Public Class Sync_DB
             Label1.Text = "Database Synchronization Failed"
 
         Catch ex As Exception
-            ' Any exception is reported in the list only; Label1 keeps its previous text.
+            ' Any exception is reported in the list, with its message, and in Label1.
             lstStatus.Items.Add("Database Synchronization Failed")
+            lstStatus.Items.Add(ex.Message)
+            Label1.Text = "Database Synchronization Failed"
         End Try
     End Sub
 
