@@ -35,10 +35,11 @@ Public Class clsDB
         ' when it is created. Every later connection to that file must give the same password, or
         ' opening it fails. Changing either value here affects only files created after the
         ' change, never files that already exist.
-        Dim CeEngine As SqlCeEngine = New SqlCeEngine(CeConnection)
-        ' The file has no tables after this call; the schema is added separately, one statement at
-        ' a time, by Create_Table.
-        CeEngine.CreateDatabase()
+        Using CeEngine As SqlCeEngine = New SqlCeEngine(CeConnection)
+            ' The file has no tables after this call; the schema is added separately, one statement at
+            ' a time, by Create_Table.
+            CeEngine.CreateDatabase()
+        End Using
 
     End Sub
 
@@ -50,7 +51,7 @@ Public Class clsDB
     ''' </summary>
     Public Shared Sub Create_Table(ByVal Table_SQL As String)
 
-        Dim cmd As SqlCeCommand
+        Dim cmd As SqlCeCommand = Nothing
 
         Try
             cmd = New SqlCeCommand(Table_SQL, cn)
@@ -69,6 +70,8 @@ Public Class clsDB
             ' MsgBox waits for the user to close it, so each failed statement pauses the whole run
             ' until its box is dismissed.
             MsgBox(ex.Message)
+        Finally
+            If cmd IsNot Nothing Then cmd.Dispose()
         End Try
 
     End Sub

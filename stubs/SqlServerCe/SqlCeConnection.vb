@@ -28,6 +28,7 @@ Public Class SqlCeConnection
 End Class
 
 Public Class SqlCeEngine
+    Implements IDisposable
 
     Private ReadOnly File As String
 
@@ -39,6 +40,9 @@ Public Class SqlCeEngine
     Public Sub CreateDatabase()
         If IO.File.Exists(File) Then Throw New IO.IOException("The database file already exists. [ File name = " & File & " ]")
         SqliteConnection.CreateFile(File)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
     End Sub
 
 End Class
