@@ -98,7 +98,7 @@ Public Class clsDashBoard
             ' A package sold at two prices gives two result rows.
             DTPrice = DTPackageRows.DefaultView.ToTable(True, "Price")
             For j As Integer = 0 To DTPrice.Rows.Count - 1
-                SaleCount = DTPatient.AsEnumerable().Where(Function(r) r.Field(Of String)("Package Name") = DTPackage.Rows(i)(0) And r.Field(Of String)("Price") = DTPrice.Rows(j)(0)).Count(Function(r) r.Field(Of String)("Price"))
+                SaleCount = DTPatient.AsEnumerable().Where(Function(r) r.Field(Of String)("Package Name") = DTPackage.Rows(i)(0) And r.Field(Of String)("Price") = DTPrice.Rows(j)(0)).Count()
                 ' Price must be integer text for Convert.ToInt32. For example, 3 sales at 1500
                 ' give 4500.
                 TotalSales = SaleCount * Convert.ToInt32(DTPrice.Rows(j)(0))
@@ -266,6 +266,8 @@ Public Class clsDashBoard
             StrPatientCondition = StrDate_t_patient
             ' Newest registration first, so row 0 holds the patient's current name and status.
             DTPatient = MCP_CE.GetDataTable(STRSQL.t_patient(StrPatientCondition & " and a.mrd_no = '" & Replace(MRDNo, "'", "''") & "' order by a.id desc"), Connnayan_hospital)
+            PatientName = ""
+            LastStep = ""
             If DTPatient.Rows.Count > 0 Then
                 PatientName = DTPatient.Rows(0)("Name")
                 LastStep = DTPatient.Rows(0)("Current Status")
