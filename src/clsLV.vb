@@ -46,6 +46,7 @@ Public Class clsLV
         ListView1.View = View.Details
         ListView1.GridLines = True
         ListView1.FullRowSelect = True
+        ListView1.Columns.Clear()
         ListView1.Columns.Add("", 140)
         ListView1.Columns.Add("", 300)
         ListView1.Items.Clear()
