@@ -7,8 +7,9 @@ Imports MySql.Data.MySqlClient
 Public Class clsSync
 
     Public Shared Function Sync_DB(ByVal connLocal As SqlCeConnection) As Boolean
+        Dim ConnServer As MySqlConnection = Nothing
         Try
-            Dim ConnServer As New MySqlConnection(MCP.cnServer())
+            ConnServer = New MySqlConnection(MCP.cnServer())
             SyncToServer("b_blog_category", "id", connLocal, ConnServer)
             SyncToServer("b_blog_content", "id", connLocal, ConnServer)
             SyncToServer("m_ac_head", "id", connLocal, ConnServer)
@@ -76,6 +77,8 @@ Public Class clsSync
             Return True
         Catch EX As Exception
             MsgBox(EX.Message)
+        Finally
+            If ConnServer IsNot Nothing Then ConnServer.Close()
         End Try
     End Function
 
@@ -91,7 +94,7 @@ Public Class clsSync
         For Each row As DataRow In dt_Local.Rows
             Record_Id = CInt(row(Identity_Field))
             ID_Server = CInt(taldarenGenSQL.InsertDataRow(row, connServer))
-            cmd_local = New SqlCeCommand("Update " & Table_Name & " SET  `sync` = 1 where  " & Identity_Field & " = '" & Record_Id & "'", connLocal)
+            cmd_local = New SqlCeCommand("Update " & Table_Name & " SET  sync = 1 where  " & Identity_Field & " = '" & Record_Id & "'", connLocal)
             If connLocal.State = ConnectionState.Closed Then connLocal.Open()
             cmd_local.ExecuteNonQuery()
         Next
