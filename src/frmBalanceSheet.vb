@@ -80,9 +80,13 @@ Public Class frmBalanceSheet
                 End With
                 ' The form keeps one connection and opens it only for each command, closing it
                 ' again afterwards.
-                If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
-                scmd.ExecuteNonQuery()
-                Connnayan_hospital.Close()
+                Try
+                    If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+                    scmd.ExecuteNonQuery()
+                Finally
+                    Connnayan_hospital.Close()
+                    scmd.Dispose()
+                End Try
                 Select Case MsgBox("Record Saved. Do you want to print it ?", MsgBoxStyle.YesNo, "")
                     ' Fill_Param closes this form, so the fields are read for printing first and
                     ' the clear and refresh below are skipped.
@@ -109,7 +113,7 @@ Public Class frmBalanceSheet
         clsCRPT.Fill_Param(1, "MRD No", txtMrdNo.Text)
         clsCRPT.Fill_Param(2, "Date", dtpPaymentDate.Value.ToString("dd MMM yyyy"))
         clsCRPT.Fill_Param(3, "Patient Name", txtPatientName.Text)
-        clsCRPT.Fill_Param(3, "Invoice No", txtInvoiceNo.Text)
+        clsCRPT.Fill_Param(4, "Invoice No", txtInvoiceNo.Text)
         frmPreview.Show()
         Me.Close()
     End Sub
@@ -165,16 +169,21 @@ Public Class frmBalanceSheet
                         .AddWithValue("@narration", txtNarration.Text)
                         .AddWithValue("@bill_amount", txtBillAmount.Text)
                         .AddWithValue("@credit_amount", txtCreditAmount.Text)
-                        ' Example: balance 200 and credit 700 store a debit of -500.
-                        .AddWithValue("@debit_amount", Val(txtBalance.Text) - Val(txtCreditAmount.Text))
+                        ' As on Add: balance 200 and credit 700 store a debit of 500, balance -200
+                        ' and credit 300 store 300, and a Return (negative credit) stores 0.
+                        .AddWithValue("@debit_amount", If(Val(txtCreditAmount.Text) < 0, 0, Val(txtCreditAmount.Text) - Math.Max(Val(txtBalance.Text), 0)))
                         .AddWithValue("@advance", txtAdvance.Text)
                         .AddWithValue("@due", txtDue.Text)
                         .AddWithValue("@balance", txtBalance.Text)
                         .AddWithValue("@remarks", txtRemarks.Text)
                     End With
-                    If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
-                    scmd.ExecuteNonQuery()
-                    Connnayan_hospital.Close()
+                    Try
+                        If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+                        scmd.ExecuteNonQuery()
+                    Finally
+                        Connnayan_hospital.Close()
+                        scmd.Dispose()
+                    End Try
                     MsgBox("Record updated successfully.")
 
                     MCP.ClearAll(Me)
