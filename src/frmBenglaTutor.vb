@@ -12,7 +12,8 @@ Public Class frmBenglaTutor
             sFont = New Font("Verdana", 12, FontStyle.Bold Or FontStyle.Italic)
             TextBox1.Font = sFont
         ElseIf strFont = "Verdana" Then
-            clsFont.Bengla_Font(Me.txtB, 16)
+            txtFontName.Text = "SutonnyMJ"
+            clsFont.Bengla_Font(Me.TextBox1, 16)
         End If
 
     End Sub
