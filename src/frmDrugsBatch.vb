@@ -103,7 +103,7 @@ Public Class frmDrugsBatch
     Private Sub btn_Edit_Click(sender As System.Object, e As System.EventArgs) Handles btn_Edit.Click
         Dim cmd As SqlServerCe.SqlCeCommand
         Try
-            If Validate_Entry() Then
+            If lbl_Mode.Text = "Edit / Delete" AndAlso Validate_Entry() Then
                 Dim KVP As KeyValuePair(Of String, String) = cmbUOM.SelectedItem
                 Dim qpu As Integer = MCP_CE.Qty_Per_Unit(CInt(KVP.Key), Connnayan_hospital)
 
@@ -165,7 +165,7 @@ Public Class frmDrugsBatch
         ' The same exact-code filter is applied to both lists, so the lower list shows only
         ' batches of that code.
         MCP_CE.Fill_ListView(STRSQL.m_druglists(" where a.drug_code = '" & Replace(Me.txtSearchDrugCode.Text, "'", "''") & "'"), "Record ID", lvSearchDrugsList, Connnayan_hospital)
-        MCP_CE.Fill_ListView(STRSQL.t_drugs(" where a.drug_code = '" & Replace(Me.txtSearchDrugCode.Text, "'", "''") & "'"), "Record ID", lvDrugsList, Connnayan_hospital)
+        clsLV.Drugs_List(" where a.drug_code = '" & Replace(Me.txtSearchDrugCode.Text, "'", "''") & "'", lvDrugsList, Connnayan_hospital)
     End Sub
     Private Sub txtSearchDrugName_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtSearchDrugName.TextChanged
 
