@@ -39,13 +39,14 @@ Public Class frmDrugsPackages
                 End With
             End If
         Catch ex As Exception
+            Connnayan_hospital.Close()
             ' Shows both the short message and the full exception text.
             MsgBox(ex.Message & ex.ToString)
         End Try
     End Sub
     Private Sub btn_Edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Edit.Click
         Try
-            If Validate_Entry() = True Then
+            If lbl_Mode.Text = "Edit / Delete" AndAlso Validate_Entry() = True Then
                 Dim PackageNamex As String = cmbPackage.Text
                 Dim SQLx As New SqlCeCommand
                 With SQLx
@@ -76,6 +77,7 @@ Public Class frmDrugsPackages
                 End With
             End If
         Catch ex As Exception
+            Connnayan_hospital.Close()
             MsgBox(ex.Message & ex.ToString)
         End Try
     End Sub
@@ -95,6 +97,7 @@ Public Class frmDrugsPackages
                     Connnayan_hospital.Close()
                 End With
             Catch ex As Exception
+                Connnayan_hospital.Close()
                 MsgBox(ex.Message & ex.ToString)
             End Try
             ' This clear and reload also runs when the delete failed, so the entry leaves the form
@@ -107,6 +110,7 @@ Public Class frmDrugsPackages
     Sub Refresh_LV()
 
         lbl_Mode.Text = "Add"
+        txtSerial.ReadOnly = True
         ' The next ID is the current max id plus 1, padded to three digits: a max of 6 shows as
         ' 007, and 1233 shows as 1234.
         txtRecordID.Text = Format(MCP_CE.GetMaxIDPlus1("id", "t_drugs_with_packages", Connnayan_hospital, Nothing), "000")
