@@ -61,6 +61,8 @@ Public Class frmEmployeeAttendence
             End If
         Catch ex As Exception
             MsgBox(ex.Message + ex.ToString)
+        Finally
+            Connnayan_hospital.Close()
         End Try
     End Sub
     Function Validate_Entry() As Boolean
@@ -142,6 +144,8 @@ Public Class frmEmployeeAttendence
             End If
         Catch ex As Exception
             MsgBox(ex.Message + ex.ToString)
+        Finally
+            Connnayan_hospital.Close()
         End Try
     End Sub
     Private Sub btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delete.Click
