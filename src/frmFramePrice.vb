@@ -136,8 +136,12 @@ Public Class frmFramePrice
             Dim dt As New DataTable
             ' Single quotes are doubled so a quote in the code stays inside the SQL literal.
             dt = MCP_CE.GetDataTable(STRSQL.t_framestocks(" where a.frame_code = '" & Replace(rec.SubItems(1).Text, "'", "''") & "'"), Connnayan_hospital)
-            ' Rows(0) throws when the selected frame code has no row in t_framestocks.
-            txt_Retail_Stock_Bal.Text = dt.Rows(0)("Available Quantity")
+            ' A selected frame code with no row in t_framestocks leaves the stock balance blank.
+            If dt.Rows.Count > 0 Then
+                txt_Retail_Stock_Bal.Text = dt.Rows(0)("Available Quantity")
+            Else
+                txt_Retail_Stock_Bal.Text = ""
+            End If
             rec = Nothing
         End If
     End Sub
@@ -289,9 +293,9 @@ Public Class frmFramePrice
         End If
     End Sub
 
-    Private Sub txtMrpPerPcs_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMrpPerPcs.TextChanged
+    Private Sub txtMrpPerPcs_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMrpPerPcs.TextChanged, txtCostPerPcs.TextChanged
         ' Val turns empty or non-numeric text into 0, so with MRP 1500 and cost 1200 this shows
-        ' 300, and with an empty cost it shows 1500. Only MRP edits trigger this recalculation.
+        ' 300, and with an empty cost it shows 1500. Both MRP and cost edits trigger this recalculation.
         txtProfitPerPcs.Text = Val(txtMrpPerPcs.Text) - Val(txtCostPerPcs.Text)
     End Sub
 
