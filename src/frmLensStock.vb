@@ -18,37 +18,40 @@ Public Class frmLensStock
     Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
         Try
             If Validate_Entry() = True Then
-                Dim cmd_Save As New SqlCeCommand
-                With cmd_Save
-                    .CommandText = "Insert into t_lens_dioptor_stock(lens_code, lens_name, dioptor, uom,retail_quantity_per_unit, unit_stock_balance, retail_stock_balance, alert_value) Values (@lens_code, @lens_name, @dioptor, @uom,@retail_quantity_per_unit, @unit_stock_balance, @retail_stock_balance, @alert_value)"
-                    .Connection = Connnayan_hospital
-                    With .Parameters
-                        .AddWithValue("@lens_code", txtLensCode.Text)
-                        .AddWithValue("@lens_name", txtLensName.Text)
-                        .AddWithValue("@dioptor", cmbDioptor.Text)
-                        ' The selected UOM pair is split: Value is stored as uom, and the quantity
-                        ' per unit of the Key (the unit's id) as retail_quantity_per_unit.
-                        .AddWithValue("@uom", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Value)
-                        .AddWithValue("@retail_quantity_per_unit", MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital))
-                        .AddWithValue("@unit_stock_balance", txtStockBalUOM.Text)
-                        .AddWithValue("@retail_stock_balance", txtStockBalRetail.Text)
-                        .AddWithValue("@alert_value", txtAlertValue.Text)
-                    End With
-                    ' Opens only when closed, so a connection left open by an earlier failed
-                    ' execute is reused rather than opened twice.
-                    If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
-                    .ExecuteNonQuery()
+                Using cmd_Save As New SqlCeCommand
+                    With cmd_Save
+                        .CommandText = "Insert into t_lens_dioptor_stock(lens_code, lens_name, dioptor, uom,retail_quantity_per_unit, unit_stock_balance, retail_stock_balance, alert_value) Values (@lens_code, @lens_name, @dioptor, @uom,@retail_quantity_per_unit, @unit_stock_balance, @retail_stock_balance, @alert_value)"
+                        .Connection = Connnayan_hospital
+                        With .Parameters
+                            .AddWithValue("@lens_code", txtLensCode.Text)
+                            .AddWithValue("@lens_name", txtLensName.Text)
+                            .AddWithValue("@dioptor", cmbDioptor.Text)
+                            ' The selected UOM pair is split: Value is stored as uom, and the quantity
+                            ' per unit of the Key (the unit's id) as retail_quantity_per_unit.
+                            .AddWithValue("@uom", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Value)
+                            .AddWithValue("@retail_quantity_per_unit", MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital))
+                            .AddWithValue("@unit_stock_balance", txtStockBalUOM.Text)
+                            .AddWithValue("@retail_stock_balance", txtStockBalRetail.Text)
+                            .AddWithValue("@alert_value", txtAlertValue.Text)
+                        End With
+                        ' Opens only when closed, so a connection already left open elsewhere
+                        ' is reused rather than opened twice.
+                        If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+                        .ExecuteNonQuery()
 
-                    Connnayan_hospital.Close()
-                    MsgBox("Record Save", MsgBoxStyle.OkOnly)
-                    ' After a save the form is cleared and Refresh_LV returns it to Add mode with
-                    ' the next ID.
-                    MCP.ClearAll(Me)
-                    Refresh_LV()
-                End With
+                        Connnayan_hospital.Close()
+                        MsgBox("Record Save", MsgBoxStyle.OkOnly)
+                        ' After a save the form is cleared and Refresh_LV returns it to Add mode with
+                        ' the next ID.
+                        MCP.ClearAll(Me)
+                        Refresh_LV()
+                    End With
+                End Using
             End If
         Catch ex As Exception
             MsgBox(ex.Message & ex.ToString)
+        Finally
+            Connnayan_hospital.Close()
         End Try
     End Sub
 
@@ -58,35 +61,38 @@ Public Class frmLensStock
             ' Refresh_LV sets it back to "Add", so the text must match exactly.
             If lbl_Mode.Text = "Edit / Delete" Then
                 If Validate_Entry() = True Then
-                    Dim cmd_update As New SqlCeCommand
-                    With cmd_update
-                        .CommandText = "UPDATE t_lens_dioptor_stock " & _
-                    " SET " & " lens_code= @lens_code, lens_name= @lens_name, dioptor= @dioptor, uom= @uom, retail_quantity_per_unit= @retail_quantity_per_unit, unit_stock_balance= @unit_stock_balance, retail_stock_balance= @retail_stock_balance, alert_value= @alert_value" & _
-                    " where  id = @id"
-                        .Connection = Connnayan_hospital
-                        With .Parameters
-                            .AddWithValue("@lens_code", txtLensCode.Text)
-                            .AddWithValue("@lens_name", txtLensName.Text)
-                            .AddWithValue("@dioptor", cmbDioptor.Text)
-                            .AddWithValue("@uom", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Value)
-                            .AddWithValue("@retail_quantity_per_unit", MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital))
-                            .AddWithValue("@unit_stock_balance", txtStockBalUOM.Text)
-                            .AddWithValue("@retail_stock_balance", txtStockBalRetail.Text)
-                            .AddWithValue("@alert_value", txtAlertValue.Text)
-                            .AddWithValue("@id", txtRecordID.Text)
-                        End With
-                        If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
-                        .ExecuteNonQuery()
-                        Connnayan_hospital.Close()
+                    Using cmd_update As New SqlCeCommand
+                        With cmd_update
+                            .CommandText = "UPDATE t_lens_dioptor_stock " & _
+                        " SET " & " lens_code= @lens_code, lens_name= @lens_name, dioptor= @dioptor, uom= @uom, retail_quantity_per_unit= @retail_quantity_per_unit, unit_stock_balance= @unit_stock_balance, retail_stock_balance= @retail_stock_balance, alert_value= @alert_value" & _
+                        " where  id = @id"
+                            .Connection = Connnayan_hospital
+                            With .Parameters
+                                .AddWithValue("@lens_code", txtLensCode.Text)
+                                .AddWithValue("@lens_name", txtLensName.Text)
+                                .AddWithValue("@dioptor", cmbDioptor.Text)
+                                .AddWithValue("@uom", CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Value)
+                                .AddWithValue("@retail_quantity_per_unit", MCP_CE.Qty_Per_Unit(CInt(CType(cmbUOM.SelectedItem, KeyValuePair(Of String, String)).Key), Connnayan_hospital))
+                                .AddWithValue("@unit_stock_balance", txtStockBalUOM.Text)
+                                .AddWithValue("@retail_stock_balance", txtStockBalRetail.Text)
+                                .AddWithValue("@alert_value", txtAlertValue.Text)
+                                .AddWithValue("@id", txtRecordID.Text)
+                            End With
+                            If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
+                            .ExecuteNonQuery()
+                            Connnayan_hospital.Close()
 
-                        MsgBox("Record updated successfully.", MsgBoxStyle.OkOnly)
-                        MCP.ClearAll(Me)
-                        Refresh_LV()
-                    End With
+                            MsgBox("Record updated successfully.", MsgBoxStyle.OkOnly)
+                            MCP.ClearAll(Me)
+                            Refresh_LV()
+                        End With
+                    End Using
                 End If
             End If
         Catch ex As Exception
             MsgBox(ex.Message & ex.ToString)
+        Finally
+            Connnayan_hospital.Close()
         End Try
     End Sub
 
@@ -150,11 +156,11 @@ Public Class frmLensStock
     Private Sub txtSearchLensbyCode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearchLensbyCode.TextChanged
         ' Exact match on the whole code, with quotes doubled for SQL; the list is requeried on
         ' every keystroke.
-        Search_Lens(" where a.lens_code  = '" & Replace(txtSearchLensbyCode.Text, "'", "''") & "'")
+        If txtSearchLensbyCode.Text.Length = 0 Then Search_Lens("") Else Search_Lens(" where a.lens_code  = '" & Replace(txtSearchLensbyCode.Text, "'", "''") & "'")
     End Sub
     Private Sub txtSearchLensByName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearchLensByName.TextChanged
         ' Exact match on the whole name, not a prefix search.
-        Search_Lens(" where a.lens_name  = '" & Replace(txtSearchLensByName.Text, "'", "''") & "'")
+        If txtSearchLensByName.Text.Length = 0 Then Search_Lens("") Else Search_Lens(" where a.lens_name  = '" & Replace(txtSearchLensByName.Text, "'", "''") & "'")
     End Sub
     Sub Search_Lens(ByVal Condition As String)
         MCP_CE.Fill_ListView(STRSQL.m_lens(Condition), "Record ID", lvSearchLens, Connnayan_hospital)

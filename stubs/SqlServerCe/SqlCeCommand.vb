@@ -4,6 +4,7 @@
 Imports Mono.Data.Sqlite
 
 Public Class SqlCeCommand
+    Implements IDisposable
 
     Public Property CommandText As String
     Public Property Connection As SqlCeConnection
@@ -34,7 +35,7 @@ Public Class SqlCeCommand
         End Using
     End Function
 
-    Public Sub Dispose()
+    Public Sub Dispose() Implements IDisposable.Dispose
     End Sub
 
     Friend Function ToSqlite() As SqliteCommand
