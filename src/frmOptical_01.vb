@@ -6,6 +6,10 @@ Public Class frmOptical_01
     ''' closed again after each write.
     ''' </summary>
     Dim Connnayan_hospital As New SqlCeConnection(MCP.cn())
+    ''' <summary>
+    ''' The enquiry date (style 106 text) of the registration picked in lvPatientList.
+    ''' </summary>
+    Dim Patient_Enquiry_Date As String
 
     ''' <summary>
     ''' The lists load for dtpDate's starting value, which is the current date.
@@ -55,12 +59,11 @@ Public Class frmOptical_01
                     ' was left open.
                     If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
                     .ExecuteNonQuery()
-                    ' This moves only the patient row whose enquiry date is the same day as
-                    ' dtpDate. If the picker was changed to another day, no row matches and the
-                    ' status stays as it was, with no error.
+                    ' This moves the picked registration: the patient row with its MRD number and
+                    ' enquiry date, which is dtpDate's day unless it was found by a search.
                     Dim _con As New SqlCeCommand("Update t_patient SET  current_status = 'Step V - Optical' where mrd_no = @mrd_no and CONVERT(nvarchar(15), enquiry_date, 106) = @enquiry_date", Connnayan_hospital)
                     _con.Parameters.AddWithValue("@mrd_no", txtMRDNo.Text)
-                    _con.Parameters.AddWithValue("@enquiry_date", dtpDate.Value.ToString("dd MMM yyyy"))
+                    _con.Parameters.AddWithValue("@enquiry_date", Patient_Enquiry_Date)
                     _con.ExecuteNonQuery()
                     Connnayan_hospital.Close()
 
@@ -433,16 +436,19 @@ Public Class frmOptical_01
 
     ''' <summary>
     ''' The form is cleared before the chosen patient's MRD No and name are copied in. txtRecordID
-    ''' is filled again after the clear.
+    ''' is filled again after the clear. The row is taken first: clearing a search box refills the
+    ''' list.
     ''' </summary>
     Private Sub lvPatientList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvPatientList.SelectedIndexChanged
         If lvPatientList.SelectedItems.Count <> 0 Then
+            Dim lvItem As ListViewItem = lvPatientList.SelectedItems(0)
             Call MCP.ClearAll(Me)
 
-            With lvPatientList.SelectedItems(0)
+            With lvItem
                 ' In the patient list, column 6 holds the MRD number and column 7 holds the name.
                 txtMRDNo.Text = .SubItems(6).Text
                 txtPatientName.Text = .SubItems(7).Text
+                Patient_Enquiry_Date = .SubItems(4).Text
                 clsLV.Show_Patient_Details(dtpDate.Value.ToString("dd MMM yyyy"), .SubItems(6).Text, Me.ListView1, Connnayan_hospital)
             End With
             txtRecordID.Text = Format(MCP_CE.GetMaxIDPlus1("id", "t_optical", Connnayan_hospital, Nothing), "000")
