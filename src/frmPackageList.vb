@@ -242,7 +242,7 @@ Public Class frmPackageList
                 End With
                 MsgBox("Record updated successfully.")
                 MCP.ClearAll(Me)
-                Refresh_LV_Package_Price()
+                Refresh_LV()
             End If
         Catch ex As Exception
             MsgBox(ex.Message & ex.ToString)
@@ -255,16 +255,16 @@ Public Class frmPackageList
         If lbl_Mode_2.Text = "Edit / Delete" Then
             MCP_CE.ExcuteQuery("delete from m_package_price where id = " & Val(txtRecordID2.Text) & "", Connnayan_hospital)
             MCP.ClearAll(Me)
-            Refresh_LV_Package_Price()
+            Refresh_LV()
         End If
     End Sub
     Private Sub btnRef_Pack_Price_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRef_Pack_Price.Click
         MCP.ClearAll(Me)
-        Refresh_LV_Package_Price()
+        Refresh_LV()
     End Sub
     Private Sub btn_Can_Pak_Price_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_Can_Pak_Price.Click
         MCP.ClearAll(Me)
-        Refresh_LV_Package_Price()
+        Refresh_LV()
     End Sub
     Private Sub btn_Close_Pak_Price_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_Close_Pak_Price.Click
         Me.Close()
