@@ -32,8 +32,8 @@ Public Class frmPatientFollowup
                         .AddWithValue("@followup_by", cmbFollowupBy.Text)
                         .AddWithValue("@call_details", txtCallDetails.Text)
                         ' Value is always a date even when the picker's check box is unchecked, so
-                        ' a next follow-up date is stored either way.
-                        .AddWithValue("@next_followup_date", dtpNextFollowupDate.Value)
+                        ' an unchecked picker stores no next follow-up date.
+                        .AddWithValue("@next_followup_date", If(dtpNextFollowupDate.Checked, CObj(dtpNextFollowupDate.Value), DBNull.Value))
                         .AddWithValue("@status", cmbStatus.Text)
                         .AddWithValue("@remarks", txtRemarks.Text)
                     End With
@@ -77,7 +77,7 @@ Public Class frmPatientFollowup
                             .AddWithValue("@followup_date", dtpFollowupDate.Value)
                             .AddWithValue("@followup_by", cmbFollowupBy.Text)
                             .AddWithValue("@call_details", txtCallDetails.Text)
-                            .AddWithValue("@next_followup_date", dtpNextFollowupDate.Value)
+                            .AddWithValue("@next_followup_date", If(dtpNextFollowupDate.Checked, CObj(dtpNextFollowupDate.Value), DBNull.Value))
                             .AddWithValue("@status", cmbStatus.Text)
                             .AddWithValue("@remarks", txtRemarks.Text)
                         End With
@@ -142,8 +142,9 @@ Public Class frmPatientFollowup
 
     Private Sub lv_t_patient_followup_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lv_t_patient_followup.SelectedIndexChanged
         If lv_t_patient_followup.SelectedItems.Count <> 0 Then
-            ' Indexes follow the column order of the follow-up query. Columns 3 and 6 are not read
-            ' back, so both date pickers keep their current values and an update writes those.
+            ' Indexes follow the column order of the follow-up query. Column 3 is not read
+            ' back, so the follow-up date picker keeps its current value and an update writes that.
+            Dim nextDate As Date
             With lv_t_patient_followup.SelectedItems(0)
                 lbl_Mode.Text = "Edit / Delete"
                 txtRecordID.Text = .SubItems(0).Text
@@ -151,6 +152,12 @@ Public Class frmPatientFollowup
                 txtPatientName.Text = .SubItems(2).Text
                 cmbFollowupBy.Text = .SubItems(4).Text
                 txtCallDetails.Text = .SubItems(5).Text
+                If Date.TryParse(.SubItems(6).Text, nextDate) Then
+                    dtpNextFollowupDate.Value = nextDate
+                    dtpNextFollowupDate.Checked = True
+                Else
+                    dtpNextFollowupDate.Checked = False
+                End If
                 cmbStatus.Text = .SubItems(7).Text
                 txtRemarks.Text = .SubItems(8).Text
             End With

@@ -257,6 +257,7 @@ Public Class PatientFlowTests
         Ctl(f, "btn_Add").PerformClick() : Pump()
         Assert.That(f.err1.GetError(f.txtCallDetails), [Is].EqualTo("This field is required."))
         f.txtCallDetails.Text = "Asked to come for review"
+        f.dtpNextFollowupDate.Checked = True
         f.dtpNextFollowupDate.Value = Today.AddDays(7)
         Ctl(f, "btn_Add").PerformClick() : Pump()
         Assert.That(Messages, Has.Member("Record Save"))
