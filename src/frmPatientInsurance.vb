@@ -54,8 +54,7 @@ Public Class frmPatientInsurance
                 End With
 
                 ' The connection is a shared field and is opened only when closed. If
-                ' ExecuteNonQuery throws, Close is skipped, and the state check lets the next save
-                ' reuse the connection that is still open.
+                ' ExecuteNonQuery throws, the Catch block closes it.
                 If (Connnayan_hospital.State = ConnectionState.Closed) Then Connnayan_hospital.Open()
                 cmd.ExecuteNonQuery()
                 Connnayan_hospital.Close()
@@ -69,6 +68,7 @@ Public Class frmPatientInsurance
         Catch ex As Exception
             ' Shows the message and the full exception text. The form stays as it was, so the
             ' entry can be corrected and saved again.
+            Connnayan_hospital.Close()
             MsgBox(ex.Message & ex.ToString)
         End Try
     End Sub
@@ -118,9 +118,14 @@ Public Class frmPatientInsurance
 
             End If
         Catch ex As Exception
+            Connnayan_hospital.Close()
             MsgBox(ex.Message & ex.ToString)
 
         End Try
+    End Sub
+
+    Private Sub frmPatientInsurance_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+        Connnayan_hospital.Dispose()
     End Sub
 
     Private Sub btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delete.Click

@@ -3,6 +3,7 @@
 Imports Mono.Data.Sqlite
 
 Public Class SqlCeConnection
+    Implements IDisposable
 
     Friend ReadOnly Sqlite As SqliteConnection
 
@@ -23,6 +24,10 @@ Public Class SqlCeConnection
 
     Public Sub Close()
         Sqlite.Close()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Sqlite.Dispose()
     End Sub
 
 End Class
