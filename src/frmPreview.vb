@@ -99,14 +99,14 @@ Public Class frmPreview
 
             Record_ID = dtInstant.Rows(0).Item("Record ID")
             Dim PreviousBalanceinstant As Integer = clsInventory.Find_Previous_Due(Record_ID, lvParm, Connnayan_hospital)
-            Dim RemBal As Integer = clsInventory.Find_Remaining_Balance(lvParm.Items(1).SubItems(2).Text, Connnayan_hospital)
             Dim lblPrevBalance As String = "Previous Balance"
             Dim lblRemBal As String = "Remaining Balance"
-            ' A negative balance means money is owed, so the label switches to the due wording.
+            ' A negative previous balance means money is owed, so the label switches to the due
+            ' wording. The remaining label follows the shown invoice remainder, owed when above 0.
             If PreviousBalanceinstant < 0 Then
                 lblPrevBalance = "Previous Due"
             End If
-            If RemBal < 0 Then
+            If billAmount - Val(dtInstant.Rows(0).Item("Discount")) - CreditAmount > 0 Then
                 lblRemBal = "R. Balance (Due)"
             End If
 
