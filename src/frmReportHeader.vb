@@ -33,8 +33,8 @@ Public Class frmReportHeader
         End If
     End Sub
     Public Sub Insert_Record()
+        Dim cmd As New SqlCeCommand
         Try
-            Dim cmd As New SqlCeCommand
             cmd.CommandText = "Insert into [t_report_header] ([hospital_name], [header_line_1], [header_line_2], [header_line_3], [header_line_4], [header_line_5]) Values (@hospital_name, @header_line_1, @header_line_2, @header_line_3, @header_line_4, @header_line_5)"
             cmd.Connection = Connnayan_hospital_v5
             With cmd.Parameters
@@ -56,11 +56,14 @@ Public Class frmReportHeader
             Exit Sub
         Catch myerror As Exception
             MsgBox(myerror.Message & myerror.ToString)
+        Finally
+            cmd.Dispose()
+            Connnayan_hospital_v5.Close()
         End Try
     End Sub
     Public Sub Update_Record()
+        Dim cmd As New SqlCeCommand
         Try
-            Dim cmd As New SqlCeCommand
             cmd.CommandText = "UPDATE [t_report_header] " & _
             " SET  [hospital_name]= @hospital_name, [header_line_1]= @header_line_1, [header_line_2]= @header_line_2, [header_line_3]= @header_line_3, [header_line_4]= @header_line_4, [header_line_5]= @header_line_5" & _
             " where  id = @id"
@@ -83,6 +86,9 @@ Public Class frmReportHeader
             Return
         Catch myerror As Exception
             MsgBox(myerror.Message & myerror.ToString)
+        Finally
+            cmd.Dispose()
+            Connnayan_hospital_v5.Close()
         End Try
     End Sub
 
