@@ -11,7 +11,7 @@ Public Class frmSeeReport
         ' The date is formatted as day, three-letter month and four-digit year so it compares
         ' equal, as text, with CONVERT(..., 106) on the date columns. Every query on this form
         ' relies on the two formats matching.
-        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy"), "", lv_t_patient, Connnayan_hospital)
+        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), "", lv_t_patient, Connnayan_hospital)
         ' Setting dtpDate raises dtpDate_ValueChanged. Once a patient is picked, that handler
         ' reloads the invoice list and the date in lvParm row 2 for the new day.
         dtpDate.Value = dtpSearchDate.Value
@@ -41,7 +41,7 @@ Public Class frmSeeReport
                 Fill_lvParm(1, "MRD No", .SubItems(6).Text)
                 Fill_lvParm(2, "Date", dtpDate.Value.ToString("dd MMM yyyy"))
                 Fill_lvParm(3, "Patient Name", .SubItems(7).Text)
-                Fill_lvParm(4, "Invoice No", cmbInvoiceNo.Text)
+                Fill_lvParm(4, "Invoice No", "")
 
                 ' MRD no and date are read back from lvParm rows 1 and 2, which were written just
                 ' above.
@@ -151,6 +151,7 @@ Public Class frmSeeReport
                 dt1 = MCP_CE.GetDataTable(STRSQL.t_balance(" where a.mrd_no = '" + lvParm.Items.Item(1).SubItems(2).Text.Replace("'", "''") + "' and a.invoice_no = '" + lvParm.Items.Item(4).SubItems(2).Text.Replace("'", "''") + "' and CONVERT(nvarchar(15), a.payment_date, 106) = '" + lvParm.Items.Item(2).SubItems(2).Text.Replace("'", "''") + "' order by a.id desc "), Connnayan_hospital)
                 ' Val reads the leading number of the value and gives 0 if it has none. Storing
                 ' the result in an Integer rounds half to even, so 12.5 becomes 12.
+                If dt1.Rows.Count = 0 Then Exit Sub
                 Dim Bill_Amount As Integer = Val(dt1.Rows(0)("Bill Amount"))
                 Dim Payment As Integer = Val(dt1.Rows(0)("Credit Amount"))
                 Record_ID = dt1.Rows(0)("Record ID")
@@ -198,6 +199,7 @@ Public Class frmSeeReport
                 Dim parameters5(11) As ReportParameter
                 Dim dt1 As New DataTable
                 dt1 = MCP_CE.GetDataTable(STRSQL.t_balance(" where a.mrd_no = '" + lvParm.Items.Item(1).SubItems(2).Text.Replace("'", "''") + "' and a.invoice_no = '" + lvParm.Items.Item(4).SubItems(2).Text.Replace("'", "''") + "' and CONVERT(nvarchar(15), a.payment_date, 106) = '" + lvParm.Items.Item(2).SubItems(2).Text.Replace("'", "''") + "' order by a.id desc "), Connnayan_hospital)
+                If dt1.Rows.Count = 0 Then Exit Sub
                 Dim Bill_Amount As Integer = Val(dt1.Rows(0)("Bill Amount"))
                 Dim Payment As Integer = Val(dt1.Rows(0)("Credit Amount"))
                 Record_ID = dt1.Rows(0)("Record ID")
