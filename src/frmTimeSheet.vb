@@ -13,7 +13,7 @@ Public Class frmTimeSheet
     End Sub
 
     Private Sub cmbEmpGroup_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbEmpGroup.SelectedIndexChanged
-        MCP_CE.Fill_Combo(cmbEmpName, "emp_id", "emp_name", "t_employee_list", " where emp_group = '" + cmbEmpGroup.Text + "'", Connnayan_hospital)
+        MCP_CE.Fill_Combo(cmbEmpName, "emp_id", "emp_name", "t_employee_list", " where emp_group = '" + cmbEmpGroup.Text.Replace("'", "''") + "'", Connnayan_hospital)
     End Sub
 
     Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
@@ -45,8 +45,11 @@ Public Class frmTimeSheet
                 If Connnayan_hospital.State = ConnectionState.Closed Then
                     Connnayan_hospital.Open()
                 End If
-                sqlcmd.ExecuteNonQuery()
-                Connnayan_hospital.Close()
+                Try
+                    sqlcmd.ExecuteNonQuery()
+                Finally
+                    Connnayan_hospital.Close()
+                End Try
                 MsgBox("Record Save")
 
                 MCP.ClearAll(Me)
@@ -240,8 +243,8 @@ Public Class frmTimeSheet
 
     Private Sub cmbS_Group_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbS_Group.SelectedIndexChanged
         Try
-            MCP_CE.Fill_Combo(cmbS_Name, "emp_id", "emp_name", "t_employee_list", " where emp_group = '" + cmbS_Group.Text + "'", Connnayan_hospital)
-            Refresh_Task(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpS_EntryDate.Value.ToString("dd MMM yyyy") + "' and a.emp_group = '" + cmbS_Group.Text + "'")
+            MCP_CE.Fill_Combo(cmbS_Name, "emp_id", "emp_name", "t_employee_list", " where emp_group = '" + cmbS_Group.Text.Replace("'", "''") + "'", Connnayan_hospital)
+            Refresh_Task(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpS_EntryDate.Value.ToString("dd MMM yyyy") + "' and a.emp_group = '" + cmbS_Group.Text.Replace("'", "''") + "'")
         Catch ex As Exception
 
         End Try
