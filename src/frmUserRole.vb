@@ -104,7 +104,7 @@ Public Class frmUserRole
             .Columns(8).Width = 100
         End With
 
-        ' Module choices are matched by position in cmbModule_SelectedIndexChanged (cases 1 to 6),
+        ' Module choices are matched by position in cmbModule_SelectedIndexChanged (cases 1 to 5 and 7),
         ' not by text. Inserting or reordering entries here changes which submodule list appears.
         Dim ArryStr As String() = {"", "Master", "Reception", "Administration", "Accounts", "Inventory", "Report", "Website", "Utility Software", "Help & Support"}
 
@@ -304,7 +304,7 @@ Public Class frmUserRole
         Dim ArryStr As String() = {"", "Master", "Reception", "Administration", "Accounts", "Inventory", "Report", "Website", "Utility Software", "Help & Support"}
         Dim ArryStr2 As String() = {""}
 
-        ' Index 0 and any index above 6 leave only the blank submodule entry.
+        ' Index 0, index 6 and any index above 7 leave only the blank submodule entry.
         Select Case cmbModule.SelectedIndex
             Case 1
                 ArryStr2 = {"", "Drop Down Lists", "Add Email List", "Add Employee List"}
@@ -316,7 +316,7 @@ Public Class frmUserRole
                 ArryStr2 = {"", "Account Head", "Insurance", "Daily Expense Report"}
             Case 5
                 ArryStr2 = {"", "Pharmacy", "Optical", "Miscellaneous"}
-            Case 6
+            Case 7
                 ArryStr2 = {"", "Website Contents", "Blog"}
         End Select
 
