@@ -33,6 +33,7 @@ Public Class frmcgExpenses
         SFy = Val(dtpExpenseDate.Value.ToString("yy")) + 1
         cmbFy.Items.Add(FFy - 1 & "-" & SFy - 1)
         cmbFy.Items.Add(FFy & "-" & SFy)
+        cmbFyMonth.Items.Clear()
         cmbFyMonth.Items.Add("")
         cmbFyMonth.Items.Add(dtpExpenseDate.Value.ToString("MMM") & "-" & FFy)
     End Sub
@@ -71,6 +72,7 @@ Public Class frmcgExpenses
                 Refresh_LV()
             End If
         Catch ex As Exception
+            Connnayan_hospital.Close()
             MsgBox(ex.Message + ex.ToString)
         End Try
     End Sub
@@ -160,15 +162,15 @@ Public Class frmcgExpenses
             With Me.lv_t_fy_expenses.SelectedItems(0)
                 Me.lbl_Mode.Text = "Edit / Delete"
                 Me.txtRecordID.Text = .SubItems(0).Text
+                ' Setting the date raises ValueChanged, which recomputes fy and fy_month from this
+                ' date. It is set first so the values copied from columns 1 and 2 below are kept.
+                Me.dtpExpenseDate.Value = Convert.ToDateTime(.SubItems(7).Text)
                 Me.cmbFy.Text = .SubItems(1).Text
                 Me.cmbFyMonth.Text = .SubItems(2).Text
                 Me.cmbGroup.Text = .SubItems(3).Text
                 Me.txtHeadName.Text = .SubItems(4).Text
                 Me.cmbSubGroup.Text = .SubItems(5).Text
                 Me.txtSubHeadName.Text = .SubItems(6).Text
-                ' Setting the date raises ValueChanged, which recomputes fy and fy_month from this
-                ' date. That replaces the values copied from columns 1 and 2 above.
-                Me.dtpExpenseDate.Value = Convert.ToDateTime(.SubItems(7).Text)
                 Me.txtExpenseDetails.Text = .SubItems(8).Text
                 Me.txtAmount.Text = .SubItems(9).Text
                 Me.txtUserId.Text = .SubItems(11).Text
