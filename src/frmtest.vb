@@ -87,8 +87,8 @@ Public Class frmtest
     ''' Each click inserts all thirteen names again; nothing checks for rows already present.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim squmcd As New SqlCeCommand
         Try
-            Dim squmcd As New SqlCeCommand
             squmcd.Connection = Mod_DB.cn
             ' The command needs an open connection; it is closed after the last insert.
             Mod_DB.cn.Open()
@@ -155,6 +155,8 @@ Public Class frmtest
             MsgBox("DOnw")
 
         Catch ex As Exception
+            squmcd.Dispose()
+            Mod_DB.cn.Close()
             MsgBox(ex.Message)
         End Try
 
