@@ -11,7 +11,8 @@ Public Class frmHindiTutor
             sFont = New Font("Verdana", 12, FontStyle.Bold Or FontStyle.Italic)
             TextBox1.Font = sFont
         ElseIf strFont = "Verdana" Then
-            clsFont.Hindi_Font(Me.txtB, 16)
+            txtFontName.Text = "Kruti Dev 010"
+            clsFont.Hindi_Font(Me.TextBox1, 16)
         End If
 
     End Sub
