@@ -113,6 +113,7 @@ Public Class frmPackageList
     End Sub
 
     Private Sub btn_Edit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_Edit.Click
+        If lbl_Mode.Text <> "Edit / Delete" Then Exit Sub
         Try
             Dim sSQL As New SqlCeCommand
             With sSQL
