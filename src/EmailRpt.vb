@@ -15,7 +15,7 @@ Public Class EmailRpt
         Dim ds As New DataSet
         Dim dt_Report As New DataTable
         Dim sql As String
-        sql = " where CONVERT(nvarchar(15), enquiry_date, 106) = '" & DateTimePicker1.Value.ToString("dd MMM yyyy") & "'"
+        sql = " where CONVERT(nvarchar(15), enquiry_date, 106) = '" & DateTimePicker1.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'"
         dt_Report = MCP_CE.GetDataTable(STRSQL.t_patient(sql), Connnayan_hospital)
         dt_Report.TableName = "Patient Entry"
         ds.Tables.Add(dt_Report)
@@ -26,7 +26,7 @@ Public Class EmailRpt
         pg = (From a In dt_Report Where a.Field(Of String)("For") = "Paying").ToList.Count
         tp = (From a In dt_Report Where a.Field(Of String)("For") = "TPA").ToList.Count
         sw = (From a In dt_Report Where a.Field(Of String)("For") = "Swasthya Sathi").ToList.Count
-        sb.AppendLine("<p style=""text-align: center;""><span style=""color: #808080;""><strong>OPD Details of " & DateTimePicker1.Value.ToString("dd MMM yyyy") & " :-</strong></span></p><hr/>")
+        sb.AppendLine("<p style=""text-align: center;""><span style=""color: #808080;""><strong>OPD Details of " & DateTimePicker1.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & " :-</strong></span></p><hr/>")
         sb.AppendLine("<p><strong>Total Patient Registration :</strong> " & PE & " , <strong>RBSY</strong> (" & rb & "), <strong>Paying</strong> (" & pg & "), <strong>TPA</strong> (" & tp & "), <strong>Swasthya Sathi</strong> (" & sw & ")</p>")
         rbsy = (From a In dt_Report Where a.Field(Of String)("Insurance") = "Yes").ToList.Count
         Paying = (From a In dt_Report Where a.Field(Of String)("Insurance") = "No").ToList.Count
@@ -161,7 +161,7 @@ Public Class EmailRpt
 
         ' Billing is filtered on bill_date, so its totals can cover patients who registered on
         ' other days.
-        sql = " where CONVERT(nvarchar(15), a.bill_date, 106) = '" & DateTimePicker1.Value.ToString("dd MMM yyyy") & "'"
+        sql = " where CONVERT(nvarchar(15), a.bill_date, 106) = '" & DateTimePicker1.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'"
         ' Reassigning dt_Report leaves the patient table in ds, because ds keeps its own
         ' reference.
         dt_Report = MCP_CE.GetDataTable(STRSQL.t_billing(sql), Connnayan_hospital)
@@ -178,7 +178,7 @@ Public Class EmailRpt
         db = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Balance"))
         sb.AppendLine("<p><strong>Total Billing  :- Rs. " & ob & "</strong>, <strong>Amount Received  :- Rs. " & ar & "</strong>, <strong>Due  :- Rs. " & db & "</strong></p>")
 
-        sql = " where CONVERT(nvarchar(15), a.bill_date, 106) = '" & DateTimePicker1.Value.ToString("dd MMM yyyy") & "'"
+        sql = " where CONVERT(nvarchar(15), a.bill_date, 106) = '" & DateTimePicker1.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'"
         dt_Report = MCP_CE.GetDataTable(STRSQL.t_billing_items(sql), Connnayan_hospital)
         dt_Report.TableName = "Sales_Items"
         ds.Tables.Add(dt_Report)
@@ -207,7 +207,7 @@ Public Class EmailRpt
             Case Else
                 LstAttachments.Items.Add(Inv_report)
         End Select
-        sendmail(lvEmail_List, "Report for " & DateTimePicker1.Value.ToString("dd MMM yyyy"), sb.ToString, LstAttachments)
+        sendmail(lvEmail_List, "Report for " & DateTimePicker1.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), sb.ToString, LstAttachments)
     End Sub
 
     ''' <summary>

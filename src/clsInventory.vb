@@ -165,9 +165,9 @@ Public Class clsInventory
         ' with the supplier id as Key.
         Select Case cmbPurchasedFrom.SelectedIndex
             Case -1, 0
-                Querry = STRSQL.t_framestock_entry(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchasedDate.Value.ToString("dd MMM yyyy") & "' order by  a.supplier_id,a.serial")
+                Querry = STRSQL.t_framestock_entry(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchasedDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "' order by  a.supplier_id,a.serial")
             Case Else
-                Querry = STRSQL.t_framestock_entry(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchasedDate.Value.ToString("dd MMM yyyy") & "' and a.supplier_id = '" & Replace(CType(cmbPurchasedFrom.SelectedItem, KeyValuePair(Of String, String)).Key, "'", "''") & "'")
+                Querry = STRSQL.t_framestock_entry(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchasedDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "' and a.supplier_id = '" & Replace(CType(cmbPurchasedFrom.SelectedItem, KeyValuePair(Of String, String)).Key, "'", "''") & "'")
         End Select
 
         dtTable = MCP_CE.GetDataTable(Querry, Connnayan_hospital)
@@ -179,9 +179,9 @@ Public Class clsInventory
 
         Select Case cmbPurchasedFrom.SelectedIndex
             Case -1, 0
-                Querry = STRSQL.t_lensstock_entry(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchasedDate.Value.ToString("dd MMM yyyy") & "' order by a.supplier_id,a.serial")
+                Querry = STRSQL.t_lensstock_entry(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchasedDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "' order by a.supplier_id,a.serial")
             Case Else
-                Querry = STRSQL.t_lensstock_entry(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchasedDate.Value.ToString("dd MMM yyyy") & "' and a.supplier_id = '" & Replace(CType(cmbPurchasedFrom.SelectedItem, KeyValuePair(Of String, String)).Key, "'", "''") & "'")
+                Querry = STRSQL.t_lensstock_entry(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchasedDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "' and a.supplier_id = '" & Replace(CType(cmbPurchasedFrom.SelectedItem, KeyValuePair(Of String, String)).Key, "'", "''") & "'")
         End Select
 
         dtTable = MCP_CE.GetDataTable(Querry, Connnayan_hospital)
@@ -191,9 +191,9 @@ Public Class clsInventory
 
         Select Case cmbPurchasedFrom.SelectedIndex
             Case -1, 0
-                Querry = STRSQL.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchasedDate.Value.ToString("dd MMM yyyy") & "' order by a.supplier_id,a.serial")
+                Querry = STRSQL.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchasedDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "' order by a.supplier_id,a.serial")
             Case Else
-                Querry = STRSQL.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchasedDate.Value.ToString("dd MMM yyyy") & "' and a.supplier_id = '" & Replace(CType(cmbPurchasedFrom.SelectedItem, KeyValuePair(Of String, String)).Key, "'", "''") & "'")
+                Querry = STRSQL.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchasedDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "' and a.supplier_id = '" & Replace(CType(cmbPurchasedFrom.SelectedItem, KeyValuePair(Of String, String)).Key, "'", "''") & "'")
         End Select
 
         dtTable = MCP_CE.GetDataTable(Querry, Connnayan_hospital)

@@ -111,7 +111,7 @@ Public Class frmBalanceSheet
         frmPreview.lvParm.Items.Clear()
         clsCRPT.Fill_Param(0, "Report Name", "Due Collection")
         clsCRPT.Fill_Param(1, "MRD No", txtMrdNo.Text)
-        clsCRPT.Fill_Param(2, "Date", dtpPaymentDate.Value.ToString("dd MMM yyyy"))
+        clsCRPT.Fill_Param(2, "Date", dtpPaymentDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
         clsCRPT.Fill_Param(3, "Patient Name", txtPatientName.Text)
         clsCRPT.Fill_Param(4, "Invoice No", txtInvoiceNo.Text)
         frmPreview.Show()

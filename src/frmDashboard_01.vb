@@ -69,7 +69,7 @@ Public Class frmDashboard_01
         Dim status As Boolean
         status = True
         If lblTo.Visible = False Then
-            Return " where CONVERT(nvarchar(15), " + Date_Field + ", 106)  = '" + dtpForDate.Value.ToString("dd MMM yyyy") + "'"
+            Return " where CONVERT(nvarchar(15), " + Date_Field + ", 106)  = '" + dtpForDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "'"
         ElseIf lblTo.Visible = status Then
             Return " where CONVERT(nvarchar(10), " + Date_Field + ", 126) between '" + dtpForDate.Value.ToString("yyyy-MM-dd") + "' and '" + dtpToDate.Value.ToString("yyyy-MM-dd") + "'"
         Else

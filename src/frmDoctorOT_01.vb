@@ -19,9 +19,9 @@ Public Class frmDoctorOT_01
         txtRecordID.Text = Format(GetMaxIDPlus1("id", "t_dchamber", Me.Connnayan_hospital, Nothing), "000")
         ' SQL style 106 and the .NET "dd MMM yyyy" string must produce identical text (day,
         ' abbreviated month, four-digit year) for this equality to match. The .NET side uses the
-        ' current culture's month names.
+        ' invariant culture's month names, as style 106 does.
         Fill_ListView(
-            STRSQL.t_dchamber(" where CONVERT(nvarchar(15), a.exm_date, 106)  = '" & dtpDate.Value.ToString("dd MMM yyyy") & "'"
+            STRSQL.t_dchamber(" where CONVERT(nvarchar(15), a.exm_date, 106)  = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'"
                               ), "Record ID", Me.lv_t_dchamber, Me.Connnayan_hospital)
         ' Columns(0) to Columns(17) are indexed directly, so the query must return at least 18
         ' columns or this throws ArgumentOutOfRangeException.
@@ -48,7 +48,7 @@ Public Class frmDoctorOT_01
         End With
 
         clsLV.Patient_Records(
-            dtpDate.Value.ToString("dd MMM yyyy"),
+            dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture),
             " and current_status in ('Step II - Optometrist')",
             Me.lvPatientList, Me.Connnayan_hospital
             )
@@ -478,7 +478,7 @@ Public Class frmDoctorOT_01
                 ' number and the enquiry day in the same text form as the date filters.
                 cmd = New SqlCeCommand("Update t_patient SET  current_status = 'Step III - Doctor' where mrd_no = @mrd_no and CONVERT(nvarchar(15), enquiry_date, 106) = @enquiry_date", Me.Connnayan_hospital)
                 cmd.Parameters.AddWithValue("@mrd_no", txtMRDNo.Text)
-                cmd.Parameters.AddWithValue("@enquiry_date", dtpDate.Value.ToString("dd MMM yyyy"))
+                cmd.Parameters.AddWithValue("@enquiry_date", dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
                 cmd.ExecuteNonQuery()
 
                 Me.Connnayan_hospital.Close()
@@ -510,7 +510,7 @@ Public Class frmDoctorOT_01
         frmPreview.lvParm.Items.Clear() ' Clear List
         clsCRPT.Fill_Param(0, "Report Name", "Doctor Chember") ' Report Name
         clsCRPT.Fill_Param(1, "MRD No", txtMRDNo.Text)
-        clsCRPT.Fill_Param(2, "Date", dtpDate.Value.ToString("dd MMM yyyy")) ' Date
+        clsCRPT.Fill_Param(2, "Date", dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture)) ' Date
         clsCRPT.Fill_Param(3, "Patient Name", txtPatientName.Text)
         'Close Me
         frmPreview.Show()
@@ -622,9 +622,9 @@ Public Class frmDoctorOT_01
         cmbDoctorName.Text = lvlist.SubItems(21).Text
         ' The serial is taken from t_dchamber rows with the same exam date as dtpDate, so changing
         ' the date before picking a patient changes the serial.
-        txtSerial.Text = GetCountPlus1("t_dchamber", " where CONVERT(nvarchar(15), exm_date, 106)  = '" & dtpDate.Value.ToString("dd MMM yyyy") & "'", Me.Connnayan_hospital)
+        txtSerial.Text = GetCountPlus1("t_dchamber", " where CONVERT(nvarchar(15), exm_date, 106)  = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", Me.Connnayan_hospital)
 
-        clsLV.Show_Patient_Details(dtpDate.Value.ToString("dd MMM yyyy"), lvlist.SubItems(6).Text, ListView1, Me.Connnayan_hospital)
+        clsLV.Show_Patient_Details(dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), lvlist.SubItems(6).Text, ListView1, Me.Connnayan_hospital)
         txtInTime.Focus()
 
     End Sub

@@ -42,8 +42,8 @@ Public Class frmDoctorOT_02
         cmbDoctorName.Text = lvItems.SubItems(21).Text
         ' Style 106 renders the date as "dd mon yyyy". The match is therefore by day only, and the
         ' time part of ot_date is ignored.
-        txtSerial.Text = MCP_CE.GetCountPlus1("t_ot", " where CONVERT(nvarchar(15), ot_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy") & "'", Connnayan_hospital)
-        clsLV.Show_Patient_Details(dtpDate.Value.ToString("dd MMM yyyy"), lvItems.SubItems(6).Text, ListView1, Connnayan_hospital)
+        txtSerial.Text = MCP_CE.GetCountPlus1("t_ot", " where CONVERT(nvarchar(15), ot_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", Connnayan_hospital)
+        clsLV.Show_Patient_Details(dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), lvItems.SubItems(6).Text, ListView1, Connnayan_hospital)
         txtRecordID.Text = Format(MCP_CE.GetMaxIDPlus1("id", "t_ot", Connnayan_hospital, Nothing), "000")
         Dim DT As New DataTable
         ' The latest counselling row sets the package. The second query narrows to that
@@ -131,7 +131,7 @@ Public Class frmDoctorOT_02
                 ' patient stays in lvPatientList.
                 cmd = New SqlCeCommand("Update t_patient SET  current_status = 'Step VII - OT Discharge' where mrd_no = @mrd_no and CONVERT(nvarchar(15), enquiry_date, 106) = @enquiry_date", Connnayan_hospital)
                 cmd.Parameters.AddWithValue("@mrd_no", txtMRDNo.Text)
-                cmd.Parameters.AddWithValue("@enquiry_date", dtpDate.Value.ToString("dd MMM yyyy"))
+                cmd.Parameters.AddWithValue("@enquiry_date", dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
                 cmd.ExecuteNonQuery()
                 Connnayan_hospital.Close()
                 ' Yes goes to Fill_Param, which closes this form. No clears the fields and stays
@@ -153,7 +153,7 @@ Public Class frmDoctorOT_02
         My.Forms.frmPreview.lvParm.Items.Clear()
         clsCRPT.Fill_Param(0, "Report Name", "OT")
         clsCRPT.Fill_Param(1, "MRD No", txtMRDNo.Text)
-        clsCRPT.Fill_Param(2, "Date", dtpDate.Value.ToString("dd MMM yyyy"))
+        clsCRPT.Fill_Param(2, "Date", dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
         clsCRPT.Fill_Param(3, "Patient Name", txtPatientName.Text)
         My.Forms.frmPreview.Show()
         Me.Close()
@@ -233,7 +233,7 @@ Public Class frmDoctorOT_02
         ' When the value is numeric, "000" pads it to three digits, so 7 shows as "007" and 1234
         ' stays "1234".
         txtRecordID.Text = Format(MCP_CE.GetMaxIDPlus1("id", "t_ot", Connnayan_hospital, Nothing), "000")
-        MCP_CE.Fill_ListView(STRSQL.t_ot(" where CONVERT(nvarchar(15), a.ot_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy") & "'"), "Record ID", lvOT, Connnayan_hospital)
+        MCP_CE.Fill_ListView(STRSQL.t_ot(" where CONVERT(nvarchar(15), a.ot_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'"), "Record ID", lvOT, Connnayan_hospital)
         With lvOT
             ' Indexes 0 to 11 require STRSQL.t_ot to return at least twelve columns, or this
             ' throws.
@@ -251,7 +251,7 @@ Public Class frmDoctorOT_02
             .Columns(11).Width = 100
             ' This sits inside the With block but works on lvPatientList. It lists the day's
             ' patients whose status is not yet the discharge step.
-            clsLV.Patient_Records(dtpDate.Value.ToString("dd MMM yyyy"), " and current_status <>  'Step VII - OT Discharge'", lvPatientList, Connnayan_hospital)
+            clsLV.Patient_Records(dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), " and current_status <>  'Step VII - OT Discharge'", lvPatientList, Connnayan_hospital)
         End With
     End Sub
     Private Sub lvOT_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvOT.SelectedIndexChanged

@@ -121,10 +121,9 @@ Public Class frmDrugPurchase
         txtRecordID.Text = GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital)
         txtIndent_No.Text = "I" & Format(GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital), "000")
         ' The register is filtered by comparing dates as text. Style 106 gives two-digit day,
-        ' abbreviated month, four-digit year, matching "dd MMM yyyy". The .NET side uses the
-        ' current culture's month names, so both sides must abbreviate months the same way for
-        ' rows to match.
-        clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtp_Indent_Date.Value.ToString("dd MMM yyyy") & "'", lvPurchaseRegister, Connnayan_hospital)
+        ' abbreviated month, four-digit year, matching "dd MMM yyyy" in the invariant culture,
+        ' whose month abbreviations are those of style 106.
+        clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtp_Indent_Date.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", lvPurchaseRegister, Connnayan_hospital)
     End Sub
 
     Private Sub cmbPriceCat_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPriceCat.SelectedIndexChanged
@@ -661,7 +660,7 @@ Public Class frmDrugPurchase
             lvPurchasedItems.Items.Clear()
             ' Read after the insert, so the next ID reflects the row just added.
             txtRecordID.Text = GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital)
-            clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106)  = '" & dtp_Indent_Date.Value.ToString("dd MMM yyyy") & "'", lvPurchaseRegister, Connnayan_hospital)
+            clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106)  = '" & dtp_Indent_Date.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", lvPurchaseRegister, Connnayan_hospital)
             txtIndent_No.Text = "I" & Format(GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital), "000")
         End If
     End Sub
@@ -677,7 +676,7 @@ Public Class frmDrugPurchase
                 .AddWithValue("@supplier_name", CType(cmbSupplier.SelectedItem, KeyValuePair(Of String, String)).Value)
                 ' Serial counts the earlier purchases on the same date from the same supplier. It
                 ' is computed before this insert, so the first one of the day gets 1.
-                .AddWithValue("@serial", GetCountPlus1("t_purchase_register", " where CONVERT(nvarchar(15), purchase_date, 106) = '" & dtp_Indent_Date.Value.ToString("dd MMM yyyy") & "' And supplier_id = '" & SqlText(CType(cmbSupplier.SelectedItem, KeyValuePair(Of String, String)).Key) & "'", Connnayan_hospital))
+                .AddWithValue("@serial", GetCountPlus1("t_purchase_register", " where CONVERT(nvarchar(15), purchase_date, 106) = '" & dtp_Indent_Date.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "' And supplier_id = '" & SqlText(CType(cmbSupplier.SelectedItem, KeyValuePair(Of String, String)).Key) & "'", Connnayan_hospital))
                 .AddWithValue("@indent_no", txtIndent_No.Text)
                 .AddWithValue("@item_type", "Drugs")
                 .AddWithValue("@item_purchased", lvPurchasedItems.Items.Count)
@@ -852,7 +851,7 @@ Public Class frmDrugPurchase
         Fill_Combo(cmbUOM, "id", "unit_name", "m_medicine_unit", "", Connnayan_hospital)
         txtRecordID.Text = GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital)
         txtIndent_No.Text = "I" & Format(GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital), "000")
-        clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtp_Indent_Date.Value.ToString("dd MMM yyyy") & "'", lvPurchaseRegister, Connnayan_hospital)
+        clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtp_Indent_Date.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", lvPurchaseRegister, Connnayan_hospital)
     End Sub
 
     Private Sub btn_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Cancel.Click

@@ -38,7 +38,7 @@ Public Class frmEmployeeAttendence
                     ' The day is compared as text in the same dd MMM yyyy shape that CONVERT style
                     ' 106 produces. The time part of attendance_date therefore does not affect the
                     ' match.
-                    .AddWithValue("@serial", GetCountPlus1("t_attendance", " where CONVERT(nvarchar(15), attendance_date, 106) = '" & dpAe.Value.ToString("dd MMM yyyy") & "'", Connnayan_hospital))
+                    .AddWithValue("@serial", GetCountPlus1("t_attendance", " where CONVERT(nvarchar(15), attendance_date, 106) = '" & dpAe.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", Connnayan_hospital))
                     .AddWithValue("@emp_group", cmbEmployeeGroup.Text)
                     ' Items in comEname are KeyValuePair(Of String, String) pairs, with emp_id as
                     ' the key and emp_name as the value.
@@ -74,7 +74,7 @@ Public Class frmEmployeeAttendence
         ' The number is padded to three digits, so 7 is shown as 007.
         txtRecordNo.Text = Format(GetMaxIDPlus1("id", "t_attendance", Connnayan_hospital, Nothing), "000")
         ' Only entries for the day currently in dpAe are listed.
-        Fill_ListView(STRSQL.t_attendance(" where CONVERT(nvarchar(15), attendance_date, 106) = '" & dpAe.Value.ToString("dd MMM yyyy") & "'"), "Record ID", lstv_AttEmp, Connnayan_hospital)
+        Fill_ListView(STRSQL.t_attendance(" where CONVERT(nvarchar(15), attendance_date, 106) = '" & dpAe.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'"), "Record ID", lstv_AttEmp, Connnayan_hospital)
 
         With lstv_AttEmp
             .Columns(0).Width = 60

@@ -76,7 +76,7 @@ Public Class frmExpensesDetails
     Sub Refresh_LV()
         lbl_Mode.Text = "Add"
         txtRecordID.Text = Format(GetMaxIDPlus1("id", "t_expenses_details", Connnayan_hospital, Nothing), "000")
-        Fill_ListView(STRSQL.t_expenses_details(" where CONVERT(nvarchar(15), a.exp_date, 106) = '" & dtpExpenseDate.Value.ToString("dd MMM yyyy") & "'"), "Record ID", lv_t_expenses_details, Connnayan_hospital)
+        Fill_ListView(STRSQL.t_expenses_details(" where CONVERT(nvarchar(15), a.exp_date, 106) = '" & dtpExpenseDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'"), "Record ID", lv_t_expenses_details, Connnayan_hospital)
         With lv_t_expenses_details
             .Columns(0).Width = 60
             .Columns(1).Width = 50

@@ -88,7 +88,7 @@ Public Class frmFramePurchase
     ' "I007" and 1234 gives "I1234".
     txtIndentNo.Text = "I" & Format(MCP_CE.GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital, Nothing), "000")
     '' Register
-    clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchaseDate.Value.ToString("dd MMM yyyy") & "'", lvPurchaseRegister, Connnayan_hospital)
+    clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchaseDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", lvPurchaseRegister, Connnayan_hospital)
     MCP_CE.Fill_Combo_Single_Item(cmbStyle, "filter_value", "m_frame_filter", " where filter = 'Style'", Connnayan_hospital)
     MCP_CE.Fill_Combo_Single_Item(cmbFrameType, "filter_value", "m_frame_filter", " where filter = 'Type'", Connnayan_hospital)
     MCP_CE.Fill_Combo_Single_Item(cmbMaterial, "filter_value", "m_frame_filter", " where filter = 'Material'", Connnayan_hospital)
@@ -146,7 +146,7 @@ Public Class frmFramePurchase
       txtRecordID.Text = MCP_CE.GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital, Nothing)
       txtIndentNo.Text = "I" & Format(MCP_CE.GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital, Nothing), "000")
       '' Register
-      clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchaseDate.Value.ToString("dd MMM yyyy") & "'", lvPurchaseRegister, Connnayan_hospital)
+      clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpPurchaseDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", lvPurchaseRegister, Connnayan_hospital)
     End If
   End Sub
   Public Sub Insert_t_purchase_register()
@@ -162,7 +162,7 @@ Public Class frmFramePurchase
           ' The serial is one more than the register rows already stored for this date and
           ' supplier, counted before this insert. Two earlier purchases from the same supplier
           ' that day give serial 3.
-          .AddWithValue("@serial", MCP_CE.GetCountPlus1("t_purchase_register", " where CONVERT(nvarchar(15), purchase_date, 106) = '" & dtpPurchaseDate.Value.ToString("dd MMM yyyy") & "' And supplier_id = '" & DirectCast(cmbSupplierName.SelectedItem, KeyValuePair(Of String, String)).Key & "'", Connnayan_hospital))
+          .AddWithValue("@serial", MCP_CE.GetCountPlus1("t_purchase_register", " where CONVERT(nvarchar(15), purchase_date, 106) = '" & dtpPurchaseDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "' And supplier_id = '" & DirectCast(cmbSupplierName.SelectedItem, KeyValuePair(Of String, String)).Key & "'", Connnayan_hospital))
           .AddWithValue("@indent_no", txtIndentNo.Text)
           .AddWithValue("@item_type", "Frame")
           ' This is the number of list lines, not the number of pieces bought.

@@ -121,7 +121,7 @@ Public Class frmLensPurchase
 
         ' SQL style 106 yields day, abbreviated month and four-digit year, the same shape as "dd
         ' MMM yyyy". The month abbreviations on both sides must agree for rows to match.
-        clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpIndentDate.Value.ToString("dd MMM yyyy") & "'", lvPurchaseRegister, Connnayan_hospital)
+        clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpIndentDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", lvPurchaseRegister, Connnayan_hospital)
 
         Fill_Combo_Single_Item(cmbDiopter, "dioptor", "m_lens_diopter", "", Connnayan_hospital)
         clsLV.t_lens_dioptor_stock("", lvSearchLens, Connnayan_hospital)
@@ -268,7 +268,7 @@ Public Class frmLensPurchase
             txtRecordID.Text = GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital, Nothing)
             txtIndent_No.Text = "I" + Format(GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital, Nothing), "000")
 
-            clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpIndentDate.Value.ToString("dd MMM yyyy") & "'", lvPurchaseRegister, Connnayan_hospital)
+            clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" & dtpIndentDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", lvPurchaseRegister, Connnayan_hospital)
 
         End If
 
@@ -294,7 +294,7 @@ Public Class frmLensPurchase
                 ' Serial is the count of register rows already saved for this date and supplier,
                 ' plus one. It is computed before the insert, so the first purchase of the day
                 ' from a supplier gets 1.
-                .AddWithValue("@serial", GetCountPlus1("t_purchase_register", " where CONVERT(nvarchar(15), purchase_date, 106) = '" & dtpIndentDate.Value.ToString("dd MMM yyyy") & "' And supplier_id = '" & Replace(CType(cmbSupplier.SelectedItem, KeyValuePair(Of String, String)).Key, "'", "''") & "'", Connnayan_hospital))
+                .AddWithValue("@serial", GetCountPlus1("t_purchase_register", " where CONVERT(nvarchar(15), purchase_date, 106) = '" & dtpIndentDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "' And supplier_id = '" & Replace(CType(cmbSupplier.SelectedItem, KeyValuePair(Of String, String)).Key, "'", "''") & "'", Connnayan_hospital))
                 .AddWithValue("@indent_no", txtIndent_No.Text)
                 .AddWithValue("@item_type", "Lens")
                 ' Number of list rows, not the total units bought.

@@ -88,7 +88,7 @@ Public Class frmMeetingDetails
     Sub Refresh_LV()
         lbl_Mode.Text = "Add"
         txtRecordID.Text = Format(MCP_CE.GetMaxIDPlus1("id", "t_meeting_details", Connnayan_hospital, Nothing), "000")
-        MCP_CE.Fill_ListView(STRSQL.t_meeting_details(" where CONVERT(nvarchar(15), a.meeting_date, 106) = '" + dtpMeetingDate.Value.ToString("dd MMM yyyy") + "'"), "Record ID", lv_t_meeting_details, Connnayan_hospital)
+        MCP_CE.Fill_ListView(STRSQL.t_meeting_details(" where CONVERT(nvarchar(15), a.meeting_date, 106) = '" + dtpMeetingDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "'"), "Record ID", lv_t_meeting_details, Connnayan_hospital)
         With lv_t_meeting_details
             .Columns(0).Width = 60
             .Columns(1).Width = 90

@@ -24,7 +24,7 @@ Public Class frmMiscPurchase
 
         ' Both sides compare date text ("dd mon yyyy" from style 106), so the time part is
         ' ignored. This relies on the client's month abbreviations matching the server's.
-        clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" + dtpPurchaseDate.Value.ToString("dd MMM yyyy") + "'", lvPurchaseRegister, Connnayan_hospital)
+        clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" + dtpPurchaseDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "'", lvPurchaseRegister, Connnayan_hospital)
         ' Choosing the second entry fires cmbS_Category_SelectedIndexChanged, which loads
         ' lstGroupItems. With one entry or none, the item list stays empty until the user picks a
         ' category.
@@ -307,7 +307,7 @@ Public Class frmMiscPurchase
             txtRecordID.Text = MCP_CE.GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital, Nothing)
             txtIndentNo.Text = "I" + Format(MCP_CE.GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital, Nothing), "000")
 
-            clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" + dtpPurchaseDate.Value.ToString("dd MMM yyyy") + "'", lvPurchaseRegister, Connnayan_hospital)
+            clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" + dtpPurchaseDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "'", lvPurchaseRegister, Connnayan_hospital)
         End If
     End Sub
     Sub Insert_t_purchase_register()
@@ -321,7 +321,7 @@ Public Class frmMiscPurchase
                 .AddWithValue("@supplier_name", CType(cmbSupplierName.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Value)
                 ' The serial comes from MCP_CE.GetCountPlus1 over register rows with the same
                 ' purchase day and supplier id.
-                .AddWithValue("@serial", MCP_CE.GetCountPlus1("t_purchase_register", " where CONVERT(nvarchar(15), purchase_date, 106) = '" + dtpPurchaseDate.Value.ToString("dd MMM yyyy") + "' And supplier_id = '" + Replace(CType(cmbSupplierName.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Key, "'", "''") + "'", Connnayan_hospital))
+                .AddWithValue("@serial", MCP_CE.GetCountPlus1("t_purchase_register", " where CONVERT(nvarchar(15), purchase_date, 106) = '" + dtpPurchaseDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "' And supplier_id = '" + Replace(CType(cmbSupplierName.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Key, "'", "''") + "'", Connnayan_hospital))
                 .AddWithValue("@indent_no", txtIndentNo.Text)
                 .AddWithValue("@item_type", "Miscellaneous")
                 .AddWithValue("@item_purchased", lvPurchasedItems.Items.Count)
@@ -493,7 +493,7 @@ Public Class frmMiscPurchase
         txtRecordID.Text = MCP_CE.GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital, Nothing)
         txtIndentNo.Text = "I" + Format(MCP_CE.GetMaxIDPlus1("id", "t_purchase_register", Connnayan_hospital, Nothing), "000")
 
-        clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" + dtpPurchaseDate.Value.ToString("dd MMM yyyy") + "'", lvPurchaseRegister, Connnayan_hospital)
+        clsLV.t_purchase_register(" where CONVERT(nvarchar(15), a.purchase_date, 106) = '" + dtpPurchaseDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "'", lvPurchaseRegister, Connnayan_hospital)
 
         ' As on load, this reselects the second category to reload the item list.
         If cmbS_Category.Items.Count > 1 Then cmbS_Category.SelectedIndex = 1

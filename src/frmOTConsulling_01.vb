@@ -38,9 +38,9 @@ Public Class frmOTConsulling_01
         lbl_Mode.Text = "Add"
         txtMRDNo.Text = lvItems.SubItems(6).Text
         txtPatientName.Text = lvItems.SubItems(7).Text
-        txtSerial.Text = MCP_CE.GetCountPlus1("t_otcounselling", " where CONVERT(nvarchar(15), counselling_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy") & "'", Connnayan_hospital)
+        txtSerial.Text = MCP_CE.GetCountPlus1("t_otcounselling", " where CONVERT(nvarchar(15), counselling_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", Connnayan_hospital)
         txtInTime.Text = Now.ToString("h:mm tt")
-        clsLV.Show_Patient_Details(dtpDate.Value.ToString("dd MMM yyyy"), lvItems.SubItems(6).Text, ListView1, Connnayan_hospital)
+        clsLV.Show_Patient_Details(dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), lvItems.SubItems(6).Text, ListView1, Connnayan_hospital)
         txtRecordID.Text = Format(MCP_CE.GetMaxIDPlus1("id", "t_otcounselling", Connnayan_hospital, Nothing), "000")
         cmbCounsellorName.Focus()
     End Sub
@@ -59,7 +59,7 @@ Public Class frmOTConsulling_01
                 ' The visit of the picked day moves on to this step, as the optical screen lists it.
                 cmd = New SqlCeCommand("Update t_patient SET  current_status = 'Step IV - OT Counselling' where mrd_no = @mrd_no and CONVERT(nvarchar(15), enquiry_date, 106) = @enquiry_date", Connnayan_hospital)
                 cmd.Parameters.AddWithValue("@mrd_no", txtMRDNo.Text)
-                cmd.Parameters.AddWithValue("@enquiry_date", dtpDate.Value.ToString("dd MMM yyyy"))
+                cmd.Parameters.AddWithValue("@enquiry_date", dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
                 cmd.ExecuteNonQuery()
                 Connnayan_hospital.Close()
                 Select Case MsgBox("Record Saved. Do you want to print it ?", MsgBoxStyle.YesNo, "")
@@ -99,7 +99,7 @@ Public Class frmOTConsulling_01
         frmPreview.lvParm.Items.Clear()
         clsCRPT.Fill_Param(0, "Report Name", "OT Counselling")
         clsCRPT.Fill_Param(1, "MRD No", txtMRDNo.Text)
-        clsCRPT.Fill_Param(2, "Date", dtpDate.Value.ToString("dd MMM yyyy"))
+        clsCRPT.Fill_Param(2, "Date", dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
         clsCRPT.Fill_Param(3, "Patient Name", txtPatientName.Text)
         frmPreview.Show()
         Me.Close()
@@ -142,7 +142,7 @@ Public Class frmOTConsulling_01
     Sub Refresh_LV()
         lbl_Mode.Text = "Add"
         txtRecordID.Text = Format(MCP_CE.GetMaxIDPlus1("id", "t_otcounselling", Connnayan_hospital, Nothing), "000")
-        MCP_CE.Fill_ListView(STRSQL.t_otcounselling(" where CONVERT(nvarchar(15), a.counselling_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy") & "'"), "Record ID", lv_t_otcounselling, Connnayan_hospital)
+        MCP_CE.Fill_ListView(STRSQL.t_otcounselling(" where CONVERT(nvarchar(15), a.counselling_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'"), "Record ID", lv_t_otcounselling, Connnayan_hospital)
         With lv_t_otcounselling
             .Columns(0).Width = 60
             .Columns(1).Width = 100
@@ -157,7 +157,7 @@ Public Class frmOTConsulling_01
             .Columns(10).Width = 100
             .Columns(11).Width = 150
         End With
-        clsLV.Patient_Records(dtpDate.Value.ToString("dd MMM yyyy"), " and current_status = 'Step III - Doctor'", lvPatientList, Connnayan_hospital)
+        clsLV.Patient_Records(dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), " and current_status = 'Step III - Doctor'", lvPatientList, Connnayan_hospital)
     End Sub
 
     ''' <summary>

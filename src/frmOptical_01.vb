@@ -51,7 +51,7 @@ Public Class frmOptical_01
                         ' with SQL Server style 106, to dtpDate as "dd MMM yyyy" text, so both
                         ' sides must keep that same format. It is worked out before the insert
                         ' runs, so the new row is not in the count.
-                        .AddWithValue("@serial", MCP_CE.GetCountPlus1("t_optical", " where CONVERT(nvarchar(15), opt_date, 106)  = '" & dtpDate.Value.ToString("dd MMM yyyy") & "'", Connnayan_hospital))
+                        .AddWithValue("@serial", MCP_CE.GetCountPlus1("t_optical", " where CONVERT(nvarchar(15), opt_date, 106)  = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", Connnayan_hospital))
                     End With
                     ' The insert and the status update run as two separate statements with no
                     ' transaction. If the update fails, the optical row stays saved. An exception
@@ -92,7 +92,7 @@ Public Class frmOptical_01
         frmPreview.lvParm.Items.Clear()
         Call clsCRPT.Fill_Param(0, "Report Name", "Optical")
         Call clsCRPT.Fill_Param(1, "MRD No", txtMRDNo.Text)
-        Call clsCRPT.Fill_Param(2, "Date", dtpDate.Value.ToString("dd MMM yyyy"))
+        Call clsCRPT.Fill_Param(2, "Date", dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
         Call clsCRPT.Fill_Param(3, "Patient Name", txtPatientName.Text)
         frmPreview.Show()
         Me.Close()
@@ -169,7 +169,7 @@ Public Class frmOptical_01
 
         ' This lists the optical entries of dtpDate's day, using the same style-106 text match as
         ' the serial.
-        Call MCP_CE.Fill_ListView(STRSQL.t_optical(" where CONVERT(nvarchar(15), a.opt_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy") & "'"), "Record ID", Me.lvOptical, Connnayan_hospital)
+        Call MCP_CE.Fill_ListView(STRSQL.t_optical(" where CONVERT(nvarchar(15), a.opt_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'"), "Record ID", Me.lvOptical, Connnayan_hospital)
         With lvOptical
             ' This needs at least 21 columns from the query. With fewer, the Columns indexer
             ' throws.
@@ -194,7 +194,7 @@ Public Class frmOptical_01
             .Columns(18).Width = 100
             .Columns(19).Width = 100
             .Columns(20).Width = 100
-            Call clsLV.Patient_Records(dtpDate.Value.ToString("dd MMM yyyy"), " and current_status IN  ('Step I - Reception','Step II - Optometrist','Step III - Doctor','Step IV - OT Counselling')", Me.lvPatientList, Connnayan_hospital)
+            Call clsLV.Patient_Records(dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), " and current_status IN  ('Step I - Reception','Step II - Optometrist','Step III - Doctor','Step IV - OT Counselling')", Me.lvPatientList, Connnayan_hospital)
         End With
     End Sub
 
@@ -449,7 +449,7 @@ Public Class frmOptical_01
                 txtMRDNo.Text = .SubItems(6).Text
                 txtPatientName.Text = .SubItems(7).Text
                 Patient_Enquiry_Date = .SubItems(4).Text
-                clsLV.Show_Patient_Details(dtpDate.Value.ToString("dd MMM yyyy"), .SubItems(6).Text, Me.ListView1, Connnayan_hospital)
+                clsLV.Show_Patient_Details(dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), .SubItems(6).Text, Me.ListView1, Connnayan_hospital)
             End With
             txtRecordID.Text = Format(MCP_CE.GetMaxIDPlus1("id", "t_optical", Connnayan_hospital, Nothing), "000")
         End If

@@ -14,7 +14,7 @@ Partial Public Class frmOptomiest_03
         ' The date goes in as text such as "05 Mar 2024". The second argument is appended to the
         ' query as an extra condition, so it must start with " and". Only patients still at the
         ' reception step are listed.
-        clsLV.Patient_Records(dtpOptomDate.Value.ToString("dd MMM yyyy"), " and current_status = 'Step I - Reception'", lvPatientList, Connnayan_hospital)
+        clsLV.Patient_Records(dtpOptomDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), " and current_status = 'Step I - Reception'", lvPatientList, Connnayan_hospital)
 
         ' Only employees in the Optometrist group are offered. emp_id is the stored value and
         ' emp_name is the shown text.

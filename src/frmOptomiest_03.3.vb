@@ -127,15 +127,14 @@ Partial Public Class frmOptomiest_03
 
                 ' The match compares text, not dates. enquiry_date is converted with SQL style 106
                 ' (two-digit day, month abbreviation, four-digit year), and the parameter is built
-                ' with "dd MMM yyyy" to give the same shape. "MMM" follows the current culture, so
-                ' the two strings only agree when that culture gives the same month abbreviations
-                ' as the database. If nothing matches, zero rows change, no error is raised, and
-                ' the exam row inserted above stays.
+                ' with "dd MMM yyyy" in the invariant culture to give the same text. If nothing
+                ' matches, zero rows change, no error is raised, and the exam row inserted above
+                ' stays.
                 Cmd_SqlCe = New SqlCeCommand("Update t_patient SET  current_status = 'Step II - Optometrist' where mrd_no = @mrd_no and CONVERT(nvarchar(15), enquiry_date, 106) = @enquiry_date", Connnayan_hospital)
                 ' The same MRD text as the inserted row, so the status change targets the patient
                 ' just examined.
                 Cmd_SqlCe.Parameters.AddWithValue("@mrd_no", txtMrdNo.Text)
-                Cmd_SqlCe.Parameters.AddWithValue("@enquiry_date", dtpOptomDate.Value.ToString("dd MMM yyyy"))
+                Cmd_SqlCe.Parameters.AddWithValue("@enquiry_date", dtpOptomDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
                 Cmd_SqlCe.ExecuteNonQuery()
 
 
@@ -175,7 +174,7 @@ Partial Public Class frmOptomiest_03
         frmPreview.lvParm.Items.Clear()
         clsCRPT.Fill_Param(0, "Report Name", "Optomiest Report")
         clsCRPT.Fill_Param(1, "MRD No", txtMrdNo.Text)
-        clsCRPT.Fill_Param(2, "Date", dtpOptomDate.Value.ToString("dd MMM yyyy"))
+        clsCRPT.Fill_Param(2, "Date", dtpOptomDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
         clsCRPT.Fill_Param(3, "Patient Name", txtPatientName.Text)
         ' The preview is shown before this form closes. The report parameters are read from the
         ' text boxes above while they still hold the saved record.
@@ -366,10 +365,10 @@ Partial Public Class frmOptomiest_03
         ' The serial counts the records already on the chosen date, plus 1. With 3 records that
         ' day, the next serial is 4. Dates are matched as "dd MMM yyyy" text against style 106, as
         ' in the status update.
-        txtSerial.Text = CStr(MCP_CE.GetCountPlus1("t_optom_1", " where  CONVERT(nvarchar(15), optom_date, 106) = '" + dtpOptomDate.Value.ToString("dd MMM yyyy") + "'", Connnayan_hospital))
+        txtSerial.Text = CStr(MCP_CE.GetCountPlus1("t_optom_1", " where  CONVERT(nvarchar(15), optom_date, 106) = '" + dtpOptomDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "'", Connnayan_hospital))
         ' The list uses the same day filter as the serial count. Changing dtpOptomDate only
         ' changes what is shown after this method runs again.
-        MCP_CE.Fill_ListView(STRSQL.t_optom_1(" where  CONVERT(nvarchar(15), a.optom_date, 106)  = '" + dtpOptomDate.Value.ToString("dd MMM yyyy") + "'"), "Record ID", lv_t_optom_1, Connnayan_hospital)
+        MCP_CE.Fill_ListView(STRSQL.t_optom_1(" where  CONVERT(nvarchar(15), a.optom_date, 106)  = '" + dtpOptomDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "'"), "Record ID", lv_t_optom_1, Connnayan_hospital)
         With lv_t_optom_1
             ' Widths are set by position for 89 columns, 0 to 88. If the list query returns fewer
             ' columns, the first missing index throws ArgumentOutOfRangeException. Column 0 is the

@@ -51,7 +51,7 @@ Public Class frmPatientEntry
         Try
             If Validate_Entry() Then
                 ' The serial is the count of the day's visits plus one, taken at the moment of saving.
-                txtSerial.Text = MCP_CE.GetCountPlus1("t_patient", " where CONVERT(nvarchar(15), enquiry_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy") & "'", Connnayan_hospital)
+                txtSerial.Text = MCP_CE.GetCountPlus1("t_patient", " where CONVERT(nvarchar(15), enquiry_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", Connnayan_hospital)
                 txtInvoiceNo.Text = Invoice_No(CInt(txtSerial.Text))
                 Dim cmd As New SqlCeCommand With {
                     .CommandText = "Insert into t_patient(patient_type, serial_no, sex, enquiry_date, enq_time, mrd_no, patient_name, marital_status, gurdian_name, address, area_locality, contact_no, age, occupation, insurance, insurance_details, refered_by, refered_for, rbsy_no, services, doctor_name, remarks, entry_time, package_name, package_price, invoice_no, advance_payment, payment_mode, current_status, receptionist, sales_executive) Values (@patient_type, @serial_no, @sex, @enquiry_date, @enq_time, @mrd_no, @patient_name, @marital_status, @gurdian_name, @address, @area_locality, @contact_no, @age, @occupation, @insurance, @insurance_details, @refered_by, @refered_for, @rbsy_no, @services, @doctor_name, @remarks, @entry_time, @package_name, @package_price, @invoice_no, @advance_payment, @payment_mode, @current_status, @receptionist, @sales_executive)",
@@ -116,7 +116,7 @@ Public Class frmPatientEntry
         frmPreview.lvParm.Items.Clear()
         clsCRPT.Fill_Param(0, "Report Name", "Patient Entry")
         clsCRPT.Fill_Param(1, "MRD No", txtMRDNo.Text)
-        clsCRPT.Fill_Param(2, "Date", dtpDate.Value.ToString("dd MMM yyyy"))
+        clsCRPT.Fill_Param(2, "Date", dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
         clsCRPT.Fill_Param(3, "Patient Name", txtPatientName.Text)
         clsCRPT.Fill_Param(4, "Invoice No", txtInvoiceNo.Text)
         clsCRPT.Fill_Param(5, "Particular", cmbPackageName.Text)
@@ -199,9 +199,9 @@ Public Class frmPatientEntry
         Dim nextID As Integer = MCP_CE.GetMaxIDPlus1("id", "t_patient", Connnayan_hospital, Nothing)
         txtRecordID.Text = Format(nextID, "000")
         txtMRDNo.Text = Format(nextID, "000000")
-        txtSerial.Text = MCP_CE.GetCountPlus1("t_patient", " where CONVERT(nvarchar(15), enquiry_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy") & "'", Connnayan_hospital)
+        txtSerial.Text = MCP_CE.GetCountPlus1("t_patient", " where CONVERT(nvarchar(15), enquiry_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", Connnayan_hospital)
         txtInvoiceNo.Text = Invoice_No(CInt(txtSerial.Text))
-        clsLV.Patient_Records(dtpDate.Value.ToString("dd MMM yyyy"), "", lvPatientList, Connnayan_hospital)
+        clsLV.Patient_Records(dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), "", lvPatientList, Connnayan_hospital)
     End Sub
 
     ''' <summary>

@@ -9,7 +9,7 @@ Public Class frmPatientFollowup
 
     Private Sub frmPatientFollowup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The patient list starts on the follow-up picker's current date.
-        clsLV.Patient_Records(dtpFollowupDate.Value.ToString("dd MMM yyyy"), "", lvPatientList, Connnayan_hospital)
+        clsLV.Patient_Records(dtpFollowupDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), "", lvPatientList, Connnayan_hospital)
         Refresh_LV()
         Fill_Combo(cmbFollowupBy, "emp_id", "emp_name", "t_employee_list", "", Connnayan_hospital)
     End Sub
@@ -123,7 +123,7 @@ Public Class frmPatientFollowup
         ' CONVERT style 106 and the "dd MMM yyyy" format must yield identical text, month
         ' abbreviation included, or no rows match the chosen follow-up date.
         Fill_ListView(STRSQL.t_patient_followup(" where CONVERT(nvarchar(15), a.followup_date, 106) = '" _
-                          & Me.dtpFollowupDate.Value.ToString("dd MMM yyyy") & "'"), _
+                          & Me.dtpFollowupDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'"), _
                "Record ID", lv_t_patient_followup, Connnayan_hospital)
         ' Widths are set by index 0 to 8, so the follow-up query must return at least nine columns
         ' or this throws.
@@ -325,7 +325,7 @@ Public Class frmPatientFollowup
     End Sub
 
     Private Sub dtpS_EntryDate_ValueChanged(sender As Object, e As EventArgs) Handles dtpS_EntryDate.ValueChanged
-        clsLV.Patient_Records(dtpS_EntryDate.Value.ToString("dd MMM yyyy"), "", lvPatientList, Connnayan_hospital)
+        clsLV.Patient_Records(dtpS_EntryDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), "", lvPatientList, Connnayan_hospital)
     End Sub
 
     Private Sub lvPatientList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvPatientList.SelectedIndexChanged

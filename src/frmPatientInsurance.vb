@@ -19,7 +19,7 @@ Public Class frmPatientInsurance
         Fill_Combo_Single_Item(cmbPolicyType, "policy_type", "m_ins_policy_type", "", Connnayan_hospital)
 
 
-        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy"), "", lv_patients, Connnayan_hospital)
+        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), "", lv_patients, Connnayan_hospital)
     End Sub
 
     Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
@@ -146,10 +146,9 @@ Public Class frmPatientInsurance
         ' to at least three digits: 7 shows as "007" and 1234 stays "1234".
         txtRecordID.Text = Format(GetMaxIDPlus1("id", "t_patient_insurance", Connnayan_hospital, Nothing), "000")
         ' Lists only records whose stored date, rendered with SQL style 106 (day, abbreviated
-        ' month, four-digit year), equals the picker date formatted as "dd MMM yyyy". The two
-        ' sides match only while the current culture produces the same month abbreviations as
-        ' style 106.
-        Fill_ListView(STRSQL.t_patient_insurance(" where CONVERT(nvarchar(15), a.date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy") & "'"), "Record ID", lv_t_patient_insurance, Connnayan_hospital)
+        ' month, four-digit year), equals the picker date formatted as "dd MMM yyyy" with the
+        ' invariant culture's English month abbreviations, as style 106 gives them.
+        Fill_ListView(STRSQL.t_patient_insurance(" where CONVERT(nvarchar(15), a.date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'"), "Record ID", lv_t_patient_insurance, Connnayan_hospital)
 
         ' This block assumes the query returns at least 20 columns. With fewer, Columns(n) throws.
         With lv_t_patient_insurance
@@ -446,24 +445,24 @@ Public Class frmPatientInsurance
 #End Region
 
     Private Sub dtp_S_Date_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtp_S_Date.ValueChanged
-        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy"), "", lv_patients, Connnayan_hospital)
+        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), "", lv_patients, Connnayan_hospital)
     End Sub
 
     Private Sub txt_S_MRDNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_S_MRDNo.TextChanged
         ' Each search box replaces the other filters, so only one criterion applies at a time
         ' besides the date. Doubling quotes keeps the literal intact: a'b is sent as a''b. Like
         ' with a trailing % matches by prefix, so an empty box matches every row.
-        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy"), " and a.mrd_no Like '" & Replace(txt_S_MRDNo.Text, "'", "''") & "%'", lv_patients, Connnayan_hospital)
+        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), " and a.mrd_no Like '" & Replace(txt_S_MRDNo.Text, "'", "''") & "%'", lv_patients, Connnayan_hospital)
     End Sub
 
     Private Sub txt_S_MobileNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_S_MobileNo.TextChanged
-        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy"), " and a.contact_no Like '" & Replace(txt_S_MobileNo.Text, "'", "''") & "%'", lv_patients, Connnayan_hospital)
+        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), " and a.contact_no Like '" & Replace(txt_S_MobileNo.Text, "'", "''") & "%'", lv_patients, Connnayan_hospital)
     End Sub
 
     Private Sub cmb_S_have_insurance_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_S_have_insurance.SelectedIndexChanged
         ' The blank first item sends a.insurance = '', so it selects rows whose value is empty
         ' rather than clearing the filter.
-        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy"), " and a.insurance = '" & Replace(cmb_S_have_insurance.Text, "'", "''") & "'", lv_patients, Connnayan_hospital)
+        clsLV.Patient_Records(dtp_S_Date.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), " and a.insurance = '" & Replace(cmb_S_have_insurance.Text, "'", "''") & "'", lv_patients, Connnayan_hospital)
     End Sub
 
     Private Sub lv_patients_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lv_patients.SelectedIndexChanged

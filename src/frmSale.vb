@@ -11,17 +11,17 @@ Public Class frmSale
     Dim Connnayan_hospital As New SqlCeConnection(MCP.cn())
 
     Private Sub dtpSearchDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpSearchDate.ValueChanged
-        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy"), "", lvPatientList, Connnayan_hospital)
+        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), "", lvPatientList, Connnayan_hospital)
     End Sub
 
     Private Sub txtS_MRD_No_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtS_MRD_No.TextChanged
         ' Single quotes are doubled so the typed text stays inside the SQL string literal. The
         ' fragment starts with " and" because it is appended to the date filter.
-        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy"), " and a.mrd_no = '" & txtS_MRD_No.Text.Replace("'", "''") & "'", lvPatientList, Connnayan_hospital)
+        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), " and a.mrd_no = '" & txtS_MRD_No.Text.Replace("'", "''") & "'", lvPatientList, Connnayan_hospital)
     End Sub
 
     Private Sub txtS_MobileNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtS_MobileNo.TextChanged
-        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy"), " and a.contact_no = '" & txtS_MobileNo.Text.Replace("'", "''") & "'", lvPatientList, Connnayan_hospital)
+        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), " and a.contact_no = '" & txtS_MobileNo.Text.Replace("'", "''") & "'", lvPatientList, Connnayan_hospital)
     End Sub
 
     Private Sub lvPatientList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvPatientList.SelectedIndexChanged
@@ -36,7 +36,7 @@ Public Class frmSale
 
         ' Picking a patient recomputes the invoice number from the bills already saved for the
         ' bill date.
-        Dim intMax1 As Integer = MCP_CE.GetCountPlus1("t_billing", " where CONVERT(nvarchar(15), bill_date, 106) = '" & dtpBillDate.Value.ToString("dd MMM yyyy") & "'", Connnayan_hospital)
+        Dim intMax1 As Integer = MCP_CE.GetCountPlus1("t_billing", " where CONVERT(nvarchar(15), bill_date, 106) = '" & dtpBillDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", Connnayan_hospital)
         Dim strInvoiceNo As String = dtpBillDate.Value.ToString("ddMMyy") & "-" & Format(intMax1, "00")
         Dim Pro_Code As String = PC.Hospital_Name
         Select Case Pro_Code
@@ -335,7 +335,7 @@ Public Class frmSale
     Private Sub frmSale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lvPurchased_columns()
 
-        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy"), "", lvPatientList, Connnayan_hospital)
+        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), "", lvPatientList, Connnayan_hospital)
 
         MCP_CE.Fill_Combo_Single_Item(cmbPaymentMode, "payment_mode", "m_payment_mode", "", Connnayan_hospital)
         Refresh_Invoice_No()
@@ -542,7 +542,7 @@ Public Class frmSale
         ' Parameter positions 0 to 4 are fixed slots in the preview's parameter list.
         clsCRPT.Fill_Param(0, "Report Name", "Billing")
         clsCRPT.Fill_Param(1, "MRD No", txtMrdNo.Text)
-        clsCRPT.Fill_Param(2, "Date", dtpBillDate.Value.ToString("dd MMM yyyy"))
+        clsCRPT.Fill_Param(2, "Date", dtpBillDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
         clsCRPT.Fill_Param(3, "Patient Name", txtBillTo.Text)
         clsCRPT.Fill_Param(4, "Invoice No", txtInvoiceNo.Text)
         frmPreview.Show()
@@ -769,7 +769,7 @@ Public Class frmSale
         ' The sequence is the count of bills already on the bill date plus one. The filter
         ' compares text, so the .NET date format must produce the same day-month-year form as
         ' CONVERT style 106 on the database side.
-        Dim intMax1 As Integer = MCP_CE.GetCountPlus1("t_billing", " where CONVERT(nvarchar(15), bill_date, 106) = '" & dtpBillDate.Value.ToString("dd MMM yyyy") & "'", Connnayan_hospital)
+        Dim intMax1 As Integer = MCP_CE.GetCountPlus1("t_billing", " where CONVERT(nvarchar(15), bill_date, 106) = '" & dtpBillDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", Connnayan_hospital)
         ' The number is the bill date as ddMMyy, a hyphen, then the sequence padded to two digits.
         ' Sequence 3 gives "-03", and 100 stays "100".
         Dim strInvoiceNo As String = dtpBillDate.Value.ToString("ddMMyy") & "-" & Format(intMax1, "00")

@@ -19,10 +19,10 @@ Public Class frmSeeReport
     Private Sub txtS_MRD_No_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtS_MRD_No.TextChanged
         ' Single quotes are doubled so the typed text stays inside the SQL literal. The trailing %
         ' makes this a prefix match, so an empty box lists every patient for the day.
-        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy"), " and a.mrd_no like '" + txtS_MRD_No.Text.Replace("'", "''") + "%'", lv_t_patient, Connnayan_hospital)
+        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), " and a.mrd_no like '" + txtS_MRD_No.Text.Replace("'", "''") + "%'", lv_t_patient, Connnayan_hospital)
     End Sub
     Private Sub txtS_MobileNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtS_MobileNo.TextChanged
-        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy"), " and a.contact_no like '" + txtS_MobileNo.Text.Replace("'", "''") + "%'", lv_t_patient, Connnayan_hospital)
+        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), " and a.contact_no like '" + txtS_MobileNo.Text.Replace("'", "''") + "%'", lv_t_patient, Connnayan_hospital)
     End Sub
     Private Sub lv_t_patient_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lv_t_patient.SelectedIndexChanged
         ' SelectedIndexChanged also fires when the selection is cleared, and then no item is
@@ -39,7 +39,7 @@ Public Class frmSeeReport
                 txtPatientName.Text = .SubItems(7).Text
                 Fill_lvParm(0, "Report Name", "Patient Entry")
                 Fill_lvParm(1, "MRD No", .SubItems(6).Text)
-                Fill_lvParm(2, "Date", dtpDate.Value.ToString("dd MMM yyyy"))
+                Fill_lvParm(2, "Date", dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
                 Fill_lvParm(3, "Patient Name", .SubItems(7).Text)
                 Fill_lvParm(4, "Invoice No", "")
 
@@ -258,7 +258,7 @@ Public Class frmSeeReport
         If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", PC.Dashboard_URL()) Else Process.Start(PC.Dashboard_URL())
     End Sub
     Private Sub frmSeeReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy"), "", lv_t_patient, Connnayan_hospital)
+        clsLV.Patient_Records(dtpSearchDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), "", lv_t_patient, Connnayan_hospital)
     End Sub
     Private Sub cmbInvoiceNo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbInvoiceNo.SelectedIndexChanged
         ' Keeps lvParm row 4 in step with the invoice the Billing report filters on. lvParm
@@ -273,12 +273,12 @@ Public Class frmSeeReport
             Dim SI As Integer
             ' The date comes straight from the picker, not from typed text, so it is not
             ' quote-escaped.
-            dt1 = MCP_CE.GetDataTable("Select * from t_billing where mrd_no = '" + txtMrdNo.Text.Replace("'", "''") + "' and CONVERT(nvarchar(15), bill_date, 106) = '" + dtpDate.Value.ToString("dd MMM yyyy") + "'", Connnayan_hospital)
+            dt1 = MCP_CE.GetDataTable("Select * from t_billing where mrd_no = '" + txtMrdNo.Text.Replace("'", "''") + "' and CONVERT(nvarchar(15), bill_date, 106) = '" + dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "'", Connnayan_hospital)
             cmbInvoiceNo.Items.Clear()
             For SI = 0 To dt1.Rows.Count - 1
                 cmbInvoiceNo.Items.Add(dt1.Rows(SI).Item("invoice_no"))
             Next
-            lvParm.Items.Item(2).SubItems(2).Text = dtpDate.Value.ToString("dd MMM yyyy")
+            lvParm.Items.Item(2).SubItems(2).Text = dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture)
         End If
     End Sub
 End Class

@@ -7,9 +7,8 @@ Public Class frmTimeSheet
         Refresh_LV()
         ' Tasks are matched by day as text: SQL style 106 gives "dd mon yyyy" and must equal the
         ' picker's "dd MMM yyyy" string, so any time of day is ignored, e.g. day 5 of March gives
-        ' "05 Mar" plus the year. The month abbreviation follows the current culture, so the two
-        ' sides must use the same month names or nothing matches.
-        Refresh_Task(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpS_EntryDate.Value.ToString("dd MMM yyyy") + "'")
+        ' "05 Mar" plus the year, with the invariant culture's month names on both sides.
+        Refresh_Task(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpS_EntryDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "'")
     End Sub
 
     Private Sub cmbEmpGroup_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbEmpGroup.SelectedIndexChanged
@@ -128,7 +127,7 @@ Public Class frmTimeSheet
         ' does not send it.
         txtRecordID.Text = Format(MCP_CE.GetMaxIDPlus1("id", "t_timesheet", Connnayan_hospital, Nothing), "000")
         ' The entries list is filtered by the entry form's work date, not by the search date.
-        MCP_CE.Fill_ListView(STRSQL.t_timesheet(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpDate.Value.ToString("dd MMM yyyy") + "'"), "Record ID", lv_t_timesheet, Connnayan_hospital)
+        MCP_CE.Fill_ListView(STRSQL.t_timesheet(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "'"), "Record ID", lv_t_timesheet, Connnayan_hospital)
 
         With lv_t_timesheet
             ' Twelve columns are expected; fewer would throw here.
@@ -244,7 +243,7 @@ Public Class frmTimeSheet
     Private Sub cmbS_Group_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbS_Group.SelectedIndexChanged
         Try
             MCP_CE.Fill_Combo(cmbS_Name, "emp_id", "emp_name", "t_employee_list", " where emp_group = '" + cmbS_Group.Text.Replace("'", "''") + "'", Connnayan_hospital)
-            Refresh_Task(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpS_EntryDate.Value.ToString("dd MMM yyyy") + "' and a.emp_group = '" + cmbS_Group.Text.Replace("'", "''") + "'")
+            Refresh_Task(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpS_EntryDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "' and a.emp_group = '" + cmbS_Group.Text.Replace("'", "''") + "'")
         Catch ex As Exception
 
         End Try
@@ -269,7 +268,7 @@ Public Class frmTimeSheet
 
     Private Sub dtpS_EntryDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpS_EntryDate.ValueChanged
         Try
-            Refresh_Task(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpS_EntryDate.Value.ToString("dd MMM yyyy") + "'")
+            Refresh_Task(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpS_EntryDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "'")
         Catch ex As Exception
 
         End Try
@@ -278,7 +277,7 @@ Public Class frmTimeSheet
     Private Sub cmbS_Name_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbS_Name.SelectedIndexChanged
         Try
             ' The name filter uses emp_id from the selected pair, not the shown name.
-            Refresh_Task(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpS_EntryDate.Value.ToString("dd MMM yyyy") + "' and a.emp_id = '" + DirectCast(cmbS_Name.SelectedItem, KeyValuePair(Of String, String)).Key + "'")
+            Refresh_Task(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpS_EntryDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "' and a.emp_id = '" + DirectCast(cmbS_Name.SelectedItem, KeyValuePair(Of String, String)).Key + "'")
         Catch ex As Exception
 
         End Try

@@ -133,7 +133,7 @@ Public Class frmcgExpenses
         Me.txtRecordID.Text = Format(GetMaxIDPlus1("id", "t_fy_expenses", Connnayan_hospital, Nothing), "000")
         ' The filter compares the date in SQL style 106 with the same date formatted here as "dd
         ' MMM yyyy". For example, both give "05 Mar 2024", so the two formats must stay in step.
-        Call Fill_ListView(t_fy_expenses(" where CONVERT(nvarchar(15), a.expense_date, 106) = '" & dtpExpenseDate.Value.ToString("dd MMM yyyy") & "'"), "Record ID", lv_t_fy_expenses, Connnayan_hospital)
+        Call Fill_ListView(t_fy_expenses(" where CONVERT(nvarchar(15), a.expense_date, 106) = '" & dtpExpenseDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'"), "Record ID", lv_t_fy_expenses, Connnayan_hospital)
         ' The list must have at least 13 columns, or these indexes throw.
         With Me.lv_t_fy_expenses
             .Columns(0).Width = 60

@@ -97,7 +97,7 @@ Public Class frmtodolist
     Sub Refresh_LV()
         lbl_Mode.Text = "Add"
         txtRecordID.Text = Format(MCP_CE.GetMaxIDPlus1("id", "t_to_do_list", Connnayan_hospital, Nothing), "000")
-        MCP_CE.Fill_ListView(STRSQL.t_to_do_list(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpDate.Value.ToString("dd MMM yyyy") + "'"), "Record ID", lv_t_to_do_list, Connnayan_hospital)
+        MCP_CE.Fill_ListView(STRSQL.t_to_do_list(" where CONVERT(nvarchar(15), a.date, 106) = '" + dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) + "'"), "Record ID", lv_t_to_do_list, Connnayan_hospital)
         With lv_t_to_do_list
             .Columns(0).Width = 60
             .Columns(1).Width = 90
