@@ -6,6 +6,10 @@ Public Class frmDoctorOT_01
     ''' it afterwards.
     ''' </summary>
     Dim Connnayan_hospital As New SqlCeConnection(MCP.cn())
+    ''' <summary>
+    ''' The enquiry date (style 106 text) of the registration picked in lvPatientList.
+    ''' </summary>
+    Dim Patient_Enquiry_Date As String
 
     ''' <summary>
     ''' This resets the form to Add mode and reloads the chamber grid and the patient list for the
@@ -475,10 +479,10 @@ Public Class frmDoctorOT_01
 
                 ' Moving the patient to 'Step III - Doctor' takes them off the list on the next
                 ' Refresh_LV, which shows only 'Step II - Optometrist'. The match uses the MRD
-                ' number and the enquiry day in the same text form as the date filters.
+                ' number and the enquiry day of the picked registration.
                 cmd = New SqlCeCommand("Update t_patient SET  current_status = 'Step III - Doctor' where mrd_no = @mrd_no and CONVERT(nvarchar(15), enquiry_date, 106) = @enquiry_date", Me.Connnayan_hospital)
                 cmd.Parameters.AddWithValue("@mrd_no", txtMRDNo.Text)
-                cmd.Parameters.AddWithValue("@enquiry_date", dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
+                cmd.Parameters.AddWithValue("@enquiry_date", Patient_Enquiry_Date)
                 cmd.ExecuteNonQuery()
 
                 Me.Connnayan_hospital.Close()
@@ -620,6 +624,7 @@ Public Class frmDoctorOT_01
         txtMRDNo.Text = lvlist.SubItems(6).Text
         txtPatientName.Text = lvlist.SubItems(7).Text
         cmbDoctorName.Text = lvlist.SubItems(21).Text
+        Patient_Enquiry_Date = lvlist.SubItems(4).Text
         ' The serial is taken from t_dchamber rows with the same exam date as dtpDate, so changing
         ' the date before picking a patient changes the serial.
         txtSerial.Text = GetCountPlus1("t_dchamber", " where CONVERT(nvarchar(15), exm_date, 106)  = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", Me.Connnayan_hospital)

@@ -4,6 +4,10 @@ Public Class frmDoctorOT_02
     ''' This one connection is shared by every query and command on this form.
     ''' </summary>
     Dim Connnayan_hospital As New SqlCeConnection(MCP.cn)
+    ''' <summary>
+    ''' The enquiry date (style 106 text) of the registration picked in lvPatientList.
+    ''' </summary>
+    Dim Patient_Enquiry_Date As String
     Sub lvAdviceList_columns()
         lvAdviceList.View = View.Details
         lvAdviceList.GridLines = True
@@ -40,6 +44,7 @@ Public Class frmDoctorOT_02
         txtMRDNo.Text = lvItems.SubItems(6).Text
         txtPatientName.Text = lvItems.SubItems(7).Text
         cmbDoctorName.Text = lvItems.SubItems(21).Text
+        Patient_Enquiry_Date = lvItems.SubItems(4).Text
         ' Style 106 renders the date as "dd mon yyyy". The match is therefore by day only, and the
         ' time part of ot_date is ignored.
         txtSerial.Text = MCP_CE.GetCountPlus1("t_ot", " where CONVERT(nvarchar(15), ot_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", Connnayan_hospital)
@@ -126,12 +131,12 @@ Public Class frmDoctorOT_02
                     Connnayan_hospital.Open()
                 End If
                 cmd.ExecuteNonQuery()
-                ' After the insert, the patient's t_patient row for the picked day is moved to
+                ' After the insert, the picked registration's t_patient row is moved to
                 ' this step. The status text must match the filter in Refresh_LV exactly, or the
                 ' patient stays in lvPatientList.
                 cmd = New SqlCeCommand("Update t_patient SET  current_status = 'Step VII - OT Discharge' where mrd_no = @mrd_no and CONVERT(nvarchar(15), enquiry_date, 106) = @enquiry_date", Connnayan_hospital)
                 cmd.Parameters.AddWithValue("@mrd_no", txtMRDNo.Text)
-                cmd.Parameters.AddWithValue("@enquiry_date", dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
+                cmd.Parameters.AddWithValue("@enquiry_date", Patient_Enquiry_Date)
                 cmd.ExecuteNonQuery()
                 Connnayan_hospital.Close()
                 ' Yes goes to Fill_Param, which closes this form. No clears the fields and stays

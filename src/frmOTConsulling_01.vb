@@ -6,6 +6,10 @@ Imports System.Data.SqlServerCe
 ''' </summary>
 Public Class frmOTConsulling_01
     Dim Connnayan_hospital As New SqlCeConnection(MCP.cn())
+    ''' <summary>
+    ''' The enquiry date (style 106 text) of the registration picked in lvPatientList.
+    ''' </summary>
+    Dim Patient_Enquiry_Date As String
 
     Private Sub frmOTConsulling_01_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -38,6 +42,7 @@ Public Class frmOTConsulling_01
         lbl_Mode.Text = "Add"
         txtMRDNo.Text = lvItems.SubItems(6).Text
         txtPatientName.Text = lvItems.SubItems(7).Text
+        Patient_Enquiry_Date = lvItems.SubItems(4).Text
         txtSerial.Text = MCP_CE.GetCountPlus1("t_otcounselling", " where CONVERT(nvarchar(15), counselling_date, 106) = '" & dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'", Connnayan_hospital)
         txtInTime.Text = Now.ToString("h:mm tt")
         clsLV.Show_Patient_Details(dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture), lvItems.SubItems(6).Text, ListView1, Connnayan_hospital)
@@ -56,10 +61,10 @@ Public Class frmOTConsulling_01
                     Connnayan_hospital.Open()
                 End If
                 cmd.ExecuteNonQuery()
-                ' The visit of the picked day moves on to this step, as the optical screen lists it.
+                ' The picked registration moves on to this step, as the optical screen lists it.
                 cmd = New SqlCeCommand("Update t_patient SET  current_status = 'Step IV - OT Counselling' where mrd_no = @mrd_no and CONVERT(nvarchar(15), enquiry_date, 106) = @enquiry_date", Connnayan_hospital)
                 cmd.Parameters.AddWithValue("@mrd_no", txtMRDNo.Text)
-                cmd.Parameters.AddWithValue("@enquiry_date", dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
+                cmd.Parameters.AddWithValue("@enquiry_date", Patient_Enquiry_Date)
                 cmd.ExecuteNonQuery()
                 Connnayan_hospital.Close()
                 Select Case MsgBox("Record Saved. Do you want to print it ?", MsgBoxStyle.YesNo, "")
