@@ -8,7 +8,7 @@ Public Class EmailRpt
     Public Shared Sub Daily_Patient_Records(ByVal lvEmail_List As ListView, ByVal DateTimePicker1 As DateTimePicker, ByVal cmbSupplier As ComboBox, ByVal Connnayan_hospital As Data.SqlServerCe.SqlCeConnection)
         'body Related Variables
         Dim sb As New Text.StringBuilder
-        Dim xc, pc, conc, c, rbsy, Paying, TPA, SwsthyaSathi As Integer
+        Dim xc, StatusCount, conc, c, WithInsurance, WithoutInsurance As Integer
         Dim comma As String
 
         'Workbook Related variables
@@ -28,9 +28,9 @@ Public Class EmailRpt
         sw = (From a In dt_Report Where a.Field(Of String)("For") = "Swasthya Sathi").ToList.Count
         sb.AppendLine("<p style=""text-align: center;""><span style=""color: #808080;""><strong>OPD Details of " & DateTimePicker1.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & " :-</strong></span></p><hr/>")
         sb.AppendLine("<p><strong>Total Patient Registration :</strong> " & PE & " , <strong>RBSY</strong> (" & rb & "), <strong>Paying</strong> (" & pg & "), <strong>TPA</strong> (" & tp & "), <strong>Swasthya Sathi</strong> (" & sw & ")</p>")
-        rbsy = (From a In dt_Report Where a.Field(Of String)("Insurance") = "Yes").ToList.Count
-        Paying = (From a In dt_Report Where a.Field(Of String)("Insurance") = "No").ToList.Count
-        sb.AppendLine("<p><strong>Patients  :- </strong><strong>With Insurance :</strong> (" & rbsy & ") , <strong>Without Insurance</strong> (" & Paying & ")</p>")
+        WithInsurance = (From a In dt_Report Where a.Field(Of String)("Insurance") = "Yes").ToList.Count
+        WithoutInsurance = (From a In dt_Report Where a.Field(Of String)("Insurance") = "No").ToList.Count
+        sb.AppendLine("<p><strong>Patients  :- </strong><strong>With Insurance :</strong> (" & WithInsurance & ") , <strong>Without Insurance</strong> (" & WithoutInsurance & ")</p>")
 
         sb.AppendLine("<p><strong>Reffer By  :- </strong>")
         Dim dv As New DataView()
@@ -62,8 +62,8 @@ Public Class EmailRpt
             Else
                 comma = ","
             End If
-            pc = (From a In dt_Report Where a.Field(Of String)("Current Status") = "" & dt.Rows(i).Item("Current Status") & "").ToList.Count
-            sb.Append("<strong>" & dt.Rows(i).Item("Current Status") & " :</strong> (" & pc & ") " & comma & "")
+            StatusCount = (From a In dt_Report Where a.Field(Of String)("Current Status") = "" & dt.Rows(i).Item("Current Status") & "").ToList.Count
+            sb.Append("<strong>" & dt.Rows(i).Item("Current Status") & " :</strong> (" & StatusCount & ") " & comma & "")
         Next
         sb.Append("</p>")
 
@@ -114,15 +114,15 @@ Public Class EmailRpt
         sb.AppendLine("<p><strong>Patient Type  :- </strong>")
         dv = dt_Report.DefaultView
         dt = dv.ToTable(True, "Patient Type")
-        Dim ot As Integer
+        Dim PatientTypeCount As Integer
         For i = 0 To (dt.Rows.Count - 1)
             If i = (dt.Rows.Count - 1) Then
                 comma = ""
             Else
                 comma = ","
             End If
-            ot = (From a In dt_Report Where a.Field(Of String)("Patient Type") = "" & dt.Rows(i).Item("Patient Type") & "").ToList.Count
-            sb.Append("<strong>" & dt.Rows(i).Item("Patient Type") & " :</strong> (" & ot & ") " & comma & "")
+            PatientTypeCount = (From a In dt_Report Where a.Field(Of String)("Patient Type") = "" & dt.Rows(i).Item("Patient Type") & "").ToList.Count
+            sb.Append("<strong>" & dt.Rows(i).Item("Patient Type") & " :</strong> (" & PatientTypeCount & ") " & comma & "")
         Next
         sb.Append("</p>")
 
@@ -130,15 +130,15 @@ Public Class EmailRpt
         sb.AppendLine("<p><strong>Sex  :- </strong>")
         dv = dt_Report.DefaultView
         dt = dv.ToTable(True, "Sex")
-        Dim gender As Integer
+        Dim SexCount As Integer
         For i = 0 To (dt.Rows.Count - 1)
             If i = (dt.Rows.Count - 1) Then
                 comma = ""
             Else
                 comma = ","
             End If
-            gender = (From a In dt_Report Where a.Field(Of String)("Sex") = "" & dt.Rows(i).Item("Sex") & "").ToList.Count
-            sb.Append("<strong>" & dt.Rows(i).Item("Sex") & " :</strong> (" & gender & ") " & comma & "")
+            SexCount = (From a In dt_Report Where a.Field(Of String)("Sex") = "" & dt.Rows(i).Item("Sex") & "").ToList.Count
+            sb.Append("<strong>" & dt.Rows(i).Item("Sex") & " :</strong> (" & SexCount & ") " & comma & "")
         Next
         sb.Append("</p>")
 
@@ -170,13 +170,13 @@ Public Class EmailRpt
         ' second table with the same name.
         ds.Tables.Add(dt_Report)
 
-        Dim ob, ar, db As Integer
+        Dim TotalBilling, AmountReceived, Due As Integer
         ' These columns must hold non-null Int32 values, or Field throws. A day with no bills sums
         ' to 0.
-        ob = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Total"))
-        ar = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Advance"))
-        db = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Balance"))
-        sb.AppendLine("<p><strong>Total Billing  :- Rs. " & ob & "</strong>, <strong>Amount Received  :- Rs. " & ar & "</strong>, <strong>Due  :- Rs. " & db & "</strong></p>")
+        TotalBilling = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Total"))
+        AmountReceived = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Advance"))
+        Due = dt_Report.AsEnumerable.Sum(Function(r) r.Field(Of Int32)("Balance"))
+        sb.AppendLine("<p><strong>Total Billing  :- Rs. " & TotalBilling & "</strong>, <strong>Amount Received  :- Rs. " & AmountReceived & "</strong>, <strong>Due  :- Rs. " & Due & "</strong></p>")
 
         sql = " where CONVERT(nvarchar(15), a.bill_date, 106) = '" & DateTimePicker1.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'"
         dt_Report = MCP_CE.GetDataTable(STRSQL.t_billing_items(sql), Connnayan_hospital)

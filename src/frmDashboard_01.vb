@@ -224,13 +224,13 @@ Public Class frmDashboard_01
                                 ' Example: a Particular at Rate 50 sold twice, with quantities 2
                                 ' and 3 and amounts 100 and 150, gives Quantity 5 and Total Sale
                                 ' 250.
-                                Dim cnt_Rate As Integer = (From r As DataRow In dt_Third.AsEnumerable Select r.Field(Of Int32)("Quantity")).Sum
-                                Dim cnt1 As Integer = (From r As DataRow In dt_Third.AsEnumerable Select r).Sum(Function(r) r.Field(Of Int32)(Value_Field_Name))
+                                Dim Quantity_Sold As Integer = (From r As DataRow In dt_Third.AsEnumerable Select r.Field(Of Int32)("Quantity")).Sum
+                                Dim Total_Sale As Integer = (From r As DataRow In dt_Third.AsEnumerable Select r).Sum(Function(r) r.Field(Of Int32)(Value_Field_Name))
 
 
                                 ' The date is taken from the first row of the group, so a group
                                 ' spanning several bill dates shows only one.
-                                Dim drf_temp() As String = {dt_Second.Rows(0)("Bill Date"), dt_Temp.Rows(i)(0), dt_First_Temp.Rows(If_Count)(0), dt_Second_Temp.Rows(is_count)(0), cnt_Rate, cnt1}
+                                Dim drf_temp() As String = {dt_Second.Rows(0)("Bill Date"), dt_Temp.Rows(i)(0), dt_First_Temp.Rows(If_Count)(0), dt_Second_Temp.Rows(is_count)(0), Quantity_Sold, Total_Sale}
 
                                 dtf.Rows.Add(drf_temp)
                             Next
@@ -240,12 +240,12 @@ Public Class frmDashboard_01
                 Next
 
             Next
-            Dim dtf_16 As New DataTable
+            Dim dtf_Distinct As New DataTable
             ' CopyToDataTable throws on no rows, so a period without bills keeps the empty dtf.
-            dtf_16 = If(dtf.Rows.Count = 0, dtf, dtf.AsEnumerable().Distinct(DataRowComparer.Default).CopyToDataTable())
+            dtf_Distinct = If(dtf.Rows.Count = 0, dtf, dtf.AsEnumerable().Distinct(DataRowComparer.Default).CopyToDataTable())
 
             Dim view As DataView
-            view = New DataView(dtf_16)
+            view = New DataView(dtf_Distinct)
 
 
             ' Date is a string column here, so this sorts by the text of the date.
