@@ -399,8 +399,8 @@ Public Class clsInventory
         Dim dt As New DataTable
         dt = MCP_CE.GetDataTable("Select * from t_balance where mrd_no = '" & Replace(MRD_No, "'", "''") & "' and invoice_no = '" & Replace(Invoice_No, "'", "''") & "'", Connnayan_hospital)
         If dt.Rows.Count > 0 Then
-            For TTA As Integer = 0 To dt.Rows.Count - 1
-                Paid_Total = Paid_Total + Val(dt.Rows(TTA).Item("credit_amount"))
+            For i As Integer = 0 To dt.Rows.Count - 1
+                Paid_Total = Paid_Total + Val(dt.Rows(i).Item("credit_amount"))
             Next
         End If
         Return Paid_Total

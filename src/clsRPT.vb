@@ -26,9 +26,9 @@ Public Class clsRPT
     End Sub
 
     Public Shared Sub SetSubDataSource(ByVal sender As Object, ByVal e As SubreportProcessingEventArgs)
-        Dim dt_LHMR_Header As New DataTable
-        dt_LHMR_Header = GetDataTable("Select * from t_report_header", Mod_DB.cn)
-        e.DataSources.Add(New ReportDataSource("t_report_header", dt_LHMR_Header))
+        Dim dt_Report_Header As New DataTable
+        dt_Report_Header = GetDataTable("Select * from t_report_header", Mod_DB.cn)
+        e.DataSources.Add(New ReportDataSource("t_report_header", dt_Report_Header))
     End Sub
 
 End Class

@@ -95,7 +95,7 @@ Public Class frmDrugsList
 
     Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
         Try
-            Dim coba As String = cmbAlphabet.Text
+            Dim AlphabetText As String = cmbAlphabet.Text
             If Validate_Entry() = True Then
                 Dim cmd As New SqlCeCommand
                 cmd.CommandText = "Insert into m_druglists(alphabet, serial, drug_code, drug_name, generic_name, brand_name, used_for, source) Values (@alphabet, @serial, @drug_code, @drug_name, @generic_name, @brand_name, @used_for, @source)"
@@ -121,7 +121,7 @@ Public Class frmDrugsList
                 Refresh_LV()
                 ' Refresh_LV runs first because it reads the letter. Putting the letter back
                 ' re-selects it, which recomputes the next serial and code for the same letter.
-                cmbAlphabet.Text = coba
+                cmbAlphabet.Text = AlphabetText
             End If
 
         Catch ex As Exception
@@ -157,7 +157,7 @@ Public Class frmDrugsList
         Try
             ' Updates only after a row has been picked from the list.
             If lbl_Mode.Text = "Edit / Delete" Then
-                Dim coba As String = cmbAlphabet.Text
+                Dim AlphabetText As String = cmbAlphabet.Text
                 Dim cmd As New SqlCeCommand
                 cmd.CommandText = "UPDATE m_druglists  SET  alphabet=  @alphabet,serial=  @serial,drug_code=  @drug_code,drug_name=  @drug_name,generic_name=  @generic_name,brand_name=  @brand_name,used_for=  @used_for,source=  @source where id = @id"
                 cmd.Connection = Connnayan_hospital
@@ -181,7 +181,7 @@ Public Class frmDrugsList
                 MsgBox("Record updated successfully.")
                 ClearAll(Me)
                 Refresh_LV()
-                cmbAlphabet.Text = coba
+                cmbAlphabet.Text = AlphabetText
 
             End If
 
@@ -212,10 +212,10 @@ Public Class frmDrugsList
         ' Deletes only the row picked from the list, then keeps the letter so the list stays
         ' filtered.
         If lbl_Mode.Text = "Edit / Delete" Then
-            Dim coba As String = cmbAlphabet.Text
+            Dim AlphabetText As String = cmbAlphabet.Text
             ExcuteQuery("delete from m_druglists where id = " & Val(txtRecordNo.Text) & "", Connnayan_hospital)
             ClearAll(Me)
-            cmbAlphabet.Text = coba
+            cmbAlphabet.Text = AlphabetText
             Refresh_LV()
         End If
     End Sub

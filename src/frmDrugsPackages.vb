@@ -8,9 +8,9 @@ Public Class frmDrugsPackages
     Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
         Try
             If Validate_Entry() = True Then
-                Dim PackageNamex As String = cmbPackage.Text
-                Dim SQLx As New SqlCeCommand
-                With SQLx
+                Dim PackageName As String = cmbPackage.Text
+                Dim cmd As New SqlCeCommand
+                With cmd
                     .CommandText = "Insert into t_drugs_with_packages(package_code, package_name, serial, drug_code, drug_name, instruction) Values " & _
                     "(@package_code, @package_name, @serial, @drug_code, @drug_name, @instruction)"
 
@@ -35,7 +35,7 @@ Public Class frmDrugsPackages
                     ' package again and recomputes the serial for the next entry.
                     MCP.ClearAll(Me)
                     Refresh_LV()
-                    cmbPackage.Text = PackageNamex
+                    cmbPackage.Text = PackageName
                 End With
             End If
         Catch ex As Exception
@@ -47,9 +47,9 @@ Public Class frmDrugsPackages
     Private Sub btn_Edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Edit.Click
         Try
             If lbl_Mode.Text = "Edit / Delete" AndAlso Validate_Entry() = True Then
-                Dim PackageNamex As String = cmbPackage.Text
-                Dim SQLx As New SqlCeCommand
-                With SQLx
+                Dim PackageName As String = cmbPackage.Text
+                Dim cmd As New SqlCeCommand
+                With cmd
                     .CommandText = "UPDATE t_drugs_with_packages  SET  " & _
                     "package_code=  @package_code," & _
                     "package_name=  @package_name," & _
@@ -73,7 +73,7 @@ Public Class frmDrugsPackages
                     MsgBox("Record updated successfully.")
                     MCP.ClearAll(Me)
                     Refresh_LV()
-                    cmbPackage.Text = PackageNamex
+                    cmbPackage.Text = PackageName
                 End With
             End If
         Catch ex As Exception
@@ -85,10 +85,10 @@ Public Class frmDrugsPackages
         ' The mode reads "Edit / Delete" only after a row is picked in lvDrugsList. In Add mode
         ' txtRecordID holds a not-yet-used ID.
         If lbl_Mode.Text = "Edit / Delete" Then
-            Dim PackageNamex As String = cmbPackage.Text
+            Dim PackageName As String = cmbPackage.Text
             Try
-                Dim SQLx As New SqlCeCommand
-                With SQLx
+                Dim cmd As New SqlCeCommand
+                With cmd
                     .CommandText = "delete from t_drugs_with_packages where id = @id"
                     .Connection = Connnayan_hospital
                     .Parameters.AddWithValue("@id", txtRecordID.Text)
@@ -104,7 +104,7 @@ Public Class frmDrugsPackages
             ' either way.
             MCP.ClearAll(Me)
             Refresh_LV()
-            cmbPackage.Text = PackageNamex
+            cmbPackage.Text = PackageName
         End If
     End Sub
     Sub Refresh_LV()

@@ -126,7 +126,7 @@ Public Class frmEmailList
     Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
         Try
             If Validate_Entry() = True Then
-                Dim X As String = cmbGroupName.Text
+                Dim GroupNameText As String = cmbGroupName.Text
                 Dim cmd As New SqlCeCommand
                 cmd.CommandText = "Insert into t_email_list(group_name, person_name, email_id) Values (@group_name, @person_name, @email_id)"
                 cmd.Connection = Connnayan_hospital
@@ -141,7 +141,7 @@ Public Class frmEmailList
                 MsgBox("Record Save")
                 ClearAll(Me)
                 Refresh_G_LV()
-                cmbGroupName.Text = X
+                cmbGroupName.Text = GroupNameText
             End If
         Catch ex As Exception
             MsgBox(ex.Message & ex.ToString)
@@ -152,7 +152,7 @@ Public Class frmEmailList
         Try
             If lbl_Mode.Text = "Edit / Delete" Then
                 If Validate_Entry() = True Then
-                    Dim X As String = cmbGroupName.Text
+                    Dim GroupNameText As String = cmbGroupName.Text
                     Dim cmd As New SqlCeCommand
                     cmd.CommandText = "UPDATE t_email_list  SET  group_name= @group_name, person_name= @person_name, email_id= @email_id where  id = @id"
                     cmd.Connection = Connnayan_hospital
@@ -168,7 +168,7 @@ Public Class frmEmailList
                     MsgBox("Record updated successfully.")
                     ClearAll(Me)
                     Refresh_G_LV()
-                    cmbGroupName.Text = X
+                    cmbGroupName.Text = GroupNameText
                 End If
             End If
         Catch ex As Exception
@@ -178,7 +178,7 @@ Public Class frmEmailList
 
     Private Sub btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delete.Click
         If lbl_Mode.Text = "Edit / Delete" Then
-            Dim X As String = cmbGroupName.Text
+            Dim GroupNameText As String = cmbGroupName.Text
             Dim cmd As New SqlCeCommand("delete from t_email_list where id = @id", Connnayan_hospital)
             cmd.Parameters.AddWithValue("@id", CInt(Val(txtRecordID.Text)))
             If Connnayan_hospital.State = ConnectionState.Closed Then Connnayan_hospital.Open()
@@ -186,7 +186,7 @@ Public Class frmEmailList
             Connnayan_hospital.Close()
             ClearAll(Me)
             Refresh_G_LV()
-            cmbGroupName.Text = X
+            cmbGroupName.Text = GroupNameText
         End If
     End Sub
 

@@ -7,7 +7,7 @@ Partial Public Class frmOptomiest_03
     ''' Handles MyBase.Load binds this to the form's Load event, so the "02" in the method name does
     ''' not affect which form runs it.
     ''' </summary>
-    Private Sub frmOptomiest_02_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmOptomiest_03_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Call Refresh_LV()
 
@@ -26,7 +26,7 @@ Partial Public Class frmOptomiest_03
     ''' result is an empty string.
     ''' </summary>
     Private Function str_types_of_complain()
-        Dim stbTyoe As New StringBuilder
+        Dim stbType As New StringBuilder
         ' The ListBox only collects items and is never added to the form.
         Dim lstStr As New ListBox
         If chk_Pain.Checked = True Then
@@ -62,12 +62,12 @@ Partial Public Class frmOptomiest_03
         ' comma.
         For i As Integer = 0 To lstStr.Items.Count - 1
             If i = lstStr.Items.Count - 1 Then
-                stbTyoe.Append(lstStr.Items(i))
+                stbType.Append(lstStr.Items(i))
             Else
-                stbTyoe.Append(lstStr.Items(i) & ", ")
+                stbType.Append(lstStr.Items(i) & ", ")
             End If
         Next
-        Return stbTyoe.ToString
+        Return stbType.ToString
     End Function
 
     Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click

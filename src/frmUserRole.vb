@@ -177,7 +177,7 @@ Public Class frmUserRole
 
     Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
         Try
-            If Validate_Entry_2() = True Then
+            If Validate_Permission_Entry() = True Then
                 Dim cmd As New SqlCeCommand
                 cmd.CommandText = "Insert into t_role_permission(role_name, module, submodule, can_add, can_edit, can_delete, see_report, see_online_reports) Values (@role_name, @module, @submodule, @can_add, @can_edit, @can_delete, @see_report, @see_online_reports)"
                 cmd.Connection = Connnayan_hospital
@@ -207,7 +207,7 @@ Public Class frmUserRole
     Private Sub btn_Edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Edit.Click
         Try
             If lbl_Mode.Text = "Edit / Delete" Then
-                If Validate_Entry_2() = True Then
+                If Validate_Permission_Entry() = True Then
                     Dim cmd As New SqlCeCommand
                     cmd.CommandText = "UPDATE t_role_permission  SET  role_name= @role_name, module= @module, submodule= @submodule, can_add= @can_add, can_edit= @can_edit, can_delete= @can_delete, see_report= @see_report, see_online_reports= @see_online_reports where  id = @id"
 
@@ -243,7 +243,7 @@ Public Class frmUserRole
 
     Private Sub btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delete.Click
         If lbl_Mode.Text = "Edit / Delete" Then
-            If Validate_Entry_2() = True Then
+            If Validate_Permission_Entry() = True Then
                 ExcuteQuery("delete from t_role_permission where id = " & Val(txtRecordID.Text) & "", Connnayan_hospital)
                 ClearAll(Me)
                 Refresh_LV()
@@ -292,7 +292,7 @@ Public Class frmUserRole
         Return passed
     End Function
 
-    Function Validate_Entry_2() As Boolean
+    Function Validate_Permission_Entry() As Boolean
         ' Exit Function returns False, the Boolean default. If the role check fails, the module
         ' check is skipped, so its error mark is not updated.
         If Check_cmbRoleName() = False Then Exit Function

@@ -87,75 +87,75 @@ Public Class frmtest
     ''' Each click inserts all thirteen names again; nothing checks for rows already present.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim squmcd As New SqlCeCommand
+        Dim cmd As New SqlCeCommand
         Try
-            squmcd.Connection = Mod_DB.cn
+            cmd.Connection = Mod_DB.cn
             ' The command needs an open connection; it is closed after the last insert.
             Mod_DB.cn.Open()
-            squmcd.CommandText = "INSERT INTO m_area ( area_name) " & _
+            cmd.CommandText = "INSERT INTO m_area ( area_name) " & _
                    "VALUES ( 'Asansol City')"
-            squmcd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
-            squmcd.CommandText = "INSERT INTO m_area ( area_name) " & _
+            cmd.CommandText = "INSERT INTO m_area ( area_name) " & _
                    "VALUES ( 'Burnpur')"
-            squmcd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
 
-            squmcd.CommandText = "INSERT INTO m_area ( area_name) " & _
+            cmd.CommandText = "INSERT INTO m_area ( area_name) " & _
                    "VALUES ( 'Kulti')"
-            squmcd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
-            squmcd.CommandText = "INSERT INTO m_area ( area_name) " & _
+            cmd.CommandText = "INSERT INTO m_area ( area_name) " & _
                    "VALUES ( 'Gopalpur')"
-            squmcd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
-            squmcd.CommandText = "INSERT INTO m_area ( area_name) " & _
+            cmd.CommandText = "INSERT INTO m_area ( area_name) " & _
                    "VALUES ( 'Niyamatpur')"
-            squmcd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
 
-            squmcd.CommandText = "INSERT INTO m_area ( area_name) " & _
+            cmd.CommandText = "INSERT INTO m_area ( area_name) " & _
                    "VALUES ( 'Barakar')"
-            squmcd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
-            squmcd.CommandText = "INSERT INTO m_area ( area_name) " & _
+            cmd.CommandText = "INSERT INTO m_area ( area_name) " & _
                   "VALUES ( 'Sarwari')"
-            squmcd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
-            squmcd.CommandText = "INSERT INTO m_area ( area_name) " & _
+            cmd.CommandText = "INSERT INTO m_area ( area_name) " & _
                    "VALUES ( 'Andal')"
-            squmcd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
-            squmcd.CommandText = "INSERT INTO m_area ( area_name) " & _
+            cmd.CommandText = "INSERT INTO m_area ( area_name) " & _
                   "VALUES ( 'Raniganj')"
-            squmcd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
-            squmcd.CommandText = "INSERT INTO m_area ( area_name) " & _
+            cmd.CommandText = "INSERT INTO m_area ( area_name) " & _
                    "VALUES ( 'Durgapur')"
-            squmcd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
 
-            squmcd.CommandText = "INSERT INTO m_area ( area_name) " & _
+            cmd.CommandText = "INSERT INTO m_area ( area_name) " & _
                    "VALUES ( 'Puruliya')"
-            squmcd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
 
-            squmcd.CommandText = "INSERT INTO m_area ( area_name) " & _
+            cmd.CommandText = "INSERT INTO m_area ( area_name) " & _
                    "VALUES ( 'ISMILE')"
-            squmcd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
-            squmcd.CommandText = "INSERT INTO m_area ( area_name) " & _
+            cmd.CommandText = "INSERT INTO m_area ( area_name) " & _
                    "VALUES ( 'RASDANGA')"
-            squmcd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
 
-            squmcd.Dispose()
+            cmd.Dispose()
 
             Mod_DB.cn.Close()
             MsgBox("DOnw")
 
         Catch ex As Exception
-            squmcd.Dispose()
+            cmd.Dispose()
             Mod_DB.cn.Close()
             MsgBox(ex.Message)
         End Try
