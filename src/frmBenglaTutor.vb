@@ -48,7 +48,7 @@ Public Class frmBenglaTutor
         lvi = Nothing
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBenglaTutor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillList()
         clsFont.Bengla_Font(Me.txtB, 18)
         clsFont.Bengla_Font_LV(Me.ListView1, 18)

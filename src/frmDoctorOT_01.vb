@@ -436,7 +436,7 @@ Public Class frmDoctorOT_01
 
     End Sub
 
-    Private Sub btn_Add_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
+    Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
         Try
             If Me.Validate_Entry = True Then
 

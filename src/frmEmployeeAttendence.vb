@@ -88,7 +88,7 @@ Public Class frmEmployeeAttendence
             .Columns(8).Width = 100
         End With
     End Sub
-    Private Sub lv_t_attendance_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstv_AttEmp.SelectedIndexChanged
+    Private Sub lstv_AttEmp_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstv_AttEmp.SelectedIndexChanged
 
         ' This event also fires when a selection is cleared, so an empty selection is ignored.
         If lstv_AttEmp.SelectedItems.Count <> 0 Then

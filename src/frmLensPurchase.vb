@@ -483,14 +483,14 @@ Public Class frmLensPurchase
         ClearAll(Me)
     End Sub
 
-    Private Sub txtSearchDrugCode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearchLensbyCode.TextChanged
+    Private Sub txtSearchLensbyCode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearchLensbyCode.TextChanged
         ' Exact match on the whole code, not a prefix; an empty box lists every lens again.
         Dim str As String = " where a.lens_code  = '" & txtSearchLensbyCode.Text.Replace("'", "''") & "'"
         If txtSearchLensbyCode.Text.Length = 0 Then str = ""
         clsLV.t_lens_dioptor_stock(str, lvSearchLens, Connnayan_hospital)
     End Sub
 
-    Private Sub txtSearchDrugName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearchLensByName.TextChanged
+    Private Sub txtSearchLensByName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearchLensByName.TextChanged
         ' Exact match on the whole name, as with the code search.
         Dim str As String = " where a.lens_name  = '" & txtSearchLensByName.Text.Replace("'", "''") & "'"
         If txtSearchLensByName.Text.Length = 0 Then str = ""

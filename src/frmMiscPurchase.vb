@@ -68,7 +68,7 @@ Public Class frmMiscPurchase
         f(6) = CType(cmbUom.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Value
         ' Column 7 receives the quantity per unit of the UOM combo's Key (the unit's id). The save
         ' steps read this column back as uom_qty and as the retail multiplier for stock.
-        f(7) = CType(MCP_CE.Qty_Per_Unit(CType(cmbUom.SelectedItem, System.Collections.Generic.KeyValuePair(Of String, String)).Key, Connnayan_hospital), String)
+        f(7) = MCP_CE.Qty_Per_Unit(CType(cmbUom.SelectedItem, KeyValuePair(Of String, String)).Key, Connnayan_hospital)
         f(8) = cmbPriceCat.Text
         f(9) = txtRatePerUnit.Text
         f(10) = txtMRPPerUnit.Text
@@ -513,11 +513,11 @@ Public Class frmMiscPurchase
     Private Sub cmbSupplierName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbSupplierName.KeyPress
         If e.KeyChar = Chr(13) Then cmbUom.Focus()
     End Sub
-    Private Sub txtPurchaseRate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRatePerUnit.KeyPress
+    Private Sub txtRatePerUnit_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRatePerUnit.KeyPress
         If e.KeyChar = Chr(13) Then txtMRPPerUnit.Focus()
         If ((Not (Char.IsDigit(e.KeyChar))) AndAlso (Not (Char.IsControl(e.KeyChar)))) Then e.Handled = True
     End Sub
-    Private Sub txtMrp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMRPPerUnit.KeyPress
+    Private Sub txtMRPPerUnit_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMRPPerUnit.KeyPress
         If e.KeyChar = Chr(13) Then txtQuantity.Focus()
         If ((Not (Char.IsDigit(e.KeyChar))) AndAlso (Not (Char.IsControl(e.KeyChar)))) Then e.Handled = True
     End Sub

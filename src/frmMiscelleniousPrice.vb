@@ -469,7 +469,7 @@ Public Class frmMiscelleniousPrice
     End Function
 
 
-    Private Sub cmbS_Category_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbS_ItemCategory.SelectedIndexChanged
+    Private Sub cmbS_ItemCategory_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbS_ItemCategory.SelectedIndexChanged
 
         ' Quotes are doubled so a category name with an apostrophe stays inside the string
         ' literal.

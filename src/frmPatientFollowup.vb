@@ -319,7 +319,7 @@ Public Class frmPatientFollowup
     End Sub
 
 
-    Private Sub txtSearchDrugName_TextChanged(sender As Object, e As EventArgs) Handles txtS_patientName.TextChanged
+    Private Sub txtS_patientName_TextChanged(sender As Object, e As EventArgs) Handles txtS_patientName.TextChanged
         ' Empty text gives a pattern of '%%', which lists every patient.
         Fill_ListView(t_patient(" where a.patient_name Like '%" & Replace(txtS_patientName.Text, "'", "''") & "%'"), "Record ID", lvPatientList, Connnayan_hospital)
     End Sub

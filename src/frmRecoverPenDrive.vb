@@ -10,7 +10,7 @@ Public Class frmRecoverPenDrive
         End Try
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cnbDisks.SelectedIndexChanged
+    Private Sub cnbDisks_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cnbDisks.SelectedIndexChanged
         ' Drive names end in a backslash, so E:\ yields E:\*.*; /s /d reaches subfolders and
         ' folders too.
         txtSellCommand.Text = "attrib -h -r -s /s /d " & cnbDisks.Text & "*.*"

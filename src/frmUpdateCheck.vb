@@ -33,18 +33,18 @@ Public Class frmUpdateCheck
             ProgressBar1.Value = 15
             Dim source As String = dt_update().Rows(0)("download_url")
             Dim target As String = Application.StartupPath & "\ehms.update"
-            AddHandler Client.DownloadProgressChanged, AddressOf pC
+            AddHandler Client.DownloadProgressChanged, AddressOf Client_DownloadProgressChanged
             ProgressBar1.Value = 20
-            AddHandler Client.DownloadFileCompleted, AddressOf pC2
+            AddHandler Client.DownloadFileCompleted, AddressOf Client_DownloadFileCompleted
             Client.DownloadFileAsync(New Uri(source), target)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
-    Public Sub pC(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)
+    Public Sub Client_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)
         ProgressBar1.Value = e.ProgressPercentage
     End Sub
-    Public Sub pC2(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+    Public Sub Client_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
         Try
             If e.Error IsNot Nothing OrElse e.Cancelled Then
                 MsgBox("Unable to connect with Server. Internet connection Failed.", MsgBoxStyle.Information)
