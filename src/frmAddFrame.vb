@@ -106,7 +106,7 @@ Public Class frmAddFrame
     End Sub
 
     Private Sub txtFrameCode_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFrameCode.KeyPress
-        If e.KeyChar = Chr(13) Then txtFrameName.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtFrameName.Focus()
     End Sub
 
     Function Check_txtFrameCode() As Boolean

@@ -277,17 +277,17 @@ Public Class frmCodeGroup
     End Sub
     Private Sub cmbGroupName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbGroupName.KeyPress
         ' Enter moves focus along group, head name, sub-head, then sub-head name.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             Me.txtHeadName.Focus()
         End If
     End Sub
     Private Sub txtHeadName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtHeadName.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             Me.txtSubHead.Focus()
         End If
     End Sub
     Private Sub txtSubHead_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSubHead.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             Me.txtSubHeadName.Focus()
         End If
     End Sub

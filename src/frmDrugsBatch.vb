@@ -222,41 +222,41 @@ Public Class frmDrugsBatch
     End Sub
 #Region "SHIFT CONTROL"
     Private Sub txtDrugCode_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtDrugCode.KeyPress
-        If e.KeyChar = Chr(13) Then txtDrugName.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtDrugName.Focus()
     End Sub
     Private Sub txtDrugName_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtDrugName.KeyPress
-        If e.KeyChar = Chr(13) Then txtBatchNo.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtBatchNo.Focus()
     End Sub
     Private Sub txtBatchNo_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtBatchNo.KeyPress
-        If e.KeyChar = Chr(13) Then cmbManufacturer.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then cmbManufacturer.Focus()
     End Sub
     Private Sub cmbManufacturer_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles cmbManufacturer.KeyPress
-        If e.KeyChar = Chr(13) Then cmbUOM.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then cmbUOM.Focus()
     End Sub
     Private Sub cmbUOM_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles cmbUOM.KeyPress
-        If e.KeyChar = Chr(13) Then txtStockBalUOM.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtStockBalUOM.Focus()
     End Sub
     Private Sub txtStockBalUOM_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtStockBalUOM.KeyPress
         ' Enter is a control character, so the digit filter below does not swallow it.
-        If e.KeyChar = Chr(13) Then txtStockBalRetail.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtStockBalRetail.Focus()
         If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
     Private Sub txtStockBalRetail_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtStockBalRetail.KeyPress
-        If e.KeyChar = Chr(13) Then txtAlertValue.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtAlertValue.Focus()
         If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
     Private Sub txtAlertValue_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtAlertValue.KeyPress
-        If e.KeyChar = Chr(13) Then dtpMFGDate.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then dtpMFGDate.Focus()
         If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
     Private Sub dtpMFGDate_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles dtpMFGDate.KeyPress
-        If e.KeyChar = Chr(13) Then dtpExpDate.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then dtpExpDate.Focus()
     End Sub
 #End Region
 

@@ -216,27 +216,27 @@ Public Class frmDrugsPackages
     Private Sub txtRecordID_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRecordID.KeyPress
         ' Enter moves focus along the entry order: record ID, package, package code, serial, drug
         ' code, drug name, then instruction.
-        If AscW(e.KeyChar) = 13 Then cmbPackage.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then cmbPackage.Focus()
     End Sub
 
     Private Sub cmbPackage_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbPackage.KeyPress
-        If AscW(e.KeyChar) = 13 Then txtPackageCode.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtPackageCode.Focus()
     End Sub
 
     Private Sub txtPackageCode_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPackageCode.KeyPress
-        If AscW(e.KeyChar) = 13 Then txtSerial.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtSerial.Focus()
     End Sub
 
     Private Sub txtSerial_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSerial.KeyPress
-        If AscW(e.KeyChar) = 13 Then txtDrugCode.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtDrugCode.Focus()
     End Sub
 
     Private Sub txtDrugCode_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDrugCode.KeyPress
-        If AscW(e.KeyChar) = 13 Then txtDrugName.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtDrugName.Focus()
     End Sub
 
     Private Sub txtDrugName_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDrugName.KeyPress
-        If AscW(e.KeyChar) = 13 Then txtInstruction.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtInstruction.Focus()
     End Sub
 #End Region
 

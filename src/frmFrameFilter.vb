@@ -136,7 +136,7 @@ Public Class frmFrameFilter
     End Sub
 
     Private Sub cmbFilter_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbFilter.KeyPress
-        If e.KeyChar = Chr(13) Then txtFilterValue.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtFilterValue.Focus()
     End Sub
 
     Function Check_cmbFilter() As Boolean

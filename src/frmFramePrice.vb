@@ -157,19 +157,19 @@ Public Class frmFramePrice
         Me.Close()
     End Sub
     Private Sub txtFrameCode_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFrameCode.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtFrameName.Focus()
         End If
     End Sub
 
     Private Sub txtFrameName_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFrameName.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtPriceCat.Focus()
         End If
     End Sub
 
     Private Sub txtPriceCat_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPriceCat.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtCostPerPcs.Focus()
         End If
         ' Only digits and control keys such as Backspace and Enter get through, so prices are
@@ -179,7 +179,7 @@ Public Class frmFramePrice
         End If
     End Sub
     Private Sub txtCostPerPcs_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCostPerPcs.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtMrpPerPcs.Focus()
         End If
         If Char.IsDigit(e.KeyChar) = False AndAlso Char.IsControl(e.KeyChar) = False Then
@@ -187,7 +187,7 @@ Public Class frmFramePrice
         End If
     End Sub
     Private Sub txtMrpPerPcs_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMrpPerPcs.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtProfitPerPcs.Focus()
         End If
         If Char.IsDigit(e.KeyChar) = False AndAlso Char.IsControl(e.KeyChar) = False Then

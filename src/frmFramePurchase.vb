@@ -307,50 +307,50 @@ Public Class frmFramePurchase
   End Sub
   Private Sub txtIndentNo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtIndentNo.KeyPress
     ' Enter moves focus along the entry fields in order.
-    If e.KeyChar = Chr(13) Then dtpPurchaseDate.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then dtpPurchaseDate.Focus()
   End Sub
   Private Sub dtpPurchaseDate_KeyPress(sender As Object, e As KeyPressEventArgs) Handles dtpPurchaseDate.KeyPress
-    If e.KeyChar = Chr(13) Then txtFrameCode.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then txtFrameCode.Focus()
   End Sub
   Private Sub txtFrameCode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFrameCode.KeyPress
-    If e.KeyChar = Chr(13) Then txtFrameName.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then txtFrameName.Focus()
   End Sub
   Private Sub txtFrameName_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFrameName.KeyPress
-    If e.KeyChar = Chr(13) Then cmbFrameType.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then cmbFrameType.Focus()
   End Sub
   Private Sub cmbFrameType_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbFrameType.KeyPress
-    If e.KeyChar = Chr(13) Then cmbShape.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then cmbShape.Focus()
   End Sub
   Private Sub cmbShape_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbShape.KeyPress
-    If e.KeyChar = Chr(13) Then cmbMaterial.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then cmbMaterial.Focus()
   End Sub
   Private Sub cmbMaterial_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbMaterial.KeyPress
-    If e.KeyChar = Chr(13) Then cmbStyle.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then cmbStyle.Focus()
   End Sub
   Private Sub cmbStyle_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbStyle.KeyPress
-    If e.KeyChar = Chr(13) Then cmbSupplierName.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then cmbSupplierName.Focus()
   End Sub
   ''' <summary>
   ''' Both this handler and the next one handle Enter on cmbSupplierName. The next one moves focus
   ''' to txtRate.
   ''' </summary>
   Private Sub cmbSupplierId_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbSupplierName.KeyPress
-    If e.KeyChar = Chr(13) Then cmbSupplierName.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then cmbSupplierName.Focus()
   End Sub
   Private Sub cmbSupplierName_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbSupplierName.KeyPress
-    If e.KeyChar = Chr(13) Then txtRate.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then txtRate.Focus()
   End Sub
   Private Sub txtRate_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtRate.KeyPress
-    If e.KeyChar = Chr(13) Then txtMrp.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then txtMrp.Focus()
   End Sub
   Private Sub txtMrp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMrp.KeyPress
-    If e.KeyChar = Chr(13) Then txtQuantity.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then txtQuantity.Focus()
     ' Only digits and control keys get through, so decimals cannot be typed here. Enter passes
     ' because it is a control character.
     If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then e.Handled = True
   End Sub
   Private Sub txtQuantity_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtQuantity.KeyPress
-    If e.KeyChar = Chr(13) Then txtTotal.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then txtTotal.Focus()
     If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then e.Handled = True
   End Sub
   Private Sub txtTotal_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTotal.KeyPress
@@ -424,15 +424,15 @@ Public Class frmFramePurchase
 #End Region
 #Region "Validation of Purchased Master Payment credential"
   Private Sub txtAmountPaid_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtAmountPaid.KeyPress
-    If e.KeyChar = Chr(13) Then btnSave.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then btnSave.Focus()
     If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then e.Handled = True
   End Sub
   Private Sub txtDiscount_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDiscount.KeyPress
-    If e.KeyChar = Chr(13) Then txtDue.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then txtDue.Focus()
     If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then e.Handled = True
   End Sub
   Private Sub txtDue_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDue.KeyPress
-    If e.KeyChar = Chr(13) Then btnSave.Focus()
+    If e.KeyChar = ChrW(Keys.Enter) Then btnSave.Focus()
     If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then e.Handled = True
   End Sub
   ''' <summary>

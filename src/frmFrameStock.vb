@@ -151,7 +151,7 @@ Public Class frmFrameStock
     End Sub
 
     Private Sub txtAvailableQty_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAvailableQty.KeyPress
-        If e.KeyChar = Chr(13) Then txtAlertValue.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtAlertValue.Focus()
         If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then e.Handled = True
     End Sub
 

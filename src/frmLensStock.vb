@@ -174,23 +174,23 @@ Public Class frmLensStock
 
     Private Sub txtLensCode_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLensCode.KeyPress
          ' Enter moves focus through the fields in the same order as the tab indexes.
-         If e.KeyChar = Chr(13) Then txtLensName.Focus()
+         If e.KeyChar = ChrW(Keys.Enter) Then txtLensName.Focus()
     End Sub
 
     Private Sub txtLensName_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLensName.KeyPress
-        If e.KeyChar = Chr(13) Then cmbDioptor.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then cmbDioptor.Focus()
     End Sub
 
     Private Sub cmbDioptor_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbDioptor.KeyPress
-        If e.KeyChar = Chr(13) Then cmbUOM.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then cmbUOM.Focus()
     End Sub
 
     Private Sub cmbUOM_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbUOM.KeyPress
-         If e.KeyChar = Chr(13) Then txtStockBalUOM.Focus()
+         If e.KeyChar = ChrW(Keys.Enter) Then txtStockBalUOM.Focus()
     End Sub
 
     Private Sub txtStockBalUOM_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtStockBalUOM.KeyPress
-        If e.KeyChar = Chr(13) Then txtStockBalRetail.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtStockBalRetail.Focus()
 
         ' Only digits and control keys such as Backspace and Enter get through, so decimals and
         ' minus signs cannot be typed. Pasted text is not filtered.
@@ -200,7 +200,7 @@ Public Class frmLensStock
     End Sub
 
     Private Sub txtStockBalRetail_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtStockBalRetail.KeyPress
-        If e.KeyChar = Chr(13) Then txtAlertValue.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtAlertValue.Focus()
         If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If

@@ -106,7 +106,7 @@ Public Class frmLenseList
     End Sub
 
     Private Sub txtLensCode_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLensCode.KeyPress
-        If e.KeyChar = Chr(13) Then txtLensName.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtLensName.Focus()
     End Sub
 
     Function Check_txtLensCode() As Boolean

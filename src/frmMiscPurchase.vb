@@ -236,17 +236,17 @@ Public Class frmMiscPurchase
         Refresh_Stock_Bal()
     End Sub
     Private Sub txtAmountPaid_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAmountPaid.KeyPress
-        If e.KeyChar = Chr(13) Then btnSave.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then btnSave.Focus()
         ' Only digits and control keys are accepted, so a decimal point or minus sign cannot be
         ' typed. Enter is a control character and still moves the focus.
         If ((Not (Char.IsDigit(e.KeyChar))) AndAlso (Not (Char.IsControl(e.KeyChar)))) Then e.Handled = True
     End Sub
     Private Sub txtDiscount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDiscount.KeyPress
-        If e.KeyChar = Chr(13) Then txtDue.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtDue.Focus()
         If ((Not (Char.IsDigit(e.KeyChar))) AndAlso (Not (Char.IsControl(e.KeyChar)))) Then e.Handled = True
     End Sub
     Private Sub txtDue_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDue.KeyPress
-        If e.KeyChar = Chr(13) Then btnSave.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then btnSave.Focus()
         If ((Not (Char.IsDigit(e.KeyChar))) AndAlso (Not (Char.IsControl(e.KeyChar)))) Then e.Handled = True
     End Sub
     Function Check_LK_Grand_Total() As Boolean
@@ -499,30 +499,30 @@ Public Class frmMiscPurchase
         If cmbS_Category.Items.Count > 1 Then cmbS_Category.SelectedIndex = 1
     End Sub
     Private Sub txtIndentNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtIndentNo.KeyPress
-        If e.KeyChar = Chr(13) Then dtpPurchaseDate.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then dtpPurchaseDate.Focus()
     End Sub
     Private Sub cmbItemCategory_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbItemCategory.KeyPress
-        If e.KeyChar = Chr(13) Then txtItemCode.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtItemCode.Focus()
     End Sub
     Private Sub txtItemCode_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemCode.KeyPress
-        If e.KeyChar = Chr(13) Then txtItemName.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtItemName.Focus()
     End Sub
     Private Sub txtItemName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemName.KeyPress
-        If e.KeyChar = Chr(13) Then cmbSupplierName.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then cmbSupplierName.Focus()
     End Sub
     Private Sub cmbSupplierName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbSupplierName.KeyPress
-        If e.KeyChar = Chr(13) Then cmbUom.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then cmbUom.Focus()
     End Sub
     Private Sub txtRatePerUnit_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRatePerUnit.KeyPress
-        If e.KeyChar = Chr(13) Then txtMRPPerUnit.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtMRPPerUnit.Focus()
         If ((Not (Char.IsDigit(e.KeyChar))) AndAlso (Not (Char.IsControl(e.KeyChar)))) Then e.Handled = True
     End Sub
     Private Sub txtMRPPerUnit_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMRPPerUnit.KeyPress
-        If e.KeyChar = Chr(13) Then txtQuantity.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtQuantity.Focus()
         If ((Not (Char.IsDigit(e.KeyChar))) AndAlso (Not (Char.IsControl(e.KeyChar)))) Then e.Handled = True
     End Sub
     Private Sub txtQuantity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQuantity.KeyPress
-        If e.KeyChar = Chr(13) Then txtAmount.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtAmount.Focus()
         ' Quantity is digits only. Each change recomputes stock and amount through TextChanged.
         If ((Not (Char.IsDigit(e.KeyChar))) AndAlso (Not (Char.IsControl(e.KeyChar)))) Then e.Handled = True
     End Sub

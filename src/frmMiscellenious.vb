@@ -76,12 +76,12 @@ Public Class frmMiscellenious
     ''' Enter steps focus through group, then item code, then item name.
     ''' </summary>
     Private Sub cmbGroupName_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles cmbGroupName.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtItemCode.Focus()
         End If
     End Sub
     Private Sub txtItemCode_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemCode.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtItemName.Focus()
         End If
     End Sub

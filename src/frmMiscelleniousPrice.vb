@@ -236,19 +236,19 @@ Public Class frmMiscelleniousPrice
 
     Private Sub txtItemCode_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemCode.KeyPress
         ' Item code is read-only; Enter just moves focus along the entry order.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtItemName.Focus()
         End If
     End Sub
 
     Private Sub txtItemName_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemName.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             cmbUom.Focus()
         End If
     End Sub
 
     Private Sub txtPriceCat_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPriceCat.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtCostPerUnit.Focus()
         End If
         ' Only digits and control keys get through, so a decimal point or minus sign cannot be
@@ -259,7 +259,7 @@ Public Class frmMiscelleniousPrice
     End Sub
 
     Private Sub txtCostPerUnit_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCostPerUnit.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtMrpPerUnit.Focus()
         End If
         If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
@@ -268,7 +268,7 @@ Public Class frmMiscelleniousPrice
     End Sub
 
     Private Sub txtMrpPerUnit_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMrpPerUnit.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtProfitPerUnit.Focus()
         End If
         If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
@@ -278,7 +278,7 @@ Public Class frmMiscelleniousPrice
 
 
     Private Sub txtProfitPerUnit_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtProfitPerUnit.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtCostPerPcs.Focus()
         End If
         If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
@@ -287,7 +287,7 @@ Public Class frmMiscelleniousPrice
     End Sub
 
     Private Sub txtCostPerPcs_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCostPerPcs.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtMrpPerPcs.Focus()
         End If
         If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
@@ -296,7 +296,7 @@ Public Class frmMiscelleniousPrice
     End Sub
 
     Private Sub txtMrpPerPcs_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMrpPerPcs.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtProfitPerPcs.Focus()
         End If
         If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then

@@ -167,16 +167,16 @@ Public Class frmMiscelleniousStock
     End Sub
 
     Private Sub cmbUOM_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbUOM.KeyPress
-        If e.KeyChar = Chr(13) Then txtStockBalUOM.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtStockBalUOM.Focus()
     End Sub
 
     Private Sub txtStockBalUOM_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtStockBalUOM.KeyPress
-        If e.KeyChar = Chr(13) Then txtStockBalRetail.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtStockBalRetail.Focus()
         If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then e.Handled = True
     End Sub
 
     Private Sub txtStockBalRetail_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtStockBalRetail.KeyPress
-        If e.KeyChar = Chr(13) Then txtAlertValue.Focus()
+        If e.KeyChar = ChrW(Keys.Enter) Then txtAlertValue.Focus()
         If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then e.Handled = True
     End Sub
 

@@ -7,7 +7,7 @@ Public Class frmPackageList
     Private Connnayan_hospital As New SqlCeConnection(MCP.cn())
     
     Private Sub txtPackageCode_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtPackageName.Focus()
         End If
     End Sub

@@ -183,39 +183,39 @@ Public Class frmPatientFollowup
     ''' status, remarks.
     ''' </summary>
     Private Sub txtMrdNo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMrdNo.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtPatientName.Focus()
         End If
     End Sub
 
     Private Sub txtPatientName_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPatientName.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             dtpFollowupDate.Focus()
         End If
     End Sub
 
     Private Sub dtpFollowupDate_KeyPress(sender As Object, e As KeyPressEventArgs) Handles dtpFollowupDate.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             cmbFollowupBy.Focus()
         End If
     End Sub
     Private Sub cmbFollowupBy_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbFollowupBy.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtCallDetails.Focus()
         End If
     End Sub
     Private Sub txtCallDetails_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCallDetails.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             dtpNextFollowupDate.Focus()
         End If
     End Sub
     Private Sub dtpNextFollowupDate_KeyPress(sender As Object, e As KeyPressEventArgs) Handles dtpNextFollowupDate.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             cmbStatus.Focus()
         End If
     End Sub
     Private Sub cmbStatus_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbStatus.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtRemarks.Focus()
         End If
     End Sub

@@ -225,53 +225,53 @@ Public Class frmPatientInsurance
 
     Private Sub txtMrdNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMrdNo.KeyPress
         ' Enter moves focus through the fields in form order.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtPatientName.Focus()
         End If
     End Sub
 
     Private Sub txtPatientName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPatientName.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             cmbInsuranceType.Focus()
         End If
     End Sub
 
     Private Sub cmbInsuranceType_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbInsuranceType.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             cmbInsuranceCompany.Focus()
         End If
     End Sub
 
     Private Sub cmbInsuranceCompany_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbInsuranceCompany.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             cmbPolicyType.Focus()
         End If
     End Sub
 
     Private Sub cmbPolicyType_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbPolicyType.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtPolicyNo.Focus()
         End If
     End Sub
 
     Private Sub txtPolicyNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPolicyNo.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtInsuranceValidity.Focus()
         End If
     End Sub
 
     Private Sub txtInsuranceValidity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtInsuranceValidity.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtPolicyAmount.Focus()
         End If
     End Sub
 
     Private Sub txtPolicyAmount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPolicyAmount.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtPolicyHolderName.Focus()
         End If
 
-        ' Chr(13) is a control character, so Enter still passes after the focus moves. Decimal
+        ' ChrW(Keys.Enter) is a control character, so Enter still passes after the focus moves. Decimal
         ' points and minus signs are blocked, so typed amounts are whole numbers.
         If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
@@ -279,19 +279,19 @@ Public Class frmPatientInsurance
     End Sub
 
     Private Sub txtPolicyHolderName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPolicyHolderName.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtRelation.Focus()
         End If
     End Sub
 
     Private Sub txtRelation_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRelation.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtSumInsured.Focus()
         End If
     End Sub
 
     Private Sub txtSumInsured_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSumInsured.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             cmbCompanyPay.Focus()
         End If
 
@@ -301,19 +301,19 @@ Public Class frmPatientInsurance
     End Sub
 
     Private Sub cmbCompanyPay_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbCompanyPay.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtCompanyPayDetails.Focus()
         End If
     End Sub
 
     Private Sub txtCompanyPayDetails_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCompanyPayDetails.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             dtpDate.Focus()
         End If
     End Sub
 
     Private Sub txtClaimAmount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtClaimAmount.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             cmbClaimSubmitted.Focus()
         End If
 
@@ -323,7 +323,7 @@ Public Class frmPatientInsurance
     End Sub
 
     Private Sub txtUserId_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtRemarks.Focus()
         End If
     End Sub
