@@ -106,6 +106,10 @@ Public Class AdminTests
         PickRow(f.lv_t_role_permission, 3, "Insurance")
         Ctl(f, "btn_Delete").PerformClick()
         Assert.That(Query("select * from t_role_permission").Rows.Count, [Is].EqualTo(0))
+        f.cmbModule.Text = "Website"
+        Assert.That(f.cmbSubmodule.Items, [Is].EqualTo(New String() {"", "Website Contents", "Blog"}))
+        f.cmbModule.Text = "Report"
+        Assert.That(f.cmbSubmodule.Items, [Is].EqualTo(New String() {""}))
 
         PickRow(Ctl(f, "lv_m_user_role"), 1, "Head Cashier")
         Ctl(f, "btn_G_Delete").PerformClick()
@@ -167,6 +171,14 @@ Public Class AdminTests
         f.txtAmount.Text = "2700"
         Ctl(f, "btn_Edit").PerformClick()
         Assert.That(Query("select amount from t_fy_expenses").Rows(0)(0), [Is].EqualTo(2700))
+        PickRow(Ctl(f, "lv_t_fy_expenses"), 8, "Ambulance diesel")
+        Ctl(f, "cmbFy").Text = "2025-26"
+        Ctl(f, "btn_Edit").PerformClick()
+        f.dtpExpenseDate.Value = New Date(2026, 12, 14, 9, 30, 0) ' same day, a time of day as when the form opens
+        Assert.That(Ctl(f, "cmbFyMonth").Items.Count, [Is].EqualTo(2))
+        PickRow(Ctl(f, "lv_t_fy_expenses"), 8, "Ambulance diesel")
+        Ctl(f, "btn_Edit").PerformClick()
+        Assert.That(Query("select fy from t_fy_expenses").Rows(0)(0), [Is].EqualTo("2025-26"))
         PickRow(Ctl(f, "lv_t_fy_expenses"), 8, "Ambulance diesel")
         Ctl(f, "btn_Delete").PerformClick()
         Assert.That(Query("select * from t_fy_expenses").Rows.Count, [Is].EqualTo(0))

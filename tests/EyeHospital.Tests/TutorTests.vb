@@ -34,6 +34,10 @@ Public Class TutorTests
         DoubleClick(f.ListView1, 64)
         DoubleClick(f.ListView1, 65)
         Assert.That(f.txtB.Text, [Is].EqualTo("AB"))
+        f.Button2.PerformClick()
+        f.Button2.PerformClick()
+        Assert.That(f.txtFontName.Text, [Is].EqualTo("SutonnyMJ"))
+        Assert.That(f.TextBox1.Font.Name, [Is].EqualTo(FamilyOf("Resources/sutonnyMJ.ttf")))
         Assert.That(Errors, [Is].Empty)
     End Sub
 
@@ -46,6 +50,10 @@ Public Class TutorTests
         Assert.That(f.ListView1.Font.Name, [Is].EqualTo(FamilyOf("Resources/Kruti_Dev_010.ttf")))
         DoubleClick(f.ListView1, 96)
         Assert.That(f.txtB.Text, [Is].EqualTo("a"))
+        f.Button2.PerformClick()
+        f.Button2.PerformClick()
+        Assert.That(f.txtFontName.Text, [Is].EqualTo("Kruti Dev 010"))
+        Assert.That(f.TextBox1.Font.Name, [Is].EqualTo(FamilyOf("Resources/Kruti_Dev_010.ttf")))
         Assert.That(Errors, [Is].Empty)
     End Sub
 
