@@ -29,7 +29,7 @@ Partial Class frmRecoverPenDrive
         Me.Label2 = New System.Windows.Forms.Label()
         Me.cnbDisks = New System.Windows.Forms.ComboBox()
         Me.btnRunCMD = New System.Windows.Forms.Button()
-        Me.txtSellCommand = New System.Windows.Forms.TextBox()
+        Me.txtShellCommand = New System.Windows.Forms.TextBox()
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -95,21 +95,21 @@ Partial Class frmRecoverPenDrive
         Me.btnRunCMD.Text = "Run Command"
         Me.btnRunCMD.UseVisualStyleBackColor = True
         '
-        'txtSellCommand
+        'txtShellCommand
         '
-        Me.txtSellCommand.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtSellCommand.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtSellCommand.Location = New System.Drawing.Point(203, 349)
-        Me.txtSellCommand.Name = "txtSellCommand"
-        Me.txtSellCommand.Size = New System.Drawing.Size(245, 22)
-        Me.txtSellCommand.TabIndex = 6
+        Me.txtShellCommand.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtShellCommand.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtShellCommand.Location = New System.Drawing.Point(203, 349)
+        Me.txtShellCommand.Name = "txtShellCommand"
+        Me.txtShellCommand.Size = New System.Drawing.Size(245, 22)
+        Me.txtShellCommand.TabIndex = 6
         '
         'frmRecoverPenDrive
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(757, 387)
-        Me.Controls.Add(Me.txtSellCommand)
+        Me.Controls.Add(Me.txtShellCommand)
         Me.Controls.Add(Me.btnRunCMD)
         Me.Controls.Add(Me.cnbDisks)
         Me.Controls.Add(Me.Label2)
@@ -130,5 +130,5 @@ Partial Class frmRecoverPenDrive
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents cnbDisks As System.Windows.Forms.ComboBox
     Friend WithEvents btnRunCMD As System.Windows.Forms.Button
-    Friend WithEvents txtSellCommand As System.Windows.Forms.TextBox
+    Friend WithEvents txtShellCommand As System.Windows.Forms.TextBox
 End Class

@@ -1,7 +1,7 @@
 Imports System.Data.SqlServerCe
 
 ''' <summary>
-''' The reception, administration and accounts screens (issue 15), each driven through its own form
+''' The reception, administration and accounts screens, each driven through its own form
 ''' as a user drives it.
 ''' </summary>
 Public Class AdminTests
@@ -236,7 +236,7 @@ Public Class AdminTests
         Dim drives As String() = IO.Directory.GetLogicalDrives()
         Assert.That(f.cnbDisks.Items.Cast(Of String), [Is].EqualTo(drives))
         f.cnbDisks.SelectedIndex = 0
-        Assert.That(f.txtSellCommand.Text, [Is].EqualTo("attrib -h -r -s /s /d " & drives(0) & "*.*"))
+        Assert.That(f.txtShellCommand.Text, [Is].EqualTo("attrib -h -r -s /s /d " & drives(0) & "*.*"))
     End Sub
 
     <Test> Public Sub CalculatorStartsTheSystemsCalculator()
