@@ -177,6 +177,15 @@ Public Class AdminScreenTests
         Pump()
         Assert.That(f.UcPanel2.lv.Items, [Is].Empty)
         Assert.That(Messages, [Is].EqualTo({"Done"}))
+
+        ' A package sold at price 0 still counts as one sale.
+        Insert("t_patient", "enquiry_date", Now, "mrd_no", "MRD3", "patient_name", "Chitra", "refered_by", "Dr. Sample Referrer A", "refered_for", "Review",
+               "area_locality", "Park Street", "occupation", "Teacher", "package_name", "Review", "package_price", "0", "current_status", "Optometrist",
+               "receptionist", "Sample Receptionist", "sales_executive", "Ravi")
+        f.cmbReportFor.Text = "Today"
+        f.btnHome.PerformClick()
+        Pump()
+        Assert.That(f.UcPanel3.lv.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Review").SubItems(2).Text, [Is].EqualTo("1"))
     End Sub
 
 End Class

@@ -270,6 +270,24 @@ Public Class InventoryTests
         Click(f, "btn_Delete")
         Assert.That(Query("Select * from t_frame_price").Rows.Count, [Is].EqualTo(0))
         Assert.That(Messages, [Is].EqualTo({"Record Save", "Record updated successfully."}))
+
+        ' Changing the cost after the MRP recalculates the profit, and that profit is saved.
+        PickRow(Ctl(f, "lv_t_framestocks"), 1, "F001")
+        Ctl(f, "txtCostPerPcs").Text = "1200"
+        Ctl(f, "txtMrpPerPcs").Text = "1500"
+        Assert.That(Ctl(f, "txtProfitPerPcs").Text, [Is].EqualTo("300"))
+        Ctl(f, "txtCostPerPcs").Text = "1000"
+        Assert.That(Ctl(f, "txtProfitPerPcs").Text, [Is].EqualTo("500"))
+        Click(f, "btn_Add")
+        Assert.That(Value("Select profit_per_pcs from t_frame_price"), [Is].EqualTo(500))
+
+        ' A price row whose frame code has no stock row leaves the stock balance blank.
+        Insert("t_frame_price", "frame_code", "F999", "frame_name", "OAKLEY", "price_cat", 1, "cost_per_pcs", 800, "mrp_per_pcs", 1200, "profit_per_pcs", 400)
+        Click(f, "btn_Refresh")
+        PickRow(Ctl(f, "lv_t_frame_price"), 1, "F001")
+        PickRow(Ctl(f, "lv_t_frame_price"), 1, "F999")
+        Assert.That(Ctl(f, "txt_Retail_Stock_Bal").Text, [Is].EqualTo(""))
+        Assert.That(Errors, [Is].Empty)
     End Sub
 
     <Test> Public Sub J57_PurchaseFrames()
