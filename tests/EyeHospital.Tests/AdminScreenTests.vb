@@ -29,7 +29,7 @@ Public Class AdminScreenTests
     End Sub
 
     <Test>
-    Public Sub J32_User_Added_Edited_And_Deleted()
+    Public Sub User_Added_Edited_And_Deleted()
         Dim f = Open(Of frmAddUser)()
         Fill_User(f)
         f.btn_Add.PerformClick()
@@ -50,7 +50,7 @@ Public Class AdminScreenTests
     End Sub
 
     <Test>
-    Public Sub J32_User_Without_Password_Is_Refused()
+    Public Sub User_Without_Password_Is_Refused()
         Dim f = Open(Of frmAddUser)()
         Fill_User(f)
         f.txtPassword.Text = ""
@@ -60,7 +60,7 @@ Public Class AdminScreenTests
     End Sub
 
     <Test>
-    Public Sub J33_Assigned_Task_Appears_In_TimeSheet_Task_List()
+    Public Sub Assigned_Task_Appears_In_TimeSheet_Task_List()
         Dim f = Open(Of frmtodolist)()
         f.cmbEmpGroup.Text = "Doctor"
         f.cmbEmpName.Text = "Dr. Sample Doctor B"
@@ -79,7 +79,7 @@ Public Class AdminScreenTests
     End Sub
 
     <Test>
-    Public Sub J34_Meeting_Recorded()
+    Public Sub Meeting_Recorded()
         Dim f = Open(Of frmMeetingDetails)()
         f.txtSubject.Text = "Monthly review"
         f.txtTimePeriod.Text = "10:00 - 11:00"
@@ -92,7 +92,7 @@ Public Class AdminScreenTests
     End Sub
 
     <Test>
-    Public Sub J75_Blog_Category_And_Post()
+    Public Sub Blog_Category_And_Post()
         Dim c = Open(Of frmBlogCategory)()
         c.txtCategoryName.Text = "Eye Care"
         c.btn_Add.PerformClick()
@@ -110,7 +110,7 @@ Public Class AdminScreenTests
     End Sub
 
     <Test>
-    Public Sub J71_Tables_Columns_And_Next_Id()
+    Public Sub Tables_Columns_And_Next_Id()
         Dim f = Open(Of frmGetColID)()
         Assert.That(f.cmbTable.Items, Has.Member("t_users").And.Member("m_user_role"))
         f.cmbTable.Text = "m_user_role"
@@ -124,7 +124,7 @@ Public Class AdminScreenTests
     ''' dashboard's pages and its e-mail report.
     ''' </summary>
     <Test>
-    Public Sub J62_Dashboard_Pages_Fill_Their_Panels()
+    Public Sub Dashboard_Pages_Fill_Their_Panels()
         Dim cn As New SqlCeConnection(Conn_String)
         For Each p In {"'MRD1', 'Asha', 'Dr. Sample Referrer A', 'Cataract', 'Park Street', 'Teacher', 'Phaco', '15000', 'OT Done', 'Sample Receptionist', 'Ravi'",
                        "'MRD2', 'Bina', 'Doctor Sample Referrer B', 'Glasses', 'Lake Road', 'Clerk', 'Consultation', '300', 'Optometrist', 'Sample Receptionist', 'Ravi'"}

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The inventory screens of issue 10 (lens list and dioptors, frame names, filters and stock,
+''' The inventory screens (lens list and dioptors, frame names, filters and stock,
 ''' miscellaneous stock), each through its own form, and the chains they feed: stock, price and
 ''' purchase of a lens, a frame and a miscellaneous item on the existing screens.
 ''' </summary>

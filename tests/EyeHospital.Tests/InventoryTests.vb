@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The pharmacy, lens, frame and miscellaneous stock, price and purchase screens, each driven
-''' through its own form as a user runs it. The stock and master rows the screens of issue 10 write
+''' through its own form as a user runs it. The stock and master rows the screens write
 ''' (lens list, dioptors, frame and miscellaneous stock) are put in the scratch database as those
 ''' screens write them.
 ''' </summary>
@@ -40,7 +40,7 @@ Public Class InventoryTests
                "quantity_per_unit", 12, "unit_stock_bal", 2, "retail_stock_bal", 24, "alert_value", 1)
     End Sub
 
-    <Test> Public Sub J42_DrugsList()
+    <Test> Public Sub DrugsList()
         Dim f = Open(Of frmDrugsList)()
         Assert.That(Ctl(f, "lvDrugsList").Items.Count, [Is].EqualTo(26))
         f.cmbAlphabet.Text = "Z"
@@ -63,7 +63,7 @@ Public Class InventoryTests
         Assert.That(Messages, [Is].EqualTo({"Record Save", "Record updated successfully."}))
     End Sub
 
-    <Test> Public Sub J44_DrugBatches()
+    <Test> Public Sub DrugBatches()
         Dim f = Open(Of frmDrugsBatch)()
         f.txtSearchDrugName.Text = "Xiidra"
         PickRow(Ctl(f, "lvSearchDrugsList"), 3, "X0001")
@@ -92,7 +92,7 @@ Public Class InventoryTests
         Assert.That(Messages, [Is].EqualTo({"Record Save", "Record updated successfully."}))
     End Sub
 
-    <Test> Public Sub J45_DrugPrices()
+    <Test> Public Sub DrugPrices()
         AddDrugBatch()
         Dim f = Open(Of frmDrugsPrice)()
         PickRow(Ctl(f, "lvSearchDrugsList"), 3, "B1")
@@ -120,7 +120,7 @@ Public Class InventoryTests
         Assert.That(Messages, [Is].EqualTo({"Record Save", "Record updated successfully."}))
     End Sub
 
-    <Test> Public Sub J46_DrugsWithPackages()
+    <Test> Public Sub DrugsWithPackages()
         Dim f = Open(Of frmDrugsPackages)()
         f.txtSearchDrugCode.Text = "X0001"
         PickRow(Ctl(f, "lvSearchDrugsList"), 3, "X0001")
@@ -142,7 +142,7 @@ Public Class InventoryTests
         Assert.That(Messages, [Is].EqualTo({"Record Save", "Record updated successfully."}))
     End Sub
 
-    <Test> Public Sub J47_PurchaseDrugs()
+    <Test> Public Sub PurchaseDrugs()
         AddDrugBatch()
         Insert("t_drugs_price", "drug_code", "X0001", "drug_name", "Xiidra", "batch_no", "B1", "manufacturer", "NOVARTIS", "uom", "Dozen", "uom_qty", 12,
                "price_cat", 1, "cost_per_unit", 100, "mrp_per_unit", 120, "profit_per_unit", 20, "cost_per_pcs", 9, "mrp_per_pcs", 11, "profit_per_pcs", 2)
@@ -181,7 +181,7 @@ Public Class InventoryTests
         Assert.That(Messages, [Is].EqualTo({"Record Save", "Record Save"}))
     End Sub
 
-    <Test> Public Sub J50_LensStock()
+    <Test> Public Sub LensStock()
         Insert("m_lens", "lens_code", "L001", "lens_name", "Single Vision")
         Insert("m_lens_diopter", "dioptor", "1.5")
         Dim f = Open(Of frmLensStock)()
@@ -205,7 +205,7 @@ Public Class InventoryTests
         Assert.That(Messages, [Is].EqualTo({"Record Save", "Record updated successfully."}))
     End Sub
 
-    <Test> Public Sub J51_LensPrices()
+    <Test> Public Sub LensPrices()
         AddLensStock()
         Dim f = Open(Of frmLensPrice)()
         PickRow(Ctl(f, "lvSearchLensList"), 1, "L001")
@@ -229,7 +229,7 @@ Public Class InventoryTests
         Assert.That(Messages, [Is].EqualTo({"Record Save", "Record updated successfully."}))
     End Sub
 
-    <Test> Public Sub J52_PurchaseLens()
+    <Test> Public Sub PurchaseLens()
         AddLensStock()
         Insert("t_lens_price", "lens_code", "L001", "lens_name", "Single Vision", "diopter", "1.5", "uom", "Dozen", "uom_qty", 12, "price_cat", 1,
                "cost_per_unit", 500, "mrp_per_unit", 650, "profit_per_unit", 150, "cost_per_pcs", 45, "mrp_per_pcs", 60, "profit_per_pcs", 15)
@@ -250,7 +250,7 @@ Public Class InventoryTests
         Assert.That(Messages, [Is].EqualTo({"Record Save"}))
     End Sub
 
-    <Test> Public Sub J56_FramePrices()
+    <Test> Public Sub FramePrices()
         AddFrameStock()
         Dim f = Open(Of frmFramePrice)()
         PickRow(Ctl(f, "lv_t_framestocks"), 1, "F001")
@@ -290,7 +290,7 @@ Public Class InventoryTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
-    <Test> Public Sub J57_PurchaseFrames()
+    <Test> Public Sub PurchaseFrames()
         AddFrameStock()
         Insert("t_frame_price", "frame_code", "F001", "frame_name", "RAYBAN", "price_cat", 1, "cost_per_pcs", 800, "mrp_per_pcs", 1200, "profit_per_pcs", 400)
         Dim f = Open(Of frmFramePurchase)()
@@ -328,7 +328,7 @@ Public Class InventoryTests
         Assert.That(Messages, [Is].EqualTo({"Record Save", "Record Save"}))
     End Sub
 
-    <Test> Public Sub J58_MiscellaneousGroupsAndItems()
+    <Test> Public Sub MiscellaneousGroupsAndItems()
         Dim f = Open(Of frmMiscellenious)()
         Click(f, "btn_G_Add")
         Assert.That(ErrorOn(f, "txtGroupName"), [Is].EqualTo("This field is required."))
@@ -364,7 +364,7 @@ Public Class InventoryTests
         Assert.That(Messages, [Is].EqualTo({"Record Save", "Record Save", "Record updated successfully.", "Record updated successfully."}))
     End Sub
 
-    <Test> Public Sub J60_MiscellaneousPrices()
+    <Test> Public Sub MiscellaneousPrices()
         AddMiscStock()
         Dim f = Open(Of frmMiscelleniousPrice)()
         Ctl(f, "cmbS_ItemCategory").Text = "Eye OPD Set"
@@ -388,7 +388,7 @@ Public Class InventoryTests
         Assert.That(Messages, [Is].EqualTo({"Record Save", "Record updated successfully."}))
     End Sub
 
-    <Test> Public Sub J61_PurchaseMiscellaneousItems()
+    <Test> Public Sub PurchaseMiscellaneousItems()
         AddMiscStock()
         Insert("t_miscellaneous_price", "item_category", "Eye OPD Set", "item_code", "EYEOPD01", "item_name", "Slit Lamp", "uom", "Dozen", "uom_quantity", 12,
                "price_cat", 1, "cost_per_unit", 100, "mrp_per_unit", 150, "profit_per_unit", 50, "cost_per_pcs", 10, "mrp_per_pcs", 15, "profit_per_pcs", 5)
@@ -424,7 +424,7 @@ Public Class InventoryTests
         Assert.That(Messages, [Is].EqualTo({"Record Save", "Record Save"}))
     End Sub
 
-    <Test> Public Sub J21_PackageListAndPrices()
+    <Test> Public Sub PackageListAndPrices()
         Dim f = Open(Of frmPackageList)()
         Dim code As String = Ctl(f, "txtPackageCode").Text
         Click(f, "btn_Add")

@@ -3,7 +3,7 @@ Imports System.Runtime.CompilerServices
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
-''' The licence screens (J01-J05): start, trial registration, obtain new key, active licence info,
+''' The licence screens: start, trial registration, obtain new key, active licence info,
 ''' check for update. They run behind the scratch licence of the fixture Licence; the start and the
 ''' registration also meet the licence stand-in itself, which holds no key and refuses every
 ''' registration.
@@ -21,7 +21,7 @@ Public Class LicenceTests
         Licence.RootSql("DELETE FROM ehms_test_licence.t_update_link;")
     End Sub
 
-    ''' <summary>J01: the licence stand-in holds no key for this machine, so the start goes to trial registration.</summary>
+    ''' <summary>The licence stand-in holds no key for this machine, so the start goes to trial registration.</summary>
     <Test> Public Sub StartWithoutAKeyOpensTrialRegistration()
         UseLicenceServer(Global.Eye_Hospital.My.Settings.LicenceServer)
         Dim f As New frmWelcome
@@ -32,7 +32,7 @@ Public Class LicenceTests
         Assert.That(Application.OpenForms.OfType(Of Home)(), [Is].Empty)
     End Sub
 
-    ''' <summary>J01: behind the check the key's dates and days are shown, the progress runs and Home opens.</summary>
+    ''' <summary>Behind the check the key's dates and days are shown, the progress runs and Home opens.</summary>
     <Test> Public Sub StartWithAnActiveKeyOpensHome()
         Licence.SetKey(30, 10)
         Dim f As New frmWelcome
@@ -54,7 +54,7 @@ Public Class LicenceTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
-    ''' <summary>J01: an expired key is shown InActive with no days left, and the start stops at its close button.</summary>
+    ''' <summary>An expired key is shown InActive with no days left, and the start stops at its close button.</summary>
     <Test> Public Sub StartWithAnExpiredKeyStops()
         Licence.SetKey(30, 40)
         Dim f As New frmWelcome
@@ -67,7 +67,7 @@ Public Class LicenceTests
         Assert.That(Application.OpenForms.OfType(Of Home)(), [Is].Empty)
     End Sub
 
-    ''' <summary>J02: an empty required field gets its error icon and nothing is registered.</summary>
+    ''' <summary>An empty required field gets its error icon and nothing is registered.</summary>
     <Test> Public Sub TrialRegistrationMarksAnEmptyRequiredField()
         Dim f As New frmTrialRegistration
         f.Show()
@@ -80,7 +80,7 @@ Public Class LicenceTests
         Assert.That(Messages, [Is].Empty)
     End Sub
 
-    ''' <summary>J02: the licence stand-in refuses a complete registration; the refusal is shown and the local database stays.</summary>
+    ''' <summary>The licence stand-in refuses a complete registration; the refusal is shown and the local database stays.</summary>
     <Test> Public Sub TrialRegistrationIsRefusedByTheLicenceServer()
         UseLicenceServer(Global.Eye_Hospital.My.Settings.LicenceServer)
         Dim f As New frmTrialRegistration
@@ -95,7 +95,7 @@ Public Class LicenceTests
         Assert.That(Query("select * from t_license_key").Rows.Count, [Is].EqualTo(0))
     End Sub
 
-    ''' <summary>J03: a key newer than the local one on the licence server comes into the local t_license_key.</summary>
+    ''' <summary>A key newer than the local one on the licence server comes into the local t_license_key.</summary>
     <Test> Public Sub ObtainNewKeyBringsTheServersKeyHome()
         MCP_CE.ExcuteQuery("Insert into t_license_key (pc_ref_no, company_name, licence_key, key_validity, grace_days) Values ('" & P.Get_ID() & "', '" & Licence.Hospital & "', 'Free Trial', 15, 0)", New SqlCeConnection(MCP.cn()))
         Dim f As New frmObtainKey
@@ -120,7 +120,7 @@ Public Class LicenceTests
         Assert.That(Value("select licence_key from t_license_key"), [Is].EqualTo("TEST-KEY-365"))
     End Sub
 
-    ''' <summary>J04: the active licence's details, counted from its activation date.</summary>
+    ''' <summary>The active licence's details, counted from its activation date.</summary>
     <Test> Public Sub ActiveLicenceInfoShowsTheKey()
         Licence.SetKey(30, 10)
         Dim f As New frmAbout
@@ -136,7 +136,7 @@ Public Class LicenceTests
         Assert.That(shown("Remaining Days"), [Is].EqualTo("19 Days").Or.EqualTo("20 Days"))
     End Sub
 
-    ''' <summary>J05: with no version recorded on the licence server there is nothing to update.</summary>
+    ''' <summary>With no version recorded on the licence server there is nothing to update.</summary>
     <Test> Public Sub CheckForUpdateWithNoVersionRecorded()
         Dim f As New frmUpdateCheck
         f.Show()
@@ -144,7 +144,7 @@ Public Class LicenceTests
         Assert.That(f.btnUpdate.Enabled, [Is].False)
     End Sub
 
-    ''' <summary>J05: the version recorded on the licence server is the one running ("V" and the program's version).</summary>
+    ''' <summary>The version recorded on the licence server is the one running ("V" and the program's version).</summary>
     <Test> Public Sub CheckForUpdateWithThisVersionRecorded()
         Licence.RootSql("INSERT INTO ehms_test_licence.t_update_link (app_version, application_name, release_notes, download_url) " &
                         "VALUES ('V1.0.0.0', 'Eye Hospital Managment System', 'First release.', 'http://127.0.0.1:9/ehms.update');")
@@ -154,7 +154,7 @@ Public Class LicenceTests
         Assert.That(f.btnUpdate.Enabled, [Is].False)
     End Sub
 
-    ''' <summary>J05: a newer version on the licence server is offered with its notes.</summary>
+    ''' <summary>A newer version on the licence server is offered with its notes.</summary>
     <Test> Public Sub CheckForUpdateOffersANewerVersion()
         Licence.RootSql("INSERT INTO ehms_test_licence.t_update_link (app_version, application_name, release_notes, download_url) " &
                         "VALUES ('V9.0.0.0', 'Eye Hospital Managment System', 'Faster billing.', 'http://127.0.0.1:9/ehms.update');")

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The master-list screens (issue 9): each lists its table with the default rows, adds, edits and
+''' The master-list screens: each lists its table with the default rows, adds, edits and
 ''' deletes a row, and refuses an empty required field; the rows are offered on the screens that read them.
 ''' </summary>
 <TestFixture>

@@ -47,7 +47,7 @@ Public Class PatientEntryTests
         conn.Close()
     End Sub
 
-    <Test> Public Sub J07_RegisterTwoPatientsPrintTheSlipEditAndDeleteOne()
+    <Test> Public Sub RegisterTwoPatientsPrintTheSlipEditAndDeleteOne()
         Dim f As New frmPatientEntry()
         f.Show()
         Pump()
@@ -119,7 +119,7 @@ Public Class PatientEntryTests
         Assert.That({rows(1)("mrd_no"), rows(1)("serial_no")}, [Is].EqualTo({mrd, 2}))
     End Sub
 
-    <Test> Public Sub J10_CounselAPatientAfterTheDoctorAndPrint()
+    <Test> Public Sub CounselAPatientAfterTheDoctorAndPrint()
         Dim mrd As String = Register("Asha Roy", "9830000001")
         ' The doctor's step (frmDoctorOT_01) hands the visit on with this status.
         SeenByTheDoctor()
@@ -157,7 +157,7 @@ Public Class PatientEntryTests
         Assert.That(Query("Select * from t_otcounselling").Rows.Count, [Is].EqualTo(0))
     End Sub
 
-    <Test> Public Sub J12_FindAdviceAddsTheChosenAdvice()
+    <Test> Public Sub FindAdviceAddsTheChosenAdvice()
         Dim ot = Eye_Hospital.My.MyProject.Forms.frmDoctorOT_02
         ot.Show()
         Pump()
