@@ -192,6 +192,19 @@ Public Class PatientFlowTests
         Assert.That(order("le_axis"), [Is].EqualTo("80"))
         Assert.That(Query("Select current_status from t_patient where mrd_no = 'MRD-1101'").Rows(0)(0), [Is].EqualTo("Step V - Optical"))
         Assert.That(Preview(), Does.Contain("MRD-1101").And.Contain("ORD-77").And.Contain("Bifocal"))
+
+        ' A patient registered the day before, found by the MRD search, moves on to optical too.
+        Insert("t_patient", "mrd_no", "MRD-1102", "patient_name", "Dev Kar", "enquiry_date", Today.AddDays(-1), "current_status", "Step IV - OT Counselling")
+        f = New frmOptical_01
+        f.Show() : Pump()
+        f.txtSearchMRD.Text = "MRD-1102" : Pump()
+        PickRow(Ctl(f, "lvPatientList"), 6, "MRD-1102")
+        f.txtOrderNo.Text = "ORD-78"
+        f.txtRE_DSPH.Text = "-1.00" : f.txtRE_DCYL.Text = "-0.50" : f.txtRE_AXIS.Text = "90"
+        f.txtLE_DSPH.Text = "-1.25" : f.txtLE_DCYL.Text = "-0.25" : f.txtLE_AXIS.Text = "80"
+        Answers.Enqueue("No")
+        Ctl(f, "btn_Add").PerformClick() : Pump()
+        Assert.That(Value("Select current_status from t_patient where mrd_no = 'MRD-1102'"), [Is].EqualTo("Step V - Optical"))
         Assert.That(Errors, [Is].Empty)
     End Sub
 
@@ -267,7 +280,8 @@ Public Class PatientFlowTests
         Assert.That(calls.Rows(0)("followup_by"), [Is].EqualTo("Sample Receptionist"))
         Assert.That(CDate(calls.Rows(0)("next_followup_date")).Date, [Is].EqualTo(Today.AddDays(7)))
 
-        ' The day's calls list it; a row click loads it, Edit changes it.
+        ' The day's calls list it; a row click loads it, Edit changes it and keeps its next date.
+        f.dtpNextFollowupDate.Value = Today.AddDays(30)
         PickRow(Ctl(f, "lv_t_patient_followup"), 1, "MRD-1301")
         f.txtCallDetails.Text = "Came for review"
         Ctl(f, "cmbStatus").Text = "Close"
@@ -275,6 +289,16 @@ Public Class PatientFlowTests
         calls = Query("Select * from t_patient_followup")
         Assert.That(calls.Rows(0)("call_details"), [Is].EqualTo("Came for review"))
         Assert.That(calls.Rows(0)("status"), [Is].EqualTo("Close"))
+        Assert.That(CDate(calls.Rows(0)("next_followup_date")).Date, [Is].EqualTo(Today.AddDays(7)))
+
+        ' A call saved with the next date's box unchecked stores no next date.
+        PickRow(Ctl(f, "lvPatientList"), 6, "MRD-1301")
+        Ctl(f, "cmbFollowupBy").Text = "Sample Receptionist"
+        Ctl(f, "cmbStatus").Text = "Close"
+        f.txtCallDetails.Text = "No review needed"
+        f.dtpNextFollowupDate.Checked = False
+        Ctl(f, "btn_Add").PerformClick() : Pump()
+        Assert.That(Value("Select next_followup_date from t_patient_followup where call_details = 'No review needed'"), [Is].EqualTo(DBNull.Value))
         Assert.That(Errors, [Is].Empty)
     End Sub
 
@@ -469,6 +493,15 @@ Public Class PatientFlowTests
         Assert.That(paid("due"), [Is].EqualTo(0))
         Assert.That(CInt(paid("balance")), [Is].EqualTo(0))
         Assert.That(Preview(), Does.Contain("txtInvoiceNo: " & invoice).And.Contain("TITAN HALF RIM").And.Contain("txttotalAmount: " & total).And.Contain("txtPayment: " & total - 200).And.Contain("txtRemBal: 0"))
+
+        ' The receipt, picked and edited unchanged, keeps the debit Add stored.
+        f = New frmBalanceSheet
+        f.Show() : Pump()
+        f.txtInvoiceNo.Text = invoice : Pump()
+        PickRow(Ctl(f, "lv_t_balance"), 0, CStr(paid("id")))
+        Ctl(f, "btn_Edit").PerformClick() : Pump()
+        Assert.That(Messages, Has.Member("Record updated successfully."))
+        Assert.That(Value("Select debit_amount from t_balance where id = " & CStr(paid("id"))), [Is].EqualTo(paid("debit_amount")).And.EqualTo(total - 200))
         Assert.That(Errors, [Is].Empty)
     End Sub
 
