@@ -1,5 +1,5 @@
 ''' <summary>
-''' The patient-flow jobs (J08-J17) run as a user runs them: patients registered at reception
+''' The patient-flow jobs run as a user runs them: patients registered at reception
 ''' today, each screen opened, filled, saved and printed, the database and the preview read back.
 ''' </summary>
 Public Class PatientFlowTests
@@ -71,7 +71,7 @@ Public Class PatientFlowTests
         f.Close()
     End Sub
 
-    <Test> Public Sub J08_OptometristExam()
+    <Test> Public Sub OptometristExam()
         Register("MRD-801", "Asha Roy")
         Dim f As New frmOptomiest_03
         f.Show() : Pump()
@@ -135,7 +135,7 @@ Public Class PatientFlowTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
-    <Test> Public Sub J09_DoctorChamber()
+    <Test> Public Sub DoctorChamber()
         Register("MRD-901", "Bikash Sen", "Dr. Sample Doctor B")
         SeenByOptometrist("MRD-901")
         Dim f As New frmDoctorOT_01
@@ -171,7 +171,7 @@ Public Class PatientFlowTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
-    <Test> Public Sub J11_Optical()
+    <Test> Public Sub Optical()
         Register("MRD-1101", "Chandra Das")
         SeenByOptometrist("MRD-1101")
         SeenByDoctor("MRD-1101")
@@ -208,7 +208,7 @@ Public Class PatientFlowTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
-    <Test> Public Sub J12_OTAndDischarge()
+    <Test> Public Sub OTAndDischarge()
         Register("MRD-1201", "Jaya Roy")
         SeenByOptometrist("MRD-1201")
         SeenByDoctor("MRD-1201")
@@ -260,7 +260,7 @@ Public Class PatientFlowTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
-    <Test> Public Sub J13_FollowUp()
+    <Test> Public Sub FollowUp()
         Register("MRD-1301", "Dipa Ghosh")
         Dim f As New frmPatientFollowup
         f.Show() : Pump()
@@ -302,7 +302,7 @@ Public Class PatientFlowTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
-    <Test> Public Sub J14_PatientInsurance()
+    <Test> Public Sub PatientInsurance()
         Insert("m_ins_type", "insurance_type", "MEDICLAIM")
         Insert("m_ins_policy_type", "policy_type", "FAMILY FLOATER")
         Register("MRD-1401", "Esha Paul", insurance:="Yes")
@@ -339,7 +339,7 @@ Public Class PatientFlowTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
-    <Test> Public Sub J15_PrintReports()
+    <Test> Public Sub PrintReports()
         Stock()
         Register("MRD-1501", "Ira Sen")
         SeenByOptometrist("MRD-1501")
@@ -364,7 +364,7 @@ Public Class PatientFlowTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
-    <Test> Public Sub J64_SeeOnlineReportHandsTheDashboardToTheBrowser()
+    <Test> Public Sub SeeOnlineReportHandsTheDashboardToTheBrowser()
         Register("MRD-1601", "Tara Das")
         Dim f As New frmSeeReport
         f.Show() : Pump()
@@ -420,7 +420,7 @@ Public Class PatientFlowTests
         Return invoice
     End Function
 
-    <Test> Public Sub J16_BillDrugLensFrameAndItem()
+    <Test> Public Sub BillDrugLensFrameAndItem()
         Stock()
         Register("MRD-1601", "Gita Bose")
         Dim f As New frmSale
@@ -466,7 +466,7 @@ Public Class PatientFlowTests
         Assert.That(Errors, [Is].Empty)
     End Sub
 
-    <Test> Public Sub J17_DueCollectionAndReceipt()
+    <Test> Public Sub DueCollectionAndReceipt()
         Stock()
         Register("MRD-1701", "Hari Nath")
         Dim invoice As String = Bill("MRD-1701", "Frame", "F01", 200)
