@@ -38,7 +38,6 @@ Public Class MCP_CE
 
             If myconnection.State = ConnectionState.Closed Then myconnection.Open()
             id = my_Command.ExecuteScalar
-            If myconnection.State = ConnectionState.Open Then myconnection.Close()
 
             Return id + 1
         Catch ex As Exception
@@ -58,7 +57,6 @@ Public Class MCP_CE
 
             If myconnection.State = ConnectionState.Closed Then myconnection.Open()
             Qty = my_Command.ExecuteScalar
-            If myconnection.State = ConnectionState.Open Then myconnection.Close()
 
             Return Qty
         Catch ex As Exception
@@ -95,7 +93,6 @@ Public Class MCP_CE
 
             If myconnection.State = ConnectionState.Closed Then myconnection.Open()
             id = my_Command.ExecuteScalar
-            If myconnection.State = ConnectionState.Open Then myconnection.Close()
 
             Return id + 1
         Catch ex As Exception
@@ -142,8 +139,6 @@ Public Class MCP_CE
             Combobox_Name.DisplayMember = "Value"
             Combobox_Name.ValueMember = "Key"
 
-            myconnection.Close()
-
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -168,8 +163,6 @@ Public Class MCP_CE
                 text_field = ds.Tables(0).Rows(i).Item(ValueField)
                 Combobox_Name.Items.Add(ds.Tables(0).Rows(i).Item(ValueField))
             Next
-
-            myconnection.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message)
