@@ -186,7 +186,7 @@ Public Class frmCodeGroup
 
                 ' The condition uses alias a, so it depends on the query from STRSQL.m_ac_sub_head
                 ' using that alias.
-                Call Refresh_LV(" where a.group_name = '" & Me.cmbGroupName.Text & "'")
+                Call Refresh_LV(" where a.group_name = '" & Me.cmbGroupName.Text.Replace("'", "''") & "'")
             End If
         Catch ex As Exception
             MsgBox(ex.Message & ex.ToString)
@@ -358,17 +358,17 @@ Public Class frmCodeGroup
         Me.txtRecordID.Text = Format(MCP_CE.GetMaxIDPlus1("id", "m_ac_sub_head", Me.Connnayan_hospital, Nothing), "000")
         ' The sub-head code is the group letter, a dot, and the count of that group's sub-heads
         ' plus one. For example, group "B" with 4 rows gives "B.5".
-        Me.txtSubHead.Text = Me.cmbGroupName.Text & "." & MCP_CE.GetCountPlus1("m_ac_sub_head", " where group_name = '" & Me.cmbGroupName.Text & "'", Connnayan_hospital)
+        Me.txtSubHead.Text = Me.cmbGroupName.Text & "." & MCP_CE.GetCountPlus1("m_ac_sub_head", " where group_name = '" & Me.cmbGroupName.Text.Replace("'", "''") & "'", Connnayan_hospital)
         ' The head name comes from m_ac_head, matched on group_code to the chosen letter.
-        Me.txtHeadName.Text = MCP_CE.Get_Field_Values("group_name", "m_ac_head", " where group_code = '" & Me.cmbGroupName.Text & "'", Connnayan_hospital)
-        Refresh_LV(" where a.group_name = '" & Me.cmbGroupName.Text & "'")
+        Me.txtHeadName.Text = MCP_CE.Get_Field_Values("group_name", "m_ac_head", " where group_code = '" & Me.cmbGroupName.Text.Replace("'", "''") & "'", Connnayan_hospital)
+        Refresh_LV(" where a.group_name = '" & Me.cmbGroupName.Text.Replace("'", "''") & "'")
     End Sub
     ''' <summary>
     ''' Selecting a row in lv_m_ac_head sets cmbGroup.Text, which can raise this handler.
     ''' Refresh_G_LV then sets lbl_Mode back to "Add" and puts the next id in txt_G_Record_ID.
     ''' </summary>
     Private Sub cmbGroup_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbGroup.SelectedIndexChanged
-        Refresh_G_LV(" where a.group_code = '" & Me.cmbGroup.Text & "'")
+        Refresh_G_LV(" where a.group_code = '" & Me.cmbGroup.Text.Replace("'", "''") & "'")
     End Sub
 #End Region
 End Class

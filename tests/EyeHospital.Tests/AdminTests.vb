@@ -146,6 +146,12 @@ Public Class AdminTests
         PickRow(Ctl(f, "lv_m_ac_sub_head"), 4, "Taxi Fares")
         Ctl(f, "btn_Delete").PerformClick()
         Assert.That(Query("select * from m_ac_sub_head where sub_head = 'B.7'").Rows.Count, [Is].EqualTo(0))
+        Insert("m_ac_head", "group_code", "K'", "group_name", "Kids' Clinic")
+        Ctl(f, "btn_G_Refresh").PerformClick()
+        f.cmbGroupName.Text = "K'"
+        f.txtSubHeadName.Text = "Toys"
+        Ctl(f, "btn_Add").PerformClick()
+        Assert.That(Listed(Ctl(f, "lv_m_ac_sub_head"), 4, "Toys"), [Is].True)
         Assert.That(Errors, [Is].Empty)
     End Sub
 
