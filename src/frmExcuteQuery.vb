@@ -29,7 +29,7 @@ Public Class frmExcuteQuery
 
     Private Sub txtPassword_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPassword.TextChanged
         Select Case txtPassword.Text
-            Case "mshflexgrid1"
+            Case My.Settings.ExecuteQueryPassword
                 btnExcuteQuery.Enabled = True
             Case Else
                 btnExcuteQuery.Enabled = False

@@ -115,6 +115,15 @@ Namespace My
                 Return CType(Me("ExternalIpUrl"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("mshflexgrid1")>  _
+        Public ReadOnly Property ExecuteQueryPassword() As String
+            Get
+                Return CType(Me("ExecuteQueryPassword"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
