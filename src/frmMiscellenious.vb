@@ -261,8 +261,6 @@ Public Class frmMiscellenious
             ' Acts only after a row is picked in the group list, which sets this exact text.
             If lbl_Mode_01.Text = "Edit / Delete" Then
                 Dim cmd As New SqlCeCommand()
-                ' Items store their group's name rather than its id, so a rename here leaves
-                ' existing item rows carrying the old name.
                 cmd.CommandText = ("UPDATE m_miscellaneous_group " & " SET " & " group_name=  @group_name," & "allow_sale=  @allow_sale" & " where id = @id")
                 cmd.Connection = Connnayan_hospital
                 With cmd.Parameters
@@ -273,11 +271,19 @@ Public Class frmMiscellenious
                 If Connnayan_hospital.State = ConnectionState.Closed Then
                     Connnayan_hospital.Open()
                 End If
+                ' Items store their group's name rather than its id, so they take the new name
+                ' first, matched by the name the group row still holds.
+                Dim cmdItems As New SqlCeCommand("UPDATE m_miscellaneous_items SET group_name = @group_name where group_name IN (select group_name from m_miscellaneous_group where id = @id)", Connnayan_hospital)
+                cmdItems.Parameters.AddWithValue("@group_name", txtGroupName.Text)
+                cmdItems.Parameters.AddWithValue("@id", txt_G_Record_ID.Text)
+                cmdItems.ExecuteNonQuery()
                 cmd.ExecuteNonQuery()
                 Connnayan_hospital.Close()
                 MsgBox("Record updated successfully.")
                 ClearAll(Me)
                 Refresh_LV()
+                ' The group combo is reloaded so the renamed group can be picked for items at once.
+                Fill_Combo_Single_Item(cmbGroupName, "group_name", "m_miscellaneous_group", "", Connnayan_hospital)
             End If
         Catch ex As Exception
             MsgBox(ex.Message + ex.ToString)

@@ -354,10 +354,14 @@ Public Class InventoryTests
         Click(f, "btn_Delete")
         Assert.That(Query("Select * from m_miscellaneous_items where item_code = 'CLK01'").Rows.Count, [Is].EqualTo(0))
 
+        Insert("m_miscellaneous_items", "group_name", "Contact Lens Kit", "serial", 1, "item_code", "CLK02", "item_name", "Lens Tweezer")
         PickRow(Ctl(f, "lstGropNames"), 1, "Contact Lens Kit")
         Ctl(f, "txtGroupName").Text = "Contact Lens Kits"
         Click(f, "btn_G_Edit")
         Assert.That(Value("Select allow_sale from m_miscellaneous_group where group_name = 'Contact Lens Kits'"), [Is].EqualTo("Yes"))
+        Ctl(f, "cmbGroupName").Text = "Contact Lens Kits"
+        Assert.That(Ctl(f, "cmbGroupName").Text, [Is].EqualTo("Contact Lens Kits"))
+        Assert.That(Listed(Ctl(f, "lstGroupItems"), 3, "CLK02"), [Is].True)
         PickRow(Ctl(f, "lstGropNames"), 1, "Contact Lens Kits")
         Click(f, "btn_G_Delete")
         Assert.That(Query("Select * from m_miscellaneous_group where group_name like 'Contact Lens Kit%'").Rows.Count, [Is].EqualTo(0))
