@@ -109,9 +109,9 @@ Public Class frmDashboard_01
         Dim dt_Temp As DataTable = dv.ToTable(True, "Optomiest Name")
 
         For i As Integer = 0 To dt_Temp.Rows.Count - 1
-            Dim cnt As Integer = (From r As DataRow In dt_Optometrist Where r.Field(Of String)("Optomiest Name") = dt_Temp.Rows(i)(0) Select r).ToList.Count
+            Dim cnt As Integer = (From r As DataRow In dt_Optometrist Where r("Optomiest Name").Equals(dt_Temp.Rows(i)(0)) Select r).ToList.Count
             Dim lsv(1) As String
-            lsv(0) = dt_Temp.Rows(i)(0)
+            lsv(0) = dt_Temp.Rows(i)(0).ToString
             lsv(1) = cnt
             Dim lvi As New ListViewItem(lsv)
             UC_Panel.lv.Items.Add(lvi)
@@ -119,8 +119,8 @@ Public Class frmDashboard_01
     End Sub
     ''' <summary>
     ''' Builds one row per distinct value of Doctor_Field_Name, with the number of query rows
-    ''' holding it; rows A, A, B give A 2 and B 1. The column must be text, since Field(Of String)
-    ''' throws on other types. Columns are added, not replaced, so Clear must run first.
+    ''' holding it; rows A, A, B give A 2 and B 1, and rows without a value count under a blank
+    ''' name. Columns are added, not replaced, so Clear must run first.
     ''' </summary>
     Sub Count_Records(ByVal UC_Panel As ucPanel, ByVal Heading As String, ByVal SQL As String, ByVal Doctor_Field_Name As String)
         UC_Panel.Heading = Heading
@@ -132,9 +132,9 @@ Public Class frmDashboard_01
         Dim dt_Temp As DataTable = dv.ToTable(True, Doctor_Field_Name)
 
         For i As Integer = 0 To dt_Temp.Rows.Count - 1
-            Dim count As Integer = (From r As DataRow In dt Where r.Field(Of String)(Doctor_Field_Name) = dt_Temp.Rows(i)(0) Select r).ToList.Count
+            Dim count As Integer = (From r As DataRow In dt Where r(Doctor_Field_Name).Equals(dt_Temp.Rows(i)(0)) Select r).ToList.Count
             Dim lsv(1) As String
-            lsv(0) = dt_Temp.Rows(i)(0)
+            lsv(0) = dt_Temp.Rows(i)(0).ToString
             lsv(1) = count
             Dim lvi As New ListViewItem(lsv)
             UC_Panel.lv.Items.Add(lvi)
@@ -154,9 +154,9 @@ Public Class frmDashboard_01
             ' Value_Field_Name must be an Int32 column, and the sum throws OverflowException if a
             ' group exceeds the Int32 range. Example: amounts 100 and 250 for one Item Type show
             ' 350.
-            Dim count As Integer = (From r As DataRow In dt Where r.Field(Of String)(Field_Name) = dt_Temp.Rows(i)(0) Select r.Field(Of Int32)(Value_Field_Name)).Sum
+            Dim count As Integer = (From r As DataRow In dt Where r(Field_Name).Equals(dt_Temp.Rows(i)(0)) Select r.Field(Of Int32)(Value_Field_Name)).Sum
             Dim lsv(1) As String
-            lsv(0) = dt_Temp.Rows(i)(0)
+            lsv(0) = dt_Temp.Rows(i)(0).ToString
             lsv(1) = count
             Dim lvi As New ListViewItem(lsv)
             UC_Panel.lv.Items.Add(lvi)
@@ -201,7 +201,7 @@ Public Class frmDashboard_01
             Dim dt_Temp As DataTable = dv.ToTable(True, Field_Name)
 
             For i As Integer = 0 To dt_Temp.Rows.Count - 1
-                Dim dt_First As DataTable = (dt.Select("[" & Field_Name & "] = '" & dt_Temp.Rows(i)(0) & "'")).CopyToDataTable
+                Dim dt_First As DataTable = (dt.Select("[" & Field_Name & "] = '" & dt_Temp.Rows(i)(0).ToString.Replace("'", "''") & "'")).CopyToDataTable
                 ' This loop and the one over I_S rebuild the same groups once per source row, so
                 ' identical rows are added to dtf several times. The Distinct below reduces them
                 ' to one.
@@ -210,7 +210,7 @@ Public Class frmDashboard_01
                     Dim dt_First_Temp As DataTable = dt_First_Value.ToTable(True, ar(0))
 
                     For If_Count As Integer = 0 To dt_First_Temp.Rows.Count - 1
-                        Dim dt_Second As DataTable = (dt_First.Select("[" & ar(0) & "] = '" & dt_First_Temp.Rows(If_Count)(0) & "'")).CopyToDataTable
+                        Dim dt_Second As DataTable = (dt_First.Select("[" & ar(0) & "] = '" & dt_First_Temp.Rows(If_Count)(0).ToString.Replace("'", "''") & "'")).CopyToDataTable
 
                         For I_S As Integer = 0 To dt_Second.Rows.Count - 1
                             Dim dt_Second_Value As DataView = dt_Second.DefaultView
@@ -350,10 +350,11 @@ Public Class frmDashboard_01
         End With
     End Sub
     ''' <summary>
-    ''' Tables are keyed by panel heading. A table left from an earlier click with the same heading
-    ''' must be removed first, because adding a second table with that name throws.
+    ''' Tables are keyed by panel heading. Tables of an earlier page are cleared first, so Send mails
+    ''' only the page shown; adding a second table with the same heading would throw.
     ''' </summary>
     Sub Prepare_DS()
+        ds.Tables.Clear()
         If ds.Tables.Contains(UcPanel1.Heading) Then
             ds.Tables.Remove(UcPanel1.Heading)
         End If

@@ -165,7 +165,7 @@ Public Class AdminScreenTests
         Assert.That(Messages, [Is].EqualTo({"Done"}))
         Dim mails = MailsTo("dashboard@hospital.example")
         Assert.That(mails.Count, [Is].EqualTo(before + 1))
-        Assert.That(mails.Last(), Does.Contain("Phaco"))
+        Assert.That(mails.Last(), Does.Contain("Phaco").And.Not.Contain("Employees Attendance Report").And.Not.Contain("Step I - Reception"))
 
         ' "This Month" counts today's patients; a page over a day without bills stays empty.
         f.cmbReportFor.Text = "This Month"
@@ -186,6 +186,19 @@ Public Class AdminScreenTests
         f.btnHome.PerformClick()
         Pump()
         Assert.That(f.UcPanel3.lv.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Review").SubItems(2).Text, [Is].EqualTo("1"))
+
+        ' A patient without referrer or occupation counts under a blank name; an item whose type
+        ' and name hold an apostrophe shows in the item-wise report.
+        Insert("t_patient", "enquiry_date", Now, "mrd_no", "MRD4", "patient_name", "Deepa")
+        f.btnSalesPerson.PerformClick()
+        Pump()
+        Assert.That(f.UcPanel1.lv.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "").SubItems(1).Text, [Is].EqualTo("1"))
+        Insert("t_billing_items", "bill_date", Now, "invoice_no", "INV2", "mrd_no", "MRD1", "patient_name", "Asha", "item_type", "Doctor's Fee",
+               "particular", "Dr. O'Brien Review", "rate", 500, "quantity", 1, "amount", 500)
+        f.btnReportPageIV.PerformClick()
+        Pump()
+        Assert.That(Listed(f.UcPanel2.lv, 2, "Dr. O'Brien Review"), [Is].True)
+        Assert.That(Messages, [Is].EqualTo({"Done"}))
     End Sub
 
 End Class
