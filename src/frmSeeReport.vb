@@ -30,8 +30,11 @@ Public Class frmSeeReport
         ' stay on screen.
         If lv_t_patient.SelectedItems.Count <> 0 Then
             ' lvParm is rebuilt on every pick. The rest of the form reads it by position: 0 report
-            ' name, 1 MRD no, 2 date, 3 patient name, 4 invoice no. Adding or reordering rows
-            ' shifts every reader.
+            ' name, 1 MRD no, 2 date, 3 patient name, 4 invoice no, then for the registration slip
+            ' 5 particular, 6 rate, 7 discount, 8 advance, 9 due, 10 payment mode (from the
+            ' visit's package columns; a registration stores no discount, so the due is rate minus
+            ' advance, as frmPatientEntry shows a reloaded visit). Adding or reordering rows shifts
+            ' every reader.
             lvParm.Items.Clear()
             Dim SI As Integer
             With lv_t_patient.SelectedItems(0)
@@ -42,6 +45,12 @@ Public Class frmSeeReport
                 Fill_lvParm(2, "Date", dtpDate.Value.ToString("dd MMM yyyy", System.Globalization.CultureInfo.InvariantCulture))
                 Fill_lvParm(3, "Patient Name", .SubItems(7).Text)
                 Fill_lvParm(4, "Invoice No", "")
+                Fill_lvParm(5, "Particular", .SubItems(24).Text)
+                Fill_lvParm(6, "Rate", Val(.SubItems(25).Text))
+                Fill_lvParm(7, "Discount", 0)
+                Fill_lvParm(8, "Advance", Val(.SubItems(26).Text))
+                Fill_lvParm(9, "Due", Val(.SubItems(25).Text) - Val(.SubItems(26).Text))
+                Fill_lvParm(10, "Payment Mode", .SubItems(27).Text)
 
                 ' MRD no and date are read back from lvParm rows 1 and 2, which were written just
                 ' above.

@@ -351,6 +351,9 @@ Public Class PatientFlowTests
         PickRow(f.lv_t_patient, 6, "MRD-1501")
         Assert.That(f.txtPatientName.Text, [Is].EqualTo("Ira Sen"))
         Dim viewer As Control = f.ReportViewer1.Controls(0)
+        ' Right after the pick, Print Report shows the registration slip.
+        f.btnPrint.PerformClick() : Pump()
+        Assert.That(viewer.Text, Does.Contain("particular: DOCTORS CHECK UP").And.Contain("Rate: 200").And.Contain("Due: 200").And.Contain("payment_mode: CASH"))
         f.cmbReport.Text = "Optomiest Report"
         f.btnSeeReport.PerformClick() : Pump()
         Assert.That(viewer.Text, Does.Contain("t_optom_1: 1 row(s)").And.Contain("Dr. Sample Optometrist"))
