@@ -51,7 +51,7 @@ Public Class addpdf
                 End While
                 Dim form As iTextSharp.text.pdf.PRAcroForm = reader.AcroForm
                 If form IsNot Nothing AndAlso writer IsNot Nothing Then
-                    writer.Close()
+                    writer.CopyAcroForm(reader)
 
                 End If
                 I += 1

@@ -44,26 +44,29 @@ Public Class ReportTests
         Dim dir As String = ScratchFolder()
         Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Dim files As New List(Of String)
-        For Each pages In {2, 3, 1, 4}
+        ' The fifth file has a form field.
+        For Each pages In {2, 3, 1, 4, 1}
             Dim name As String = Path.Combine(dir, files.Count & ".pdf")
             Using stream As New FileStream(name, FileMode.Create)
                 Dim doc As New iTextSharp.text.Document()
-                iTextSharp.text.pdf.PdfWriter.GetInstance(doc, stream)
+                Dim w = iTextSharp.text.pdf.PdfWriter.GetInstance(doc, stream)
                 doc.Open()
                 For p As Integer = 1 To pages
                     doc.NewPage()
                     doc.Add(New iTextSharp.text.Paragraph("page " & p))
                 Next
+                If files.Count = 4 Then w.AddAnnotation(New iTextSharp.text.pdf.TextField(w, New iTextSharp.text.Rectangle(50, 700, 250, 720), "name").GetTextField())
                 doc.Close()
             End Using
             files.Add(name)
         Next
 
-        ' Two joins in one run of the screen: the second overwrites the first's Output.pdf.
+        ' Three joins in one run of the screen: each overwrites the previous Output.pdf. The third
+        ' starts with the file that has a form.
         Dim f As New addpdf()
         f.Show()
         Dim output As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "Output.pdf")
-        For Each pick In {({files(0), files(1)}, 5), ({files(1), files(2), files(3)}, 8)}
+        For Each pick In {({files(0), files(1)}, 5), ({files(1), files(2), files(3)}, 8), ({files(4), files(0)}, 3)}
             f.ListBox1.Items.Clear()
             f.ListBox1.Items.AddRange(pick.Item1)
             Assert.That(HandedToBrowser(AddressOf f.Button2.PerformClick), [Is].EqualTo({output}))
