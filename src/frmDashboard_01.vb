@@ -351,28 +351,10 @@ Public Class frmDashboard_01
     End Sub
     ''' <summary>
     ''' Tables are keyed by panel heading. Tables of an earlier page are cleared first, so Send mails
-    ''' only the page shown; adding a second table with the same heading would throw.
+    ''' only the page shown and no heading is added twice, which would throw.
     ''' </summary>
     Sub Prepare_DS()
         ds.Tables.Clear()
-        If ds.Tables.Contains(UcPanel1.Heading) Then
-            ds.Tables.Remove(UcPanel1.Heading)
-        End If
-        If ds.Tables.Contains(UcPanel2.Heading) Then
-            ds.Tables.Remove(UcPanel2.Heading)
-        End If
-        If ds.Tables.Contains(UcPanel3.Heading) Then
-            ds.Tables.Remove(UcPanel3.Heading)
-        End If
-        If ds.Tables.Contains(UcPanel4.Heading) Then
-            ds.Tables.Remove(UcPanel4.Heading)
-        End If
-        If ds.Tables.Contains(UcPanel5.Heading) Then
-            ds.Tables.Remove(UcPanel5.Heading)
-        End If
-        If ds.Tables.Contains(UcPanel6.Heading) Then
-            ds.Tables.Remove(UcPanel6.Heading)
-        End If
         ds.Tables.Add(Create_DT(UcPanel1))
         ds.Tables.Add(Create_DT(UcPanel2))
         ds.Tables.Add(Create_DT(UcPanel3))
